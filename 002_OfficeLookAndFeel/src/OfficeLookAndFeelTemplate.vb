@@ -1,0 +1,3 @@
+Partial Public Class OfficeLookAndFeelTemplate
+    Inherits GrapeCity.Win.MultiRow.Template
+End Class

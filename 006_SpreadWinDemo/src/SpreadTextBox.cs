@@ -1,0 +1,45 @@
+using System;
+using System.Drawing;
+using System.Windows.Forms;
+using FarPoint.Win.Spread;
+using FarPoint.Win.Spread.DrawingSpace;
+
+public class SpreadTextBox : TextBox, IEmbeddedControlSupport
+{
+	public SpreadTextBox()
+	{
+		this.TextChanged += new EventHandler(Me_TextChanged);
+	}
+	private Moving _moving;
+	private ChildActivationPolicy _activation = ChildActivationPolicy.DblClick;
+	public virtual ChildActivationPolicy ActivationPolicy
+	{
+		get	{return _activation;}
+		set	{}
+	}
+
+	public virtual Moving CanMove
+	{
+		get	{return _moving;}
+		set	{_moving = value;}
+	}
+	private Sizing _sizing;
+	public virtual Sizing CanSize
+	{
+		get	{return _sizing;}
+		set	{_sizing = value;}
+	}
+	public void ControlPaint(Graphics g, Rectangle r, FarPoint.Win.Spread.Appearance appearance, object value, bool isSelected, bool isLocked, float zoomFactor)
+	{
+		Region oldClip;
+		oldClip = g.Clip;
+		g.SetClip(r, System.Drawing.Drawing2D.CombineMode.Intersect);
+		g.FillRectangle(new SolidBrush(this.BackColor),r);
+		g.DrawString(this.Text, this.Font,new SolidBrush(this.ForeColor), r.X, r.Y);
+		g.SetClip(oldClip, System.Drawing.Drawing2D.CombineMode.Replace);
+	}
+	public void Me_TextChanged(object sender, EventArgs e)
+	{
+		this.BackColor = Color.Beige;
+	}
+}

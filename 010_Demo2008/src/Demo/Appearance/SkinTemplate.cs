@@ -1,0 +1,291 @@
+using System.ComponentModel;
+using System.Drawing;
+using System.Windows.Forms;
+using GrapeCity.Win.MultiRow;
+
+namespace Demo.Appearance
+{
+    [ToolboxItem(true)]
+    public sealed class SkinTemplate : Template
+    {
+        private IContainer components;
+        private ColumnHeaderSection columnHeaderSection1;
+        private TextBoxCell textBoxCell1;
+        private ColumnHeaderCell columnHeaderCell1;
+        private ColumnHeaderCell columnHeaderCell2;
+        private ColumnHeaderCell columnHeaderCell3;
+        private ColumnHeaderCell columnHeaderCell4;
+        private ColumnHeaderCell columnHeaderCell5;
+        private ColumnHeaderCell columnHeaderCell6;
+        private CornerHeaderCell cornerHeaderCell1;
+        private TextBoxCell textBoxCell2;
+        private TextBoxCell textBoxCell3;
+        private NumericUpDownCell numericUpDownCell1;
+        private ComboBoxCell comboBoxCell1;
+        private ColumnHeaderCell columnHeaderCell7;
+        private ColumnHeaderCell columnHeaderCell8;
+        private TextBoxCell textBoxCell4;
+        private TextBoxCell textBoxCell5;
+        private DateTimePickerCell textBoxCell6;
+        private RowHeaderCell rowHeaderCell1;
+
+        public SkinTemplate()
+        {
+            InitializeComponent();
+        }
+
+        protected override void Dispose(bool disposing)
+        {
+            if ((disposing) && (components != null))
+                components.Dispose();
+            base.Dispose(disposing);
+        }
+
+        private void InitializeComponent()
+        {
+            CellStyle cellStyle1 = new CellStyle();
+            CellStyle cellStyle2 = new CellStyle();
+            CellStyle cellStyle3 = new CellStyle();
+            Border border2 = new Border();
+            CellStyle cellStyle4 = new CellStyle();
+            Border border3 = new Border();
+            this.columnHeaderSection1 = new ColumnHeaderSection();
+            this.cornerHeaderCell1 = new CornerHeaderCell();
+            this.columnHeaderCell1 = new ColumnHeaderCell();
+            this.columnHeaderCell2 = new ColumnHeaderCell();
+            this.columnHeaderCell3 = new ColumnHeaderCell();
+            this.columnHeaderCell4 = new ColumnHeaderCell();
+            this.columnHeaderCell5 = new ColumnHeaderCell();
+            this.columnHeaderCell6 = new ColumnHeaderCell();
+            this.columnHeaderCell7 = new ColumnHeaderCell();
+            this.columnHeaderCell8 = new ColumnHeaderCell();
+            this.textBoxCell1 = new TextBoxCell();
+            this.textBoxCell2 = new TextBoxCell();
+            this.textBoxCell3 = new TextBoxCell();
+            this.numericUpDownCell1 = new NumericUpDownCell();
+            this.comboBoxCell1 = new ComboBoxCell();
+            this.textBoxCell4 = new TextBoxCell();
+            this.textBoxCell5 = new TextBoxCell();
+            this.rowHeaderCell1 = new RowHeaderCell();
+            this.textBoxCell6 = new DateTimePickerCell();
+            ((Section)(this.Row)).Cells.Add(this.rowHeaderCell1);
+            ((Section)(this.Row)).Cells.Add(this.textBoxCell1);
+            ((Section)(this.Row)).Cells.Add(this.textBoxCell2);
+            ((Section)(this.Row)).Cells.Add(this.comboBoxCell1);
+            ((Section)(this.Row)).Cells.Add(this.textBoxCell3);
+            ((Section)(this.Row)).Cells.Add(this.numericUpDownCell1);
+            ((Section)(this.Row)).Cells.Add(this.textBoxCell6);
+            ((Section)(this.Row)).Cells.Add(this.textBoxCell4);
+            ((Section)(this.Row)).Cells.Add(this.textBoxCell5);
+            this.Row.Height = 42;
+            ((Section)(this.columnHeaderSection1)).Cells.Add(this.cornerHeaderCell1);
+            ((Section)(this.columnHeaderSection1)).Cells.Add(this.columnHeaderCell1);
+            ((Section)(this.columnHeaderSection1)).Cells.Add(this.columnHeaderCell2);
+            ((Section)(this.columnHeaderSection1)).Cells.Add(this.columnHeaderCell3);
+            ((Section)(this.columnHeaderSection1)).Cells.Add(this.columnHeaderCell4);
+            ((Section)(this.columnHeaderSection1)).Cells.Add(this.columnHeaderCell5);
+            ((Section)(this.columnHeaderSection1)).Cells.Add(this.columnHeaderCell6);
+            ((Section)(this.columnHeaderSection1)).Cells.Add(this.columnHeaderCell7);
+            ((Section)(this.columnHeaderSection1)).Cells.Add(this.columnHeaderCell8);
+            ((Section)(this.columnHeaderSection1)).Height = 51;
+            this.columnHeaderSection1.Name = "columnHeaderSection1";
+            this.cornerHeaderCell1.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
+            this.cornerHeaderCell1.Location = new System.Drawing.Point(0, 0);
+            this.cornerHeaderCell1.Name = "cornerHeaderCell1";
+            this.cornerHeaderCell1.Size = new System.Drawing.Size(50, 50);
+            this.cornerHeaderCell1.TabIndex = 8;
+            this.cornerHeaderCell1.UseVisualStyleBackColor = false;
+            this.columnHeaderCell1.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
+            this.columnHeaderCell1.GutterStyles = GutterStyles.None;
+            this.columnHeaderCell1.Location = new System.Drawing.Point(50, 0);
+            this.columnHeaderCell1.Name = "columnHeaderCell1";
+            this.columnHeaderCell1.Size = new System.Drawing.Size(135, 25);
+            this.columnHeaderCell1.TabIndex = 0;
+            this.columnHeaderCell1.UseVisualStyleBackColor = false;
+            this.columnHeaderCell1.Value = "UserName";
+            this.columnHeaderCell2.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
+            this.columnHeaderCell2.GutterStyles = GutterStyles.None;
+            this.columnHeaderCell2.Location = new System.Drawing.Point(50, 25);
+            this.columnHeaderCell2.Name = "columnHeaderCell2";
+            this.columnHeaderCell2.Size = new System.Drawing.Size(135, 25);
+            this.columnHeaderCell2.TabIndex = 1;
+            this.columnHeaderCell2.UseVisualStyleBackColor = false;
+            this.columnHeaderCell2.Value = "Initials";
+            this.columnHeaderCell3.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
+            this.columnHeaderCell3.GutterStyles = GutterStyles.None;
+            this.columnHeaderCell3.Location = new System.Drawing.Point(185, 0);
+            this.columnHeaderCell3.Name = "columnHeaderCell3";
+            this.columnHeaderCell3.Size = new System.Drawing.Size(100, 50);
+            this.columnHeaderCell3.TabIndex = 2;
+            this.columnHeaderCell3.UseVisualStyleBackColor = false;
+            this.columnHeaderCell3.Value = "Gender";
+            this.columnHeaderCell4.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
+            this.columnHeaderCell4.GutterStyles = GutterStyles.None;
+            this.columnHeaderCell4.Location = new System.Drawing.Point(285, 0);
+            this.columnHeaderCell4.Name = "columnHeaderCell4";
+            this.columnHeaderCell4.Size = new System.Drawing.Size(100, 25);
+            this.columnHeaderCell4.TabIndex = 3;
+            this.columnHeaderCell4.UseVisualStyleBackColor = false;
+            this.columnHeaderCell4.Value = "Company";
+            this.columnHeaderCell5.FlatAppearance.MouseDownBackColor = System.Drawing.Color.Cyan;
+            this.columnHeaderCell5.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(192, 255, 255);
+            this.columnHeaderCell5.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
+            this.columnHeaderCell5.GutterStyles = GutterStyles.None;
+            this.columnHeaderCell5.Location = new System.Drawing.Point(285, 25);
+            this.columnHeaderCell5.Name = "columnHeaderCell5";
+            this.columnHeaderCell5.Size = new System.Drawing.Size(80, 25);
+            this.columnHeaderCell5.TabIndex = 4;
+            this.columnHeaderCell5.UseVisualStyleBackColor = false;
+            this.columnHeaderCell5.Value = "Department";
+            this.columnHeaderCell6.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
+            this.columnHeaderCell6.GutterStyles = GutterStyles.None;
+            this.columnHeaderCell6.Location = new System.Drawing.Point(385, 0);
+            this.columnHeaderCell6.Name = "columnHeaderCell6";
+            this.columnHeaderCell6.Size = new System.Drawing.Size(110, 25);
+            this.columnHeaderCell6.TabIndex = 5;
+            this.columnHeaderCell6.UseVisualStyleBackColor = false;
+            this.columnHeaderCell6.Value = "EmployedDate";
+            this.columnHeaderCell7.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
+            this.columnHeaderCell7.GutterStyles = GutterStyles.None;
+            this.columnHeaderCell7.Location = new System.Drawing.Point(385, 25);
+            this.columnHeaderCell7.Name = "columnHeaderCell7";
+            this.columnHeaderCell7.Size = new System.Drawing.Size(210, 25);
+            this.columnHeaderCell7.TabIndex = 6;
+            this.columnHeaderCell7.UseVisualStyleBackColor = false;
+            this.columnHeaderCell7.Value = "Address";
+            this.columnHeaderCell8.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
+            this.columnHeaderCell8.GutterStyles = GutterStyles.None;
+            this.columnHeaderCell8.Location = new System.Drawing.Point(495, 0);
+            this.columnHeaderCell8.Name = "columnHeaderCell8";
+            this.columnHeaderCell8.Size = new System.Drawing.Size(100, 25);
+            this.columnHeaderCell8.TabIndex = 7;
+            this.columnHeaderCell8.UseVisualStyleBackColor = false;
+            this.columnHeaderCell8.Value = "PhoneNo";
+            this.textBoxCell1.DataField = "UserName";
+            this.textBoxCell1.Location = new System.Drawing.Point(50, 0);
+            this.textBoxCell1.Name = "textBoxCell1";
+            this.textBoxCell1.Size = new System.Drawing.Size(135, 21);
+            this.textBoxCell1.TabIndex = 0;
+            this.textBoxCell2.DataField = "Initials";
+            this.textBoxCell2.Location = new System.Drawing.Point(50, 21);
+            this.textBoxCell2.Name = "textBoxCell2";
+            this.textBoxCell2.Size = new System.Drawing.Size(135, 21);
+            this.textBoxCell2.TabIndex = 1;
+            this.textBoxCell3.DataField = "Company";
+            this.textBoxCell3.Location = new System.Drawing.Point(285, 0);
+            this.textBoxCell3.Name = "textBoxCell3";
+            this.textBoxCell3.Size = new System.Drawing.Size(100, 21);
+            this.textBoxCell3.TabIndex = 3;
+            this.numericUpDownCell1.DataField = "Department";
+            this.numericUpDownCell1.Location = new System.Drawing.Point(285, 21);
+            this.numericUpDownCell1.Minimum = new decimal(new int[] {
+            0,
+            0,
+            0,
+            0});
+            this.numericUpDownCell1.Name = "numericUpDownCell1";
+            this.numericUpDownCell1.ShowSpinButton = GrapeCity.Win.MultiRow.CellButtonVisibility.ShowForCurrentCell;
+            cellStyle1.TextAlign = GrapeCity.Win.MultiRow.MultiRowContentAlignment.MiddleRight;
+            this.numericUpDownCell1.Style = cellStyle1;
+            this.numericUpDownCell1.TabIndex = 4;
+            this.comboBoxCell1.DataField = "Gender";
+            this.comboBoxCell1.Items.AddRange(new object[] {
+            "F",
+            "M"});
+            this.comboBoxCell1.Location = new System.Drawing.Point(185, 0);
+            this.comboBoxCell1.Name = "comboBoxCell1";
+            this.comboBoxCell1.ShowDropDownButton = GrapeCity.Win.MultiRow.CellButtonVisibility.ShowForCurrentCell;
+            this.comboBoxCell1.Size = new System.Drawing.Size(100, 42);
+            this.comboBoxCell1.TabIndex = 2;
+            this.textBoxCell4.DataField = "Address1";
+            this.textBoxCell4.Location = new System.Drawing.Point(385, 21);
+            this.textBoxCell4.Name = "textBoxCell4";
+            this.textBoxCell4.Size = new System.Drawing.Size(210, 21);
+            this.textBoxCell4.TabIndex = 6;
+            this.textBoxCell5.DataField = "PhoneNo";
+            this.textBoxCell5.Location = new System.Drawing.Point(495, 0);
+            this.textBoxCell5.Name = "textBoxCell5";
+            this.textBoxCell5.Size = new System.Drawing.Size(100, 21);
+            this.textBoxCell5.TabIndex = 7;
+            this.rowHeaderCell1.FlatStyle = System.Windows.Forms.FlatStyle.Flat;
+            this.rowHeaderCell1.Location = new System.Drawing.Point(0, 0);
+            this.rowHeaderCell1.Name = "rowHeaderCell1";
+            this.rowHeaderCell1.Size = new System.Drawing.Size(50, 42);
+            this.rowHeaderCell1.TabIndex = 8;
+            this.rowHeaderCell1.UseVisualStyleBackColor = false;
+            this.rowHeaderCell1.ValueFormat = "%1%";
+            this.textBoxCell6.DataField = "EmployedDate";
+            this.textBoxCell6.Location = new System.Drawing.Point(385, 0);
+            this.textBoxCell6.Name = "textBoxCell6";
+            this.textBoxCell6.ShowDropDownButton = GrapeCity.Win.MultiRow.CellButtonVisibility.ShowForCurrentCell;
+            this.textBoxCell6.Size = new System.Drawing.Size(110, 21);
+            cellStyle2.ImeMode = System.Windows.Forms.ImeMode.Off;
+            cellStyle2.TextAlign = GrapeCity.Win.MultiRow.MultiRowContentAlignment.MiddleRight;
+            this.textBoxCell6.Style = cellStyle2;
+            this.textBoxCell6.TabIndex = 5;
+            this.ColumnHeaders.AddRange(new GrapeCity.Win.MultiRow.ColumnHeaderSection[] {
+            this.columnHeaderSection1});
+            cellStyle3.BackColor = System.Drawing.SystemColors.Control;
+            cellStyle3.Border = border2;
+            cellStyle3.DisabledBackColor = System.Drawing.SystemColors.Control;
+            cellStyle3.DisabledForeColor = System.Drawing.SystemColors.GrayText;
+            cellStyle3.Font = new System.Drawing.Font("Microsoft Sans Serif", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(128)));
+            cellStyle3.ForeColor = System.Drawing.SystemColors.WindowText;
+            cellStyle3.Format = "";
+            cellStyle3.GradientDirection = GrapeCity.Win.MultiRow.GradientDirection.RightDown;
+            cellStyle3.GradientStyle = GrapeCity.Win.MultiRow.GradientStyle.None;
+            cellStyle3.ImageAlign = GrapeCity.Win.MultiRow.MultiRowContentAlignment.MiddleCenter;
+            cellStyle3.ImeMode = System.Windows.Forms.ImeMode.NoControl;
+            cellStyle3.ImeSentenceMode = GrapeCity.Win.MultiRow.ImeSentenceMode.Hiragana;
+            cellStyle3.LineAdjustment = GrapeCity.Win.MultiRow.LineAdjustment.Alphabetic;
+            cellStyle3.Margin = new System.Windows.Forms.Padding(0);
+            cellStyle3.Multiline = GrapeCity.Win.MultiRow.MultiRowTriState.True;
+            cellStyle3.Padding = new System.Windows.Forms.Padding(0);
+            cellStyle3.PatternColor = System.Drawing.SystemColors.WindowText;
+            cellStyle3.PatternStyle = GrapeCity.Win.MultiRow.MultiRowHatchStyle.None;
+            cellStyle3.SelectionBackColor = System.Drawing.SystemColors.Highlight;
+            cellStyle3.SelectionForeColor = System.Drawing.SystemColors.HighlightText;
+            cellStyle3.TextAdjustment = GrapeCity.Win.MultiRow.TextAdjustment.Height;
+            cellStyle3.TextAlign = GrapeCity.Win.MultiRow.MultiRowContentAlignment.MiddleLeft;
+            cellStyle3.TextAngle = 0F;
+            cellStyle3.TextEffect = GrapeCity.Win.MultiRow.TextEffect.Normal;
+            cellStyle3.TextImageRelation = GrapeCity.Win.MultiRow.MultiRowTextImageRelation.Overlay;
+            cellStyle3.TextIndent = 0;
+            cellStyle3.TextVertical = GrapeCity.Win.MultiRow.MultiRowTriState.False;
+            cellStyle3.UseCompatibleTextRendering = GrapeCity.Win.MultiRow.MultiRowTriState.False;
+            cellStyle3.WordWrap = GrapeCity.Win.MultiRow.MultiRowTriState.True;
+            this.ColumnHeadersDefaultHeaderCellStyle = cellStyle3;
+            cellStyle4.BackColor = System.Drawing.SystemColors.Control;
+            cellStyle4.Border = border3;
+            cellStyle4.DisabledBackColor = System.Drawing.SystemColors.Control;
+            cellStyle4.DisabledForeColor = System.Drawing.SystemColors.GrayText;
+            cellStyle4.Font = new System.Drawing.Font("Microsoft Sans Serif", 9F, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, ((byte)(128)));
+            cellStyle4.ForeColor = System.Drawing.SystemColors.WindowText;
+            cellStyle4.Format = "";
+            cellStyle4.GradientDirection = GrapeCity.Win.MultiRow.GradientDirection.RightDown;
+            cellStyle4.GradientStyle = GrapeCity.Win.MultiRow.GradientStyle.None;
+            cellStyle4.ImageAlign = GrapeCity.Win.MultiRow.MultiRowContentAlignment.MiddleCenter;
+            cellStyle4.ImeMode = System.Windows.Forms.ImeMode.NoControl;
+            cellStyle4.ImeSentenceMode = GrapeCity.Win.MultiRow.ImeSentenceMode.Hiragana;
+            cellStyle4.LineAdjustment = GrapeCity.Win.MultiRow.LineAdjustment.Alphabetic;
+            cellStyle4.Margin = new System.Windows.Forms.Padding(0);
+            cellStyle4.Multiline = GrapeCity.Win.MultiRow.MultiRowTriState.True;
+            cellStyle4.Padding = new System.Windows.Forms.Padding(0);
+            cellStyle4.PatternColor = System.Drawing.SystemColors.WindowText;
+            cellStyle4.PatternStyle = GrapeCity.Win.MultiRow.MultiRowHatchStyle.None;
+            cellStyle4.SelectionBackColor = System.Drawing.SystemColors.Highlight;
+            cellStyle4.SelectionForeColor = System.Drawing.SystemColors.HighlightText;
+            cellStyle4.TextAdjustment = GrapeCity.Win.MultiRow.TextAdjustment.Height;
+            cellStyle4.TextAlign = GrapeCity.Win.MultiRow.MultiRowContentAlignment.MiddleLeft;
+            cellStyle4.TextAngle = 0F;
+            cellStyle4.TextEffect = GrapeCity.Win.MultiRow.TextEffect.Normal;
+            cellStyle4.TextImageRelation = GrapeCity.Win.MultiRow.MultiRowTextImageRelation.Overlay;
+            cellStyle4.TextIndent = 0;
+            cellStyle4.TextVertical = GrapeCity.Win.MultiRow.MultiRowTriState.False;
+            cellStyle4.UseCompatibleTextRendering = GrapeCity.Win.MultiRow.MultiRowTriState.False;
+            cellStyle4.WordWrap = GrapeCity.Win.MultiRow.MultiRowTriState.True;
+            this.RowsDefaultHeaderCellStyle = cellStyle4;
+            this.Width = 595;
+        }
+    }
+}

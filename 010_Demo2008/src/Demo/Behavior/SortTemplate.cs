@@ -1,0 +1,10 @@
+namespace Demo.Behavior
+{
+    public sealed partial class SortTemplate
+    {
+        public SortTemplate()
+        {
+            InitializeComponent();
+        }
+    }
+}

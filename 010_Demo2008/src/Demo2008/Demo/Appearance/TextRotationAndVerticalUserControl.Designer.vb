@@ -1,0 +1,55 @@
+Namespace Demo2008.Demo.Appearance
+Partial Class TextRotationAndVerticalUserControl
+    Inherits DemoBaseUserControl
+
+
+    #Region "コード ジェネレーターで生成されたコード"
+
+    'ユーザー コントロール ( UserControl ) をオーバーライドして、コンポーネント一覧をクリーンアップします。
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        If disposing AndAlso components IsNot Nothing Then
+            components.Dispose()
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'Windows フォーム デザイナーで必要です。
+    Private components As System.ComponentModel.IContainer
+
+    'メモ: 以下のプロシージャは Windows フォーム デザイナーで必要です。
+    'Windows フォーム デザイナーを使用して変更できます。  
+    'コード エディターを使って変更しないでください。
+    Private gcMultiRow1 As GrapeCity.Win.MultiRow.GcMultiRow
+    Private Sub InitializeComponent()
+        Me.gcMultiRow1 = New GrapeCity.Win.MultiRow.GcMultiRow()
+        Me.panelMain.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'panelMain
+        '
+        Me.panelMain.Controls.Add(Me.gcMultiRow1)
+        '
+        'gcMultiRow1
+        '
+        Me.gcMultiRow1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.gcMultiRow1.Location = New System.Drawing.Point(0, 0)
+        Me.gcMultiRow1.Name = "gcMultiRow1"
+        Me.gcMultiRow1.Size = New System.Drawing.Size(666, 403)
+        Me.gcMultiRow1.TabIndex = 0
+        Me.gcMultiRow1.Text = "gcMultiRow1"
+        '
+        'TextRotationAndVerticalUserControl
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.Description = "Displays various text display styles including TextEffect, TextAngle etc."
+        Me.Name = "TextRotationAndVerticalUserControl"
+        Me.Title = "Text Rotation and Vertical"
+        Me.panelMain.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+
+#End Region
+
+End Class
+End Namespace

@@ -1,0 +1,4 @@
+Partial Public Class Tax1040Template
+    Inherits GrapeCity.Win.MultiRow.Template
+
+End Class
