@@ -30,7 +30,7 @@ namespace valmeNia
 		{
 			DataSet objDataSetOrders = new DataSet();
 
-			if (DatabaseToUse() == DatabaseEnum.ACCESS )
+			if (DatabaseToUse() == DBType.Access )
 			{
 				strSql= "Select EmployeeID, FirstName + ' ' + LastName as fpName from Employees";
 
@@ -138,7 +138,7 @@ namespace valmeNia
 			DataSet objDataSetOrders = new DataSet();
 			int strOrderID;
 
-			if (DatabaseToUse() == DatabaseEnum.ACCESS )
+			if (DatabaseToUse() == DBType.Access )
 			{
 				strSql = "Insert Into Orders (";
 				strSql = strSql + "CustomerID,SalesPerson,OrderDate,ShipMethod,Freight,ShipCompany,ShipName,ShipAddress,ShipAddress2,ShipCity,ShipRegion,ShipPostalCode,ShipCountry,ShipPhone,BillCompany,BillName,BillAddress,BillAddress2,BillCity,BillRegion,BillPostalCode,BillCountry,BillPhone,PaymentMethod,PaymentNumber,CardExpDate,CardholderName,OrderSubTotal,OrderTotal,AmtPaid,BalanceDue,OrderTax";
@@ -405,7 +405,7 @@ namespace valmeNia
 		{
 			DataSet objDataSetOrders = new DataSet();
   
-			if (DatabaseToUse() == DatabaseEnum.ACCESS )
+			if (DatabaseToUse() == DBType.Access )
 			{
 				strSql = "UPDATE Orders Set ";
 				strSql = strSql + "SalesPerson = ?,";
@@ -640,7 +640,7 @@ namespace valmeNia
 		{
 			DataSet objDataSetOrders = new DataSet();
 
-			if (DatabaseToUse() == DatabaseEnum.ACCESS )
+			if (DatabaseToUse() == DBType.Access )
 			{
 
 				strSql = "Insert Into OrderDetails (";
@@ -746,7 +746,7 @@ namespace valmeNia
 		{
 			DataSet objDataSetOrders = new DataSet();
 
-			if (DatabaseToUse() == DatabaseEnum.ACCESS )
+			if (DatabaseToUse() == DBType.Access )
 			{
 				strSql = "DELETE  from OrderDetails where OrderNum = " + OrderNum;
 				//first create an ODBC connection object 
@@ -817,7 +817,7 @@ namespace valmeNia
 		{
 			DataSet objDataSetOrders = new DataSet();
 
-			if (DatabaseToUse() == DatabaseEnum.ACCESS )
+			if (DatabaseToUse() == DBType.Access )
 			{
 				strSql = "Select * from Orders as ORD INNER JOIN OrderDetails as ORDDET on ORD.orderid=ORDDET.ordernum where OrderID= " + OrderNum;
 

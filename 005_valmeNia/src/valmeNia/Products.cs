@@ -19,7 +19,7 @@ namespace valmeNia
 		public DataTable GetProduct(int productID) 
 		{
 			DataSet ds = new DataSet();
-			if (DatabaseToUse() == WhichDatabase.Access) 
+			if (DatabaseToUse() == DBType.Access) 
 			{
 				strSql = "Select * from Products where productID = ?";
 				OleDbConnection conn = new OleDbConnection(connectionString);
@@ -68,7 +68,7 @@ namespace valmeNia
 		public DataTable GetProducts() 
 		{
 			DataSet ds = new DataSet();
-			if (DatabaseToUse() == WhichDatabase.Access) 
+			if (DatabaseToUse() == DBType.Access) 
 			{
 				strSql = "Select * from Products";
 				OleDbConnection conn = new OleDbConnection(connectionString);
@@ -113,7 +113,7 @@ namespace valmeNia
 		public DataTable GetProductsbySubCategory(int subCategoryID)
 		{
 			DataSet ds = new DataSet();
-			if (DatabaseToUse() == WhichDatabase.Access) 
+			if (DatabaseToUse() == DBType.Access) 
 			{
 				strSql = "Select * from Products where subCategoryID = ?";
 				OleDbConnection conn = new OleDbConnection(connectionString);
@@ -162,7 +162,7 @@ namespace valmeNia
 		public DataTable GetProductsbyVendor(int vendorID)
 		{
 			DataSet ds = new DataSet();
-			if (DatabaseToUse() == WhichDatabase.Access) 
+			if (DatabaseToUse() == DBType.Access) 
 			{
 				strSql = "Select * from Products where vendorID = ?";
 				OleDbConnection conn = new OleDbConnection(connectionString);
@@ -212,7 +212,7 @@ namespace valmeNia
 		{
 			DataSet ds = new DataSet();
 
-			if (DatabaseToUse() == WhichDatabase.Access) 
+			if (DatabaseToUse() == DBType.Access) 
 			{
 				strSql = "Select ";
 				strSql += "P.ProductID, P.ImageLink, V.Company,P.Product,P.Description, P.VintageYear, P.Price, P.QtyInStock, ";

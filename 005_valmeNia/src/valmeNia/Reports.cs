@@ -19,7 +19,7 @@ namespace valmeNia
 		{
 			DataSet ds = new DataSet();
 
-			if (DatabaseToUse() == WhichDatabase.Access) 
+			if (DatabaseToUse() == DBType.Access) 
 			{
 				strSql = "Select OrderDate, OrderSubtotal, Freight, OrderTax," +
 					"OrderTotal from Orders where OrderDate between ? and ? Order By OrderDate ASC;";
@@ -74,7 +74,7 @@ namespace valmeNia
 		{
 			DataSet ds = new DataSet();
 
-			if (DatabaseToUse() == WhichDatabase.Access) 
+			if (DatabaseToUse() == DBType.Access) 
 			{
 				strSql = "Select OD.ProductID,OD.Description,OD.UnitPrice,OD.Quantity,OD.LineTotal ";
 				strSql += "from OrderDetails OD ";
@@ -131,7 +131,7 @@ namespace valmeNia
 		public DataTable GetOpenInvoices() 
 		{
 			DataSet ds = new DataSet();
-			if (DatabaseToUse() == WhichDatabase.Access) 
+			if (DatabaseToUse() == DBType.Access) 
 			{
 				strSql = "Select * from Receivables where [AccountOpen] = -1 ORDER By Company Asc,OrderDate Asc;";
 				OleDbConnection conn = new OleDbConnection(connectionString);

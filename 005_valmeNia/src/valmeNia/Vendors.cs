@@ -19,7 +19,7 @@ namespace valmeNia
 		private DataTable GetVendors() 
 		{
 			DataSet ds = new DataSet();
-			if (DatabaseToUse() == WhichDatabase.Access) 
+			if (DatabaseToUse() == DBType.Access) 
 			{
 				strSql = "Select * from Vendors";
 				OleDbConnection conn = new OleDbConnection(connectionString);
@@ -64,7 +64,7 @@ namespace valmeNia
 		private DataTable GetVendor(int vendorID) 
 		{
 			DataSet ds = new DataSet();
-			if (DatabaseToUse() == WhichDatabase.Access) 
+			if (DatabaseToUse() == DBType.Access) 
 			{
 				strSql = "Select * from Vendors where vendorID = ?";
 				OleDbConnection conn = new OleDbConnection(connectionString);
@@ -114,7 +114,7 @@ namespace valmeNia
 		{
 			DataSet ds = new DataSet();
 
-			if (DatabaseToUse() == WhichDatabase.Access) 
+			if (DatabaseToUse() == DBType.Access) 
 			{
 				strSql = "Select DISTINCT  V.Country, V.State from Vendors as V ";
 				strSql += "INNER JOIN Products as P ON P.VendorID = V.VendorID ";

@@ -1,0 +1,48 @@
+using System;
+using System.Collections.Generic;
+using System.Windows.Forms;
+
+namespace Samples.Tests
+{
+    /// <summary>Answers the modal windows (message boxes, dialogs) that the code under test opens.</summary>
+    public static class Dialogs
+    {
+        /// <summary>Runs <paramref name="action"/>; each modal window that opens meanwhile is recorded by its text and closed.</summary>
+        public static List<string> Answer(Action action, Func<Form, bool> handle = null)
+        {
+            var seen = new List<string>();
+            var timer = new Timer { Interval = 50 };
+            timer.Tick += (s, e) =>
+            {
+                foreach (Form f in new List<Form>(EnumerateForms()))
+                {
+                    if (!f.Modal || f.Tag as string == "answered") continue;
+                    f.Tag = "answered";
+                    seen.Add(f.GetType().Name + ": " + DialogText(f));
+                    if (handle == null || !handle(f))
+                        f.Close();
+                }
+            };
+            timer.Start();
+            try { action(); }
+            finally { timer.Stop(); timer.Dispose(); }
+            return seen;
+        }
+
+        static IEnumerable<Form> EnumerateForms()
+        {
+            foreach (Form f in Application.OpenForms) yield return f;
+        }
+
+        /// <summary>The caption and the texts of a window's controls, joined.</summary>
+        public static string DialogText(Control c)
+        {
+            var text = c.Text;
+            var message = c.GetType().GetField("msgbox_text", System.Reflection.BindingFlags.NonPublic | System.Reflection.BindingFlags.Instance);
+            if (message != null) text += " | " + message.GetValue(c);   // Mono's message box draws its text itself
+            foreach (Control child in c.Controls)
+                text += " | " + DialogText(child);
+            return text;
+        }
+    }
+}
