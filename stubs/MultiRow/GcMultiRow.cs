@@ -1,0 +1,253 @@
+// Stand-in for an outside library (GrapeCity.Win.MultiRow grid) that can't be had: the grid control.
+using System;
+using System.Collections;
+using System.Collections.Generic;
+using System.ComponentModel;
+using System.Drawing;
+using System.Windows.Forms;
+
+namespace GrapeCity.Win.MultiRow
+{
+    /// <summary>
+    /// Shows a Template: its column header sections at the top, one row per item of DataSource (then the new
+    /// row) in a scrolling band, its column footer sections at the bottom. Sections and rows are the grid's own
+    /// clones of the template's; bound cells read and write the data item's field named by their DataField.
+    /// </summary>
+    public partial class GcMultiRow : Control
+    {
+        private Template _template;
+        private object _dataSource;
+        private IList _list;
+        private PropertyDescriptorCollection _fields;
+        private bool _addingItem;
+        private bool _allowUserToAddRows = true;
+        private readonly ColumnHeaderSectionCollection _columnHeaders = new ColumnHeaderSectionCollection();
+        private readonly ColumnFooterSectionCollection _columnFooters = new ColumnFooterSectionCollection();
+        private readonly RowCollection _rows = new RowCollection();
+        private readonly VScrollBar _scrollBar = new VScrollBar { Dock = DockStyle.Right, Visible = false };
+        private int _scrollY;
+
+        public GcMultiRow()
+        {
+            SetStyle(ControlStyles.AllPaintingInWmPaint | ControlStyles.OptimizedDoubleBuffer | ControlStyles.ResizeRedraw
+                | ControlStyles.Selectable | ControlStyles.UserPaint, true);
+            BackColor = SystemColors.AppWorkspace;
+            _scrollBar.ValueChanged += (s, e) => { EndEdit(); _scrollY = _scrollBar.Value; Invalidate(); };
+            Controls.Add(_scrollBar);
+        }
+
+        public Template Template
+        {
+            get { return _template; }
+            set
+            {
+                CancelEdit();
+                _template = value;
+                _columnHeaders.Clear();
+                _columnFooters.Clear();
+                if (value != null)
+                {
+                    foreach (ColumnHeaderSection section in value.ColumnHeaders) _columnHeaders.Add(Adopt((ColumnHeaderSection)section.Clone()));
+                    foreach (ColumnFooterSection section in value.ColumnFooters) _columnFooters.Add(Adopt((ColumnFooterSection)section.Clone()));
+                }
+                RebuildRows();
+            }
+        }
+
+        /// <summary>A DataTable, DataView or list; its items become the rows.</summary>
+        public object DataSource
+        {
+            get { return _dataSource; }
+            set
+            {
+                var oldBindingList = _list as IBindingList;
+                if (oldBindingList != null) oldBindingList.ListChanged -= OnListChanged;
+                _dataSource = value;
+                _list = value == null ? null : ListBindingHelper.GetList(value) as IList;
+                _fields = _list == null ? null : ListBindingHelper.GetListItemProperties(_list);
+                var bindingList = _list as IBindingList;
+                if (bindingList != null) bindingList.ListChanged += OnListChanged;
+                RebuildRows();
+            }
+        }
+
+        /// <summary>The grid's own copies of the template's column header sections.</summary>
+        public ColumnHeaderSectionCollection ColumnHeaders { get { return _columnHeaders; } }
+        public ColumnFooterSectionCollection ColumnFooters { get { return _columnFooters; } }
+        public RowCollection Rows { get { return _rows; } }
+        public int RowCount { get { return _rows.Count; } }
+
+        /// <summary>Whether the new row is shown after the data rows.</summary>
+        public bool AllowUserToAddRows
+        {
+            get { return _allowUserToAddRows; }
+            set { _allowUserToAddRows = value; RebuildRows(); }
+        }
+
+        /// <summary>Shift+click selects the cells from the current cell to the clicked one.</summary>
+        public bool AllowUserToShiftSelect { get; set; }
+        /// <summary>Ctrl+click on a selected cell deselects it.</summary>
+        public bool AllowUserToReverseSelect { get; set; }
+
+        private T Adopt<T>(T section) where T : Section
+        {
+            section.GcMultiRow = this;
+            return section;
+        }
+
+        private void RebuildRows()
+        {
+            CancelEdit();
+            _current = _anchor = null;
+            _rows.List.Clear();
+            if (_template != null)
+            {
+                if (_list != null)
+                    foreach (object item in _list) AddRow(item);
+                if (_allowUserToAddRows) AddRow(null);
+            }
+            UpdateScrollBar();
+            Invalidate();
+        }
+
+        private Row AddRow(object item)
+        {
+            var row = Adopt((Row)_template.Row.Clone());
+            row.Index = _rows.Count;
+            row.DataBoundItem = item;
+            row.IsNewRow = item == null;
+            row.Fields = _fields;
+            _rows.List.Add(row);
+            return row;
+        }
+
+        /// <summary>A value given to the new row: adds an item to the list for it (with the row's other typed values) and a new row after it.</summary>
+        internal void AddItemFor(Row row)
+        {
+            var bindingList = _list as IBindingList;
+            if (bindingList == null || !bindingList.AllowNew) throw new InvalidOperationException("The data source takes no new rows.");
+            _addingItem = true;
+            try
+            {
+                object item = bindingList.AddNew();
+                row.DataBoundItem = item;
+                row.IsNewRow = false;
+                foreach (Cell cell in row.Cells)
+                {
+                    if (row.HasField(cell.DataField) && cell.PendingValue != null)
+                    {
+                        _fields.Find(cell.DataField, false).SetValue(item, cell.PendingValue);
+                        cell.PendingValue = null;
+                    }
+                }
+                var editable = item as IEditableObject;
+                if (editable != null) editable.EndEdit();
+                if (_allowUserToAddRows) AddRow(null);
+            }
+            finally
+            {
+                _addingItem = false;
+            }
+            UpdateScrollBar();
+        }
+
+        private void OnListChanged(object sender, ListChangedEventArgs e)
+        {
+            if (_addingItem) return;
+            if (e.ListChangedType == ListChangedType.ItemChanged) Invalidate();
+            else RebuildRows();
+        }
+
+        internal void OnCellValueChanged(Cell cell)
+        {
+            Invalidate();
+        }
+
+        // Layout: header sections from the top, footer sections from the bottom, rows between, scrolled.
+        private int HeadersHeight { get { int h = 0; foreach (Section s in _columnHeaders) h += s.Height; return h; } }
+        private int FootersHeight { get { int h = 0; foreach (Section s in _columnFooters) h += s.Height; return h; } }
+        private Rectangle RowsArea
+        {
+            get
+            {
+                int top = HeadersHeight;
+                return new Rectangle(0, top, ClientSize.Width, Math.Max(0, ClientSize.Height - FootersHeight - top));
+            }
+        }
+
+        /// <summary>Every section with its bounds on screen (rows may lie outside RowsArea).</summary>
+        private IEnumerable<KeyValuePair<Section, Rectangle>> SectionBounds()
+        {
+            int y = 0;
+            foreach (Section s in _columnHeaders)
+            {
+                yield return new KeyValuePair<Section, Rectangle>(s, new Rectangle(0, y, s.Width, s.Height));
+                y += s.Height;
+            }
+            y = RowsArea.Top - _scrollY;
+            foreach (Row row in _rows)
+            {
+                yield return new KeyValuePair<Section, Rectangle>(row, new Rectangle(0, y, row.Width, row.Height));
+                y += row.Height;
+            }
+            y = RowsArea.Bottom;
+            foreach (Section s in _columnFooters)
+            {
+                yield return new KeyValuePair<Section, Rectangle>(s, new Rectangle(0, y, s.Width, s.Height));
+                y += s.Height;
+            }
+        }
+
+        /// <summary>Where a cell of the grid is drawn; empty for a cell the grid doesn't hold.</summary>
+        public Rectangle GetCellDisplayRectangle(Cell cell)
+        {
+            foreach (var pair in SectionBounds())
+                if (pair.Key == cell.Section)
+                    return new Rectangle(pair.Value.Location + (Size)cell.Location, cell.Size);
+            return Rectangle.Empty;
+        }
+
+        /// <summary>The cell at a point of the control (the last one drawn where cells overlap), or null.</summary>
+        public Cell HitTest(Point point)
+        {
+            Rectangle rowsArea = RowsArea;
+            foreach (var pair in SectionBounds())
+            {
+                if (!pair.Value.Contains(point) || (pair.Key is Row && !rowsArea.Contains(point))) continue;
+                for (int i = pair.Key.Cells.Count - 1; i >= 0; i--)
+                {
+                    Cell cell = pair.Key.Cells[i];
+                    if (new Rectangle(pair.Value.Location + (Size)cell.Location, cell.Size).Contains(point)) return cell;
+                }
+            }
+            return null;
+        }
+
+        private void UpdateScrollBar()
+        {
+            int total = 0;
+            foreach (Row row in _rows) total += row.Height;
+            int view = RowsArea.Height;
+            _scrollBar.Visible = total > view;
+            _scrollBar.Maximum = Math.Max(0, total);
+            _scrollBar.LargeChange = Math.Max(1, view);
+            _scrollBar.SmallChange = _template == null ? 20 : Math.Max(1, _template.Row.Height);
+            int max = Math.Max(0, total - view);
+            if (_scrollY > max) _scrollBar.Value = _scrollY = max;
+        }
+
+        protected override void OnResize(EventArgs e)
+        {
+            base.OnResize(e);
+            UpdateScrollBar();
+        }
+
+        protected override void OnMouseWheel(MouseEventArgs e)
+        {
+            base.OnMouseWheel(e);
+            if (!_scrollBar.Visible) return;
+            int max = Math.Max(0, _scrollBar.Maximum - _scrollBar.LargeChange);
+            _scrollBar.Value = Math.Max(0, Math.Min(max, _scrollBar.Value - Math.Sign(e.Delta) * 3 * _scrollBar.SmallChange));
+        }
+    }
+}
