@@ -122,6 +122,7 @@ namespace GrapeCity.Win.MultiRow
                 EndEdit();
                 return;
             }
+            bool wasCurrent = cell == _current;
             Keys modifiers = ModifierKeys;
             if ((modifiers & Keys.Shift) != 0 && AllowUserToShiftSelect && _anchor != null)
             {
@@ -138,7 +139,8 @@ namespace GrapeCity.Win.MultiRow
                 ClearSelection();
                 cell.Selected = true;
                 CurrentCell = _anchor = cell;
-                if (_current == cell) BeginEdit(false);
+                // A click on the current cell edits it; on another cell it moves there (typing then replaces the value).
+                if (wasCurrent) BeginEdit(false);
             }
             Invalidate();
         }
