@@ -25,6 +25,7 @@ namespace GrapeCity.Win.MultiRow
         ThickDouble = 20,
         Solid = 21,
         Continuous = 22,
+        Single = 23,
     }
 
     // The values of System.Drawing.ContentAlignment; NotSet lets each cell type use its own default.

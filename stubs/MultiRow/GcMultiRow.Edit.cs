@@ -26,7 +26,6 @@ namespace GrapeCity.Win.MultiRow
 
         /// <summary>The control over the cell being edited, or null.</summary>
         public Control EditingControl { get { return _editingControl; } }
-        public bool IsCurrentCellInEditMode { get { return _editingControl != null; } }
 
         private static bool CanEdit(Cell cell)
         {
@@ -80,7 +79,7 @@ namespace GrapeCity.Win.MultiRow
         }
 
         /// <summary>Closes the editing control, the cell keeping its value.</summary>
-        public void CancelEdit()
+        internal void CancelEdit()
         {
             if (_editingControl != null) CloseEditingControl();
         }

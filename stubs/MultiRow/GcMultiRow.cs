@@ -20,7 +20,7 @@ namespace GrapeCity.Win.MultiRow
         private IList _list;
         private PropertyDescriptorCollection _fields;
         private bool _addingItem;
-        private bool _allowUserToAddRows = true;
+        private bool _allowUserToAddRows = true; // the new row is shown after the data rows
         private readonly ColumnHeaderSectionCollection _columnHeaders = new ColumnHeaderSectionCollection();
         private readonly ColumnFooterSectionCollection _columnFooters = new ColumnFooterSectionCollection();
         private readonly RowCollection _rows = new RowCollection();
@@ -75,14 +75,6 @@ namespace GrapeCity.Win.MultiRow
         public ColumnHeaderSectionCollection ColumnHeaders { get { return _columnHeaders; } }
         public ColumnFooterSectionCollection ColumnFooters { get { return _columnFooters; } }
         public RowCollection Rows { get { return _rows; } }
-        public int RowCount { get { return _rows.Count; } }
-
-        /// <summary>Whether the new row is shown after the data rows.</summary>
-        public bool AllowUserToAddRows
-        {
-            get { return _allowUserToAddRows; }
-            set { _allowUserToAddRows = value; RebuildRows(); }
-        }
 
         /// <summary>Shift+click selects the cells from the current cell to the clicked one.</summary>
         public bool AllowUserToShiftSelect { get; set; }
@@ -199,7 +191,7 @@ namespace GrapeCity.Win.MultiRow
         }
 
         /// <summary>Where a cell of the grid is drawn; empty for a cell the grid doesn't hold.</summary>
-        public Rectangle GetCellDisplayRectangle(Cell cell)
+        internal Rectangle GetCellDisplayRectangle(Cell cell)
         {
             foreach (var pair in SectionBounds())
                 if (pair.Key == cell.Section)
@@ -208,7 +200,7 @@ namespace GrapeCity.Win.MultiRow
         }
 
         /// <summary>The cell at a point of the control (the last one drawn where cells overlap), or null.</summary>
-        public Cell HitTest(Point point)
+        private Cell HitTest(Point point)
         {
             Rectangle rowsArea = RowsArea;
             foreach (var pair in SectionBounds())

@@ -25,8 +25,6 @@ namespace GrapeCity.Win.MultiRow
         public string Name { get; set; }
         public Point Location { get; set; }
         public Size Size { get; set; }
-        public int Width { get { return Size.Width; } set { Size = new Size(value, Size.Height); } }
-        public int Height { get { return Size.Height; } set { Size = new Size(Size.Width, value); } }
         public int TabIndex { get; set; }
         /// <summary>Name of the bound field (exact column name); blank when the data has no such field.</summary>
         public string DataField { get; set; }
@@ -52,11 +50,11 @@ namespace GrapeCity.Win.MultiRow
         protected virtual bool DefaultReadOnly { get { return false; } }
 
         /// <summary>The section (template section, grid header/footer or grid row) holding the cell.</summary>
-        public Section Section { get; internal set; }
+        internal Section Section { get; set; }
         public GcMultiRow GcMultiRow { get { return Section == null ? null : Section.GcMultiRow; } }
-        public int RowIndex { get { var row = Section as Row; return row == null ? -1 : row.Index; } }
-        public int CellIndex { get { return Section == null ? -1 : Section.Cells.IndexOf(this); } }
-        public bool Selected { get; set; }
+        internal int RowIndex { get { var row = Section as Row; return row == null ? -1 : row.Index; } }
+        internal int CellIndex { get { return Section == null ? -1 : Section.Cells.IndexOf(this); } }
+        internal bool Selected { get; set; }
 
         public virtual object Value
         {
@@ -84,7 +82,7 @@ namespace GrapeCity.Win.MultiRow
         public object FormattedValue { get { return GetFormattedValue(Value); } }
 
         /// <summary>The type a typed-in value is turned into: the bound field's, else the current value's.</summary>
-        public virtual Type ValueType
+        internal virtual Type ValueType
         {
             get
             {
@@ -152,10 +150,5 @@ namespace GrapeCity.Win.MultiRow
         internal virtual Color DefaultBackColor { get { return Color.Empty; } }
 
         internal virtual BorderBase DefaultBorder { get { return null; } }
-
-        public override string ToString()
-        {
-            return GetType().Name + " " + Name;
-        }
     }
 }

@@ -20,7 +20,7 @@ namespace GrapeCity.Win.MultiRow
 
         public override Type EditType { get { return typeof(TextBoxEditingControl); } }
 
-        public override Type ValueType { get { return typeof(DateTime); } }
+        internal override Type ValueType { get { return typeof(DateTime); } }
 
         protected override object GetFormattedValue(object value)
         {

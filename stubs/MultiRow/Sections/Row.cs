@@ -15,9 +15,9 @@ namespace GrapeCity.Win.MultiRow
             Selectable = true;
         }
 
-        public int Index { get; internal set; }
+        internal int Index { get; set; }
         /// <summary>The bound item (a DataRowView for a DataTable); null for the new row and unbound rows.</summary>
-        public object DataBoundItem { get; internal set; }
+        internal object DataBoundItem { get; set; }
         public bool IsNewRow { get; internal set; }
 
         internal PropertyDescriptorCollection Fields { get; set; }

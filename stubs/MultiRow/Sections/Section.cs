@@ -5,7 +5,7 @@ using System.Drawing;
 namespace GrapeCity.Win.MultiRow
 {
     /// <summary>A band of cells placed by their Location. The grid works on its own clones of the template's sections.</summary>
-    public abstract partial class Section : ICloneable
+    public abstract partial class Section
     {
         private CellCollection _cells;
         private int _width;
@@ -36,10 +36,10 @@ namespace GrapeCity.Win.MultiRow
             set { _width = value; }
         }
 
-        public Template Template { get; internal set; }
-        public GcMultiRow GcMultiRow { get; internal set; }
+        internal Template Template { get; set; }
+        internal GcMultiRow GcMultiRow { get; set; }
 
-        public virtual object Clone()
+        internal Section Clone()
         {
             var copy = (Section)MemberwiseClone();
             copy._cells = null;

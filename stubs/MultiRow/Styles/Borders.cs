@@ -7,8 +7,6 @@ namespace GrapeCity.Win.MultiRow
     /// <summary>One border line: its style and colour.</summary>
     public partial struct Line
     {
-        public static readonly Line Empty = new Line(LineStyle.None, Color.Empty);
-
         public Line(LineStyle style, Color color)
         {
             Style = style;

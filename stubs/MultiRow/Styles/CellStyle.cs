@@ -22,7 +22,7 @@ namespace GrapeCity.Win.MultiRow
         public MultiRowTriState Multiline { get; set; }
         public ImeMode ImeMode { get; set; }
 
-        public virtual CellStyle Clone()
+        internal CellStyle Clone()
         {
             return (CellStyle)MemberwiseClone();
         }
