@@ -4,7 +4,7 @@ using System.Windows.Forms;
 namespace FarPoint.Win.Spread.Design
 {
     /// <summary>The designer's main window: an empty form here.</summary>
-    public class DesignerMain : Form
+    public partial class DesignerMain : Form
     {
         public bool StandAlone { get; set; }
 
@@ -15,7 +15,7 @@ namespace FarPoint.Win.Spread.Design
     }
 
     /// <summary>The splash window: a form holding a picture box.</summary>
-    public class StartupScreen : Form
+    public partial class StartupScreen : Form
     {
         public StartupScreen()
         {
