@@ -5,8 +5,9 @@ cd "$(dirname "$0")"
 part="${1:-}"; shift
 case "$part" in
   004) exe=004_FarPointWinSpreadDesignDesigner/src/bin/Debug/net48/FarPointWinSpreadDesignDesigner.exe ;;
+  006) exe=006_SpreadWinDemo/src/bin/Debug/net48/SpreadWinDemo.exe ;;
   007) exe=007_DenpyoA/src/bin/Debug/net48/DenpyoA.exe ;;
-  *) echo "usage: ./run.sh 004|007 [arguments]" >&2; exit 2 ;;
+  *) echo "usage: ./run.sh 004|006|007 [arguments]" >&2; exit 2 ;;
 esac
 [ -f "$exe" ] || dotnet build FarPointSamples.slnx -nologo -v q || exit 1
 export MONO_IOMAP=all

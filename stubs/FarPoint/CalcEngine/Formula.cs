@@ -1,4 +1,4 @@
-// Stand-in for an outside library (FarPoint.* grid) that can't be had: the formula engine (A1 references, ranges, + - * / ^, SUM, ROUND).
+// Stand-in for an outside library (FarPoint.* grid) that can't be had: the formula engine (A1 references, ranges, other sheets' cells, + - * / ^, SUM, ROUND, custom functions).
 using System;
 using System.Collections.Generic;
 using System.Globalization;
@@ -10,6 +10,12 @@ namespace FarPoint.CalcEngine
     internal interface ICellSource
     {
         object GetCellValue(int row, int column);
+    }
+
+    /// <summary>A cell source that can name the other sheets of its workbook (for references such as Sheet2!A1).</summary>
+    internal interface IWorkbookSource : ICellSource
+    {
+        ICellSource Sheet(string name);
     }
 
     /// <summary>
@@ -167,6 +173,7 @@ namespace FarPoint.CalcEngine
                     while (pos < s.Length && (char.IsLetterOrDigit(s[pos]) || s[pos] == '$' || s[pos] == '_' || s[pos] == '.')) pos++;
                     string word = s.Substring(start, pos - start);
                     if (Peek() == '(') return Call(word);
+                    if (pos < s.Length && s[pos] == '!') { pos++; return OnSheet(word, Primary()); }
                     Ref a;
                     if (!Ref.TryParse(word, out a)) throw new FormatException("Unknown name in formula: " + word);
                     if (Peek() == ':')
@@ -189,6 +196,18 @@ namespace FarPoint.CalcEngine
                     return (cells, ro, co) => cells.GetCellValue(a.RowAt(ro), a.ColumnAt(co));
                 }
                 throw new FormatException("Unexpected character in formula: " + s);
+            }
+
+            /// <summary>A reference read on the named sheet of the workbook instead of the formula's own.</summary>
+            static Node OnSheet(string sheet, Node reference)
+            {
+                return (cells, ro, co) =>
+                {
+                    var book = cells as IWorkbookSource;
+                    var other = book == null ? null : book.Sheet(sheet);
+                    if (other == null) throw new FormulaException();
+                    return reference(other, ro, co);
+                };
             }
 
             Node Call(string name)

@@ -6,7 +6,9 @@ namespace FarPoint.Win
     /// <summary>A border drawn around a cell.</summary>
     public partial interface IBorder
     {
-        void Paint(Graphics g, Rectangle r);
+        /// <summary>The room the border takes on each side of the cell.</summary>
+        Inset Inset { get; }
+        void Paint(Graphics g, int x, int y, int width, int height);
     }
 
     /// <summary>Lines of one colour and width on the chosen sides of a cell.</summary>
@@ -19,13 +21,15 @@ namespace FarPoint.Win
         }
         public Color Color { get; private set; }
         public int Thickness { get; private set; }
+        public Inset Inset { get { return new Inset(Left ? Thickness : 0, Top ? Thickness : 0, Right ? Thickness : 0, Bottom ? Thickness : 0); } }
         public bool Left { get; private set; }
         public bool Top { get; private set; }
         public bool Right { get; private set; }
         public bool Bottom { get; private set; }
 
-        public void Paint(Graphics g, Rectangle r)
+        public void Paint(Graphics g, int x, int y, int width, int height)
         {
+            var r = new Rectangle(x, y, width, height);
             using (var pen = new Pen(Color, Thickness))
             {
                 if (Left) g.DrawLine(pen, r.Left, r.Top, r.Left, r.Bottom - 1);

@@ -206,7 +206,7 @@ namespace SpreadWinDemo.Borders
                             sheet.Cells[row, i * 2 + 10].Border = i == count ? null : new ComplexBorder(
                                 new ComplexBorderSide(GetBorderLineStyle(i), GetColor(i)));
                             //top
-                            sheet.Cells[row, i * 2 + 11].Border = line1 == count ? null : new ComplexBorder(
+                            sheet.Cells[row + 1, i * 2 + 11].Border = line1 == count ? null : new ComplexBorder(
                                new ComplexBorderSide(GetBorderLineStyle(line1), GetColor(line1)));
                             //right
                             sheet.Cells[row, i * 2 + 11].Border = line2 == count ? null : new ComplexBorder(

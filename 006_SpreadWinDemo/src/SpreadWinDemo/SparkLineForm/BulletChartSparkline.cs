@@ -260,6 +260,18 @@ namespace SpreadWinDemo.SparkLineForm
             return list;
         }
 
+        /// <summary>
+        /// Moves the change subscription from the replaced data to the new one, so a sparkline
+        /// whose data is set through the properties also reports Updated when the cells change.
+        /// </summary>
+        private void WatchData(ISegmentData oldData, ISegmentData newData)
+        {
+            if (oldData != null)
+                oldData.DataChanged -= segmentData_DataChanged;
+            if (newData != null)
+                newData.DataChanged += segmentData_DataChanged;
+        }
+
         private void segmentData_DataChanged(object sender, SegmentDataChangedEventArgs e)
         {
             if (this.Updated != null)
@@ -296,6 +308,7 @@ namespace SpreadWinDemo.SparkLineForm
             {
                 ISegmentData mMeasure = this.mMeasure;
                 this.mMeasure = value;
+                WatchData(mMeasure, value);
                 if (this.PropertyChanged != null)
                 {
                     this.PropertyChanged(this, new PropertyTrackChangedEventArgs("Measure", mMeasure, value));
@@ -314,6 +327,7 @@ namespace SpreadWinDemo.SparkLineForm
             {
                 ISegmentData mTarget = this.mTarget;
                 this.mTarget = value;
+                WatchData(mTarget, value);
                 if (this.PropertyChanged != null)
                 {
                     this.PropertyChanged(this, new PropertyTrackChangedEventArgs("Target", mTarget, value));
@@ -332,6 +346,7 @@ namespace SpreadWinDemo.SparkLineForm
             {
                 ISegmentData mMax = this.mMax;
                 this.mMax = value;
+                WatchData(mMax, value);
                 if (this.PropertyChanged != null)
                 {
                     this.PropertyChanged(this, new PropertyTrackChangedEventArgs("Max", mMax, value));
@@ -350,6 +365,7 @@ namespace SpreadWinDemo.SparkLineForm
             {
                 ISegmentData mGood = this.mGood;
                 this.mGood = value;
+                WatchData(mGood, value);
                 if (this.PropertyChanged != null)
                 {
                     this.PropertyChanged(this, new PropertyTrackChangedEventArgs("Good", mGood, value));
@@ -368,6 +384,7 @@ namespace SpreadWinDemo.SparkLineForm
             {
                 ISegmentData mBad = this.mBad;
                 this.mBad = value;
+                WatchData(mBad, value);
                 if (this.PropertyChanged != null)
                 {
                     this.PropertyChanged(this, new PropertyTrackChangedEventArgs("Bad", mBad, value));
@@ -386,6 +403,7 @@ namespace SpreadWinDemo.SparkLineForm
             {
                 ISegmentData mForecast = this.mForecast;
                 this.mForecast = value;
+                WatchData(mForecast, value);
                 if (this.PropertyChanged != null)
                 {
                     this.PropertyChanged(this, new PropertyTrackChangedEventArgs("Forecast", mForecast, value));

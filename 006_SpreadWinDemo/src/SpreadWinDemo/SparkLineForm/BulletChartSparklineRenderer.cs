@@ -61,6 +61,8 @@ namespace SpreadWinDemo.SparkLineForm
         /// </summary>
         private void PaintHorizontalBulletChart(Graphics g, Rectangle r, Color ColorScheme, double Tickunit, int f, int good, int bad, int m, int t, double max)
         {
+            System.Drawing.Drawing2D.GraphicsState s = g.Save();
+            g.SetClip(r);
 
             //multiple ranges
             System.Drawing.Brush goodScale = new System.Drawing.SolidBrush(Darker(ColorScheme, -100));
@@ -105,6 +107,7 @@ namespace SpreadWinDemo.SparkLineForm
 
             //target
             g.FillRectangle(Brushes.Gray, r.X + t, r.Y, 3, r.Height);
+            g.Restore(s);
         }
 
 

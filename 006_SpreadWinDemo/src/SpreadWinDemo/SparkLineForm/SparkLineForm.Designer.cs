@@ -353,7 +353,7 @@ namespace SpreadWinDemo.SparkLineForm
             this.FpSpread1_Sheet1.Cells.Get(4, 9).Value = 40.11;
             this.FpSpread1_Sheet1.Cells.Get(4, 10).Border = complexBorder10;
             this.FpSpread1_Sheet1.Cells.Get(4, 10).Font = new System.Drawing.Font("Tahoma", 8.25F);
-            this.FpSpread1_Sheet1.Cells.Get(4, 10).Note = "Columm sparkline referencing F5:J5";
+            this.FpSpread1_Sheet1.Cells.Get(4, 10).Note = "Column sparkline referencing F5:J5";
             this.FpSpread1_Sheet1.Cells.Get(4, 10).NoteStyle = FarPoint.Win.Spread.NoteStyle.StickyNote;
             this.FpSpread1_Sheet1.Cells.Get(4, 11).Border = complexBorder11;
             this.FpSpread1_Sheet1.Cells.Get(4, 12).Border = complexBorder12;
@@ -559,7 +559,7 @@ namespace SpreadWinDemo.SparkLineForm
             this.FpSpread1_Sheet1.Cells.Get(26, 9).Value = 516;
             this.FpSpread1_Sheet1.Cells.Get(26, 10).Border = complexBorder60;
             this.FpSpread1_Sheet1.Cells.Get(26, 10).Font = new System.Drawing.Font("Tahoma", 8.25F, System.Drawing.FontStyle.Bold);
-            this.FpSpread1_Sheet1.Cells.Get(26, 10).Note = "Group of column sparklines referencing G18:J21";
+            this.FpSpread1_Sheet1.Cells.Get(26, 10).Note = "Group of column sparklines referencing G27:J30";
             this.FpSpread1_Sheet1.Cells.Get(26, 10).NoteStyle = FarPoint.Win.Spread.NoteStyle.StickyNote;
             this.FpSpread1_Sheet1.Cells.Get(27, 5).Font = new System.Drawing.Font("Tahoma", 8.25F);
             this.FpSpread1_Sheet1.Cells.Get(27, 5).Value = "South";
@@ -662,7 +662,7 @@ namespace SpreadWinDemo.SparkLineForm
             this.FpSpread1_Sheet1.Cells.Get(34, 5).Font = new System.Drawing.Font("Tahoma", 8F, System.Drawing.FontStyle.Bold);
             this.FpSpread1_Sheet1.Cells.Get(34, 5).Value = "Bullet Sparkline:";
             this.FpSpread1_Sheet1.Cells.Get(35, 6).StyleName = "SampleCaption";
-            this.FpSpread1_Sheet1.Cells.Get(35, 6).Value = "Mearsure";
+            this.FpSpread1_Sheet1.Cells.Get(35, 6).Value = "Measure";
             this.FpSpread1_Sheet1.Cells.Get(35, 7).StyleName = "SampleCaption";
             this.FpSpread1_Sheet1.Cells.Get(35, 7).Value = "Target";
             this.FpSpread1_Sheet1.Cells.Get(35, 8).StyleName = "SampleCaption";

@@ -31,8 +31,8 @@ namespace FarPoint.Win.Spread
             this.sheet = sheet; this.area = area; r1 = row; c1 = column; r2 = row2; c2 = column2;
         }
 
-        public int Row { get { return r1; } }
-        public int Column { get { return c1; } }
+        public Row Row { get { return new Row(sheet, area, r1, r1); } }
+        public Column Column { get { return new Column(sheet, area, c1, c1); } }
 
         SheetView.Info First(bool create)
         {

@@ -52,7 +52,7 @@ namespace FarPoint.Win.Spread
             if (!s.ColumnHeader.Visible) return 0;
             float h = 0;
             for (int r = 0; r < s.ColumnHeader.RowCount; r++) h += s.RowHeight(SheetView.Area.ColumnHeader, r);
-            return (int)h;
+            return (int)h + BarHeight(s);
         }
 
         int RowHeaderWidth(SheetView s) { return s.RowHeader.Visible ? (int)SheetView.DefaultRowHeaderWidth : 0; }
@@ -200,7 +200,7 @@ namespace FarPoint.Win.Spread
                         g.DrawLine(gridPen, rect.Left, rect.Bottom - 1, rect.Right - 1, rect.Bottom - 1);
                         g.DrawLine(vGridPen, rect.Right - 1, rect.Top, rect.Right - 1, rect.Bottom - 1);
                         var border = s.Style(r, c, b => b.Border, null);
-                        if (border != null) border.Paint(g, rect);
+                        if (border != null) border.Paint(g, rect.X, rect.Y, rect.Width, rect.Height);
                     }
                     x += cw;
                 }
@@ -243,6 +243,7 @@ namespace FarPoint.Win.Spread
                 }
                 if (hh > 0) PaintHeaderCell(g, s, new Rectangle(0, 0, rw, hh), "", null, font);
             }
+            PaintExtra(g, s);
             // active cell
             if (Focused || ContainsFocus || editor != null)
             {
@@ -280,6 +281,7 @@ namespace FarPoint.Win.Spread
             int row, column;
             var s = ActiveSheet;
             if (s == null || !HitTest(e.Location, out row, out column)) return;
+            if (MouseDownExtra(e, row, column)) return;
             if (row == -1 && column >= 0)
             {
                 var col = s.Columns[column];
@@ -482,7 +484,7 @@ namespace FarPoint.Win.Spread
             var s = ActiveSheet;
             bool dirty = editorDirty;
             CloseEditor();
-            if (dirty && s != null && editRow < s.RowCount && editColumn < s.ColumnCount)
+            if (dirty && s != null && editRow < s.RowCount && editColumn < s.ColumnCount && !StoreUserFormula(s, editRow, editColumn, ctl.Text))
                 s.SetValue(editRow, editColumn, type.GetEditorValue(ctl));
             ctl.Dispose();
             return true;

@@ -53,7 +53,7 @@ namespace FarPoint.Win.Spread
         public int ActiveSheetIndex
         {
             get { return activeSheetIndex; }
-            set { StopCellEditing(); activeSheetIndex = Math.Max(0, Math.Min(value, sheets.Count - 1)); LayoutView(); Invalidate(); }
+            set { StopCellEditing(); activeSheetIndex = Math.Max(0, Math.Min(value, sheets.Count - 1)); LayoutView(); Invalidate(); OnActiveSheetChanged(); }
         }
 
         public SheetView ActiveSheet
@@ -100,6 +100,7 @@ namespace FarPoint.Win.Spread
             var e = new PrintEventArgs();
             var b = BeginPrint; if (b != null) b(this, e);
             if (e.Cancel) return;
+            PrintPages(sheets[sheet]);
             var end = EndPrint; if (end != null) end(this, e);
         }
 

@@ -52,7 +52,7 @@ namespace FarPoint.Win.Spread
             rows = new Dictionary<int, Info>(); columns = new Dictionary<int, Info>(); headerRows = new Dictionary<int, Info>();
             formulaValues = new Dictionary<long, object>();
             Models = new SheetModels(this);
-            NamedStyles = new NamedStyleCollection();
+            NamedStyles = new NamedStyleCollection { Parent = () => FpSpread == null ? null : FpSpread.NamedStyles };
             DefaultStyle = new NamedStyle("Default");
             AlternatingRows = new AlternatingRows();
             ColumnHeader = new ColumnHeader(this);
@@ -145,6 +145,7 @@ namespace FarPoint.Win.Spread
             if (row < 0 || column < 0 || row >= RowCount || column >= ColumnCount) return;
             data.SetValue(row, column, value);
             var changed = Recalculate(false);
+            RecalculateWorkbook();
             Changed();
             if (!raise) return;
             OnCellChanged(row, column);
@@ -155,7 +156,7 @@ namespace FarPoint.Win.Spread
 
         public object GetTag(int row, int column) { var i = CellInfo(row, column, false); return i == null ? null : i.Tag; }
 
-        public string GetText(int row, int column) { return GetCellType(row, column).Format(GetValue(row, column)); }
+        public string GetText(int row, int column) { string t; return TryFormat(row, column, out t) ? t : GetCellType(row, column).Format(GetValue(row, column)); }
 
         public void SetText(int row, int column, string text) { SetValue(row, column, GetCellType(row, column).Parse(text)); }
 
@@ -199,6 +200,7 @@ namespace FarPoint.Win.Spread
             activeRow = Math.Max(0, Math.Min(row, RowCount - 1));
             activeColumn = Math.Max(0, Math.Min(column, ColumnCount - 1));
             Changed();
+            ActiveCellMoved();
         }
 
         #endregion
@@ -274,6 +276,7 @@ namespace FarPoint.Win.Spread
         {
             info.Formula = string.IsNullOrEmpty(text) ? null : Formula.Parse(text);
             var changed = Recalculate(false);
+            RecalculateWorkbook();
             Changed();
             foreach (var k in changed) OnCellChanged((int)(k >> 20), (int)(k & 0xFFFFF));
         }
@@ -347,6 +350,7 @@ namespace FarPoint.Win.Spread
             a.Font = Style(row, column, b => b.Font, font);
             a.HorizontalAlignment = StyleValue(row, column, b => b.HorizontalAlignment) ?? CellHorizontalAlignment.General;
             a.VerticalAlignment = StyleValue(row, column, b => b.VerticalAlignment) ?? CellVerticalAlignment.Center;
+            ApplyConditionalFormats(row, column, a);
             return a;
         }
 

@@ -43,6 +43,8 @@ namespace FarPoint.Win.Spread
     public partial class NamedStyleCollection
     {
         readonly Dictionary<string, NamedStyle> styles = new Dictionary<string, NamedStyle>();
+        /// <summary>Where a name not found here is looked up next (a sheet's styles fall back to its grid's).</summary>
+        internal System.Func<NamedStyleCollection> Parent;
 
         public void Add(NamedStyle style) { styles[style.Name ?? ""] = style; }
         public void Clear() { styles.Clear(); }
@@ -50,7 +52,13 @@ namespace FarPoint.Win.Spread
 
         public NamedStyle this[string name]
         {
-            get { NamedStyle s; return name != null && styles.TryGetValue(name, out s) ? s : null; }
+            get
+            {
+                NamedStyle s;
+                if (name != null && styles.TryGetValue(name, out s)) return s;
+                var parent = Parent == null ? null : Parent();
+                return parent == null || parent == this ? null : parent[name];
+            }
         }
     }
 

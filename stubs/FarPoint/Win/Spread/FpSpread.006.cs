@@ -1,0 +1,374 @@
+// Stand-in for an outside library (FarPoint.* grid) that can't be had: more of the grid control (settings, selection by mouse, auto-filter menus, sheet tabs, frozen bands, notes, shapes, sparklines, PDF printing).
+using System;
+using System.Collections.Generic;
+using System.Drawing;
+using System.Windows.Forms;
+using FarPoint.Win.Spread.Model;
+
+namespace FarPoint.Win.Spread
+{
+    public enum TabStripPolicy { AsNeeded = 0, Always = 1, Never = 2 }
+
+    public enum ScrollBarTrackPolicy { Off = 0, Vertical = 1, Horizontal = 2, Both = 3 }
+
+    public delegate void PrintMessageBoxEventHandler(object sender, PrintMessageBoxEventArgs e);
+
+    /// <summary>Printing begins (BeginPrinting true) or has ended (false).</summary>
+    public partial class PrintMessageBoxEventArgs : EventArgs
+    {
+        public PrintMessageBoxEventArgs(bool beginPrinting) { BeginPrinting = beginPrinting; }
+        public bool BeginPrinting { get; private set; }
+    }
+
+    public partial class FpSpread
+    {
+        public bool AllowSheetMove { get; set; }
+        public bool AllowCellOverflow { get; set; }
+        /// <summary>When set, text typed into a cell that starts with "=" becomes the cell's formula.</summary>
+        public bool AllowUserFormulas { get; set; }
+        public bool TabStripInsertTab { get; set; }
+        public ScrollBarTrackPolicy ScrollBarTrackPolicy { get; set; }
+
+        TabStripPolicy tabStripPolicy;
+        public TabStripPolicy TabStripPolicy { get { return tabStripPolicy; } set { tabStripPolicy = value; Invalidate(); } }
+
+        readonly NamedStyleCollection namedStyles = new NamedStyleCollection();
+        /// <summary>Styles every sheet of the grid can name.</summary>
+        public NamedStyleCollection NamedStyles { get { return namedStyles; } }
+
+        public event PrintMessageBoxEventHandler PrintMessageBox;
+        internal event EventHandler ActiveCellChanged;
+        internal event EventHandler ActiveSheetChanged;
+
+        public bool StartCellEditing(EventArgs e, bool selectAll) { return StartCellEditing(); }
+
+        internal void OnActiveCellMoved(SheetView sheet)
+        {
+            var h = ActiveCellChanged;
+            if (h != null && sheet == ActiveSheet) h(this, EventArgs.Empty);
+        }
+
+        void OnActiveSheetChanged()
+        {
+            var h = ActiveSheetChanged; if (h != null) h(this, EventArgs.Empty);
+        }
+
+        /// <summary>A cell editor's text starting with "=" sets the cell's formula (with AllowUserFormulas); any other text replaces a formula.</summary>
+        bool StoreUserFormula(SheetView s, int row, int column, string text)
+        {
+            if (AllowUserFormulas && text != null && text.StartsWith("=") && text.Length > 1)
+            {
+                s.Cells[row, column].Formula = text.Substring(1);
+                return true;
+            }
+            var info = s.CellInfo(row, column, false);
+            if (info != null) info.Formula = null;
+            return false;
+        }
+
+        #region printing
+
+        /// <summary>Printing of a sheet: with PrintToPdf its cells are written to the PDF file; PrintMessageBox tells the start and the end.</summary>
+        void PrintPages(SheetView sheet)
+        {
+            var h = PrintMessageBox;
+            if (h != null) h(this, new PrintMessageBoxEventArgs(true));
+            var info = sheet.PrintInfo;
+            if (info != null && info.PrintToPdf && info.PdfWriteTo == PdfWriteTo.File && !string.IsNullOrEmpty(info.PdfFileName))
+                PdfWriter.Write(sheet, info.PdfFileName);
+            if (h != null) h(this, new PrintMessageBoxEventArgs(false));
+        }
+
+        #endregion
+
+        #region mouse
+
+        const int TabHeight = 20, GadgetSize = 14, FilterBarHeight = 20;
+        int anchorRow = -2, anchorColumn = -2;
+        ContextMenuStrip filterMenu;
+
+        int BarHeight(SheetView s) { return s.AutoFilterMode == AutoFilterMode.FilterBar && s.FilterColumns.Count > 0 ? FilterBarHeight : 0; }
+
+        bool TabsShown { get { return tabStripPolicy == TabStripPolicy.Always || (tabStripPolicy == TabStripPolicy.AsNeeded && sheets.Count > 1); } }
+
+        Rectangle TabRectangle(int index)
+        {
+            int bottom = ClientSize.Height - (hScroll.Visible ? hScroll.Height : 0);
+            return new Rectangle(2 + index * 90, bottom - TabHeight, 88, TabHeight);
+        }
+
+        int ColumnX(SheetView s, int column)
+        {
+            int x = RowHeaderWidth(s);
+            for (int c = leftColumn; c < column; c++) if (s.ColumnVisible(c)) x += (int)s.ColumnWidth(c);
+            return x;
+        }
+
+        /// <summary>Where a column's filter is opened: its header button, or its cell in the filter bar; empty when it has none.</summary>
+        Rectangle FilterTarget(SheetView s, int column)
+        {
+            if (!s.Columns[column].AllowAutoFilter || !s.ColumnVisible(column) || column < leftColumn) return Rectangle.Empty;
+            int x = ColumnX(s, column), w = (int)s.ColumnWidth(column), hh = HeaderHeight(s);
+            if (s.AutoFilterMode == AutoFilterMode.FilterBar) return new Rectangle(x, hh - FilterBarHeight, w, FilterBarHeight);
+            return new Rectangle(x + w - GadgetSize - 2, hh - GadgetSize - 3, GadgetSize, GadgetSize);
+        }
+
+        /// <summary>Runs before the grid's own handling of a press: sheet tabs, filter buttons and selecting. True when the press is used up.</summary>
+        bool MouseDownExtra(MouseEventArgs e, int row, int column)
+        {
+            var s = ActiveSheet;
+            var z = Zoom;
+            var p = new Point((int)(e.X / z), (int)(e.Y / z));
+            if (TabsShown)
+                for (int i = 0; i < sheets.Count; i++)
+                    if (TabRectangle(i).Contains(e.Location)) { ActiveSheetIndex = i; return true; }
+            if (row == -1 && column >= 0 && FilterTarget(s, column).Contains(p))
+            {
+                ShowFilterMenu(s, column, e.Location);
+                return true;
+            }
+            if (e.Button != MouseButtons.Left) return false;
+            bool add = (ModifierKeys & Keys.Control) != 0 && s.SelectionPolicy == SelectionPolicy.MultiRange;
+            if (!add) s.ClearSelection();
+            if (row == -1 && column == -1) { s.AddSelection(-1, -1, -1, -1); anchorRow = anchorColumn = -2; }
+            else if (row == -1) { s.AddSelection(-1, column, -1, 1); anchorRow = -1; anchorColumn = column; }
+            else if (column == -1) { s.AddSelection(row, -1, 1, -1); anchorRow = row; anchorColumn = -1; }
+            else if ((ModifierKeys & Keys.Shift) != 0 && s.SelectionPolicy != SelectionPolicy.Single)
+            {
+                anchorRow = s.ActiveRowIndex; anchorColumn = s.ActiveColumnIndex;
+                s.AddSelection(Math.Min(row, anchorRow), Math.Min(column, anchorColumn), Math.Abs(row - anchorRow) + 1, Math.Abs(column - anchorColumn) + 1);
+                return true;
+            }
+            else { s.AddSelection(row, column, 1, 1); anchorRow = row; anchorColumn = column; }
+            return false;
+        }
+
+        protected override void OnMouseMove(MouseEventArgs e)
+        {
+            base.OnMouseMove(e);
+            var s = ActiveSheet;
+            int row, column;
+            if (s == null || e.Button != MouseButtons.Left || anchorRow < -1 || anchorColumn < -1 || s.SelectionPolicy == SelectionPolicy.Single
+                || !HitTest(e.Location, out row, out column)) return;
+            if (anchorRow == -1) { if (column >= 0) s.ExtendSelection(-1, Math.Min(column, anchorColumn), -1, Math.Abs(column - anchorColumn) + 1); return; }
+            if (anchorColumn == -1) { if (row >= 0) s.ExtendSelection(Math.Min(row, anchorRow), -1, Math.Abs(row - anchorRow) + 1, -1); return; }
+            if (row < 0 || column < 0) return;
+            s.ExtendSelection(Math.Min(row, anchorRow), Math.Min(column, anchorColumn), Math.Abs(row - anchorRow) + 1, Math.Abs(column - anchorColumn) + 1);
+        }
+
+        protected override void OnMouseUp(MouseEventArgs e)
+        {
+            base.OnMouseUp(e);
+            anchorRow = anchorColumn = -2;
+        }
+
+        /// <summary>The filter list of a column: (All) and each of its texts; the enhanced menu adds sorting.</summary>
+        void ShowFilterMenu(SheetView s, int column, Point location)
+        {
+            if (filterMenu != null) filterMenu.Dispose();
+            filterMenu = new ContextMenuStrip();
+            if (s.AutoFilterMode == AutoFilterMode.EnhancedContextMenu)
+            {
+                filterMenu.Items.Add("Sort Ascending", null, (o, a) => s.SortRows(column, true));
+                filterMenu.Items.Add("Sort Descending", null, (o, a) => s.SortRows(column, false));
+                filterMenu.Items.Add(new ToolStripSeparator());
+            }
+            var current = s.FilterOf(column);
+            var all = new ToolStripMenuItem("(All)", null, (o, a) => s.AutoFilterColumn(column, null)) { Checked = current == null };
+            filterMenu.Items.Add(all);
+            foreach (var text in s.FilterValues(column))
+            {
+                var value = text;
+                filterMenu.Items.Add(new ToolStripMenuItem(value.Length == 0 ? "(Blanks)" : value, null, (o, a) => s.AutoFilterColumn(column, value)) { Checked = value == current });
+            }
+            filterMenu.Show(this, location);
+        }
+
+        #endregion
+
+        #region painting
+
+        /// <summary>Paints what lies over the cells: frozen bands, sparklines, selections, notes, shapes, filter buttons and sheet tabs.</summary>
+        void PaintExtra(Graphics g, SheetView s)
+        {
+            PaintFrozen(g, s);
+            if (s.SparklineContainer.Count > 0) s.SparklineContainer.Paint(g, (r, c) => CellRectangle(s, r, c));
+            using (var b = new SolidBrush(Color.FromArgb(50, SystemColors.Highlight)))
+                foreach (var sel in s.GetSelections())
+                {
+                    var rect = RangeRectangle(s, sel);
+                    if (!rect.IsEmpty) g.FillRectangle(b, rect);
+                }
+            foreach (var kv in s.Notes)
+            {
+                var note = kv.Value;
+                if (string.IsNullOrEmpty(note.Text)) continue;
+                var cell = CellRectangle(s, (int)(kv.Key >> 20), (int)(kv.Key & 0xFFFFF));
+                if (cell.IsEmpty) continue;
+                g.FillPolygon(Brushes.Red, new[] { new Point(cell.Right - 6, cell.Top), new Point(cell.Right, cell.Top), new Point(cell.Right, cell.Top + 6) });
+                if (note.Style != NoteStyle.StickyNote && note.Style != NoteStyle.PopupStickyNote) continue;
+                var box = new Rectangle(cell.Right + note.Bounds.X, cell.Top + note.Bounds.Y, note.Bounds.Width, note.Bounds.Height);
+                g.FillRectangle(Brushes.LightYellow, box);
+                g.DrawRectangle(Pens.Black, box.X, box.Y, box.Width - 1, box.Height - 1);
+                g.DrawString(note.Text, Font, Brushes.Black, new RectangleF(box.X + 2, box.Y + 2, box.Width - 4, box.Height - 4));
+            }
+            int dx = RowHeaderWidth(s), dy = HeaderHeight(s);
+            for (int c = 0; c < leftColumn; c++) if (s.ColumnVisible(c)) dx -= (int)s.ColumnWidth(c);
+            for (int r = 0; r < topRow; r++) if (s.RowVisible(r)) dy -= (int)s.RowHeight(SheetView.Area.Cells, r);
+            foreach (var shape in s.Shapes)
+            {
+                var b = shape.Bounds;
+                shape.Paint(g, new Rectangle(b.X + dx, b.Y + dy, b.Width, b.Height));
+            }
+            for (int c = leftColumn; c < s.ColumnCount; c++)
+            {
+                var target = FilterTarget(s, c);
+                if (target.IsEmpty) continue;
+                bool on = s.FilterOf(c) != null;
+                g.FillRectangle(on ? Brushes.LightSteelBlue : SystemBrushes.Control, target);
+                g.DrawRectangle(SystemPens.ControlDark, target.X, target.Y, target.Width - 1, target.Height - 1);
+                if (s.AutoFilterMode == AutoFilterMode.FilterBar)
+                    g.DrawString(s.FilterOf(c) ?? "", Font, SystemBrushes.ControlText, target.X + 2, target.Y + 3);
+                int ax = target.Right - 11, ay = target.Top + target.Height / 2 - 2;
+                g.FillPolygon(SystemBrushes.ControlText, new[] { new Point(ax, ay), new Point(ax + 7, ay), new Point(ax + 3, ay + 4) });
+            }
+            if (TabsShown)
+            {
+                var state = g.Save();
+                g.ResetTransform();
+                for (int i = 0; i < sheets.Count; i++)
+                {
+                    var t = TabRectangle(i);
+                    g.FillRectangle(i == activeSheetIndex ? Brushes.White : SystemBrushes.Control, t);
+                    g.DrawRectangle(SystemPens.ControlDark, t.X, t.Y, t.Width - 1, t.Height - 1);
+                    TextRenderer.DrawText(g, sheets[i].SheetName, Font, t, SystemColors.ControlText, TextFormatFlags.HorizontalCenter | TextFormatFlags.VerticalCenter | TextFormatFlags.EndEllipsis);
+                }
+                g.Restore(state);
+            }
+        }
+
+        /// <summary>The on-screen rectangle of a block of cells (whole rows or columns included), clipped to what shows.</summary>
+        Rectangle RangeRectangle(SheetView s, CellRange range)
+        {
+            int r1 = range.Row == -1 ? 0 : range.Row, c1 = range.Column == -1 ? 0 : range.Column;
+            int r2 = range.Row == -1 ? s.RowCount - 1 : range.Row + range.RowCount - 1, c2 = range.Column == -1 ? s.ColumnCount - 1 : range.Column + range.ColumnCount - 1;
+            r1 = Math.Max(r1, topRow); c1 = Math.Max(c1, leftColumn);
+            if (r1 > r2 || c1 > c2) return Rectangle.Empty;
+            int x = ColumnX(s, c1), y = HeaderHeight(s);
+            for (int r = topRow; r < r1; r++) if (s.RowVisible(r)) y += (int)s.RowHeight(SheetView.Area.Cells, r);
+            int w = 0, h = 0, view = ViewSize.Height;
+            for (int c = c1; c <= c2 && x + w < ViewSize.Width; c++) if (s.ColumnVisible(c)) w += (int)s.ColumnWidth(c);
+            for (int r = r1; r <= r2 && y + h < view; r++) if (s.RowVisible(r)) h += (int)s.RowHeight(SheetView.Area.Cells, r);
+            return w > 0 && h > 0 ? new Rectangle(x, y, w, h) : Rectangle.Empty;
+        }
+
+        /// <summary>Frozen rows and columns stay in place: leading ones are drawn again at the top and left when scrolled away, trailing ones at the bottom and right.</summary>
+        void PaintFrozen(Graphics g, SheetView s)
+        {
+            var view = ViewSize;
+            int hh = HeaderHeight(s), rw = RowHeaderWidth(s);
+            int bottom = view.Height - (TabsShown ? TabHeight : 0);
+            if (s.FrozenRowCount > 0 && topRow > 0)
+            {
+                int y = hh;
+                for (int r = 0; r < s.FrozenRowCount; r++) { if (!s.RowVisible(r)) continue; int h = (int)s.RowHeight(SheetView.Area.Cells, r); PaintRow(g, s, r, y, h); y += h; }
+                g.DrawLine(Pens.Black, rw, y - 1, view.Width, y - 1);
+            }
+            if (s.FrozenTrailingRowCount > 0)
+            {
+                int h = 0;
+                for (int r = s.RowCount - s.FrozenTrailingRowCount; r < s.RowCount; r++) if (s.RowVisible(r)) h += (int)s.RowHeight(SheetView.Area.Cells, r);
+                int y = Math.Min(bottom - h, hh + RowsHeight(s, topRow, s.RowCount - s.FrozenTrailingRowCount));
+                g.DrawLine(Pens.Black, rw, y, view.Width, y);
+                for (int r = s.RowCount - s.FrozenTrailingRowCount; r < s.RowCount; r++) { if (!s.RowVisible(r)) continue; int rh = (int)s.RowHeight(SheetView.Area.Cells, r); PaintRow(g, s, r, y, rh); y += rh; }
+            }
+            if (s.FrozenColumnCount > 0 && leftColumn > 0)
+            {
+                int x = rw;
+                for (int c = 0; c < s.FrozenColumnCount; c++) { if (!s.ColumnVisible(c)) continue; int w = (int)s.ColumnWidth(c); PaintColumn(g, s, c, x, w, hh, bottom); x += w; }
+                g.DrawLine(Pens.Black, x - 1, hh, x - 1, bottom);
+            }
+            if (s.FrozenTrailingColumnCount > 0)
+            {
+                int w = 0;
+                for (int c = s.ColumnCount - s.FrozenTrailingColumnCount; c < s.ColumnCount; c++) if (s.ColumnVisible(c)) w += (int)s.ColumnWidth(c);
+                int x = Math.Min(view.Width - w, ColumnX(s, s.ColumnCount - s.FrozenTrailingColumnCount));
+                g.DrawLine(Pens.Black, x, hh, x, bottom);
+                for (int c = s.ColumnCount - s.FrozenTrailingColumnCount; c < s.ColumnCount; c++) { if (!s.ColumnVisible(c)) continue; int cw = (int)s.ColumnWidth(c); PaintColumn(g, s, c, x, cw, hh, bottom); x += cw; }
+            }
+        }
+
+        static int RowsHeight(SheetView s, int from, int to)
+        {
+            int h = 0;
+            for (int r = from; r < to; r++) if (s.RowVisible(r)) h += (int)s.RowHeight(SheetView.Area.Cells, r);
+            return h;
+        }
+
+        void PaintRow(Graphics g, SheetView s, int row, int y, int height)
+        {
+            int x = RowHeaderWidth(s);
+            PaintHeaderCell(g, s, new Rectangle(0, y, x, height), (row + 1).ToString(), null, Font);
+            for (int c = leftColumn; c < s.ColumnCount && x < ViewSize.Width; c++)
+            {
+                if (!s.ColumnVisible(c)) continue;
+                int w = (int)s.ColumnWidth(c);
+                PaintOneCell(g, s, row, c, new Rectangle(x, y, w, height));
+                x += w;
+            }
+        }
+
+        void PaintColumn(Graphics g, SheetView s, int column, int x, int width, int top, int bottom)
+        {
+            int y = top;
+            for (int r = topRow; r < s.RowCount && y < bottom; r++)
+            {
+                if (!s.RowVisible(r)) continue;
+                int h = (int)s.RowHeight(SheetView.Area.Cells, r);
+                PaintOneCell(g, s, r, column, new Rectangle(x, y, width, h));
+                y += h;
+            }
+        }
+
+        void PaintOneCell(Graphics g, SheetView s, int r, int c, Rectangle rect)
+        {
+            var a = s.GetAppearance(r, c, Font);
+            var state = g.Save();
+            g.SetClip(rect);
+            s.GetCellType(r, c).PaintCell(g, rect, a, s.GetValue(r, c), false, s.IsLocked(r, c), Zoom);
+            g.Restore(state);
+            using (var pen = new Pen(s.HorizontalGridLine == null || s.HorizontalGridLine.Type == GridLineType.None ? Color.Transparent : s.HorizontalGridLine.Color))
+                g.DrawRectangle(pen, rect.X, rect.Y, rect.Width - 1, rect.Height - 1);
+            var border = s.Style(r, c, b => b.Border, null);
+            if (border != null) border.Paint(g, rect.X, rect.Y, rect.Width, rect.Height);
+        }
+
+        #endregion
+    }
+
+    public partial class SheetViewCollection
+    {
+        /// <summary>The number of sheets; setting it adds new sheets (Sheet2, Sheet3, ...) or drops the last ones.</summary>
+        public new int Count
+        {
+            get { return base.Count; }
+            set
+            {
+                while (base.Count < value) Add(new SheetView("Sheet" + (base.Count + 1)));
+                while (base.Count > value && base.Count > 1) RemoveAt(base.Count - 1);
+            }
+        }
+    }
+
+    public partial class NamedStyleCollection
+    {
+        public void AddRange(NamedStyle[] styles) { foreach (var s in styles) Add(s); }
+    }
+
+    public partial class NamedStyle
+    {
+        public Color NoteIndicatorColor { get; set; }
+        /// <summary>The cell type that paints cells of this style.</summary>
+        public CellType.BaseCellType Renderer { get; set; }
+    }
+}
