@@ -12,7 +12,7 @@ namespace SpreadWinDemo.Databinding
 {
     public static class Databinding
     {
-        private static readonly string ScriptPath = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, Path.Combine("Data", "Northwind.sql"));
+        private static readonly string ScriptPath = Path.Combine(Path.GetDirectoryName(typeof(Databinding).Assembly.Location), Path.Combine("Data", "Northwind.sql"));
 
         public static DataTable GetNWINDData(string tableName)
         {

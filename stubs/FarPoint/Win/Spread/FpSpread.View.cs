@@ -221,9 +221,10 @@ namespace FarPoint.Win.Spread
                         var span = s.Models.ColumnHeaderSpan.Find(hr, c);
                         if (span == null || (span[0] == hr && span[1] == c))
                         {
-                            int w = cw;
+                            int w = cw, sh = h;
                             if (span != null) { w = 0; for (int k = c; k < c + span[3] && k < s.ColumnCount; k++) if (s.ColumnVisible(k)) w += (int)s.ColumnWidth(k); }
-                            PaintHeaderCell(g, s, new Rectangle(x, hy, w, h), s.HeaderText(hr, c), s.HeaderInfo(hr, c, false), font);
+                            if (span != null) { sh = 0; for (int k = hr; k < hr + span[2] && k < s.ColumnHeader.RowCount; k++) sh += (int)s.RowHeight(SheetView.Area.ColumnHeader, k); }
+                            PaintHeaderCell(g, s, new Rectangle(x, hy, w, sh), s.HeaderText(hr, c), s.HeaderInfo(hr, c, false), font);
                         }
                         x += cw;
                     }

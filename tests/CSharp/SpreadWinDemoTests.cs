@@ -1,0 +1,374 @@
+using System;
+using System.Collections.Generic;
+using System.Drawing;
+using System.IO;
+using System.Linq;
+using System.Reflection;
+using System.Windows.Forms;
+using FarPoint.Win;
+using FarPoint.Win.Spread;
+using SpreadWinDemo.SparkLineForm;
+using Xunit;
+
+namespace Samples.Tests
+{
+    /// <summary>Part 006: the launcher and the seven demo forms, driven as a user would.</summary>
+    public class SpreadWinDemoTests
+    {
+        static T Field<T>(object o, string name)
+        {
+            return (T)o.GetType().GetField(name, BindingFlags.NonPublic | BindingFlags.Public | BindingFlags.Instance).GetValue(o);
+        }
+
+        static void Raise(Control c, string method, EventArgs e)
+        {
+            typeof(Control).GetMethod(method, BindingFlags.NonPublic | BindingFlags.Instance, null, new[] { e.GetType() }, null).Invoke(c, new object[] { e });
+        }
+
+        static void Click(FpSpread spread, int x, int y)
+        {
+            Raise(spread, "OnMouseDown", new MouseEventArgs(MouseButtons.Left, 1, x, y, 0));
+            Raise(spread, "OnMouseUp", new MouseEventArgs(MouseButtons.Left, 1, x, y, 0));
+        }
+
+        /// <summary>The on-screen rectangle of a cell of an unscrolled sheet (row header 40 wide, one header row).</summary>
+        static Rectangle CellRect(SheetView s, int row, int column)
+        {
+            int x = 40, y = (int)s.ColumnHeader.Rows[0].Height;
+            for (int c = 0; c < column; c++) x += (int)s.Columns[c].Width;
+            for (int r = 0; r < row; r++) y += (int)s.Rows[r].Height;
+            return new Rectangle(x, y, (int)s.Columns[column].Width, (int)s.Rows[row].Height);
+        }
+
+        static Bitmap Snapshot(Control c)
+        {
+            var b = new Bitmap(c.Width, c.Height);
+            c.DrawToBitmap(b, new Rectangle(0, 0, c.Width, c.Height));
+            return b;
+        }
+
+        static T Open<T>(T form) where T : Form
+        {
+            form.Show();
+            Application.DoEvents();
+            return form;
+        }
+
+        [Fact]
+        public void LauncherOpensEachDemo()
+        {
+            var launcher = Open(new SpreadWinDemo.Launcher());
+            try
+            {
+                foreach (Button b in launcher.Controls) b.PerformClick();
+                var open = Application.OpenForms.Cast<Form>().Where(f => f != launcher).Select(f => f.GetType().Name).OrderBy(n => n).ToArray();
+                Assert.Equal(new[] { "Borders", "ConditionalFormat", "Filtering", "Formulas", "FreezingRowsColumns", "PDFExport", "SparkLineForm" }, open);
+            }
+            finally
+            {
+                foreach (var f in Application.OpenForms.Cast<Form>().ToArray()) f.Close();
+            }
+        }
+
+        [Fact]
+        public void BordersShowsSamplesThenSetsAndClearsTheChosenBorderOnTheSelection()
+        {
+            using (var form = Open(new SpreadWinDemo.Borders.Borders()))
+            {
+                var sheet = Field<FpSpread>(form, "fpSpread1").ActiveSheet;
+                var sample = (ComplexBorder)sheet.Cells[1, 1].Border;
+                Assert.Equal(ComplexBorderSideStyle.Double, sample.Top.Style);
+                Assert.Equal(Color.Red, sample.Left.Color);
+                Assert.Equal(5, sheet.Cells[14, 2].RowSpan);
+                Assert.Equal(6, sheet.Cells[14, 2].ColumnSpan);
+                Assert.NotNull(sheet.Cells[1, 11].Border);   // the "top" sample of the pattern strip
+
+                Field<ComboBox>(form, "lineStyleComboBox").SelectedItem = ComplexBorderSideStyle.Dotted;
+                Field<ComboBox>(form, "borderColorComboBox").SelectedItem = "Blue";
+                sheet.AddSelection(3, 3, 2, 1);
+                Field<Button>(form, "setBorderButton").PerformClick();
+                sheet.AddSelection(-1, 9, -1, 1);   // a whole column
+                Field<Button>(form, "setBorderButton").PerformClick();
+                foreach (var cell in new[] { sheet.Cells[3, 3], sheet.Cells[4, 3], sheet.Cells[0, 9], sheet.Cells[sheet.RowCount - 1, 9] })
+                {
+                    var b = (ComplexBorder)cell.Border;
+                    Assert.Equal(ComplexBorderSideStyle.Dotted, b.Bottom.Style);
+                    Assert.Equal(Color.Blue, b.Right.Color);
+                }
+                Assert.Null(sheet.Cells[5, 3].Border);
+
+                Field<Button>(form, "clearBorderButton").PerformClick();
+                Assert.Null(sheet.Cells[0, 9].Border);
+                Assert.NotNull(sheet.Cells[3, 3].Border);
+                Assert.Null(sheet.Cells[sheet.RowCount - 1, 9].Border);
+            }
+        }
+
+        [Fact]
+        public void BordersSetsGridLinesAndHidesThemUntilShownAgain()
+        {
+            using (var form = Open(new SpreadWinDemo.Borders.Borders()))
+            {
+                var sheet = Field<FpSpread>(form, "fpSpread1").ActiveSheet;
+                Field<ComboBox>(form, "gridlineColorComboBox").SelectedItem = "Red";
+                Field<Button>(form, "setGridLineButton").PerformClick();
+                Assert.Equal(GridLineType.Flat, sheet.VerticalGridLine.Type);
+                Assert.Equal(Color.Red, sheet.HorizontalGridLine.Color);
+
+                var visible = Field<CheckBox>(form, "showGridLine");
+                visible.Checked = false;
+                Assert.Equal(GridLineType.None, sheet.VerticalGridLine.Type);
+                visible.Checked = true;
+                Assert.Equal(Color.Red, sheet.VerticalGridLine.Color);
+                Assert.Equal(GridLineType.Flat, sheet.HorizontalGridLine.Type);
+            }
+        }
+
+        [Fact]
+        public void FreezingSetsTheCountsTypedIgnoresOtherTextAndReportsABadCount()
+        {
+            using (var form = Open(new SpreadWinDemo.FreezingRowsColumns.FreezingRowsColumns()))
+            {
+                var sheet = Field<FpSpread>(form, "fpSpread1").ActiveSheet;
+                var boxes = new[] { "lrCount", "lcCount", "trCount", "tcCount" };
+                var buttons = new[] { "SetFreezeRowCount", "SetFreezeColumnCount", "SetTrailingRowCount", "SetTrailingColumnCount" };
+                for (int i = 0; i < 4; i++)
+                {
+                    Field<TextBox>(form, boxes[i]).Text = (i + 2).ToString();
+                    Field<Button>(form, buttons[i]).PerformClick();
+                }
+                Assert.Equal(new[] { 2, 3, 4, 5 }, new[] { sheet.FrozenRowCount, sheet.FrozenColumnCount, sheet.FrozenTrailingRowCount, sheet.FrozenTrailingColumnCount });
+
+                Field<TextBox>(form, "lrCount").Text = "abc";
+                var seen = Dialogs.Answer(() => Field<Button>(form, "SetFreezeRowCount").PerformClick());
+                Assert.Empty(seen);
+                Field<TextBox>(form, "lrCount").Text = "-1";
+                seen = Dialogs.Answer(() => Field<Button>(form, "SetFreezeRowCount").PerformClick());
+                Assert.Single(seen);
+                Assert.Contains("FrozenRowCount", seen[0]);
+                Assert.Equal(2, sheet.FrozenRowCount);
+            }
+        }
+
+        [Fact]
+        public void FilteringHidesTheRowsThatDoNotMatchInEachMode()
+        {
+            using (var form = Open(new SpreadWinDemo.Filtering.Filtering()))
+            {
+                var spread = Field<FpSpread>(form, "fpSpread1");
+                var sheet = spread.ActiveSheet;
+                var combo = Field<ComboBox>(form, "comboBox1");
+                Assert.True(sheet.Columns[1].AllowAutoFilter);
+                var modes = new[] { AutoFilterMode.EnhancedContextMenu, AutoFilterMode.FilterBar, AutoFilterMode.FilterGadget };
+                for (int mode = 0; mode < 3; mode++)
+                {
+                    combo.SelectedIndex = mode;
+                    Assert.Equal(modes[mode], sheet.AutoFilterMode);
+                    var header = CellRect(sheet, 0, 1);
+                    // the Category column's filter: its cell in the filter bar, else the button at the right of its header
+                    Click(spread, mode == 1 ? header.X + 10 : header.Right - 8, mode == 1 ? header.Y + 10 : header.Y - 10);
+                    var menu = Field<ContextMenuStrip>(spread, "filterMenu");
+                    menu.Items.Cast<ToolStripItem>().First(i => i.Text == "Condiments").PerformClick();
+                    menu.Close();
+                    var shown = Enumerable.Range(0, sheet.RowCount).Where(r => sheet.Rows[r].Visible).ToArray();
+                    Assert.Equal(new[] { 2, 3, 4, 6 }, shown);
+
+                    Click(spread, mode == 1 ? header.X + 10 : header.Right - 8, mode == 1 ? header.Y + 10 : header.Y - 10);
+                    Field<ContextMenuStrip>(spread, "filterMenu").Items.Cast<ToolStripItem>().First(i => i.Text == "(All)").PerformClick();
+                    Assert.True(Enumerable.Range(0, sheet.RowCount).All(r => sheet.Rows[r].Visible));
+                }
+            }
+        }
+
+        [Fact]
+        public void PdfExportShowsProductsAndWritesThemToThePdfChosen()
+        {
+            var products = SpreadWinDemo.Databinding.Databinding.GetNWINDData("Products");
+            var path = Path.Combine(Path.GetTempPath(), "SpreadWinDemoTest.pdf");
+            File.Delete(path);
+            using (var form = Open(new SpreadWinDemo.PDFExport.PDFExport()))
+            {
+                var sheet = Field<FpSpread>(form, "FpSpread1").Sheets[0];
+                Assert.Equal(products.Rows.Count, sheet.RowCount);
+                Assert.Equal("ProductName", products.Columns[1].ColumnName);
+                Assert.False(sheet.Columns[0].Visible);
+                Assert.True(sheet.Columns[1].AllowAutoSort);
+                Assert.True(sheet.Columns[8].AllowAutoFilter);
+                Assert.Equal(Color.AliceBlue, sheet.DefaultStyle.BackColor);
+
+                var seen = Dialogs.Answer(() => Field<Button>(form, "btnExport").PerformClick(), dialog =>
+                {
+                    var label = AllControls(dialog).FirstOrDefault(c => c is Label && c.Text == "File name:");
+                    if (label == null) return false;   // the question afterwards: answered No by closing it
+                    var name = AllControls(dialog).Where(c => c.GetType() == typeof(ComboBox)).OrderBy(c => Math.Abs(c.Top - label.Top)).First();
+                    name.Text = path;
+                    AllControls(dialog).OfType<Button>().First(b => b.Text.Replace("&", "") == "Save").PerformClick();
+                    return true;
+                });
+                Assert.Contains(seen, s => s.Contains("Would you like to view your PDF File now?"));
+            }
+            var pdf = File.ReadAllText(path, System.Text.Encoding.GetEncoding(28591));
+            Assert.StartsWith("%PDF", pdf);
+            Assert.Contains("(" + products.Rows[0]["ProductName"] + ")", pdf);
+            Assert.Contains("(ProductName)", pdf);
+            Assert.DoesNotContain("(ProductID)", pdf);   // the hidden column
+        }
+
+        static IEnumerable<Control> AllControls(Control c)
+        {
+            foreach (Control child in c.Controls)
+            {
+                yield return child;
+                foreach (var d in AllControls(child)) yield return d;
+            }
+        }
+
+        [Fact]
+        public void FormulasTotalAcrossSheetsWithTaxAndFollowAnEditedAmount()
+        {
+            using (var form = Open(new SpreadWinDemo.Formulas.Formulas()))
+            {
+                var spread = Field<FpSpread>(form, "FpSpread1");
+                Assert.Equal(3089.40, (double)spread.Sheets[0].Cells[4, 1].Value, 2);
+                Assert.Equal(2933.01, (double)spread.Sheets[1].Cells[4, 1].Value, 2);
+                var totals = spread.Sheets[3];
+                Assert.Equal(1737.40, (double)totals.Cells[0, 1].Value, 2);
+                Assert.Equal(9427.71, (double)totals.Cells[4, 1].Value, 2);
+                Assert.Equal(8013.5535, (double)totals.Cells[4, 0].Value, 4);
+                Assert.EndsWith("9427.71", totals.Cells[4, 1].Text);
+
+                // CustomerA's 0-30 amount of the first invoice is typed in anew
+                spread.ActiveSheetIndex = 0;
+                spread.ActiveSheet.SetActiveCell(0, 2);
+                spread.StartCellEditing();
+                spread.EditingControl.Text = "603.20";
+                spread.StopCellEditing();
+                Assert.Equal(3189.40, (double)spread.Sheets[0].Cells[4, 1].Value, 2);
+                Assert.Equal(1837.40, (double)totals.Cells[0, 1].Value, 2);
+                Assert.Equal(9527.71, (double)totals.Cells[4, 1].Value, 2);
+                Assert.Equal(9527.71 * 0.85, (double)totals.Cells[4, 0].Value, 4);
+            }
+        }
+
+        [Fact]
+        public void FormulaTextBoxShowsAndSetsTheActiveCellsFormulaWhileAttached()
+        {
+            using (var form = Open(new SpreadWinDemo.Formulas.Formulas()))
+            {
+                var spread = Field<FpSpread>(form, "FpSpread1");
+                var box = Field<FormulaTextBox>(form, "formulaTextBox1");
+                Field<CheckBox>(form, "checkBox1").Checked = true;
+                spread.ActiveSheet.SetActiveCell(0, 1);
+                Assert.Equal("=SUM(C1:E1)", box.Text);
+
+                spread.ActiveSheet.SetActiveCell(0, 3);
+                box.Text = "=C1*2";
+                Raise(box, "OnKeyDown", new KeyEventArgs(Keys.Return));
+                Assert.Equal(1006.40, (double)spread.ActiveSheet.Cells[0, 3].Value, 2);
+                Assert.Equal(1509.60, (double)spread.ActiveSheet.Cells[0, 1].Value, 2);
+
+                Field<CheckBox>(form, "checkBox1").Checked = false;
+                Assert.Equal("", box.Text);
+                spread.ActiveSheet.SetActiveCell(0, 1);
+                Assert.Equal("", box.Text);
+            }
+        }
+
+        [Fact]
+        public void ConditionalFormatShowsItsRuleSamples()
+        {
+            using (var form = Open(new SpreadWinDemo.ConditionalFormat.ConditionalFormat()))
+            {
+                var spread = Field<FpSpread>(form, "fpSpread1");
+                var sheet = spread.ActiveSheet;
+                using (var shot = Snapshot(spread))
+                {
+                    Func<int, int, Color> back = (r, c) => { var rect = CellRect(sheet, r, c); return shot.GetPixel(rect.X + 4, rect.Y + 4); };
+                    Assert.Equal(Color.FromArgb(198, 239, 206).ToArgb(), back(5, 6).ToArgb());   // 110 > 100: green
+                    Assert.Equal(Color.White.ToArgb(), back(5, 5).ToArgb());                     // 100
+                    Assert.Equal(Color.FromArgb(255, 199, 206).ToArgb(), back(5, 8).ToArgb());   // 60 in 60..120: red
+                    Assert.Equal(Color.FromArgb(247, 181, 128).ToArgb(), back(9, 1).ToArgb());   // lowest of the two-colour scale
+                    Assert.Equal(Color.FromArgb(99, 190, 123).ToArgb(), back(11, 13).ToArgb());  // highest of the three-colour scale
+                }
+            }
+        }
+
+        static void OpenMenu(SparkLineForm form)
+        {
+            Field<ToolStripMenuItem>(form, "SparklineToolStripMenuItem").ShowDropDown();
+            Field<ToolStripMenuItem>(form, "SparklineToolStripMenuItem").HideDropDown();
+        }
+
+        [Fact]
+        public void SparklinesGroupUngroupAndClearTheSelectedSparklines()
+        {
+            using (var form = Open(new SparkLineForm()))
+            {
+                var sheet = Field<FpSpread>(form, "FpSpread1").ActiveSheet;
+                Assert.Equal(6, sheet.SparklineContainer.Count);
+                ISparklineGroup column, line, group; ISparkline item;
+                sheet.SparklineContainer.GetSparkline(4, 10, out column, out item);
+                sheet.SparklineContainer.GetSparkline(5, 10, out line, out item);
+                Assert.NotSame(column, line);
+
+                sheet.SetActiveCell(4, 10);
+                sheet.AddSelection(4, 10, 2, 1);
+                OpenMenu(form);
+                Assert.True(Field<ToolStripMenuItem>(form, "GroupSparklinesToolStripMenuItem").Enabled);
+                Field<ToolStripMenuItem>(form, "GroupSparklinesToolStripMenuItem").PerformClick();
+                sheet.SparklineContainer.GetSparkline(5, 10, out group, out item);
+                Assert.Same(column, group);
+                Assert.Equal(5, sheet.SparklineContainer.Count);
+
+                OpenMenu(form);
+                Assert.True(Field<ToolStripMenuItem>(form, "UngroupSparklinesToolStripMenuItem").Enabled);
+                Field<ToolStripMenuItem>(form, "UngroupSparklinesToolStripMenuItem").PerformClick();
+                sheet.SparklineContainer.GetSparkline(4, 10, out column, out item);
+                sheet.SparklineContainer.GetSparkline(5, 10, out group, out item);
+                Assert.NotSame(column, group);
+                Assert.Equal(1, group.Count);
+
+                OpenMenu(form);
+                Field<ToolStripMenuItem>(form, "ClearSparklinesToolStripMenuItem").PerformClick();
+                sheet.SparklineContainer.GetSparkline(4, 10, out group, out item);
+                Assert.Null(item);
+                sheet.SparklineContainer.GetSparkline(5, 10, out group, out item);
+                Assert.Null(item);
+            }
+        }
+
+        [Fact]
+        public void NewBulletChartFromTheDialogsRangesIsDrawnByTheProjectsRenderer()
+        {
+            using (var form = Open(new SparkLineForm()))
+            {
+                var sheet = Field<FpSpread>(form, "FpSpread1").ActiveSheet;
+                sheet.SetActiveCell(19, 12);
+                Field<ToolStripMenuItem>(form, "bulletChartSparklineToolStripMenuItem").PerformClick();
+                var dialog = Application.OpenForms.OfType<SparklineSelectDataForm>().Single();
+                var boxes = Field<GroupBox>(dialog, "GroupBox1").Controls.OfType<ModelessTextBox>().ToArray();
+                Assert.Equal(6, boxes.Length);
+                for (int i = 0; i < 6; i++) boxes[i].Text = "=Sparklines!$" + (char)('G' + i) + "$37";   // 70, 135, 200, 100, 30, 135
+                Assert.Equal("=Sparklines!$M$20", Field<ModelessTextBox>(dialog, "LocationTextBox").Text);
+                Field<Button>(dialog, "OK").PerformClick();
+                Assert.False(dialog.Visible);
+
+                ISparklineGroup group; ISparkline line;
+                sheet.SparklineContainer.GetSparkline(19, 12, out group, out line);
+                Assert.IsType<BulletChartSparklineGroup>(group);
+                Assert.Equal(30.0, ((BulletChartSparkline)line).Bad.GetValue(0));
+
+                var cell = CellRect(sheet, 19, 12);
+                using (var shot = Snapshot(Field<FpSpread>(form, "FpSpread1")))
+                {
+                    Assert.Equal(Color.Gray.ToArgb(), shot.GetPixel(cell.X + 15, cell.Y + 2).ToArgb());    // the "bad" range, 30 px
+                    Assert.NotEqual(Color.Gray.ToArgb(), shot.GetPixel(cell.X + 45, cell.Y + 2).ToArgb());
+                }
+
+                sheet.Cells[36, 10].Value = 60;   // the bad range grows to 60 px and the chart is drawn again
+                using (var shot = Snapshot(Field<FpSpread>(form, "FpSpread1")))
+                    Assert.Equal(Color.Gray.ToArgb(), shot.GetPixel(cell.X + 45, cell.Y + 2).ToArgb());
+            }
+        }
+    }
+}
