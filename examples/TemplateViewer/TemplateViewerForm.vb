@@ -29,8 +29,8 @@ Public Class TemplateViewerForm
     Public Shared Function SalesTable() As DataTable
         Dim table As New DataTable("Sales")
         table.Columns.Add("Branches", GetType(String))
-        For Each month In {"April", "May", "June", "July", "August", "September"}
-            table.Columns.Add(month, GetType(Decimal))
+        For Each column As String In {"April", "May", "June", "July", "August", "September"}
+            table.Columns.Add(column, GetType(Decimal))
         Next
         table.Rows.Add("Sapporo", 1200D, 1350D, 1100D, 1500D, 1650D, 1400D)
         table.Rows.Add("Nagoya", 2100D, 1950D, 2250D, 2400D, 2300D, 2050D)

@@ -3,26 +3,27 @@ using System;
 
 namespace GrapeCity.Win.MultiRow
 {
-    // Designer files also write some values as bare numbers (LineStyle 4, 6, 11, 12, 13): those stay unnamed
-    // and are drawn as a plain line.
+    // Designer files also write some values as bare numbers: 4 (DashDot), 6 (Thin), 11 (Medium) and 12 (Thick) are
+    // fixed by part 012's twin (008 names the same lines); 13 stays unnamed and is drawn as a plain line.
+    // Dash and ThickDouble are other spellings, in 012, of the lines that 008 spells Hair and Thick.
     public enum LineStyle
     {
         None = 0,
-        Thin = 1,
-        Medium = 2,
-        Thick = 3,
+        Thin = 6,
+        Medium = 11,
+        Thick = 12,
         Double = 5,
         Dotted = 7,
         Dashed = 8,
-        Dash = 9,
-        DashDot = 10,
+        DashDot = 4,
         DashDotDot = 14,
         MediumDashed = 15,
         MediumDashDot = 16,
         MediumDashDotDot = 17,
         SlantDashDot = 18,
         Hair = 19,
-        ThickDouble = 20,
+        Dash = Hair,
+        ThickDouble = Thick,
         Solid = 21,
         Continuous = 22,
         Single = 23,

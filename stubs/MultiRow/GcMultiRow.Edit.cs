@@ -47,7 +47,7 @@ namespace GrapeCity.Win.MultiRow
             _editingCell = cell;
             control.Bounds = System.Drawing.Rectangle.Inflate(GetCellDisplayRectangle(cell), -2, -2);
             Controls.Add(control);
-            cell.InitializeEditingControl(cell.RowIndex, cell.FormattedValue, cell.Style);
+            cell.InitializeEditingControl(cell.RowIndex, cell.FormattedValue, cell.EffectiveStyle);
             editor.PrepareEditingControlForEdit(selectAll);
             control.KeyDown += OnEditingControlKeyDown;
             control.Leave += OnEditingControlLeave;
@@ -138,6 +138,7 @@ namespace GrapeCity.Win.MultiRow
                 ClearSelection();
                 cell.Selected = true;
                 CurrentCell = _anchor = cell;
+                if (cell == _current) cell.PerformClick();
                 // A click on the current cell edits it; on another cell it moves there (typing then replaces the value).
                 if (wasCurrent) BeginEdit(false);
             }
@@ -173,6 +174,7 @@ namespace GrapeCity.Win.MultiRow
         {
             base.OnKeyDown(e);
             if (e.KeyCode == Keys.F2) BeginEdit(false);
+            else if (e.KeyCode == Keys.Space && _current != null && _editingControl == null) _current.PerformClick();
         }
 
         protected override void OnKeyPress(KeyPressEventArgs e)

@@ -30,16 +30,18 @@ namespace GrapeCity.Win.MultiRow
                 g.FillRectangle(back, bounds);
             foreach (Cell cell in section.Cells)
                 PaintCell(g, cell, new Rectangle(bounds.Location + (Size)cell.Location, cell.Size));
+            if (section.Border != null) section.Border.Draw(g, bounds);
         }
 
         /// <summary>Back colour, the text as formatted, the border, then the current-cell frame.</summary>
         private void PaintCell(Graphics g, Cell cell, Rectangle r)
         {
-            CellStyle style = cell.Style;
+            CellStyle style = cell.EffectiveStyle;
             Color backColor = cell.Selected ? SelectionColor : !style.BackColor.IsEmpty ? style.BackColor : cell.DefaultBackColor;
             if (!backColor.IsEmpty)
                 using (var back = new SolidBrush(backColor)) g.FillRectangle(back, r);
 
+            Rectangle textArea = cell.PaintContent(g, r, style);
             string text = cell == _editingCell ? "" : cell.DisplayText;
             if (!string.IsNullOrEmpty(text))
             {
@@ -52,7 +54,7 @@ namespace GrapeCity.Win.MultiRow
                     format.LineAlignment = a >= 0x100 ? StringAlignment.Far : a >= 0x10 ? StringAlignment.Center : StringAlignment.Near;
                     if (style.Multiline != MultiRowTriState.True) format.FormatFlags |= StringFormatFlags.NoWrap;
                     format.Trimming = StringTrimming.EllipsisCharacter;
-                    Rectangle textBounds = Rectangle.Inflate(r, -2, -1);
+                    Rectangle textBounds = Rectangle.Inflate(textArea, -2, -1);
                     if (style.TextVertical == MultiRowTriState.True)
                     {
                         // Vertical text: drawn turned a quarter to the right, top to bottom.

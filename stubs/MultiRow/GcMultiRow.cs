@@ -152,6 +152,14 @@ namespace GrapeCity.Win.MultiRow
 
         internal void OnCellValueChanged(Cell cell)
         {
+            // Unbound, a value given to the new row makes it a row of the grid, and a new row follows it.
+            var row = cell.Section as Row;
+            if (row != null && row.IsNewRow && _list == null && _rows.Contains(row))
+            {
+                row.IsNewRow = false;
+                AddRow(null);
+                UpdateScrollBar();
+            }
             Invalidate();
         }
 

@@ -26,7 +26,7 @@ namespace GrapeCity.Win.MultiRow
                 switch (Style)
                 {
                     case LineStyle.Dotted: case LineStyle.Hair: pen.DashStyle = DashStyle.Dot; break;
-                    case LineStyle.Dashed: case LineStyle.Dash: case LineStyle.MediumDashed: pen.DashStyle = DashStyle.Dash; break;
+                    case LineStyle.Dashed: case LineStyle.MediumDashed: pen.DashStyle = DashStyle.Dash; break;
                     case LineStyle.DashDot: case LineStyle.MediumDashDot: case LineStyle.SlantDashDot: pen.DashStyle = DashStyle.DashDot; break;
                     case LineStyle.DashDotDot: case LineStyle.MediumDashDotDot: pen.DashStyle = DashStyle.DashDotDot; break;
                 }
