@@ -50,14 +50,11 @@ namespace GrapeCity.Win.MultiRow
         public ResizeMode ResizeMode { get; set; }
         public string ValueFormat { get; set; }
 
-        internal override string DisplayText
+        protected override object GetFormattedValue(object value)
         {
-            get
-            {
-                var row = Section as Row;
-                if (string.IsNullOrEmpty(ValueFormat) || row == null || row.IsNewRow || row.Index < 0) return base.DisplayText;
-                return ValueFormat.Replace("%1%", (row.Index + 1).ToString(CultureInfo.CurrentCulture));
-            }
+            var row = Section as Row;
+            if (string.IsNullOrEmpty(ValueFormat) || row == null || row.IsNewRow || row.Index < 0) return base.GetFormattedValue(value);
+            return ValueFormat.Replace("%1%", (row.Index + 1).ToString(CultureInfo.CurrentCulture));
         }
     }
 }

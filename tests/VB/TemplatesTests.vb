@@ -1,0 +1,139 @@
+Imports System.Drawing
+Imports System.Reflection
+Imports GrapeCity.Win.MultiRow
+Imports TemplateViewer
+
+''' <summary>Parts 002, 003 and 012: each template library shown by the example program, as its start makes it.</summary>
+Public Class TemplatesTests
+    Implements IDisposable
+
+    Private form As TemplateViewerForm
+    Private grid As GcMultiRow
+
+    Private Sub Open(templateName As String)
+        form = New TemplateViewerForm(templateName)
+        form.Show()
+        Pump()
+        grid = form.Controls.OfType(Of GcMultiRow)().Single()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If form IsNot Nothing Then
+            form.Close()
+            form.Dispose()
+        End If
+    End Sub
+
+    ''' <summary>Selects a cell, types the text into its editor and moves to another cell.</summary>
+    Private Sub TypeInto(cell As Cell, text As String, thenGoTo As Cell)
+        grid.CurrentCell = cell
+        Assert.True(grid.BeginEdit(True))
+        grid.EditingControl.Text = text
+        grid.CurrentCell = thenGoTo
+        Pump()
+    End Sub
+
+    ''' <summary>A left click at a point of the first row, given in the row's own coordinates.</summary>
+    Private Sub ClickRow(point As Point)
+        Dim headers = grid.ColumnHeaders.Sum(Function(s) s.Height)
+        Dim onMouseDown = GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance)
+        onMouseDown.Invoke(grid, {New MouseEventArgs(MouseButtons.Left, 1, point.X, headers + point.Y, 0)})
+        Pump()
+    End Sub
+
+    Private Shared Function Shown(cell As Cell) As String
+        Return CStr(cell.FormattedValue)
+    End Function
+
+    <Fact>
+    Public Sub OfficeLookAndFeel_HeaderLettersTwoLineRecordsNumberedRowsAndTypedValuesStay()
+        Open("OfficeLookAndFeel")
+        Dim header = grid.ColumnHeaders(0)
+        Assert.Equal({"A", "B", "C", "D", "E", "F", "G", "H", "I"},
+                     header.Cells.OfType(Of ColumnHeaderCell)().Select(Function(c) CStr(c.Value)).ToArray())
+        Dim record = grid.Rows(0)
+        Assert.Equal(42, record.Height)
+        Dim textCells = record.Cells.OfType(Of TextBoxCell)().ToList()
+        Assert.Equal(13, textCells.Count)
+        ' Two 21-pixel lines: cells on the first, on the second, and all within the 42-pixel record.
+        Assert.Contains(textCells, Function(c) c.Location.Y = 0)
+        Assert.Contains(textCells, Function(c) c.Location.Y = 21)
+        Assert.All(textCells, Sub(c) Assert.InRange(c.Location.Y + c.Size.Height, 1, 42))
+
+        TypeInto(record.Cells("TextBoxCell1"), "first", record.Cells("TextBoxCell2"))
+        TypeInto(grid.Rows(1).Cells("TextBoxCell3"), "second", grid.Rows(1).Cells("TextBoxCell4"))
+
+        Assert.Null(grid.EditingControl)
+        Assert.Equal("first", grid.Rows(0).Cells("TextBoxCell1").Value)
+        Assert.Equal("second", grid.Rows(1).Cells("TextBoxCell3").Value)
+        Assert.Equal({"1", "2", ""}, grid.Rows.Select(Function(r) Shown(r.Cells("RowHeaderCell1"))).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub RoundedGrid_RowTotalsAndFooterFollowAnEditedMonth()
+        Open("RoundedGrid")
+        Dim table = CType(grid.DataSource, DataTable)
+        Dim months = {"April", "May", "June", "July", "August", "September"}
+        Dim footer = grid.ColumnFooters(0).Cells("SummaryCell2")
+        Dim rowTotal = Function(i As Integer) months.Sum(Function(m) CDec(table.Rows(i)(m)))
+
+        Dim dataRows = grid.Rows.Where(Function(r) Not r.IsNewRow).ToList()
+        Assert.Equal(3, dataRows.Count)
+        For i = 0 To 2
+            Assert.Equal(table.Rows(i)("Branches"), dataRows(i).Cells("TextBoxCell1").Value)
+            Assert.Equal(rowTotal(i), dataRows(i).Cells("SummaryCell1").Value)
+        Next
+        Dim grandTotal = rowTotal(0) + rowTotal(1) + rowTotal(2)
+        Assert.Equal(grandTotal, footer.Value)
+        Assert.Equal(grandTotal.ToString("c"), Shown(footer))
+
+        Dim oldMay = CDec(table.Rows(1)("May"))
+        Dim oldTotal = rowTotal(1)
+        TypeInto(dataRows(1).Cells("TextBoxCell3"), (oldMay + 500D).ToString(), dataRows(1).Cells("TextBoxCell1"))
+
+        Assert.Equal(oldMay + 500D, table.Rows(1)("May"))
+        Assert.Equal(oldTotal + 500D, dataRows(1).Cells("SummaryCell1").Value)
+        Assert.Equal(grandTotal + 500D, footer.Value)
+    End Sub
+
+    <Fact>
+    Public Sub Tax1040_OpensWithItsCellsInPlaceTakesAnAmountAndTicksABox()
+        Open("Tax1040")
+        Dim template = grid.Template
+        Assert.Equal(936, template.Width)
+        Assert.Equal(2600, template.Row.Height)
+        Assert.Equal(78, grid.ColumnHeaders(0).Height)
+        Assert.Equal({"labelCell2", "labelCell3", "imageCell1", "labelCell6", "labelCell9", "labelCell1", "labelCell4"},
+                     grid.ColumnHeaders(0).Cells.Select(Function(c) c.Name).ToArray())
+        Dim row = grid.Rows(0)
+        Assert.Equal(767, row.Cells.Count)
+        ' Every cell field of the template (WithEvents: "_" and the name) holds a cell of that name: 774 in all.
+        Dim fields = template.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).
+            Where(Function(f) GetType(Cell).IsAssignableFrom(f.FieldType)).ToList()
+        Assert.Equal(774, fields.Count)
+        Assert.All(fields, Sub(f) Assert.Equal(f.Name.TrimStart("_"c), CType(f.GetValue(template), Cell).Name))
+        Assert.Equal(New Rectangle(129, 40, 297, 21), New Rectangle(row.Cells("textBoxCell1").Location, row.Cells("textBoxCell1").Size))
+        Assert.Equal(New Size(129, 78), CType(grid.ColumnHeaders(0).Cells("imageCell1").Value, Image).Size)
+        ' The entry boxes get their light-blue background from the style named "newCellStyle1", registered last.
+        Using picture As New Bitmap(grid.Width, grid.Height)
+            grid.DrawToBitmap(picture, New Rectangle(Point.Empty, grid.Size))
+            Assert.Equal(SystemColors.GradientInactiveCaption.ToArgb(), picture.GetPixel(129 + 150, 78 + 40 + 10).ToArgb())
+        End Using
+
+        TypeInto(row.Cells("textBoxCell145"), "52340", row.Cells("textBoxCell1"))
+        Assert.Equal("52340", grid.Rows(0).Cells("textBoxCell145").Value)
+        grid.CurrentCell = row.Cells("textBoxCell329")
+        Assert.False(grid.BeginEdit(True))
+
+        ClickRow(New Point(161 + 5, 202 + 10))
+        Assert.Same(row.Cells("checkBoxCell2"), grid.CurrentCell)
+        Assert.Equal(True, row.Cells("checkBoxCell2").Value)
+        ClickRow(New Point(161 + 5, 202 + 10))
+        Assert.Equal(False, row.Cells("checkBoxCell2").Value)
+        ' Line 13's box is read-only: the space key leaves it clear.
+        grid.CurrentCell = row.Cells("checkBoxCell14")
+        Dim onKeyDown = GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance)
+        onKeyDown.Invoke(grid, {New KeyEventArgs(Keys.Space)})
+        Assert.Null(row.Cells("checkBoxCell14").Value)
+    End Sub
+End Class
