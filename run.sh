@@ -5,6 +5,7 @@ cd "$(dirname "$0")"
 part="${1:-}"; shift
 case "$part" in
   004) exe=004_FarPointWinSpreadDesignDesigner/src/bin/Debug/net48/FarPointWinSpreadDesignDesigner.exe ;;
+  011) exe=011_GcFileTimeStamp/src/bin/Debug/net48/GcFileTimeStamp.exe ;;
   *) echo "usage: ./run.sh 004 [arguments]" >&2; exit 2 ;;
 esac
 [ -f "$exe" ] || dotnet build FarPointSamples.slnx -nologo -v q || exit 1

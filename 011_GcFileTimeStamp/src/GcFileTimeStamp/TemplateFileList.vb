@@ -176,7 +176,7 @@ Public Class TemplateFileList
         CellStyle4.TextAlign = GrapeCity.Win.MultiRow.MultiRowContentAlignment.MiddleRight
         Me.TextBoxCell4.Style = CellStyle4
         Me.TextBoxCell4.TabIndex = 4
-        Me.DateCreated.CustomFormat = "yyyy/MM/dd hh:mm:ss"
+        Me.DateCreated.CustomFormat = "yyyy/MM/dd HH:mm:ss"
         Me.DateCreated.DataField = "Date Created"
         Me.DateCreated.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DateCreated.Location = New System.Drawing.Point(341, 0)
@@ -189,7 +189,7 @@ Public Class TemplateFileList
         CompareCellValidator1.ComparedOperator = GrapeCity.Win.MultiRow.ValidateComparisonOperator.GreaterThanOrEqual
         CompareCellValidator1.RequiredType = GetType(Date)
         Me.DateUpdated.Validators.Add(CompareCellValidator1)
-        Me.DateUpdated.CustomFormat = "yyyy/MM/dd hh:mm:ss"
+        Me.DateUpdated.CustomFormat = "yyyy/MM/dd HH:mm:ss"
         Me.DateUpdated.DataField = "Date Updated"
         Me.DateUpdated.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DateUpdated.Location = New System.Drawing.Point(341, 21)
@@ -202,7 +202,7 @@ Public Class TemplateFileList
         CompareCellValidator2.ComparedOperator = GrapeCity.Win.MultiRow.ValidateComparisonOperator.GreaterThanOrEqual
         CompareCellValidator2.RequiredType = GetType(Date)
         Me.DateAccessed.Validators.Add(CompareCellValidator2)
-        Me.DateAccessed.CustomFormat = "yyyy/MM/dd hh:mm:ss"
+        Me.DateAccessed.CustomFormat = "yyyy/MM/dd HH:mm:ss"
         Me.DateAccessed.DataField = "Date Accessed"
         Me.DateAccessed.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.DateAccessed.Location = New System.Drawing.Point(341, 42)
