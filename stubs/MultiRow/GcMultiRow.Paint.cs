@@ -32,13 +32,14 @@ namespace GrapeCity.Win.MultiRow
                 PaintCell(g, cell, new Rectangle(bounds.Location + (Size)cell.Location, cell.Size));
         }
 
-        /// <summary>Back colour, the text as formatted, the border, then the current-cell frame.</summary>
+        /// <summary>Back colour, the cell's own content, the text as formatted, an error icon, the border, then the current-cell frame.</summary>
         private void PaintCell(Graphics g, Cell cell, Rectangle r)
         {
             CellStyle style = cell.Style;
             Color backColor = cell.Selected ? SelectionColor : !style.BackColor.IsEmpty ? style.BackColor : cell.DefaultBackColor;
             if (!backColor.IsEmpty)
                 using (var back = new SolidBrush(backColor)) g.FillRectangle(back, r);
+            cell.PaintContent(g, r);
 
             string text = cell == _editingCell ? "" : cell.DisplayText;
             if (!string.IsNullOrEmpty(text))
@@ -66,6 +67,7 @@ namespace GrapeCity.Win.MultiRow
                 }
             }
 
+            PaintErrorIcon(g, cell, r);
             BorderBase border = style.Border ?? cell.DefaultBorder;
             if (border != null) border.Draw(g, r);
             if (cell == _current)

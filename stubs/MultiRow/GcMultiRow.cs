@@ -152,6 +152,7 @@ namespace GrapeCity.Win.MultiRow
 
         internal void OnCellValueChanged(Cell cell)
         {
+            cell.Validate();
             Invalidate();
         }
 

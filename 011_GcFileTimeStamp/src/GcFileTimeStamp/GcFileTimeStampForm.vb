@@ -15,6 +15,8 @@ Namespace GcFileTimeStamp
 
         Public Sub New()
             Me.InitializeComponent()
+            ' The rows are the files found: the user adds none.
+            Me.GcMultiRow1.AllowUserToAddRows = False
             Me.GcMultiRow1.Template = New TemplateFileList()
             Me.GcMultiRow1.DataSource = Me.Files
         End Sub
@@ -83,6 +85,18 @@ Namespace GcFileTimeStamp
             Else
                 Me.StatusLabel.Text = String.Format("{0} files", Me.Files.Rows.Count)
             End If
+        End Sub
+
+        ' The row's "Apply" button: writes the row's three dates to its file.
+        Private Sub GcMultiRow1_CellClick(sender As Object, e As GrapeCity.Win.MultiRow.CellEventArgs) Handles GcMultiRow1.CellClick
+            If e.CellName <> "ButtonCell1" OrElse e.RowIndex < 0 Then
+                Return
+            End If
+            Dim row As DataRowView = Me.Files.DefaultView(e.RowIndex)
+            Dim path As String = CStr(row("Path"))
+            File.SetCreationTime(path, CDate(row("Date Created")))
+            File.SetLastWriteTime(path, CDate(row("Date Updated")))
+            File.SetLastAccessTime(path, CDate(row("Date Accessed")))
         End Sub
 
     End Class
