@@ -39,7 +39,7 @@ namespace GrapeCity.Win.MultiRow
             if (cell == null) return;
             var checkBox = cell as CheckBoxCell;
             if (checkBox != null && !checkBox.ReadOnly && !checkBox.Section.ReadOnly) checkBox.Toggle();
-            OnCellClick(new CellEventArgs(cell.RowIndex, cell.CellIndex, cell.Name));
+            OnCellClick(new CellEventArgs(cell.RowIndex, cell.Name));
         }
 
         /// <summary>Shows the tip of the error icon of the cell under the pointer.</summary>
