@@ -138,7 +138,6 @@ namespace GrapeCity.Win.MultiRow
                 ClearSelection();
                 cell.Selected = true;
                 CurrentCell = _anchor = cell;
-                if (cell == _current) cell.PerformClick();
                 // A click on the current cell edits it; on another cell it moves there (typing then replaces the value).
                 if (wasCurrent) BeginEdit(false);
             }
@@ -174,7 +173,6 @@ namespace GrapeCity.Win.MultiRow
         {
             base.OnKeyDown(e);
             if (e.KeyCode == Keys.F2) BeginEdit(false);
-            else if (e.KeyCode == Keys.Space && _current != null && _editingControl == null) _current.PerformClick();
         }
 
         protected override void OnKeyPress(KeyPressEventArgs e)

@@ -33,11 +33,13 @@ Public Class TemplatesTests
         Pump()
     End Sub
 
-    ''' <summary>A left click at a point of the first row, given in the row's own coordinates.</summary>
+    ''' <summary>A left click (button down, then click) at a point of the first row, given in the row's own coordinates.</summary>
     Private Sub ClickRow(point As Point)
         Dim headers = grid.ColumnHeaders.Sum(Function(s) s.Height)
-        Dim onMouseDown = GetType(Control).GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance)
-        onMouseDown.Invoke(grid, {New MouseEventArgs(MouseButtons.Left, 1, point.X, headers + point.Y, 0)})
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, point.X, headers + point.Y, 0)
+        For Each handler In {"OnMouseDown", "OnMouseClick"}
+            GetType(Control).GetMethod(handler, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {e})
+        Next
         Pump()
     End Sub
 
@@ -130,10 +132,11 @@ Public Class TemplatesTests
         Assert.Equal(True, row.Cells("checkBoxCell2").Value)
         ClickRow(New Point(161 + 5, 202 + 10))
         Assert.Equal(False, row.Cells("checkBoxCell2").Value)
-        ' Line 13's box is read-only: the space key leaves it clear.
-        grid.CurrentCell = row.Cells("checkBoxCell14")
-        Dim onKeyDown = GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance)
-        onKeyDown.Invoke(grid, {New KeyEventArgs(Keys.Space)})
+        ' Line 13's box is read-only: a click leaves it clear.
+        form.ClientSize = New Size(1000, 900)
+        Pump()
+        ClickRow(New Point(549 + 5, 678 + 10))
+        Assert.Same(row.Cells("checkBoxCell14"), grid.CurrentCell)
         Assert.Null(row.Cells("checkBoxCell14").Value)
     End Sub
 End Class

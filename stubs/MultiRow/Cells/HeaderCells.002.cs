@@ -7,18 +7,10 @@ namespace GrapeCity.Win.MultiRow
         Medium = 1,
     }
 
-    public enum MultiRowSelectionMode
-    {
-        Default = 0,
-        CellRange = 1,
-    }
-
     public partial class ColumnHeaderCell
     {
         /// <summary>Stored only.</summary>
         public Office2007Style Office2007Style { get; set; }
-        /// <summary>Stored only.</summary>
-        public MultiRowSelectionMode SelectionMode { get; set; }
     }
 
     public partial class CornerHeaderCell

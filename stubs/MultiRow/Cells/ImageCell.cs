@@ -4,21 +4,19 @@ using System.Drawing;
 
 namespace GrapeCity.Win.MultiRow
 {
-    /// <summary>A cell that shows its Value, an Image, fitted into the cell with its proportions kept.</summary>
+    /// <summary>Shows its Image value in the middle of the cell, made smaller to fit when it is larger.</summary>
     public partial class ImageCell : Cell
     {
         internal override string DisplayText { get { return ""; } }
 
-        internal override Rectangle PaintContent(Graphics g, Rectangle bounds, CellStyle style)
+        internal override void PaintContent(Graphics g, Rectangle bounds)
         {
             var image = Value as Image;
-            if (image != null && image.Width > 0 && image.Height > 0)
-            {
-                float scale = Math.Min(1f, Math.Min((float)bounds.Width / image.Width, (float)bounds.Height / image.Height));
-                int width = (int)(image.Width * scale), height = (int)(image.Height * scale);
-                g.DrawImage(image, bounds.Left + (bounds.Width - width) / 2, bounds.Top + (bounds.Height - height) / 2, width, height);
-            }
-            return bounds;
+            if (image == null) return;
+            Rectangle room = Rectangle.Inflate(bounds, -2, -2);
+            float scale = Math.Min(1f, Math.Min((float)room.Width / image.Width, (float)room.Height / image.Height));
+            int width = (int)(image.Width * scale), height = (int)(image.Height * scale);
+            g.DrawImage(image, room.X + (room.Width - width) / 2, room.Y + (room.Height - height) / 2, width, height);
         }
     }
 }
