@@ -7,7 +7,8 @@ case "$part" in
   004) exe=004_FarPointWinSpreadDesignDesigner/src/bin/Debug/net48/FarPointWinSpreadDesignDesigner.exe ;;
   007) exe=007_DenpyoA/src/bin/Debug/net48/DenpyoA.exe ;;
   011) exe=011_GcFileTimeStamp/src/bin/Debug/net48/GcFileTimeStamp.exe ;;
-  *) echo "usage: ./run.sh 004|007|011 [arguments]" >&2; exit 2 ;;
+  example) exe=examples/TemplateViewer/bin/Debug/net48/TemplateViewer.exe ;;
+  *) echo "usage: ./run.sh 004|007|011|example [arguments]" >&2; exit 2 ;;
 esac
 [ -f "$exe" ] || dotnet build FarPointSamples.slnx -nologo -v q || exit 1
 export MONO_IOMAP=all

@@ -16,6 +16,7 @@ namespace GrapeCity.Win.MultiRow
 
     public enum MultiRowSelectionMode
     {
+        Default = 0,
         CellRange = 1,
     }
 }
