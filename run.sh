@@ -5,7 +5,12 @@ cd "$(dirname "$0")"
 part="${1:-}"; shift
 case "$part" in
   004) exe=004_FarPointWinSpreadDesignDesigner/src/bin/Debug/net48/FarPointWinSpreadDesignDesigner.exe ;;
-  *) echo "usage: ./run.sh 004 [arguments]" >&2; exit 2 ;;
+  009) exe=009_OrderEntry/src/bin/Debug/net48/OrderEntry.exe
+       # Config reads the database folder from HKCR\FarPoint.Win.Spread\Common7, value v7.20.20132.1 (Mono keeps HKCR
+       # under /etc/mono/registry): the program's folder, where fpWine.sql is and fpWine.mdb is made from it.
+       key=/etc/mono/registry/ClassesRoot/farpoint.win.spread/common7
+       mkdir -p "$key" && printf '<values>\n<value name="v7.20.20132.1"\ntype="string">%s/</value>\n</values>\n' "$PWD/${exe%/*}" > "$key/values.xml" ;;
+  *) echo "usage: ./run.sh 004|009 [arguments]" >&2; exit 2 ;;
 esac
 [ -f "$exe" ] || dotnet build FarPointSamples.slnx -nologo -v q || exit 1
 export MONO_IOMAP=all

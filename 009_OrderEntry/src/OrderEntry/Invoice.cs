@@ -157,7 +157,7 @@ namespace OrderEntry
 				// directory.
 				sCurrentDir = System.IO.Path.GetDirectoryName(System.Windows.Forms.Application.ExecutablePath);
 				// this next line opens the template.
-				bOpen = ssInvoice.Open(sCurrentDir + @"\ssinvoice.xml");
+				bOpen = ssInvoice.Open(System.IO.Path.Combine(sCurrentDir, "ssinvoice.xml"));
 			}
 			catch (Exception ex)
 			{

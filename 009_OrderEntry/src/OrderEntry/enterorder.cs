@@ -1009,29 +1009,30 @@ namespace OrderEntry
 			ssPayment.Sheets[0].Cells[2, 1].Value = dtorder.Rows[i]["PaymentMethod"];
 			
 			//*** Payment Method Specific ***
+			// The method shapes the payment rows as a pick of it does (labels, masks, row count);
+			// each non-blank stored detail then goes into its row.
+			GetPayment(dtorder.Rows[i]["PaymentMethod"].ToString());
 			if (!string.IsNullOrEmpty(dtorder.Rows[i]["PaymentNumber"].ToString().Trim())) 
 			{
-				// Each non-blank payment detail adds one row to the three-row sheet before its
-				// value is written into the row after the fixed ones.
-				ssPayment.Sheets[0].RowCount++;
 				ssPayment.Sheets[0].Cells[3, 1].Value = dtorder.Rows[i]["PaymentNumber"];
 			}
 			if (!string.IsNullOrEmpty(dtorder.Rows[i]["CardExpDate"].ToString().Trim())) 
 			{
-				ssPayment.Sheets[0].RowCount++;
 				ssPayment.Sheets[0].Cells[4, 1].Value = dtorder.Rows[i]["CardExpDate"];
 			}
 			if (!string.IsNullOrEmpty(dtorder.Rows[i]["CardholderName"].ToString().Trim())) 
 			{
-				ssPayment.Sheets[0].RowCount++;
 				ssPayment.Sheets[0].Cells[5, 1].Value = dtorder.Rows[i]["CardholderName"];
 			}
 			
 			ssTotal.Sheets[0].Cells[0, 2].Value = dtorder.Rows[i]["OrderSubtotal"];
 			ssTotal.Sheets[0].Cells[1, 2].Value = dtorder.Rows[i]["OrderTax"];
-			// On a loaded order the tax label spans over the rate cell, since the stored tax
-			// amount is shown without a rate.
-			ssTotal.Sheets[0].Models.Span.Add(1, 0, 1, 2);
+			// An order being edited keeps its tax formula, so the stored tax gives back its rate;
+			// a viewed order shows the stored tax alone, the label spanning over the rate cell.
+			if (orderaction == OrderEntry.fpOrderEntry.fpOrderEntry.enumSearchType.EditOrder)
+				ssTotal.Sheets[0].SetValue(1, 1, Convert.ToDouble(dtorder.Rows[i]["OrderSubtotal"]) == 0 ? 0 : Convert.ToDouble(dtorder.Rows[i]["OrderTax"]) / Convert.ToDouble(dtorder.Rows[i]["OrderSubtotal"]));
+			else
+				ssTotal.Sheets[0].Models.Span.Add(1, 0, 1, 2);
 			ssTotal.Sheets[0].Cells[2, 2].Value = dtorder.Rows[i]["Freight"];
 			ssTotal.Sheets[0].Cells[3, 2].Value = dtorder.Rows[i]["OrderTotal"];
 			ssTotal.Sheets[0].Cells[4, 2].Value = dtorder.Rows[i]["AmtPaid"];
@@ -1489,8 +1490,8 @@ namespace OrderEntry
 			int pmtrows = ssPayment.Sheets[0].RowCount;
             
 			// The row count set by the payment helpers decides which fields exist: 4 rows means a
-			// payment number, 6 means card details; otherwise the three fields keep a single
-			// space.
+			// payment number, 6 means the card number and details; otherwise the three fields keep
+			// a single space.
 			if (pmtrows == 4) 
 			{
 				pmtNum = ((object) ssPayment.Sheets[0].GetValue(3, 1)).ToString();
@@ -1501,6 +1502,7 @@ namespace OrderEntry
 			} 
 			else if (pmtrows == 6) 
 			{
+				pmtNum = ((object) ssPayment.Sheets[0].GetValue(3, 1)).ToString();
 				cardExp = ((object) ssPayment.Sheets[0].GetValue(4, 1)).ToString();
 				cardName = ((object) ssPayment.Sheets[0].GetValue(5, 1)).ToString();
 				if ((cardExp == null)) 
@@ -1566,13 +1568,13 @@ namespace OrderEntry
 
 			decimal freight = Convert.ToDecimal((double) (((object) ssTotal.Sheets[0].GetValue(2, 2)) == null ? null : ((object) ssTotal.Sheets[0].GetValue(2, 2))));
 			decimal subtotal = Convert.ToDecimal((double) (((object) ssTotal.Sheets[0].GetValue(0, 2))));
-			decimal tax = Convert.ToDecimal((double) (((object) ssTotal.Sheets[0].GetValue(3, 2)) == null ? null : ((object) ssTotal.Sheets[0].GetValue(3, 2))));
-			decimal amtpaid = Convert.ToDecimal((double) (((object) ssTotal.Sheets[0].GetValue(3, 2)) == null ? null : ((object) ssTotal.Sheets[0].GetValue(3, 2))));
-			decimal ordertotal = Convert.ToDecimal((double) (((object) ssTotal.Sheets[0].GetValue(3, 2)) == null ? null : ((object) ssTotal.Sheets[0].GetValue(3, 2))));
-			decimal balance = Convert.ToDecimal((double) (((object) ssTotal.Sheets[0].GetValue(3, 2)) == null ? null : ((object) ssTotal.Sheets[0].GetValue(3, 2))));
+			decimal tax = Convert.ToDecimal((object) ssTotal.Sheets[0].GetValue(1, 2));
+			decimal amtpaid = Convert.ToDecimal((object) ssTotal.Sheets[0].GetValue(4, 2));
+			decimal ordertotal = Convert.ToDecimal((object) ssTotal.Sheets[0].GetValue(3, 2));
+			decimal balance = Convert.ToDecimal((object) ssTotal.Sheets[0].GetValue(5, 2));
 			// AddOrder returns the new order number, which the line items are saved under and
 			// which is handed back to the parent.
-			ordernum = orderline.AddOrder(custid, salesPer.ToString(), shipMethod.ToString(), Convert.ToDecimal(freight), shipCom.ToString(), shipName.ToString(), shipAdd1.ToString(), shipAdd2.ToString(), shipCity.ToString(), shipReg.ToString(), shipPC.ToString(), shipCnt.ToString(), shipPhone.ToString(), payCom.ToString(), payName.ToString(), payAdd1.ToString(), payAdd2.ToString(), payCity.ToString(), payReg.ToString(), payPC.ToString(), payCnt.ToString(), payPhone.ToString(), payMeth.ToString(), pmtNum.ToString(), cardExp.ToString(), cardName.ToString(), Convert.ToDecimal(subtotal), Convert.ToDecimal(tax), Convert.ToDecimal(ordertotal), Convert.ToDecimal(amtpaid), Convert.ToDecimal(balance));
+			ordernum = orderline.AddOrder(custid, salesPer.ToString(), shipMethod.ToString(), Convert.ToDecimal(freight), shipCom.ToString(), shipName.ToString(), shipAdd1.ToString(), shipAdd2.ToString(), shipCity.ToString(), shipReg.ToString(), shipPC.ToString(), shipCnt.ToString(), shipPhone.ToString(), payCom.ToString(), payName.ToString(), payAdd1.ToString(), payAdd2.ToString(), payCity.ToString(), payReg.ToString(), payPC.ToString(), payCnt.ToString(), payPhone.ToString(), payMeth.ToString(), pmtNum.ToString(), cardExp.ToString(), cardName.ToString(), Convert.ToDecimal(subtotal), Convert.ToDecimal(ordertotal), Convert.ToDecimal(amtpaid), Convert.ToDecimal(balance), Convert.ToDecimal(tax));
 			
 			//Save the resulting order number
 			if (ordernum == 0) 
@@ -1699,20 +1701,21 @@ namespace OrderEntry
 			} 
 			else if (pmtrows == 6) 
 			{
+				pmtNum = ((object) ssPayment.Sheets[0].GetValue(3, 1)).ToString();
 				cardExp = ((object) ssPayment.Sheets[0].GetValue(4, 1)).ToString();
 				cardName = ((object) ssPayment.Sheets[0].GetValue(5, 1)).ToString();
 			}
 
 			decimal freight = Convert.ToDecimal((object) ssTotal.Sheets[0].GetValue(2, 2));
 			decimal subtotal = Convert.ToDecimal((double) (((object) ssTotal.Sheets[0].GetValue(0, 2))));
-			decimal tax = Convert.ToDecimal((double) (((object) ssTotal.Sheets[0].GetValue(3, 2)) == null ? null : ((object) ssTotal.Sheets[0].GetValue(3, 2))));
-			decimal amtpaid = Convert.ToDecimal((double) (((object) ssTotal.Sheets[0].GetValue(3, 2)) == null ? null : ((object) ssTotal.Sheets[0].GetValue(3, 2))));
-			decimal ordertotal = Convert.ToDecimal((double) (((object) ssTotal.Sheets[0].GetValue(3, 2)) == null ? null : ((object) ssTotal.Sheets[0].GetValue(3, 2))));
-			decimal balance = Convert.ToDecimal((double) (((object) ssTotal.Sheets[0].GetValue(3, 2)) == null ? null : ((object) ssTotal.Sheets[0].GetValue(3, 2))));
+			decimal tax = Convert.ToDecimal((object) ssTotal.Sheets[0].GetValue(1, 2));
+			decimal amtpaid = Convert.ToDecimal((object) ssTotal.Sheets[0].GetValue(4, 2));
+			decimal ordertotal = Convert.ToDecimal((object) ssTotal.Sheets[0].GetValue(3, 2));
+			decimal balance = Convert.ToDecimal((object) ssTotal.Sheets[0].GetValue(5, 2));
 
 			// The header is updated first, then the order's stored line items are deleted and the
 			// current rows inserted, so an edit replaces its lines instead of adding to them.
-			orderline.UpdateOrder(OrderNumber, salesPer, shipMethod, freight, shipCom, shipName, shipAdd1, shipAdd2, shipCity, shipReg, shipPC, shipCnt, shipPhone, payCom, payName, payAdd1, payAdd2, payCity, payReg, payPC, payCnt, payPhone, payMeth, pmtNum, cardExp, cardName, subtotal, tax, ordertotal, amtpaid, balance);
+			orderline.UpdateOrder(OrderNumber, salesPer, shipMethod, freight, shipCom, shipName, shipAdd1, shipAdd2, shipCity, shipReg, shipPC, shipCnt, shipPhone, payCom, payName, payAdd1, payAdd2, payCity, payReg, payPC, payCnt, payPhone, payMeth, pmtNum, cardExp, cardName, subtotal, ordertotal, amtpaid, balance, tax);
 			
 			//Delete any existing line items
 			orderline.DeleteLineItem(OrderNumber);

@@ -19,7 +19,7 @@ namespace OrderEntry.fpOrderEntry
         private int m_ordernumber = -1;
 
         internal System.Windows.Forms.MenuStrip menuMain;
-        internal System.Windows.Forms.Panel panel3;
+        public System.Windows.Forms.Panel panel3;
 
         public fpOrderEntry()
         {
