@@ -18,16 +18,17 @@ namespace Samples.Tests
     /// </summary>
     public class OrderEntryTests : IDisposable
     {
-        readonly string connection;
+        readonly string connection, folder;
         readonly MainWindow main;
+        readonly List<string> folderFiles = new List<string>();
 
         public OrderEntryTests()
         {
             string bin = Path.GetDirectoryName(typeof(OrderEntryTests).Assembly.Location);
-            string dir = Path.Combine(Path.GetTempPath(), "fpWine-" + Guid.NewGuid().ToString("N"));
-            Directory.CreateDirectory(dir);
-            File.Copy(Path.Combine(bin, "fpWine.sql"), Path.Combine(dir, "fpWine.sql"));
-            connection = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Path.Combine(dir, "fpWine.mdb");
+            folder = Path.Combine(Path.GetTempPath(), "fpWine-" + Guid.NewGuid().ToString("N"));
+            Directory.CreateDirectory(folder);
+            File.Copy(Path.Combine(bin, "fpWine.sql"), Path.Combine(folder, "fpWine.sql"));
+            connection = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Path.Combine(folder, "fpWine.mdb");
             typeof(MainWindow).Assembly.GetType("Config").GetField("ConnectionString").SetValue(null, connection);
             // The invoice opens its layout beside the running program, as the build lays it beside OrderEntry.exe.
             string beside = Path.Combine(Path.GetDirectoryName(Application.ExecutablePath), "ssinvoice.xml");
@@ -39,6 +40,8 @@ namespace Samples.Tests
         public void Dispose()
         {
             main.Dispose();
+            Directory.Delete(folder, true);
+            folderFiles.ForEach(File.Delete);
         }
 
         void Menu(string name)
@@ -165,6 +168,222 @@ namespace Samples.Tests
             Assert.Equal("Janet Leverling", invoice.GetValue(53, 1));
             Assert.Equal("Cabernet Sauvignon 2001", invoice.GetValue(21, 2));
             Assert.Equal(32.40m, invoice.GetValue(21, 6));
+        }
+        /// <summary>Answers a Yes/No message box with Yes.</summary>
+        static bool Yes(Form f)
+        {
+            var yes = f.Controls.OfType<Button>().FirstOrDefault(b => b.Text.Replace("&", "") == "Yes");
+            if (yes == null) return false;
+            yes.PerformClick();
+            return true;
+        }
+
+        [Fact]
+        public void CancelAnOrderBeingEnteredStoresNothing()
+        {
+            EnterOrder();
+            var seen = Dialogs.Answer(() => Click("btnCancel"), Yes);
+
+            Assert.Contains("Are you sure you want to cancel?", Assert.Single(seen));
+            Assert.Empty(main.panel3.Controls);
+            Assert.Equal(3, Query("Select * from Orders").Rows.Count);
+            Assert.Equal(5, Query("Select * from OrderDetails").Rows.Count);
+        }
+
+        [Fact]
+        public void FindAndViewAnOrderShowsWhatIsStored()
+        {
+            var found = Search("mnuFindOrder", 0, 1, "Around");
+            Assert.Equal(new[] { "3" }, Column(found, 0));
+            Grid.DoubleClick(found, 0, 0);
+
+            Assert.Equal("Order #3", Child.Text);
+            Assert.Equal("Around the Horn", Spread("ssBillTo").Sheets[0].GetValue(0, 0));
+            var payment = Spread("ssPayment").Sheets[0];
+            Assert.Equal(OperationMode.ReadOnly, payment.OperationMode);
+            Assert.Equal("Visa", payment.GetValue(2, 1));
+            Assert.Equal(6, payment.RowCount);
+            Assert.Equal(new object[] { "Card Number:", "411111111111111", "Exp. Date:", "12/2008", "Cardholder Name:", "Thomas Hardy" },
+                new[] { payment.GetValue(3, 0), payment.GetValue(3, 1), payment.GetValue(4, 0), payment.GetValue(4, 1), payment.GetValue(5, 0), payment.GetValue(5, 1) });
+            var totals = Spread("ssTotal").Sheets[0];
+            Assert.Equal(new object[] { 74.50m, 3.725m, 84m, 162.23m, 162.23m, 0m }, Enumerable.Range(0, 6).Select(r => totals.GetValue(r, 2)).ToArray());
+            var products = Spread("ssProducts").Sheets[0];
+            Assert.Equal("Pinot Noir 2000", products.GetValue(0, 2));
+            Assert.Equal(6, products.GetValue(1, 0));
+            Assert.Equal(52.50m, products.GetValue(1, 5));
+        }
+
+        [Fact]
+        public void EditAnOrderAndSaveItStoresTheChanges()
+        {
+            var found = Search("mnuEditOrder", 0, 1, "Alfreds");
+            Grid.DoubleClick(found, 0, 0);
+            Assert.Equal("Edit Order #1", Child.Text);
+            Grid.Type(Spread("ssProducts"), 0, 0, "5");            // Merlot 2 -> 5 cases
+            Grid.Pick(Spread("ssPayment"), 0, 1, "2-Day");          // 6 cases: 15 + 5 x 5
+            var seen = Dialogs.Answer(() => Click("btnSavePrint"));
+
+            Assert.StartsWith("invoice: Print Invoice #1", Assert.Single(seen));
+            var order = Query("Select * from Orders where OrderID = 1").Rows[0];
+            Assert.Equal("2-Day", order["ShipMethod"]);
+            Assert.Equal(84.50m, order["OrderSubTotal"]);
+            Assert.Equal(7.1825m, order["OrderTax"]);                // the rate stays 8.5%
+            Assert.Equal(40m, order["Freight"]);
+            Assert.Equal(131.68m, order["OrderTotal"]);
+            Assert.Equal(131.68m, order["AmtPaid"]);                // Cash pays the total
+            Assert.Equal(0m, order["BalanceDue"]);
+            Assert.Equal("Cash", order["PaymentMethod"]);
+            var lines = Query("Select * from OrderDetails where OrderNum = 1 order by ProductID desc");
+            Assert.Equal(2, lines.Rows.Count);
+            Assert.Equal(5, lines.Rows[0]["Quantity"]);
+            Assert.Equal(75m, lines.Rows[0]["LineTotal"]);
+            Assert.Equal(9.50m, lines.Rows[1]["LineTotal"]);
+        }
+
+        [Fact]
+        public void EditACustomerStoresTheChange()
+        {
+            var found = Search("mnuEditCust", 0, 1, "Bottom");
+            Grid.DoubleClick(found, 0, 2);
+            Assert.Equal("Edit Customer", Child.Text);
+            var customer = Spread("ssCust");
+            Assert.Equal("Elizabeth Lincoln", customer.Sheets[0].GetValue(2, 1));
+            Grid.Type(customer, 2, 1, "Liz Lincoln");
+            var seen = Dialogs.Answer(() => Click("btnSave"));
+
+            Assert.Contains("The Customer has been updated.", Assert.Single(seen));
+            var row = Query("Select * from Customers where ID = 5").Rows[0];
+            Assert.Equal("Liz Lincoln", row["ContactName"]);
+            Assert.Equal("Bottom-Dollar Markets", row["CompanyName"]);
+            Assert.Equal(0.02, (double)row["discount"], 6);
+        }
+
+        /// <summary>Opens Add Customer and types every field but those left out.</summary>
+        FpSpread AddCustomer(params string[] leftOut)
+        {
+            Menu("mnuAddCust");
+            Assert.Equal("Add Customer", Child.Text);
+            var customer = Spread("ssCust");
+            var fields = new Dictionary<string, object[]>
+            {
+                { "Company", new object[] { 1, 1, "Chop-suey Chinese" } }, { "Contact", new object[] { 2, 1, "Yang Wang" } },
+                { "Title", new object[] { 3, 1, "Owner" } }, { "Phone", new object[] { 4, 1, "0452-076545" } },
+                { "Fax", new object[] { 5, 1, "0452-076546" } }, { "Email", new object[] { 6, 1, "yang@chopsuey.example" } },
+                { "Discount", new object[] { 7, 1, "5" } }, { "Address", new object[] { 1, 3, "Hauptstr. 29" } },
+                { "Address 2", new object[] { 2, 3, "Hof" } }, { "City", new object[] { 3, 3, "Bern" } },
+                { "Region", new object[] { 4, 3, "BE" } }, { "Postal Code", new object[] { 5, 3, "3012" } },
+                { "Country", new object[] { 6, 3, "Switzerland" } },
+            };
+            foreach (var f in fields)
+                if (!leftOut.Contains(f.Key)) Grid.Type(customer, (int)f.Value[0], (int)f.Value[1], (string)f.Value[2]);
+            return customer;
+        }
+
+        [Fact]
+        public void AddACustomerStoresIt()
+        {
+            AddCustomer();
+            var seen = Dialogs.Answer(() => Click("btnSave"));
+
+            Assert.Contains("The Customer has been saved.", Assert.Single(seen));
+            var row = Query("Select * from Customers where ID = (Select MAX(ID) from Customers)").Rows[0];
+            Assert.Equal(7, row["ID"]);
+            Assert.Equal(new object[] { "Chop-suey Chinese", "Yang Wang", "Owner", "Hauptstr. 29", "Hof", "Bern", "BE", "3012", "Switzerland", "0452-076545", "0452-076546", "yang@chopsuey.example" },
+                Enumerable.Range(2, 12).Select(c => row[c]).ToArray());
+            Assert.Equal(0.05, (double)row["discount"], 6);
+        }
+
+        [Fact]
+        public void AddACustomerWithAnEmptyRequiredFieldGivesTheMessageAndStoresNothing()
+        {
+            AddCustomer("Contact");
+            var seen = Dialogs.Answer(() => Click("btnSave"));
+            Assert.Contains("You must enter a Contact Name", Assert.Single(seen));
+
+            AddCustomer("City");
+            seen = Dialogs.Answer(() => Click("btnSave"));
+            Assert.Contains("Please fill in values for all fields", Assert.Single(seen));
+            Assert.Equal(6, Query("Select * from Customers").Rows.Count);
+        }
+
+        /// <summary>Opens Reports, picks a report, optionally types the dates and presses Run Report.</summary>
+        FpSpread RunReport(string report, string begin = null, string end = null, Func<Form, bool> answer = null)
+        {
+            Menu("mnuReports");
+            var grid = Spread("ssReport");
+            Grid.Pick(grid, 0, 1, report);
+            if (begin != null) Grid.Type(grid, 2, 1, begin);
+            if (end != null) Grid.Type(grid, 3, 1, end);
+            var seen = Dialogs.Answer(() => Grid.Click(grid, 4, 1), answer);
+            if (answer == null) Assert.Empty(seen);
+            return grid;
+        }
+
+        static object[] Row(SheetView sheet, int row) { return Enumerable.Range(0, sheet.ColumnCount).Select(c => sheet.GetValue(row, c)).ToArray(); }
+
+        [Fact]
+        public void ProductSalesReportHasARowPerProductAndASumRow()
+        {
+            var sheet = RunReport("Product Sales").Sheets[0];
+
+            Assert.Equal(6, sheet.RowCount);
+            Assert.Equal(new object[] { 1, "Cabernet Sauvignon 2001", "", 12.00m, 4, 48.0 }, Row(sheet, 0));
+            Assert.Equal(new object[] { 5, "Riesling Spaetlese 2004", "", 8.75m, 6, 52.5 }, Row(sheet, 4));
+            Assert.Equal(14.0, sheet.GetValue(5, 4));
+            Assert.Equal(162.0, sheet.GetValue(5, 5));
+            Assert.Equal("Est. Total Sales", sheet.Columns[5].Label);
+        }
+
+        [Fact]
+        public void DailySalesReportHasARowPerDayAndASumRow()
+        {
+            var sheet = RunReport("Daily Sales", "01/01/2006", "12/31/2030").Sheets[0];
+
+            Assert.Equal(new object[] { new DateTime(2006, 1, 12), 82.70, 44.0, 3.3575, 130.06 },
+                Row(sheet, 0).Select(v => v is decimal ? Convert.ToDouble(v) : v).ToArray());
+            Assert.Equal(new object[] { new DateTime(2006, 1, 13), 74.50m, 84m, 3.725m, 162.23m }, Row(sheet, 1));
+            Assert.Equal(157.20, (double)sheet.GetValue(2, 1), 6);
+            Assert.Equal(128.0, (double)sheet.GetValue(2, 2), 6);
+            Assert.Equal(292.29, (double)sheet.GetValue(2, 4), 6);
+            Assert.Equal(System.Drawing.Color.LightGray, sheet.Rows[2].BackColor);
+        }
+        [Fact]
+        public void ExcelArchiveOpensTheChosenWorkbook()
+        {
+            string file = Path.Combine(Path.GetTempPath(), "archive-" + Guid.NewGuid().ToString("N") + ".xls");
+            var book = new NPOI.HSSF.UserModel.HSSFWorkbook();
+            var ws = book.CreateSheet("Sales 2005");
+            var head = ws.CreateRow(0);
+            head.CreateCell(0).SetCellValue("Wine");
+            head.CreateCell(1).SetCellValue("Cases");
+            var line = ws.CreateRow(1);
+            line.CreateCell(0).SetCellValue("Merlot 2002");
+            line.CreateCell(1).SetCellValue(42);
+            using (var f = File.Create(file)) book.Write(f);
+            folderFiles.Add(file);
+
+            var grid = RunReport("Excel Archive", answer: f =>
+            {
+                var name = f.Controls.Find("fileNameComboBox", true).OfType<Control>().FirstOrDefault()
+                    ?? Descendants(f).OfType<ComboBox>().First(c => c.DropDownStyle == ComboBoxStyle.DropDown);
+                name.Text = file;
+                Descendants(f).OfType<Button>().First(b => b.Text.Replace("&", "") == "Open").PerformClick();
+                return true;
+            });
+
+            Assert.True(grid.Visible);
+            Assert.Equal("Sales 2005", grid.Sheets[0].SheetName);
+            Assert.Equal(new object[] { "Wine", "Cases" }, Row(grid.Sheets[0], 0));
+            Assert.Equal(new object[] { "Merlot 2002", 42.0 }, Row(grid.Sheets[0], 1));
+        }
+
+        static IEnumerable<Control> Descendants(Control c)
+        {
+            foreach (Control child in c.Controls)
+            {
+                yield return child;
+                foreach (var d in Descendants(child)) yield return d;
+            }
         }
     }
 }
