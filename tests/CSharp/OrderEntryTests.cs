@@ -96,8 +96,8 @@ namespace Samples.Tests
             Assert.Contains("The searched item was not found", Assert.Single(seen));
         }
 
-        /// <summary>Picks a customer in Enter Order and enters two lines, Ground shipping, 8.5% tax, a salesperson and Cash.</summary>
-        void EnterOrder()
+        /// <summary>Picks a customer in Enter Order and enters two lines, Ground shipping, 8.5% tax, a salesperson and the payment.</summary>
+        void EnterOrder(string paidBy = "Cash")
         {
             var found = Search("mnuEnterOrder", 0, 1, "Around");
             Grid.DoubleClick(found, 0, 2);
@@ -112,7 +112,7 @@ namespace Samples.Tests
             Grid.Pick(payment, 0, 1, "Ground");
             Grid.Type(Spread("ssTotal"), 1, 1, "8.5");
             Grid.Pick(payment, 1, 1, "Janet Leverling");
-            Grid.Pick(payment, 2, 1, "Cash");
+            Grid.Pick(payment, 2, 1, paidBy);
         }
 
         [Fact]
@@ -179,6 +179,31 @@ namespace Samples.Tests
         }
 
         [Fact]
+        public void EnterOrderPaidByCardOrCheckStoresThePaymentDetails()
+        {
+            EnterOrder("Visa");
+            var payment = Spread("ssPayment");
+            Assert.Equal(new object[] { "Card Number:", "Exp. Date:", "Cardholder Name:" }, new[] { 3, 4, 5 }.Select(r => payment.Sheets[0].GetValue(r, 0)).ToArray());
+            Grid.Type(payment, 3, 1, "411111111111111");
+            Grid.Type(payment, 4, 1, "12/2009");
+            Grid.Type(payment, 5, 1, "Thomas Hardy");
+            Dialogs.Answer(() => Click("btnSavePrint"));
+
+            var order = Query("Select * from Orders where OrderID = 4").Rows[0];
+            Assert.Equal(new object[] { "Visa", "411111111111111", "12/2009", "Thomas Hardy", 61.46m, 0m },
+                new[] { "PaymentMethod", "PaymentNumber", "CardExpDate", "CardholderName", "AmtPaid", "BalanceDue" }.Select(c => order[c]).ToArray());
+
+            EnterOrder("Check");
+            Grid.Type(Spread("ssPayment"), 3, 1, "1234");
+            Grid.Type(Spread("ssTotal"), 1, 1, "10");               // a later rate change keeps the check number
+            Dialogs.Answer(() => Click("btnSavePrint"));
+
+            order = Query("Select * from Orders where OrderID = 5").Rows[0];
+            Assert.Equal(new object[] { "Check", "1234", 62.09m, 0m },   // ROUND(41.90 + 4.19 + 16, 2)
+                new[] { "PaymentMethod", "PaymentNumber", "AmtPaid", "BalanceDue" }.Select(c => order[c]).ToArray());
+        }
+
+        [Fact]
         public void CancelAnOrderBeingEnteredStoresNothing()
         {
             EnterOrder();
@@ -220,6 +245,7 @@ namespace Samples.Tests
             Grid.DoubleClick(found, 0, 0);
             Assert.Equal("Edit Order #1", Child.Text);
             Grid.Type(Spread("ssProducts"), 0, 0, "5");            // Merlot 2 -> 5 cases
+            Assert.Equal(20.0, Spread("ssTotal").Sheets[0].GetValue(2, 2));   // the freight follows: Ground, 6 cases
             Grid.Pick(Spread("ssPayment"), 0, 1, "2-Day");          // 6 cases: 15 + 5 x 5
             var seen = Dialogs.Answer(() => Click("btnSavePrint"));
 

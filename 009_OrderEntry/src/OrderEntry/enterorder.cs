@@ -1174,18 +1174,19 @@ namespace OrderEntry
 			
 		}
 		/// <summary>
-		/// Four rows: the extra row takes a free-text payment number and is cleared each time the
-		/// method is chosen.
+		/// Four rows: the extra row takes a free-text payment number and is cleared when it is
+		/// added, so a number already typed survives a later tax rate or freight change.
 		/// </summary>
 		public void PaymentPOCheck()
 		{
             // Method Private
 
+			bool added = ssPayment.Sheets[0].RowCount != 4;
 			ssPayment.Sheets[0].RowCount = 4;
 			ssPayment.Sheets[0].SetValue(3, 0, "Payment Number:");
 			//Check Number
 			ssPayment.Sheets[0].Cells[3, 1].CellType = new TextCellType();
-			ssPayment.Sheets[0].Cells[3, 1].Text = "";
+			if (added) ssPayment.Sheets[0].Cells[3, 1].Text = "";
 		}
 		/// <summary>
 		/// Searches a table for the entry whose value equals the text and returns its key; 0 means
@@ -1263,8 +1264,7 @@ namespace OrderEntry
 		#region Spreadsheet events
 		/// <summary>
 		/// Reacts to product sheet changes: one branch copies a column-5 value into the Subtotal
-		/// cell, the other reruns freight when a change in the quantity column reaches the last
-		/// row.
+		/// cell, the other reruns freight when the quantity sum on the last row changes.
 		/// </summary>
 		private void ssProducts_Sheet1_CellChanged(System.Object sender, FarPoint.Win.Spread.SheetViewEventArgs e)
 		{
@@ -1274,7 +1274,7 @@ namespace OrderEntry
 			{
 				ssTotal.Sheets[0].SetValue(0, 2, ssProducts.Sheets[0].GetValue(maxRow, 5));
 			} 
-			else if (e.Row < maxRow & e.Column == 0 & e.Row + e.RowCount > maxRow) 
+			else if (e.Row == maxRow & e.Column == 0) 
 			{
 				//force updating on the sheet
 				ssProducts.EditMode = false;

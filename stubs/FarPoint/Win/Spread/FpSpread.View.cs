@@ -451,6 +451,15 @@ namespace FarPoint.Win.Spread
 
         void Editor_Changed(object sender, EventArgs e) { if (!fillingEditor) editorDirty = true; }
 
+        /// <summary>A value set in code into the cell being edited shows in its editor, unless the user has typed there.</summary>
+        internal void RefreshEditor(SheetView sheet, int row, int column)
+        {
+            if (editor == null || editorDirty || sheet != ActiveSheet || row != editRow || column != editColumn) return;
+            fillingEditor = true;
+            try { editorType.SetEditorValue(editor, sheet.GetValue(row, column)); }
+            finally { fillingEditor = false; }
+        }
+
         /// <summary>A pick in a combo editor raises ComboSelChange, then stores the choice in the cell.</summary>
         void Combo_SelectedIndexChanged(object sender, EventArgs e)
         {

@@ -146,6 +146,7 @@ namespace FarPoint.Win.Spread
             data.SetValue(row, column, value);
             var changed = Recalculate(false);
             Changed();
+            if (FpSpread != null) FpSpread.RefreshEditor(this, row, column);
             if (!raise) return;
             OnCellChanged(row, column);
             foreach (var k in changed) OnCellChanged((int)(k >> 20), (int)(k & 0xFFFFF));
