@@ -36,14 +36,14 @@ namespace FarPoint.Win.Spread
 
         SheetView.Info First(bool create)
         {
-            return area == SheetView.Area.Cells ? sheet.CellInfo(r1, c1, create) : sheet.HeaderInfo(r1, c1, create);
+            return sheet.AreaInfo(area, r1, c1, create);
         }
 
         void Each(Action<SheetView.Info> set)
         {
             for (int r = r1; r <= r2; r++)
                 for (int c = c1; c <= c2; c++)
-                    set(area == SheetView.Area.Cells ? sheet.CellInfo(r, c, true) : sheet.HeaderInfo(r, c, true));
+                    set(sheet.AreaInfo(area, r, c, true));
             sheet.Changed();
         }
 

@@ -238,7 +238,7 @@ namespace FarPoint.Win.Spread
                 {
                     if (!s.RowVisible(r)) continue;
                     int rh = (int)s.RowHeight(SheetView.Area.Cells, r);
-                    PaintHeaderCell(g, s, new Rectangle(0, ry, rw, rh), (r + 1).ToString(), null, font);
+                    PaintHeaderCell(g, s, new Rectangle(0, ry, rw, rh), s.RowHeader.Cells[r, 0].Text, s.AreaInfo(SheetView.Area.RowHeader, r, 0, false), font);
                     ry += rh;
                 }
                 if (hh > 0) PaintHeaderCell(g, s, new Rectangle(0, 0, rw, hh), "", null, font);

@@ -35,7 +35,7 @@ namespace FarPoint.Win.Spread
         }
 
         ISheetDataModel data;
-        Dictionary<long, Info> cells, headerCells;
+        Dictionary<long, Info> cells, headerCells, rowHeaderCells;
         Dictionary<int, Info> rows, columns, headerRows;
         Dictionary<long, object> formulaValues;
         int activeRow, activeColumn, recalcSuspended;
@@ -48,7 +48,7 @@ namespace FarPoint.Win.Spread
         public void Reset()
         {
             data = new DefaultSheetDataModel(DefaultRowCount, DefaultColumnCount);
-            cells = new Dictionary<long, Info>(); headerCells = new Dictionary<long, Info>();
+            cells = new Dictionary<long, Info>(); headerCells = new Dictionary<long, Info>(); rowHeaderCells = new Dictionary<long, Info>();
             rows = new Dictionary<int, Info>(); columns = new Dictionary<int, Info>(); headerRows = new Dictionary<int, Info>();
             formulaValues = new Dictionary<long, object>();
             Models = new SheetModels(this);
@@ -287,6 +287,10 @@ namespace FarPoint.Win.Spread
 
         internal Info CellInfo(int row, int column, bool create) { return Get(cells, Key(row, column), create); }
         internal Info HeaderInfo(int row, int column, bool create) { return Get(headerCells, Key(row, column), create); }
+        internal Info AreaInfo(Area area, int row, int column, bool create)
+        {
+            return Get(area == Area.Cells ? cells : area == Area.ColumnHeader ? headerCells : rowHeaderCells, Key(row, column), create);
+        }
         internal Info RowInfo(Area area, int row, bool create) { return Get(area == Area.ColumnHeader ? headerRows : rows, row, create); }
         internal Info ColumnInfo(int column, bool create) { return Get(columns, column, create); }
 
