@@ -15,6 +15,7 @@ namespace FarPoint.Win.Spread
         BaseCellType editorType;
         int editRow, editColumn;
         bool editorDirty, fillingEditor;
+        object editorValue;   // the cell's value the editor shows
 
         void InitView()
         {
@@ -428,7 +429,8 @@ namespace FarPoint.Win.Spread
             if (ctl == null) return false;
             editor = ctl; editorType = type; editRow = r; editColumn = c; editorDirty = false;
             fillingEditor = true;
-            type.SetEditorValue(ctl, s.GetValue(r, c));
+            editorValue = s.GetValue(r, c);
+            type.SetEditorValue(ctl, editorValue);
             fillingEditor = false;
             ctl.Font = a.Font;
             ctl.TextChanged += Editor_Changed;
@@ -452,11 +454,15 @@ namespace FarPoint.Win.Spread
         void Editor_Changed(object sender, EventArgs e) { if (!fillingEditor) editorDirty = true; }
 
         /// <summary>A value set in code into the cell being edited shows in its editor, unless the user has typed there.</summary>
-        internal void RefreshEditor(SheetView sheet, int row, int column)
+        void RefreshEditor()
         {
-            if (editor == null || editorDirty || sheet != ActiveSheet || row != editRow || column != editColumn) return;
+            var sheet = ActiveSheet;
+            if (editor == null || editorDirty || fillingEditor || sheet == null || editRow >= sheet.RowCount || editColumn >= sheet.ColumnCount) return;
+            var value = sheet.GetValue(editRow, editColumn);
+            if (object.Equals(value, editorValue)) return;
+            editorValue = value;
             fillingEditor = true;
-            try { editorType.SetEditorValue(editor, sheet.GetValue(row, column)); }
+            try { editorType.SetEditorValue(editor, value); }
             finally { fillingEditor = false; }
         }
 
@@ -470,6 +476,7 @@ namespace FarPoint.Win.Spread
             if (sender != editor || s != ActiveSheet || r >= s.RowCount || c >= s.ColumnCount) return;
             var value = editorType.GetEditorValue(editor);
             editorDirty = false;
+            editorValue = value;
             if (!object.Equals(s.GetValue(r, c), value)) s.SetValue(r, c, value);
         }
 

@@ -121,7 +121,7 @@ namespace FarPoint.Win.Spread
 
         internal void SheetChanged(SheetView sheet)
         {
-            if (sheet == ActiveSheet) { LayoutView(); Invalidate(); }
+            if (sheet == ActiveSheet) { LayoutView(); Invalidate(); RefreshEditor(); }
         }
 
         void ISupportInitialize.BeginInit() { }

@@ -48,9 +48,10 @@ namespace FarPoint.Win.Spread
         public void Reset()
         {
             data = new DefaultSheetDataModel(DefaultRowCount, DefaultColumnCount);
-            cells = new Dictionary<long, Info>(); headerCells = new Dictionary<long, Info>(); rowHeaderCells = new Dictionary<long, Info>();
+            cells = new Dictionary<long, Info>(); headerCells = new Dictionary<long, Info>();
             rows = new Dictionary<int, Info>(); columns = new Dictionary<int, Info>(); headerRows = new Dictionary<int, Info>();
             formulaValues = new Dictionary<long, object>();
+            rowHeaderCells = new Dictionary<long, Info>();
             Models = new SheetModels(this);
             NamedStyles = new NamedStyleCollection();
             DefaultStyle = new NamedStyle("Default");
@@ -146,7 +147,6 @@ namespace FarPoint.Win.Spread
             data.SetValue(row, column, value);
             var changed = Recalculate(false);
             Changed();
-            if (FpSpread != null) FpSpread.RefreshEditor(this, row, column);
             if (!raise) return;
             OnCellChanged(row, column);
             foreach (var k in changed) OnCellChanged((int)(k >> 20), (int)(k & 0xFFFFF));
