@@ -236,6 +236,10 @@ namespace Samples.Tests
             Assert.Equal("Pinot Noir 2000", products.GetValue(0, 2));
             Assert.Equal(6, products.GetValue(1, 0));
             Assert.Equal(52.50m, products.GetValue(1, 5));
+
+            var seen = Dialogs.Answer(() => Click("btnSavePrint"));   // "Print Order"
+            Assert.StartsWith("invoice: Print Invoice #3", Assert.Single(seen));
+            Assert.Equal(3, Query("Select * from Orders").Rows.Count);
         }
 
         [Fact]
