@@ -18,9 +18,8 @@ namespace FarPoint.Win
 
     public enum ComplexBorderSideStyle
     {
-        None = 0, ThinLine = 1, MediumLine = 2, ThickLine = 3, DoubleLine = 4, DotSingleLine = 5, DashSingleLine = 6,
-        Thin = 7, Mediumed = 8, Heavy = 9, VeryHeavy = 10, Double = 11, Dotted = 12, SingleDash = 13, DashDot1 = 14,
-        DotDash = 15, DashDotDot1 = 16, MediumedDash = 17, MediumDashDot = 18, MediumDashDotDot = 19, SlantedDashDot = 20
+        None = 0, DoubleLine = 1, DotSingleLine = 2, Thin = 3, Mediumed = 4, Heavy = 5, VeryHeavy = 6, Double = 7, Dotted = 8,
+        SingleDash = 9, DashDot1 = 10, DotDash = 11, DashDotDot1 = 12, MediumedDash = 13, MediumDashDotDot = 14, SlantedDashDot = 15
     }
 
     /// <summary>One side of a ComplexBorder: a line style and its colour.</summary>
@@ -38,9 +37,9 @@ namespace FarPoint.Win
                 switch (Style)
                 {
                     case ComplexBorderSideStyle.None: return 0;
-                    case ComplexBorderSideStyle.MediumLine: case ComplexBorderSideStyle.Mediumed: case ComplexBorderSideStyle.MediumedDash:
-                    case ComplexBorderSideStyle.MediumDashDot: case ComplexBorderSideStyle.MediumDashDotDot: case ComplexBorderSideStyle.SlantedDashDot: return 2;
-                    case ComplexBorderSideStyle.ThickLine: case ComplexBorderSideStyle.Heavy: case ComplexBorderSideStyle.Double: case ComplexBorderSideStyle.DoubleLine: return 3;
+                    case ComplexBorderSideStyle.Mediumed: case ComplexBorderSideStyle.MediumedDash:
+                    case ComplexBorderSideStyle.MediumDashDotDot: case ComplexBorderSideStyle.SlantedDashDot: return 2;
+                    case ComplexBorderSideStyle.Heavy: case ComplexBorderSideStyle.Double: case ComplexBorderSideStyle.DoubleLine: return 3;
                     case ComplexBorderSideStyle.VeryHeavy: return 4;
                     default: return 1;
                 }
@@ -54,8 +53,8 @@ namespace FarPoint.Win
                 switch (Style)
                 {
                     case ComplexBorderSideStyle.Dotted: case ComplexBorderSideStyle.DotSingleLine: return DashStyle.Dot;
-                    case ComplexBorderSideStyle.SingleDash: case ComplexBorderSideStyle.DashSingleLine: case ComplexBorderSideStyle.MediumedDash: return DashStyle.Dash;
-                    case ComplexBorderSideStyle.DashDot1: case ComplexBorderSideStyle.DotDash: case ComplexBorderSideStyle.MediumDashDot: case ComplexBorderSideStyle.SlantedDashDot: return DashStyle.DashDot;
+                    case ComplexBorderSideStyle.SingleDash: case ComplexBorderSideStyle.MediumedDash: return DashStyle.Dash;
+                    case ComplexBorderSideStyle.DashDot1: case ComplexBorderSideStyle.DotDash: case ComplexBorderSideStyle.SlantedDashDot: return DashStyle.DashDot;
                     case ComplexBorderSideStyle.DashDotDot1: case ComplexBorderSideStyle.MediumDashDotDot: return DashStyle.DashDotDot;
                     default: return DashStyle.Solid;
                 }

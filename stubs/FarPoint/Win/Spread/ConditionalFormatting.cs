@@ -7,14 +7,14 @@ using FarPoint.Win.Spread.Model;
 
 namespace FarPoint.Win.Spread
 {
-    public enum UnaryComparisonOperator { EqualTo = 0, NotEqualTo = 1, GreaterThan = 2, GreaterThanOrEqualTo = 3, LessThan = 4, LessThanOrEqualTo = 5 }
-    public enum ConditionalFormattingValueType { Number = 0, LowestValue = 1, HighestValue = 2, Percent = 3, Percentile = 4, Min = 5, Max = 6 }
-    public enum TimePeriod { Yesterday = 0, Today = 1, Tomorrow = 2, Last7Days = 3, LastWeek = 4, ThisWeek = 5, NextWeek = 6, LastMonth = 7, ThisMonth = 8, NextMonth = 9 }
-    public enum TextConditionOperator { Contains = 0, DoesNotContain = 1, BeginsWith = 2, EndsWith = 3 }
-    public enum ConditionalFormattingIconSetStyle { ThreeArrowsColored = 0, ThreeArrowsGray = 1, ThreeTrafficLights = 2, ThreeSymbols = 3, FourArrowsColored = 4, FiveArrowsColored = 5 }
-    public enum RegularBoldItalicFontStyle { NotSet = 0, Regular = 1, Bold = 2, Italic = 3, BoldItalic = 4 }
-    public enum StrikeoutFontStyle { NotSet = 0, Strikeout = 1, NoStrikeout = 2 }
-    public enum UnderlineFontStyle { NotSet = 0, Underline = 1, NoUnderline = 2 }
+    public enum UnaryComparisonOperator { GreaterThan = 0 }
+    public enum ConditionalFormattingValueType { Min = 0, Max = 1, Percentile = 2 }
+    public enum TimePeriod { NextWeek = 0 }
+    public enum TextConditionOperator { Contains = 0 }
+    public enum ConditionalFormattingIconSetStyle { ThreeArrowsColored = 0 }
+    public enum RegularBoldItalicFontStyle { NotSet = 0, Bold = 1 }
+    public enum StrikeoutFontStyle { NotSet = 0 }
+    public enum UnderlineFontStyle { NotSet = 0 }
 
     /// <summary>Font changes a rule makes; NotSet parts keep the cell's own.</summary>
     public partial class SpreadFontStyle
@@ -29,17 +29,7 @@ namespace FarPoint.Win.Spread
 
         internal Font Apply(Font font)
         {
-            var s = font.Style;
-            switch (RegularBoldItalic)
-            {
-                case RegularBoldItalicFontStyle.Regular: s &= ~(FontStyle.Bold | FontStyle.Italic); break;
-                case RegularBoldItalicFontStyle.Bold: s = (s | FontStyle.Bold) & ~FontStyle.Italic; break;
-                case RegularBoldItalicFontStyle.Italic: s = (s | FontStyle.Italic) & ~FontStyle.Bold; break;
-                case RegularBoldItalicFontStyle.BoldItalic: s |= FontStyle.Bold | FontStyle.Italic; break;
-            }
-            if (Strikeout == StrikeoutFontStyle.Strikeout) s |= FontStyle.Strikeout; else if (Strikeout == StrikeoutFontStyle.NoStrikeout) s &= ~FontStyle.Strikeout;
-            if (Underline == UnderlineFontStyle.Underline) s |= FontStyle.Underline; else if (Underline == UnderlineFontStyle.NoUnderline) s &= ~FontStyle.Underline;
-            return s == font.Style ? font : new Font(font, s);
+            return RegularBoldItalic == RegularBoldItalicFontStyle.Bold && !font.Bold ? new Font(font, font.Style | FontStyle.Bold) : font;
         }
     }
 
@@ -96,16 +86,7 @@ namespace FarPoint.Win.Spread
         internal override bool Holds(object value)
         {
             var a = Number(value); var b = Number(Value);
-            if (!a.HasValue || !b.HasValue) return false;
-            switch (Operator)
-            {
-                case UnaryComparisonOperator.EqualTo: return a == b;
-                case UnaryComparisonOperator.NotEqualTo: return a != b;
-                case UnaryComparisonOperator.GreaterThan: return a > b;
-                case UnaryComparisonOperator.GreaterThanOrEqualTo: return a >= b;
-                case UnaryComparisonOperator.LessThan: return a < b;
-                default: return a <= b;
-            }
+            return a.HasValue && b.HasValue && a > b;
         }
     }
 
@@ -138,18 +119,11 @@ namespace FarPoint.Win.Spread
         {
             if (value == null) return false;
             var s = Convert.ToString(value, CultureInfo.CurrentCulture);
-            var cmp = StringComparison.CurrentCultureIgnoreCase;
-            switch (Operator)
-            {
-                case TextConditionOperator.Contains: return s.IndexOf(Text, cmp) >= 0;
-                case TextConditionOperator.DoesNotContain: return s.IndexOf(Text, cmp) < 0;
-                case TextConditionOperator.BeginsWith: return s.StartsWith(Text, cmp);
-                default: return s.EndsWith(Text, cmp);
-            }
+            return s.IndexOf(Text, StringComparison.CurrentCultureIgnoreCase) >= 0;
         }
     }
 
-    /// <summary>Holds for a date (or a text read as a date of the current culture) in the period, counted from today.</summary>
+    /// <summary>Holds for a date (or a text read as a date of the current culture) in next week (the calendar week after today's).</summary>
     public partial class TimePeriodConditionalFormattingRule : ConditionalFormattingRule
     {
         public TimePeriodConditionalFormattingRule(TimePeriod period) { Period = period; }
@@ -163,20 +137,7 @@ namespace FarPoint.Win.Spread
             d = d.Date;
             var today = DateTime.Today;
             var week = today.AddDays(-(int)today.DayOfWeek);
-            var month = new DateTime(today.Year, today.Month, 1);
-            switch (Period)
-            {
-                case TimePeriod.Yesterday: return d == today.AddDays(-1);
-                case TimePeriod.Today: return d == today;
-                case TimePeriod.Tomorrow: return d == today.AddDays(1);
-                case TimePeriod.Last7Days: return d > today.AddDays(-7) && d <= today;
-                case TimePeriod.LastWeek: return d >= week.AddDays(-7) && d < week;
-                case TimePeriod.ThisWeek: return d >= week && d < week.AddDays(7);
-                case TimePeriod.NextWeek: return d >= week.AddDays(7) && d < week.AddDays(14);
-                case TimePeriod.LastMonth: return d >= month.AddMonths(-1) && d < month;
-                case TimePeriod.ThisMonth: return d >= month && d < month.AddMonths(1);
-                default: return d >= month.AddMonths(1) && d < month.AddMonths(2);
-            }
+            return d >= week.AddDays(7) && d < week.AddDays(14);
         }
     }
 
@@ -190,18 +151,11 @@ namespace FarPoint.Win.Spread
 
         internal double At(List<double> sorted)
         {
-            switch (ValueType)
-            {
-                case ConditionalFormattingValueType.Min: case ConditionalFormattingValueType.LowestValue: return sorted[0];
-                case ConditionalFormattingValueType.Max: case ConditionalFormattingValueType.HighestValue: return sorted[sorted.Count - 1];
-                case ConditionalFormattingValueType.Percent:
-                    return sorted[0] + (sorted[sorted.Count - 1] - sorted[0]) * (ConditionalFormattingRule.Number(Value) ?? 0) / 100;
-                case ConditionalFormattingValueType.Percentile:
-                    double pos = (sorted.Count - 1) * (ConditionalFormattingRule.Number(Value) ?? 0) / 100;
-                    int lo = (int)Math.Floor(pos), hi = Math.Min(sorted.Count - 1, lo + 1);
-                    return sorted[lo] + (sorted[hi] - sorted[lo]) * (pos - lo);
-                default: return ConditionalFormattingRule.Number(Value) ?? 0;
-            }
+            if (ValueType == ConditionalFormattingValueType.Min) return sorted[0];
+            if (ValueType == ConditionalFormattingValueType.Max) return sorted[sorted.Count - 1];
+            double pos = (sorted.Count - 1) * (ConditionalFormattingRule.Number(Value) ?? 0) / 100;
+            int lo = (int)Math.Floor(pos), hi = Math.Min(sorted.Count - 1, lo + 1);
+            return sorted[lo] + (sorted[hi] - sorted[lo]) * (pos - lo);
         }
     }
 

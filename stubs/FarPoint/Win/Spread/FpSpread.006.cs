@@ -7,9 +7,9 @@ using FarPoint.Win.Spread.Model;
 
 namespace FarPoint.Win.Spread
 {
-    public enum TabStripPolicy { AsNeeded = 0, Always = 1, Never = 2 }
+    public enum TabStripPolicy { AsNeeded = 0, Never = 1 }
 
-    public enum ScrollBarTrackPolicy { Off = 0, Vertical = 1, Horizontal = 2, Both = 3 }
+    public enum ScrollBarTrackPolicy { Off = 0, Both = 1 }
 
     public delegate void PrintMessageBoxEventHandler(object sender, PrintMessageBoxEventArgs e);
 
@@ -89,7 +89,7 @@ namespace FarPoint.Win.Spread
 
         int BarHeight(SheetView s) { return s.AutoFilterMode == AutoFilterMode.FilterBar && s.FilterColumns.Count > 0 ? FilterBarHeight : 0; }
 
-        bool TabsShown { get { return tabStripPolicy == TabStripPolicy.Always || (tabStripPolicy == TabStripPolicy.AsNeeded && sheets.Count > 1); } }
+        bool TabsShown { get { return tabStripPolicy == TabStripPolicy.AsNeeded && sheets.Count > 1; } }
 
         Rectangle TabRectangle(int index)
         {
@@ -133,7 +133,7 @@ namespace FarPoint.Win.Spread
             if (row == -1 && column == -1) { s.AddSelection(-1, -1, -1, -1); anchorRow = anchorColumn = -2; }
             else if (row == -1) { s.AddSelection(-1, column, -1, 1); anchorRow = -1; anchorColumn = column; }
             else if (column == -1) { s.AddSelection(row, -1, 1, -1); anchorRow = row; anchorColumn = -1; }
-            else if ((ModifierKeys & Keys.Shift) != 0 && s.SelectionPolicy != SelectionPolicy.Single)
+            else if ((ModifierKeys & Keys.Shift) != 0)
             {
                 anchorRow = s.ActiveRowIndex; anchorColumn = s.ActiveColumnIndex;
                 s.AddSelection(Math.Min(row, anchorRow), Math.Min(column, anchorColumn), Math.Abs(row - anchorRow) + 1, Math.Abs(column - anchorColumn) + 1);
@@ -148,7 +148,7 @@ namespace FarPoint.Win.Spread
             base.OnMouseMove(e);
             var s = ActiveSheet;
             int row, column;
-            if (s == null || e.Button != MouseButtons.Left || anchorRow < -1 || anchorColumn < -1 || s.SelectionPolicy == SelectionPolicy.Single
+            if (s == null || e.Button != MouseButtons.Left || anchorRow < -1 || anchorColumn < -1
                 || !HitTest(e.Location, out row, out column)) return;
             if (anchorRow == -1) { if (column >= 0) s.ExtendSelection(-1, Math.Min(column, anchorColumn), -1, Math.Abs(column - anchorColumn) + 1); return; }
             if (anchorColumn == -1) { if (row >= 0) s.ExtendSelection(Math.Min(row, anchorRow), -1, Math.Abs(row - anchorRow) + 1, -1); return; }
@@ -191,6 +191,7 @@ namespace FarPoint.Win.Spread
         /// <summary>Paints what lies over the cells: frozen bands, sparklines, selections, notes, shapes, filter buttons and sheet tabs.</summary>
         void PaintExtra(Graphics g, SheetView s)
         {
+            if (AllowCellOverflow) PaintOverflow(g, s);
             PaintFrozen(g, s);
             if (s.SparklineContainer.Count > 0) s.SparklineContainer.Paint(g, (r, c) => CellRectangle(s, r, c));
             using (var b = new SolidBrush(Color.FromArgb(50, SystemColors.Highlight)))
@@ -206,7 +207,7 @@ namespace FarPoint.Win.Spread
                 var cell = CellRectangle(s, (int)(kv.Key >> 20), (int)(kv.Key & 0xFFFFF));
                 if (cell.IsEmpty) continue;
                 g.FillPolygon(Brushes.Red, new[] { new Point(cell.Right - 6, cell.Top), new Point(cell.Right, cell.Top), new Point(cell.Right, cell.Top + 6) });
-                if (note.Style != NoteStyle.StickyNote && note.Style != NoteStyle.PopupStickyNote) continue;
+                if (note.Style != NoteStyle.StickyNote) continue;
                 var box = new Rectangle(cell.Right + note.Bounds.X, cell.Top + note.Bounds.Y, note.Bounds.Width, note.Bounds.Height);
                 g.FillRectangle(Brushes.LightYellow, box);
                 g.DrawRectangle(Pens.Black, box.X, box.Y, box.Width - 1, box.Height - 1);
@@ -244,6 +245,44 @@ namespace FarPoint.Win.Spread
                     TextRenderer.DrawText(g, sheets[i].SheetName, Font, t, SystemColors.ControlText, TextFormatFlags.HorizontalCenter | TextFormatFlags.VerticalCenter | TextFormatFlags.EndEllipsis);
                 }
                 g.Restore(state);
+            }
+        }
+
+        /// <summary>Left-aligned text too wide for its cell runs on over the empty cells to its right.</summary>
+        void PaintOverflow(Graphics g, SheetView s)
+        {
+            var view = ViewSize;
+            int y = HeaderHeight(s);
+            for (int r = topRow; r < s.RowCount && y < view.Height; r++)
+            {
+                if (!s.RowVisible(r)) continue;
+                int h = (int)s.RowHeight(SheetView.Area.Cells, r), x = RowHeaderWidth(s);
+                for (int c = leftColumn; c < s.ColumnCount && x < view.Width; c++)
+                {
+                    if (!s.ColumnVisible(c)) continue;
+                    int w = (int)s.ColumnWidth(c);
+                    var text = s.GetValue(r, c) as string;
+                    if (!string.IsNullOrEmpty(text) && s.Models.Span.Find(r, c) == null)
+                    {
+                        var a = s.GetAppearance(r, c, Font);
+                        var type = s.GetCellType(r, c) as CellType.TextCellType;
+                        int need = TextRenderer.MeasureText(text, a.Font ?? Font).Width + 4;
+                        if (need > w && (a.HorizontalAlignment == CellHorizontalAlignment.General || a.HorizontalAlignment == CellHorizontalAlignment.Left) && (type == null || !type.WordWrap))
+                        {
+                            int end = c + 1, width = w;
+                            while (width < need && end < s.ColumnCount && s.GetValue(r, end) == null && s.Models.Span.Find(r, end) == null)
+                            { if (s.ColumnVisible(end)) width += (int)s.ColumnWidth(end); end++; }
+                            if (width > w)
+                            {
+                                var rect = new Rectangle(x, y, width, h);
+                                using (var b = new SolidBrush(a.BackColor)) g.FillRectangle(b, x + w - 1, y, width - w, h - 1);
+                                CellType.BaseCellType.DrawText(g, rect, a, text, a.ForeColor, false);
+                            }
+                        }
+                    }
+                    x += w;
+                }
+                y += h;
             }
         }
 
@@ -335,7 +374,7 @@ namespace FarPoint.Win.Spread
             var a = s.GetAppearance(r, c, Font);
             var state = g.Save();
             g.SetClip(rect);
-            s.GetCellType(r, c).PaintCell(g, rect, a, s.GetValue(r, c), false, s.IsLocked(r, c), Zoom);
+            s.GetCellType(r, c).PaintCell(g, rect, a, s.PaintValue(r, c, a), false, s.IsLocked(r, c), Zoom);
             g.Restore(state);
             using (var pen = new Pen(s.HorizontalGridLine == null || s.HorizontalGridLine.Type == GridLineType.None ? Color.Transparent : s.HorizontalGridLine.Color))
                 g.DrawRectangle(pen, rect.X, rect.Y, rect.Width - 1, rect.Height - 1);

@@ -196,7 +196,7 @@ namespace FarPoint.Win.Spread
                         var type = s.GetCellType(r, c);
                         var state = g.Save();
                         g.SetClip(rect);
-                        type.PaintCell(g, rect, a, s.GetValue(r, c), selected, s.IsLocked(r, c), Zoom);
+                        type.PaintCell(g, rect, a, s.PaintValue(r, c, a), selected, s.IsLocked(r, c), Zoom);
                         g.Restore(state);
                         g.DrawLine(gridPen, rect.Left, rect.Bottom - 1, rect.Right - 1, rect.Bottom - 1);
                         g.DrawLine(vGridPen, rect.Right - 1, rect.Top, rect.Right - 1, rect.Bottom - 1);

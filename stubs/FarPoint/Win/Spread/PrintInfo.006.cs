@@ -3,9 +3,9 @@ using System.Drawing;
 
 namespace FarPoint.Win.Spread
 {
-    public enum PdfWriteMode { New = 0, Append = 1 }
+    public enum PdfWriteMode { New = 0 }
 
-    public enum PdfWriteTo { File = 0, Stream = 1 }
+    public enum PdfWriteTo { File = 0 }
 
     public partial class PrintInfo
     {

@@ -11,7 +11,7 @@ namespace FarPoint.Win.Spread
 {
     public enum AutoFilterMode { EnhancedContextMenu = 0, FilterGadget = 1, FilterBar = 2 }
 
-    public enum NoteStyle { PopupNote = 0, StickyNote = 1, PopupStickyNote = 2, Hidden = 3 }
+    public enum NoteStyle { PopupNote = 0, StickyNote = 1 }
 
     public partial class SheetView : IWorkbookSource
     {
@@ -273,6 +273,15 @@ namespace FarPoint.Win.Spread
         {
             formats[Key(row, column)] = new KeyValuePair<string, IFormatProvider>(format, info);
             Changed();
+        }
+
+        /// <summary>What a cell paints: its value, or the value in the cell's format (kept to the right like a number).</summary>
+        internal object PaintValue(int row, int column, Appearance a)
+        {
+            string text;
+            if (!TryFormat(row, column, out text)) return GetValue(row, column);
+            if (a.HorizontalAlignment == CellHorizontalAlignment.General) a.HorizontalAlignment = CellHorizontalAlignment.Right;
+            return text;
         }
 
         /// <summary>A plain (text-typed) cell with a format shows its number or date in that format.</summary>

@@ -57,7 +57,7 @@ namespace FarPoint.Win.Spread
         {
             float step = values.Count > 1 ? (float)r.Width / (values.Count - 1) : 0;
             PointF? previous = null;
-            using (var pen = new Pen(s.SeriesColor, Math.Max(1f, s.LineWeight)))
+            using (var pen = new Pen(s.SeriesColor))
                 for (int i = 0; i < values.Count; i++)
                 {
                     if (!values[i].HasValue) { if (s.DisplayEmptyCellsAs == EmptyValueStyle.Gaps) previous = null; continue; }

@@ -262,7 +262,6 @@ namespace FarPoint.Win.Spread
             NegativeColor = Color.FromArgb(128, 0, 0);
             MarkersColor = HighMarkerColor = LowMarkerColor = FirstMarkerColor = LastMarkerColor = Color.FromArgb(36, 64, 98);
             DisplayEmptyCellsAs = EmptyValueStyle.Gaps;
-            LineWeight = 1;
         }
 
         public Color SeriesColor { get; set; }
@@ -272,8 +271,6 @@ namespace FarPoint.Win.Spread
         public Color LowMarkerColor { get; set; }
         public Color FirstMarkerColor { get; set; }
         public Color LastMarkerColor { get; set; }
-        public Color AxisColor { get; set; }
-        public float LineWeight { get; set; }
         public bool ShowHigh { get; set; }
         public bool ShowLow { get; set; }
         public bool ShowNegative { get; set; }

@@ -87,7 +87,10 @@ namespace FarPoint.Win.Spread.CellType
     {
         public override void PaintCell(Graphics g, Rectangle r, Appearance appearance, object value, bool isSelected, bool isLocked, float zoomFactor)
         {
-            base.PaintCell(g, r, appearance, value, isSelected, isLocked, zoomFactor);
+            if (!WordWrap) { base.PaintCell(g, r, appearance, value, isSelected, isLocked, zoomFactor); return; }
+            using (var back = new SolidBrush(appearance.BackColor)) g.FillRectangle(back, r);
+            System.Windows.Forms.TextRenderer.DrawText(g, Format(value), appearance.Font ?? System.Windows.Forms.Control.DefaultFont, new Rectangle(r.X + 2, r.Y + 2, Math.Max(0, r.Width - 4), Math.Max(0, r.Height - 4)),
+                TextColor(appearance, value), System.Windows.Forms.TextFormatFlags.WordBreak | System.Windows.Forms.TextFormatFlags.NoPrefix);
         }
     }
 }

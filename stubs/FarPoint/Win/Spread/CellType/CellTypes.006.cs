@@ -3,7 +3,7 @@ using System.Drawing;
 
 namespace FarPoint.Win.Spread.CellType
 {
-    public enum LeadingZero { UseRegional = 0, No = 1, Yes = 2 }
+    public enum LeadingZero { UseRegional = 0 }
 
     public partial class TextCellType
     {

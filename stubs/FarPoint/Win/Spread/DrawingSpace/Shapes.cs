@@ -8,9 +8,9 @@ namespace FarPoint.Win.Spread.DrawingSpace
 {
     public enum ChildActivationPolicy { Click = 0, DblClick = 1 }
 
-    public enum Moving { None = 0, Horizontal = 1, Vertical = 2, HorizontalAndVertical = 3 }
+    public enum Moving { None = 0 }
 
-    public enum Sizing { None = 0, Width = 1, Height = 2, WidthAndHeight = 3 }
+    public enum Sizing { None = 0 }
 
     /// <summary>A control placed on a sheet, which paints itself into the sheet until it is activated.</summary>
     public partial interface IEmbeddedControlSupport
@@ -29,7 +29,6 @@ namespace FarPoint.Win.Spread.DrawingSpace
         public Color BackColor { get; set; }
         public Color ForeColor { get; set; }
         public bool FlipHorizontal { get; set; }
-        public bool FlipVertical { get; set; }
         public void SetBounds(int x, int y, int width, int height) { Bounds = new Rectangle(x, y, width, height); }
         internal abstract void Paint(Graphics g, Rectangle r);
     }
@@ -62,8 +61,7 @@ namespace FarPoint.Win.Spread.DrawingSpace
         internal override void Paint(Graphics g, Rectangle r)
         {
             int x1 = FlipHorizontal ? r.Right : r.Left, x2 = FlipHorizontal ? r.Left : r.Right;
-            int y1 = FlipVertical ? r.Bottom : r.Top, y2 = FlipVertical ? r.Top : r.Bottom;
-            using (var p = new Pen(ForeColor, 2) { StartCap = StartCap, EndCap = EndCap }) g.DrawLine(p, x1, y1, x2, y2);
+            using (var p = new Pen(ForeColor, 2) { StartCap = StartCap, EndCap = EndCap }) g.DrawLine(p, x1, r.Top, x2, r.Bottom);
         }
     }
 

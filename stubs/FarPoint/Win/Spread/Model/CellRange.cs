@@ -21,6 +21,6 @@ namespace FarPoint.Win.Spread.Model
 
     public enum ReferenceStyle { A1 = 0, R1C1 = 1 }
 
-    /// <summary>Range: one block (the default); Single: one cell; MultiRange: several blocks (Ctrl+click adds one).</summary>
-    public enum SelectionPolicy { Range = 0, Single = 1, MultiRange = 2 }
+    /// <summary>Range: one block (the default); MultiRange: several blocks (Ctrl+click adds one).</summary>
+    public enum SelectionPolicy { Range = 0, MultiRange = 1 }
 }
