@@ -6,12 +6,6 @@ Partial Public Class SampleDataSet
         Inherits Global.System.Data.TypedTableBase(Of CompanyRow)
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent CompanyRowDeleting(Me, New CompanyRowChangeEvent(CType(e.Row,CompanyRow), e.Action))
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub RemoveCompanyRow(ByVal row As CompanyRow)
             Me.Rows.Remove(row)
         End Sub

@@ -31,7 +31,7 @@ Namespace Demo2008.Demo.Behavior
 			Me.editOnShortcutKeyCheckBox = New System.Windows.Forms.RadioButton()
 			Me.editOnEnterCheckBox = New System.Windows.Forms.RadioButton()
 			Me.gcMultiRow1 = New GrapeCity.Win.MultiRow.GcMultiRow()
-			Me.sampleDataSet = New Global.SampleDataSet()
+			Me.sampleDataSet = New Global.Demo2008.SampleDataSet()
 			Me.CombinationsTableAdapter = New Global.Demo2008.SampleDataSetTableAdapters.CombinationsTableAdapter()
 			Me.CombinationsBindingSource = New System.Windows.Forms.BindingSource(Me.components)
 			Me.panelMain.SuspendLayout()

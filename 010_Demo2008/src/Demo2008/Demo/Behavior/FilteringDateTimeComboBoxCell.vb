@@ -64,8 +64,8 @@ Namespace Demo2008.Demo.Behavior
 					Return False
 				End If
 			ElseIf myText.Equals("After 2002-6-5", StringComparison.InvariantCulture) Then
-				' "After" keeps only dates strictly later than AfterTime.
-				If DateTime.Compare(targetDateTime, AfterTime) > 0 Then
+				' "After" keeps only dates strictly later than 2002-6-5, the bound held by BeforeTime.
+				If DateTime.Compare(targetDateTime, BeforeTime) > 0 Then
 					Return False
 				End If
 			Else
@@ -81,8 +81,8 @@ Namespace Demo2008.Demo.Behavior
 
 #End Region
 
-		Private Shared ReadOnly BeforeTime As DateTime
-		Private Shared ReadOnly AfterTime As DateTime
+		Private Shared ReadOnly BeforeTime As DateTime = New DateTime(2002, 6, 5)
+		Private Shared ReadOnly AfterTime As DateTime = New DateTime(2002, 6, 15)
 
 	End Class
 End Namespace

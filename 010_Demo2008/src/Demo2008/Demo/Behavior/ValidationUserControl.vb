@@ -56,13 +56,13 @@ Public Partial Class ValidationUserControl
                 Return excludeListValidator
             Case "_compareValue"
                 Dim compareValueValidator As New CompareValueValidator()
-                compareValueValidator.ComparedOperator = ValidateComparisonOperator.Equal
+                compareValueValidator.ComparedOperator = ValidateComparisonOperator.GreaterThan
                 compareValueValidator.ComparedValue = 10
 
                 Return compareValueValidator
             Case "_compareCell"
                 Dim compareCellValidator As New CompareCellValidator()
-                compareCellValidator.ComparedOperator = ValidateComparisonOperator.Equal
+                compareCellValidator.ComparedOperator = ValidateComparisonOperator.GreaterThan
                 ' This compares against the live value of the "_range" cell, so it changes
                 ' whenever that cell is edited.
                 compareCellValidator.ComparedCellName = "_range"

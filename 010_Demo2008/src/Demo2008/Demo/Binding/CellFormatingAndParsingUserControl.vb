@@ -26,7 +26,7 @@ Public Class CellFormatingAndParsingUserControl
 		Handles MyBase.Load
 
 		'テンプレートを作成
-		gcMultiRow1.Template = New CellFormattingAndParsingTemplate
+		gcMultiRow1.Template = New Demo.Appearance.CellFormattingAndParsingTemplate
 
 		'データソースの設定
 		gcMultiRow1.DataSource = UserBindingSource

@@ -58,10 +58,9 @@ Partial Public Class DataModeUserControl
         'Makes it possible that virtual mode
         Me.gcMultiRowVirtual.VirtualMode = True
 
-        ' One row per entry in EmployeeDatas.Datas plus the trailing new row: 10 employees give
-        ' 11. This must match the list's starting size, or CellValueNeeded reads past the end of
-        ' the list.
-        Me.gcMultiRowVirtual.RowCount = 11
+        ' One row per entry in EmployeeDatas.Datas plus the trailing new row. The Shared list keeps
+        ' adds and deletes across page instances, so the count is read from it.
+        Me.gcMultiRowVirtual.RowCount = EmployeeDatas.Datas.Count + 1
 
     End Sub
 #End Region '/ DataModeUserControl_Load

@@ -243,7 +243,7 @@ Public NotInheritable Class SummaryCellTemplate
         '
         'summaryCell7
         '
-        MathStatistics2.CellName = "summaryCell2"
+        MathStatistics2.CellName = "summaryCell3"
         MathStatistics2.StatisticsType = GrapeCity.Win.MultiRow.StatisticsType.Average
         Me.summaryCell7.Calculation = MathStatistics2
         Me.summaryCell7.Location = New System.Drawing.Point(371, 10)
@@ -261,7 +261,7 @@ Public NotInheritable Class SummaryCellTemplate
         '
         'summaryCell8
         '
-        MathStatistics3.CellName = "summaryCell3"
+        MathStatistics3.CellName = "summaryCell2"
         MathStatistics3.StatisticsType = GrapeCity.Win.MultiRow.StatisticsType.Count
         Me.summaryCell8.Calculation = MathStatistics3
         Me.summaryCell8.Location = New System.Drawing.Point(266, 10)

@@ -33,9 +33,10 @@ Namespace Demo2008.Demo.Others
 
 			' データバインド
 			Me.gcMultiRow1.DataSource = Me.EmployeesBindingSource
-			Call UpDataGcMultiRowBounds()
 
 			Me.EmployeesTableAdapter.Fill(Me.SampleDataSet.Employees)
+			' Sized after the fill: with no rows yet there is no row to size the grid to.
+			Call UpDataGcMultiRowBounds()
 
 		End Sub
 

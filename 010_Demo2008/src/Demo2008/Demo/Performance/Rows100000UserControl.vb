@@ -26,7 +26,7 @@ Public Class Rows100000UserControl
             Application.DoEvents()
 
             'Setting the data
-            dataTable = New Data.DataTable
+            dataTable = New System.Data.DataTable
             dataTable.Columns.Add("Text1", GetType(String))
             dataTable.Columns.Add("Text2", GetType(String))
             dataTable.Columns.Add("Number", GetType(Integer))
@@ -43,7 +43,7 @@ Public Class Rows100000UserControl
         gcMultiRow1.DataSource = dataTable
     End Sub
 
-    Private dataTable As Data.DataTable
+    Private dataTable As System.Data.DataTable
 
 End Class
 End Namespace
