@@ -5,6 +5,7 @@ cd "$(dirname "$0")"
 part="${1:-}"; shift
 case "$part" in
   004) exe=004_FarPointWinSpreadDesignDesigner/src/bin/Debug/net48/FarPointWinSpreadDesignDesigner.exe ;;
+  010) exe=010_Demo2008/src/bin/Debug/net48/Demo2008.exe ;;
   *) echo "usage: ./run.sh 004 [arguments]" >&2; exit 2 ;;
 esac
 [ -f "$exe" ] || dotnet build FarPointSamples.slnx -nologo -v q || exit 1
