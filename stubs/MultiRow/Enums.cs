@@ -26,6 +26,7 @@ namespace GrapeCity.Win.MultiRow
         Solid = 21,
         Continuous = 22,
         Single = 23,
+        Reduced27Left = 24,
     }
 
     // The values of System.Drawing.ContentAlignment; NotSet lets each cell type use its own default.
@@ -48,6 +49,11 @@ namespace GrapeCity.Win.MultiRow
         NotSet = 0,
         True = 1,
         False = 2,
+        // Other spellings of "not set" that designer files write.
+        Auto = 0,
+        Default = 0,
+        Empty = 0,
+        Inherit = 0,
     }
 
     // Designer files write 1, 5 and 6 as bare numbers; the values are kept, text is not adjusted.
@@ -55,6 +61,15 @@ namespace GrapeCity.Win.MultiRow
     {
         None = 0,
         Both = 2,
+        AdjustToFontSize = 3,
+        Antialias = 4,
+        AutoForeDevice = 7,
+        Character = 8,
+        Default = 0,
+        Disabled = 9,
+        Left = 10,
+        MiddleCenter = 11,
+        Unspecified = 0,
     }
 
     public enum ResizeMode

@@ -1,5 +1,6 @@
 // Stand-in for an outside library (GrapeCity.Win.MultiRow grid) that can't be had: current cell, selection and editing.
 using System;
+using System.Drawing;
 using System.Windows.Forms;
 
 namespace GrapeCity.Win.MultiRow
@@ -11,7 +12,7 @@ namespace GrapeCity.Win.MultiRow
         private Cell _editingCell;
         private Control _editingControl;
 
-        /// <summary>The cell with the focus frame; moving it commits a running edit.</summary>
+        /// <summary>The cell with the focus frame; moving it commits a running edit and validates the cell left.</summary>
         public Cell CurrentCell
         {
             get { return _current; }
@@ -19,8 +20,11 @@ namespace GrapeCity.Win.MultiRow
             {
                 if (value == _current) return;
                 if (!EndEdit()) return;
+                if (_current != null && !Validate(_current, ValidateReasons.CellValidating)) return;
+                Cell previous = _current;
                 _current = value;
                 Invalidate();
+                OnCurrentCellChanged(previous);
             }
         }
 
@@ -29,26 +33,42 @@ namespace GrapeCity.Win.MultiRow
 
         private static bool CanEdit(Cell cell)
         {
-            return cell != null && cell.EditType != null && !cell.ReadOnly && cell.Selectable
+            return cell != null && (cell.EditType != null || cell is IEditingCell) && !cell.ReadOnly && cell.Selectable
                 && cell.Section != null && cell.Section.Selectable && !cell.Section.ReadOnly;
         }
 
-        /// <summary>Puts the cell's editing control over the current cell, filled with its value.</summary>
+        /// <summary>
+        /// Starts editing the current cell: puts its EditType control over it, filled with its value; a cell that is
+        /// its own editor (IEditingCell, no EditType) is edited in place.
+        /// </summary>
         public bool BeginEdit(bool selectAll)
         {
-            if (_editingControl != null) return true;
+            if (_editingCell != null) return true;
             Cell cell = _current;
             if (!CanEdit(cell)) return false;
+            if (cell.EditType == null)
+            {
+                var editingCell = (IEditingCell)cell;
+                _editingCell = cell;
+                cell.InitializeEditingControl(cell.RowIndex, cell.FormattedValue, cell.InheritedStyle);
+                editingCell.PrepareEditingCellForEdit(selectAll);
+                Invalidate();
+                return true;
+            }
             var control = (Control)Activator.CreateInstance(cell.EditType);
             var editor = (IEditingControl)control;
             editor.GcMultiRow = this;
             editor.RowIndex = cell.RowIndex;
+            editor.ZoomFactor = _zoomFactor;
             _editingControl = control;
             _editingCell = cell;
-            control.Bounds = System.Drawing.Rectangle.Inflate(GetCellDisplayRectangle(cell), -2, -2);
+            Rectangle bounds = GetCellDisplayRectangle(cell);
+            control.Bounds = Rectangle.Inflate(new Rectangle((int)(bounds.X * _zoomFactor), (int)(bounds.Y * _zoomFactor),
+                (int)(bounds.Width * _zoomFactor), (int)(bounds.Height * _zoomFactor)), -2, -2);
             Controls.Add(control);
-            cell.InitializeEditingControl(cell.RowIndex, cell.FormattedValue, cell.Style);
+            cell.InitializeEditingControl(cell.RowIndex, cell.FormattedValue, cell.InheritedStyle);
             editor.PrepareEditingControlForEdit(selectAll);
+            editor.DirtyStateChanged += OnEditorDirtyStateChanged;
             control.KeyDown += OnEditingControlKeyDown;
             control.Leave += OnEditingControlLeave;
             control.Focus();
@@ -56,23 +76,19 @@ namespace GrapeCity.Win.MultiRow
             return true;
         }
 
-        /// <summary>Commits the edited value to the cell. A value that doesn't fit the cell's type is dropped (returns false).</summary>
+        private void OnEditorDirtyStateChanged(object sender, EventArgs e)
+        {
+            if (_editingCell != null) OnCellEditedValueChanged(_editingCell);
+        }
+
+        /// <summary>Commits the edited value to the cell. A value that doesn't fit the cell's type, or fails a validator that keeps the focus, is refused (returns false).</summary>
         public bool EndEdit()
         {
-            if (_editingControl == null) return true;
+            if (_editingCell == null) return true;
             Cell cell = _editingCell;
             object value;
-            bool parsed = true;
-            try
-            {
-                value = cell.ParseFormattedValue(((IEditingControl)_editingControl).FormattedValue);
-            }
-            catch (Exception e) when (e is FormatException || e is ArgumentException || e is InvalidCastException || e is OverflowException
-                || e is NotSupportedException)
-            {
-                value = null;
-                parsed = false;
-            }
+            bool parsed = TryParseEdited(cell, out value);
+            if (parsed && !ValidateValue(cell, value, ValidateReasons.EndEdit)) return false;
             CloseEditingControl();
             if (parsed && !Equals(value, cell.Value)) cell.Value = value;
             return parsed;
@@ -81,44 +97,70 @@ namespace GrapeCity.Win.MultiRow
         /// <summary>Closes the editing control, the cell keeping its value.</summary>
         internal void CancelEdit()
         {
-            if (_editingControl != null) CloseEditingControl();
+            if (_editingCell != null) CloseEditingControl();
         }
 
         private void CloseEditingControl()
         {
             Control control = _editingControl;
             Cell cell = _editingCell;
-            bool hadFocus = control.ContainsFocus;
             _editingControl = null;
             _editingCell = null;
-            control.KeyDown -= OnEditingControlKeyDown;
-            control.Leave -= OnEditingControlLeave;
-            Controls.Remove(control);
-            control.Dispose();
+            if (control != null)
+            {
+                bool hadFocus = control.ContainsFocus;
+                ((IEditingControl)control).DirtyStateChanged -= OnEditorDirtyStateChanged;
+                control.KeyDown -= OnEditingControlKeyDown;
+                control.Leave -= OnEditingControlLeave;
+                Controls.Remove(control);
+                control.Dispose();
+                if (hadFocus) Focus();
+            }
             cell.TerminateEditingControl(cell.RowIndex);
-            if (hadFocus) Focus();
             Invalidate();
         }
 
         private void OnEditingControlLeave(object sender, EventArgs e)
         {
+            if (ContainsFocus) return;
             EndEdit();
         }
 
         private void OnEditingControlKeyDown(object sender, KeyEventArgs e)
         {
-            if (e.KeyCode == Keys.Enter) { EndEdit(); e.SuppressKeyPress = true; }
-            else if (e.KeyCode == Keys.Escape) { CancelEdit(); e.SuppressKeyPress = true; }
+            if (e.KeyCode == Keys.Enter && !_shortcutKeyManager.Contains(Keys.Enter)) { EndEdit(); e.SuppressKeyPress = true; }
+            else if (e.KeyCode == Keys.Escape) { Validate(_editingCell, ValidateReasons.CancelEdit); CancelEdit(); e.SuppressKeyPress = true; }
+        }
+
+        /// <summary>Where a point of the control lies in unzoomed grid units.</summary>
+        private Point ToLogical(Point p)
+        {
+            return new Point((int)(p.X / _zoomFactor), (int)(p.Y / _zoomFactor));
+        }
+
+        private CellMouseEventArgs CellMouseArgs(Cell cell, MouseEventArgs e)
+        {
+            Rectangle r = GetCellDisplayRectangle(cell);
+            Point p = ToLogical(e.Location);
+            return new CellMouseEventArgs(cell, e.Button, e.Clicks, new Point(p.X - r.X, p.Y - r.Y));
         }
 
         protected override void OnMouseDown(MouseEventArgs e)
         {
             base.OnMouseDown(e);
             Focus();
-            Cell cell = HitTest(e.Location);
-            if (cell == null || !cell.Selectable || !cell.Section.Selectable)
+            Cell cell = HitTest(ToLogical(e.Location));
+            if (cell == null) { EndEdit(); return; }
+            if (cell is HeaderCell && !(cell.Section is Row))
             {
                 EndEdit();
+                OnHeaderMouseDown((HeaderCell)cell, CellMouseArgs(cell, e));
+                return;
+            }
+            if (!cell.Selectable || !cell.Section.Selectable)
+            {
+                EndEdit();
+                RaiseCellClick(cell);
                 return;
             }
             bool wasCurrent = cell == _current;
@@ -135,13 +177,35 @@ namespace GrapeCity.Win.MultiRow
             }
             else
             {
-                ClearSelection();
-                cell.Selected = true;
-                CurrentCell = _anchor = cell;
+                if (!wasCurrent) Select(cell);
+                if (_current != cell) return;
+                if (e.Clicks >= 2 && CanEditInViewMode && (EditMode == EditMode.EditOnKeystrokeOrShortcutKey || EditMode == EditMode.EditOnKeystroke))
+                    BeginEdit(false);
                 // A click on the current cell edits it; on another cell it moves there (typing then replaces the value).
-                if (wasCurrent) BeginEdit(false);
+                else if (wasCurrent && cell.EditType != null && CanEditInViewMode && EditMode == EditMode.EditOnKeystrokeOrShortcutKey) BeginEdit(false);
             }
+            cell.OnMouseDownInternal(CellMouseArgs(cell, e));
+            var check = cell as CheckBoxCell;
+            if (check != null && CanEditInViewMode && e.Button == MouseButtons.Left) check.Toggle();
+            RaiseCellClick(cell);
             Invalidate();
+        }
+
+        protected override void OnMouseMove(MouseEventArgs e)
+        {
+            base.OnMouseMove(e);
+            if (_current != null && e.Button != MouseButtons.None) _current.OnMouseMoveInternal(CellMouseArgs(_current, e));
+        }
+
+        protected override void OnMouseUp(MouseEventArgs e)
+        {
+            base.OnMouseUp(e);
+            if (_current != null) _current.OnMouseUpInternal(CellMouseArgs(_current, e));
+        }
+
+        private void RaiseCellClick(Cell cell)
+        {
+            if (CellClick != null) CellClick(this, new CellEventArgs(cell));
         }
 
         private void ClearSelection()
@@ -172,17 +236,28 @@ namespace GrapeCity.Win.MultiRow
         protected override void OnKeyDown(KeyEventArgs e)
         {
             base.OnKeyDown(e);
-            if (e.KeyCode == Keys.F2) BeginEdit(false);
+            if (_current != null && _editingCell == null) _current.OnKeyDownInternal(new CellKeyEventArgs(_current, e.KeyData));
+            if (e.KeyCode == Keys.F2 && CanEditInViewMode && EditMode != EditMode.EditProgrammatically && EditMode != EditMode.EditOnKeystroke) BeginEdit(false);
+            else if (e.KeyCode == Keys.Space && _current is CheckBoxCell && _editingCell == null) ((CheckBoxCell)_current).Toggle();
+            else if (HandleGridKey(e.KeyData)) e.Handled = true;
         }
 
         protected override void OnKeyPress(KeyPressEventArgs e)
         {
             base.OnKeyPress(e);
-            if (char.IsControl(e.KeyChar) || _editingControl != null || !BeginEdit(true)) return;
+            if (char.IsControl(e.KeyChar) || _editingCell != null) return;
+            if (!CanEditInViewMode || (EditMode != EditMode.EditOnKeystrokeOrShortcutKey && EditMode != EditMode.EditOnKeystroke) || !BeginEdit(true)) return;
             var textBox = _editingControl as TextBoxBase;
             if (textBox == null) return;
             textBox.SelectedText = e.KeyChar.ToString();
             e.Handled = true;
+        }
+
+        protected override bool IsInputKey(Keys keyData)
+        {
+            Keys key = keyData & Keys.KeyCode;
+            if (key == Keys.Up || key == Keys.Down || key == Keys.Left || key == Keys.Right || key == Keys.Add || key == Keys.Subtract) return true;
+            return base.IsInputKey(keyData);
         }
     }
 }

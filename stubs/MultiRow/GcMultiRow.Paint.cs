@@ -1,5 +1,7 @@
 // Stand-in for an outside library (GrapeCity.Win.MultiRow grid) that can't be had: plain painting of the grid.
+using System;
 using System.Drawing;
+using System.Drawing.Drawing2D;
 using System.Windows.Forms;
 
 namespace GrapeCity.Win.MultiRow
@@ -13,12 +15,15 @@ namespace GrapeCity.Win.MultiRow
             base.OnPaint(e);
             Graphics g = e.Graphics;
             g.Clear(BackColor);
+            // Everything is laid out in unzoomed units and drawn at ZoomFactor.
+            g.ScaleTransform(_zoomFactor, _zoomFactor);
             Rectangle rowsArea = RowsArea;
+            var all = new Rectangle(Point.Empty, LogicalClientSize);
             foreach (var pair in SectionBounds())
             {
                 bool isRow = pair.Key is Row;
                 if (isRow && !pair.Value.IntersectsWith(rowsArea)) continue;
-                g.SetClip(isRow ? rowsArea : ClientRectangle);
+                g.SetClip(isRow ? rowsArea : all);
                 PaintSection(g, pair.Key, pair.Value);
             }
             g.ResetClip();
@@ -32,45 +37,146 @@ namespace GrapeCity.Win.MultiRow
                 PaintCell(g, cell, new Rectangle(bounds.Location + (Size)cell.Location, cell.Size));
         }
 
-        /// <summary>Back colour, the text as formatted, the border, then the current-cell frame.</summary>
+        /// <summary>CellPainting first (a handler may draw the cell itself); then the background, the content, the border and the current-cell frame.</summary>
         private void PaintCell(Graphics g, Cell cell, Rectangle r)
         {
-            CellStyle style = cell.Style;
-            Color backColor = cell.Selected ? SelectionColor : !style.BackColor.IsEmpty ? style.BackColor : cell.DefaultBackColor;
-            if (!backColor.IsEmpty)
-                using (var back = new SolidBrush(backColor)) g.FillRectangle(back, r);
-
-            string text = cell == _editingCell ? "" : cell.DisplayText;
-            if (!string.IsNullOrEmpty(text))
+            CellStyle style = cell.InheritedStyle;
+            if (CellPainting != null)
             {
-                MultiRowContentAlignment align = style.TextAlign == MultiRowContentAlignment.NotSet ? cell.DefaultTextAlign : style.TextAlign;
-                using (var format = new StringFormat())
-                using (var fore = new SolidBrush(style.ForeColor.IsEmpty ? ForeColor : style.ForeColor))
-                {
-                    int a = (int)align;
-                    format.Alignment = (a & 0x444) != 0 ? StringAlignment.Far : (a & 0x222) != 0 ? StringAlignment.Center : StringAlignment.Near;
-                    format.LineAlignment = a >= 0x100 ? StringAlignment.Far : a >= 0x10 ? StringAlignment.Center : StringAlignment.Near;
-                    if (style.Multiline != MultiRowTriState.True) format.FormatFlags |= StringFormatFlags.NoWrap;
-                    format.Trimming = StringTrimming.EllipsisCharacter;
-                    Rectangle textBounds = Rectangle.Inflate(r, -2, -1);
-                    if (style.TextVertical == MultiRowTriState.True)
-                    {
-                        // Vertical text: drawn turned a quarter to the right, top to bottom.
-                        var state = g.Save();
-                        g.TranslateTransform(textBounds.Right, textBounds.Top);
-                        g.RotateTransform(90f);
-                        g.DrawString(text, style.Font ?? Font, fore, new RectangleF(0, 0, textBounds.Height, textBounds.Width), format);
-                        g.Restore(state);
-                    }
-                    else g.DrawString(text, style.Font ?? Font, fore, textBounds, format);
-                }
+                Region clip = g.Clip;
+                GraphicsState state = g.Save();
+                g.IntersectClip(r);
+                var e = new CellPaintingEventArgs(cell, g, r, style, cell.Value ?? "", cell.FormattedValue);
+                try { CellPainting(this, e); }
+                finally { g.Restore(state); g.Clip = clip; }
+                if (e.Handled) return;
             }
-
-            BorderBase border = style.Border ?? cell.DefaultBorder;
-            if (border != null) border.Draw(g, r);
+            PaintCellBackground(g, cell, r, style);
+            PaintCellContent(g, cell, r, style);
+            PaintCellBorder(g, cell, r, style);
             if (cell == _current)
                 using (var pen = new Pen(SystemColors.Highlight, 2f))
                     g.DrawRectangle(pen, r.X + 1, r.Y + 1, r.Width - 2, r.Height - 2);
+        }
+
+        /// <summary>Back colour (or the selection colour, or a flat header's), gradient and hatch pattern.</summary>
+        internal void PaintCellBackground(Graphics g, Cell cell, Rectangle r, CellStyle style)
+        {
+            Color backColor = cell.Selected ? (!style.SelectionBackColor.IsEmpty && style.SelectionBackColor != SystemColors.Highlight ? style.SelectionBackColor : SelectionColor)
+                : !style.BackColor.IsEmpty ? style.BackColor : cell.DefaultBackColor;
+            var header = cell as HeaderCell;
+            if (header != null && header.FlatStyle == FlatStyle.Flat && !cell.Selected)
+                backColor = header.FlatAppearance.MouseOverBackColor.IsEmpty ? ControlPaint.Light(SystemColors.Highlight, 1.5f) : header.FlatAppearance.MouseOverBackColor;
+            if (!backColor.IsEmpty)
+                using (var back = new SolidBrush(backColor)) g.FillRectangle(back, r);
+            if (!cell.Selected && style.GradientStyle != GradientStyle.None && style.GradientColors != null && style.GradientColors.Length >= 2 && r.Width > 0 && r.Height > 0)
+            {
+                float angle = style.GradientDirection == GradientDirection.Vertical || style.GradientDirection == GradientDirection.Top || style.GradientDirection == GradientDirection.TopToBottom ? 90f
+                    : style.GradientDirection == GradientDirection.BackwardDiagonal || style.GradientDirection == GradientDirection.Backward ? 135f
+                    : style.GradientDirection == GradientDirection.DiagonalRight ? 45f : 0f;
+                using (var brush = new LinearGradientBrush(r, style.GradientColors[0], style.GradientColors[style.GradientColors.Length - 1], angle))
+                {
+                    if (style.GradientDirection == GradientDirection.Center) brush.SetBlendTriangularShape(0.5f);
+                    g.FillRectangle(brush, r);
+                }
+            }
+            if (style.PatternStyle >= 0 && style.PatternStyle <= (MultiRowHatchStyle)52 && !style.PatternColor.IsEmpty)
+                using (var hatch = new HatchBrush((HatchStyle)(int)style.PatternStyle, style.PatternColor, Color.Transparent))
+                    g.FillRectangle(hatch, r);
+        }
+
+        /// <summary>The cell's own drawing (check box, image, bar...), else its text as formatted; then validation marks and header glyphs.</summary>
+        internal void PaintCellContent(Graphics g, Cell cell, Rectangle r, CellStyle style)
+        {
+            if (!cell.PaintContent(g, r, style))
+            {
+                bool applied = false;
+                object shown = cell == _editingCell && _editingControl != null ? "" : FormatForDisplay(cell, style, out applied);
+                // Header and rich text cells show their own text unless a CellFormatting handler set it.
+                string text = (cell is HeaderCell || cell is RichTextBoxCell) && !applied && !(cell == _editingCell && _editingControl != null) ? cell.DisplayText
+                    : Convert.ToString(shown, System.Globalization.CultureInfo.CurrentCulture);
+                if (string.IsNullOrEmpty(text) && style.NullValue != null && (cell.Value == null || cell.Value is DBNull)) text = Convert.ToString(style.NullValue);
+                if (!string.IsNullOrEmpty(text)) DrawCellText(g, cell, r, style, text);
+            }
+            if (cell.InvalidLineColor != null)
+                using (var pen = new Pen(cell.InvalidLineColor.Value, 2f)) g.DrawLine(pen, r.Left + 1, r.Bottom - 2, r.Right - 2, r.Bottom - 2);
+            if (cell.InvalidIconTip != null)
+            {
+                var mark = new Rectangle(r.Right - 14, r.Top + (r.Height - 12) / 2, 12, 12);
+                g.FillEllipse(Brushes.Red, mark);
+                g.DrawString("!", SystemFonts.DefaultFont, Brushes.White, mark.X + 3, mark.Y - 1);
+            }
+            var header = cell as ColumnHeaderCell;
+            if (header != null)
+            {
+                if (header.SortGlyphDirection != SortOrder.None)
+                {
+                    int x = r.Right - (header.DropDownList != null ? 28 : 12), y = r.Top + r.Height / 2;
+                    Point[] glyph = header.SortGlyphDirection == SortOrder.Ascending
+                        ? new[] { new Point(x, y + 3), new Point(x + 8, y + 3), new Point(x + 4, y - 3) }
+                        : new[] { new Point(x, y - 3), new Point(x + 8, y - 3), new Point(x + 4, y + 3) };
+                    g.FillPolygon(SystemBrushes.ControlDark, glyph);
+                }
+                if (header.DropDownList != null)
+                {
+                    var button = new Rectangle(r.Right - ColumnHeaderCell.DropDownButtonWidth, r.Top + 2, ColumnHeaderCell.DropDownButtonWidth - 2, r.Height - 4);
+                    ControlPaint.DrawComboButton(g, button, ButtonState.Flat);
+                }
+            }
+        }
+
+        /// <summary>Text in the style's font, colour and alignment; turned by TextAngle or set vertically; shadowed by TextEffect.</summary>
+        private void DrawCellText(Graphics g, Cell cell, Rectangle r, CellStyle style, string text)
+        {
+            MultiRowContentAlignment align = style.TextAlign == MultiRowContentAlignment.NotSet ? cell.DefaultTextAlign : style.TextAlign;
+            Color foreColor = cell.Selected && !style.SelectionForeColor.IsEmpty && style.SelectionForeColor != SystemColors.HighlightText ? style.SelectionForeColor
+                : style.ForeColor.IsEmpty ? ForeColor : style.ForeColor;
+            Font font = style.Font ?? Font;
+            using (var format = new StringFormat())
+            using (var fore = new SolidBrush(foreColor))
+            {
+                int a = (int)align;
+                format.Alignment = (a & 0x444) != 0 ? StringAlignment.Far : (a & 0x222) != 0 ? StringAlignment.Center : StringAlignment.Near;
+                format.LineAlignment = a >= 0x100 ? StringAlignment.Far : a >= 0x10 ? StringAlignment.Center : StringAlignment.Near;
+                if (style.Multiline != MultiRowTriState.True && style.WordWrap != MultiRowTriState.True) format.FormatFlags |= StringFormatFlags.NoWrap;
+                format.Trimming = StringTrimming.EllipsisCharacter;
+                Padding padding = style.Padding;
+                Rectangle textBounds = Rectangle.Inflate(new Rectangle(r.Left + padding.Left + style.TextIndent, r.Top + padding.Top,
+                    r.Width - padding.Horizontal - style.TextIndent, r.Height - padding.Vertical), -2, -1);
+                GraphicsState state = g.Save();
+                RectangleF layout = textBounds;
+                if (style.TextVertical == MultiRowTriState.True)
+                {
+                    // Vertical text: drawn turned a quarter to the right, top to bottom.
+                    g.TranslateTransform(textBounds.Right, textBounds.Top);
+                    g.RotateTransform(90f);
+                    layout = new RectangleF(0, 0, textBounds.Height, textBounds.Width);
+                }
+                else if (style.TextAngle != 0f)
+                {
+                    // Turned about the cell's centre, counter-clockwise.
+                    g.TranslateTransform(textBounds.Left + textBounds.Width / 2f, textBounds.Top + textBounds.Height / 2f);
+                    g.RotateTransform(-style.TextAngle);
+                    float side = (float)Math.Sqrt(textBounds.Width * textBounds.Width + textBounds.Height * textBounds.Height);
+                    layout = new RectangleF(-side / 2f, -textBounds.Height / 2f, side, textBounds.Height);
+                    format.Alignment = StringAlignment.Center;
+                }
+                if (style.TextEffect != TextEffect.Flat)
+                {
+                    RectangleF shadow = layout;
+                    shadow.Offset(style.TextEffect == TextEffect.Inset ? -1 : 1, style.TextEffect == TextEffect.Inset ? -1 : 1);
+                    using (var shade = new SolidBrush(style.TextEffect == TextEffect.Raised ? Color.White : Color.Gray))
+                        g.DrawString(text, font, shade, shadow, format);
+                }
+                g.DrawString(text, font, fore, layout, format);
+                g.Restore(state);
+            }
+        }
+
+        internal void PaintCellBorder(Graphics g, Cell cell, Rectangle r, CellStyle style)
+        {
+            BorderBase border = style.Border ?? cell.DefaultBorder;
+            if (border != null) border.Draw(g, r);
         }
     }
 }

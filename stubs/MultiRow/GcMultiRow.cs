@@ -32,8 +32,9 @@ namespace GrapeCity.Win.MultiRow
             SetStyle(ControlStyles.AllPaintingInWmPaint | ControlStyles.OptimizedDoubleBuffer | ControlStyles.ResizeRedraw
                 | ControlStyles.Selectable | ControlStyles.UserPaint, true);
             BackColor = SystemColors.AppWorkspace;
-            _scrollBar.ValueChanged += (s, e) => { EndEdit(); _scrollY = _scrollBar.Value; Invalidate(); };
+            _scrollBar.ValueChanged += (s, e) => { EndEdit(); _scrollY = _scrollBar.Value; Invalidate(); OnVerticalScrolled(); };
             Controls.Add(_scrollBar);
+            InitializeHorizontalScrollBar();
         }
 
         public Template Template
@@ -42,6 +43,7 @@ namespace GrapeCity.Win.MultiRow
             set
             {
                 CancelEdit();
+                var saved = SaveUnboundValues();
                 _template = value;
                 _columnHeaders.Clear();
                 _columnFooters.Clear();
@@ -51,6 +53,7 @@ namespace GrapeCity.Win.MultiRow
                     foreach (ColumnFooterSection section in value.ColumnFooters) _columnFooters.Add(Adopt((ColumnFooterSection)section.Clone()));
                 }
                 RebuildRows();
+                RestoreUnboundValues(saved);
             }
         }
 
@@ -68,6 +71,8 @@ namespace GrapeCity.Win.MultiRow
                 var bindingList = _list as IBindingList;
                 if (bindingList != null) bindingList.ListChanged += OnListChanged;
                 RebuildRows();
+                OnDataSourceChanged(EventArgs.Empty);
+                if (_list != null) OnDataBindingComplete(new MultiRowBindingCompleteEventArgs(ListChangedType.Reset));
             }
         }
 
@@ -96,8 +101,11 @@ namespace GrapeCity.Win.MultiRow
             {
                 if (_list != null)
                     foreach (object item in _list) AddRow(item);
+                else
+                    for (int i = 0; i < _unboundRowCount; i++) AddRow(null).IsNewRow = false;
                 if (_allowUserToAddRows) AddRow(null);
             }
+            ApplyFilters();
             UpdateScrollBar();
             Invalidate();
         }
@@ -148,10 +156,12 @@ namespace GrapeCity.Win.MultiRow
             if (_addingItem) return;
             if (e.ListChangedType == ListChangedType.ItemChanged) Invalidate();
             else RebuildRows();
+            OnDataBindingComplete(new MultiRowBindingCompleteEventArgs(e.ListChangedType));
         }
 
         internal void OnCellValueChanged(Cell cell)
         {
+            if (cell is IFilteringCell && !(cell.Section is Row)) ApplyFilters();
             Invalidate();
         }
 
@@ -163,7 +173,8 @@ namespace GrapeCity.Win.MultiRow
             get
             {
                 int top = HeadersHeight;
-                return new Rectangle(0, top, ClientSize.Width, Math.Max(0, ClientSize.Height - FootersHeight - top));
+                Size size = LogicalClientSize;
+                return new Rectangle(0, top, size.Width, Math.Max(0, size.Height - FootersHeight - top));
             }
         }
 
@@ -173,19 +184,20 @@ namespace GrapeCity.Win.MultiRow
             int y = 0;
             foreach (Section s in _columnHeaders)
             {
-                yield return new KeyValuePair<Section, Rectangle>(s, new Rectangle(0, y, s.Width, s.Height));
+                yield return new KeyValuePair<Section, Rectangle>(s, new Rectangle(-_scrollX, y, s.Width, s.Height));
                 y += s.Height;
             }
             y = RowsArea.Top - _scrollY;
             foreach (Row row in _rows)
             {
-                yield return new KeyValuePair<Section, Rectangle>(row, new Rectangle(0, y, row.Width, row.Height));
+                if (!row.Visible) continue;
+                yield return new KeyValuePair<Section, Rectangle>(row, new Rectangle(-_scrollX, y, row.Width, row.Height));
                 y += row.Height;
             }
             y = RowsArea.Bottom;
             foreach (Section s in _columnFooters)
             {
-                yield return new KeyValuePair<Section, Rectangle>(s, new Rectangle(0, y, s.Width, s.Height));
+                yield return new KeyValuePair<Section, Rectangle>(s, new Rectangle(-_scrollX, y, s.Width, s.Height));
                 y += s.Height;
             }
         }
@@ -218,7 +230,7 @@ namespace GrapeCity.Win.MultiRow
         private void UpdateScrollBar()
         {
             int total = 0;
-            foreach (Row row in _rows) total += row.Height;
+            foreach (Row row in _rows) if (row.Visible) total += row.Height;
             int view = RowsArea.Height;
             _scrollBar.Visible = total > view;
             _scrollBar.Maximum = Math.Max(0, total);
@@ -226,6 +238,7 @@ namespace GrapeCity.Win.MultiRow
             _scrollBar.SmallChange = _template == null ? 20 : Math.Max(1, _template.Row.Height);
             int max = Math.Max(0, total - view);
             if (_scrollY > max) _scrollBar.Value = _scrollY = max;
+            UpdateHorizontalScrollBar();
         }
 
         protected override void OnResize(EventArgs e)
@@ -237,6 +250,7 @@ namespace GrapeCity.Win.MultiRow
         protected override void OnMouseWheel(MouseEventArgs e)
         {
             base.OnMouseWheel(e);
+            if ((ModifierKeys & Keys.Control) != 0) { ZoomFactor = Math.Max(0.1f, Math.Min(4f, ZoomFactor + Math.Sign(e.Delta) * 0.1f)); return; }
             if (!_scrollBar.Visible) return;
             int max = Math.Max(0, _scrollBar.Maximum - _scrollBar.LargeChange);
             _scrollBar.Value = Math.Max(0, Math.Min(max, _scrollBar.Value - Math.Sign(e.Delta) * 3 * _scrollBar.SmallChange));

@@ -52,8 +52,8 @@ namespace GrapeCity.Win.MultiRow
         /// <summary>The section (template section, grid header/footer or grid row) holding the cell.</summary>
         internal Section Section { get; set; }
         public GcMultiRow GcMultiRow { get { return Section == null ? null : Section.GcMultiRow; } }
-        internal int RowIndex { get { var row = Section as Row; return row == null ? -1 : row.Index; } }
-        internal int CellIndex { get { return Section == null ? -1 : Section.Cells.IndexOf(this); } }
+        public int RowIndex { get { var row = Section as Row; return row == null ? -1 : row.Index; } }
+        public int CellIndex { get { return Section == null ? -1 : Section.Cells.IndexOf(this); } }
         internal bool Selected { get; set; }
 
         public virtual object Value
@@ -61,13 +61,15 @@ namespace GrapeCity.Win.MultiRow
             get
             {
                 var row = Section as Row;
+                if (row != null && row.GcMultiRow != null && row.GcMultiRow.VirtualMode) return row.GcMultiRow.GetVirtualValue(this);
                 if (row != null && row.HasField(DataField)) return row.GetFieldValue(DataField, _value);
                 return _value;
             }
             set
             {
                 var row = Section as Row;
-                if (row != null && row.HasField(DataField)) _value = row.SetFieldValue(DataField, value);
+                if (row != null && row.GcMultiRow != null && row.GcMultiRow.VirtualMode) row.GcMultiRow.PushVirtualValue(this, value);
+                else if (row != null && row.HasField(DataField)) _value = row.SetFieldValue(DataField, value);
                 else _value = value;
                 OnValueChanged();
             }
@@ -139,6 +141,7 @@ namespace GrapeCity.Win.MultiRow
             copy._style = _style == null ? null : _style.Clone();
             copy.Section = null;
             copy.Selected = false;
+            ResetOwnFields(copy);
             return copy;
         }
 

@@ -15,7 +15,7 @@ namespace GrapeCity.Win.MultiRow
             Selectable = true;
         }
 
-        internal int Index { get; set; }
+        public int Index { get; internal set; }
         /// <summary>The bound item (a DataRowView for a DataTable); null for the new row and unbound rows.</summary>
         internal object DataBoundItem { get; set; }
         public bool IsNewRow { get; internal set; }
