@@ -47,7 +47,7 @@ namespace GrapeCity.Win.MultiRow
         protected override object Calculate(SummaryCell cell)
         {
             if (string.IsNullOrEmpty(ExpressionString) || cell.Section == null) return null;
-            return new Parser(ExpressionString, cell.Section).Run();
+            return new Parser(ExpressionString.TrimStart().TrimStart('='), cell.Section).Run(); // a leading "=" may start the expression
         }
 
         private sealed class Parser

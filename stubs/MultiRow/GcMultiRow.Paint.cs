@@ -43,12 +43,18 @@ namespace GrapeCity.Win.MultiRow
             CellStyle style = cell.InheritedStyle;
             if (CellPainting != null)
             {
-                Region clip = g.Clip;
+                // The handler draws in control pixels: bounds at ZoomFactor, no scaling, clipped to the cell.
                 GraphicsState state = g.Save();
-                g.IntersectClip(r);
-                var e = new CellPaintingEventArgs(cell, g, r, style, cell.Value ?? "", cell.FormattedValue);
+                var device = new Rectangle((int)Math.Round(r.X * _zoomFactor), (int)Math.Round(r.Y * _zoomFactor),
+                    (int)Math.Round(r.Width * _zoomFactor), (int)Math.Round(r.Height * _zoomFactor));
+                RectangleF clip = g.ClipBounds;
+                g.ResetTransform();
+                g.SetClip(new RectangleF(clip.X * _zoomFactor, clip.Y * _zoomFactor, clip.Width * _zoomFactor, clip.Height * _zoomFactor));
+                g.IntersectClip(device);
+                object value = cell.Value;
+                var e = new CellPaintingEventArgs(cell, g, device, style, value == null || value is DBNull ? "" : value, cell.FormattedValue);
                 try { CellPainting(this, e); }
-                finally { g.Restore(state); g.Clip = clip; }
+                finally { g.Restore(state); }
                 if (e.Handled) return;
             }
             PaintCellBackground(g, cell, r, style);

@@ -57,6 +57,8 @@ namespace GrapeCity.Win.MultiRow
                 if (row != null) result.MergeFrom(row.DefaultCellStyle);
                 result.MergeFrom(Style.Resolve(this));
                 if (InvalidStyle != null) result.MergeFrom(InvalidStyle);
+                if (result.Font == null && grid != null) result.Font = grid.Font;
+                if (result.ForeColor.IsEmpty && grid != null) result.ForeColor = grid.ForeColor;
                 return result;
             }
         }

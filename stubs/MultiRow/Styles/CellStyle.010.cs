@@ -40,6 +40,7 @@ namespace GrapeCity.Win.MultiRow
 
         public CellStyle()
         {
+            PatternStyle = MultiRowHatchStyle.NotSet;
         }
 
         /// <summary>The style to apply for the given cell: this one, or what a named, conditional or dynamic style stands for.</summary>
