@@ -216,16 +216,20 @@ namespace GrapeCity.Win.MultiRow
         internal void Select(Cell cell)
         {
             if (cell == _current) return;
+            if (_current != null) ClearSelection();
             CurrentCell = cell;
-            if (_current != cell) return;
+            if (_current == cell) _anchor = cell;
+        }
+
+        /// <summary>Selects the cell alone (its whole row in the ListBox and Row views).</summary>
+        private void SelectOnly(Cell cell)
+        {
             ClearSelection();
             if (ViewMode == ViewMode.ListBox || ViewMode == ViewMode.Row)
             {
                 foreach (Cell c in cell.Section.Cells) if (c.Selectable && !(c is HeaderCell)) c.Selected = true;
             }
             else cell.Selected = true;
-            _anchor = cell;
-            Invalidate();
         }
 
         internal void OnCurrentCellChanged(Cell previous)

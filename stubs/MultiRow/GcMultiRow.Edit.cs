@@ -23,6 +23,7 @@ namespace GrapeCity.Win.MultiRow
                 if (_current != null && !Validate(_current, ValidateReasons.CellValidating)) return;
                 Cell previous = _current;
                 _current = value;
+                if (value != null && !value.Selected) SelectOnly(value);
                 Invalidate();
                 OnCurrentCellChanged(previous);
             }

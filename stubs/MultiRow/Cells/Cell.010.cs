@@ -44,17 +44,17 @@ namespace GrapeCity.Win.MultiRow
                 var row = Section as Row;
                 if (grid != null)
                 {
-                    result.MergeFrom(grid.DefaultCellStyle);
+                    result.MergeFrom(grid.DefaultCellStyle.Resolve(this));
                     Template template = grid.Template;
                     if (row != null && row.Index % 2 == 1 && !(this is HeaderCell))
                     {
                         if (template != null && template.AlternatingRows) result.BackColor = Color.FromArgb(235, 242, 252);
-                        result.MergeFrom(grid.AlternatingRowsDefaultCellStyle);
+                        result.MergeFrom(grid.AlternatingRowsDefaultCellStyle.Resolve(this));
                     }
                     if (template != null && this is HeaderCell)
-                        result.MergeFrom(row != null ? template.RowsDefaultHeaderCellStyle : template.ColumnHeadersDefaultHeaderCellStyle);
+                        result.MergeFrom((row != null ? template.RowsDefaultHeaderCellStyle : template.ColumnHeadersDefaultHeaderCellStyle).Resolve(this));
                 }
-                if (row != null) result.MergeFrom(row.DefaultCellStyle);
+                if (row != null) result.MergeFrom(row.DefaultCellStyle.Resolve(this));
                 result.MergeFrom(Style.Resolve(this));
                 if (InvalidStyle != null) result.MergeFrom(InvalidStyle);
                 if (result.Font == null && grid != null) result.Font = grid.Font;

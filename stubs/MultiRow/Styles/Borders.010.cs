@@ -113,3 +113,56 @@ namespace GrapeCity.Win.MultiRow
         public int Width { get; set; }
     }
 }
+
+namespace GrapeCity.Win.MultiRow
+{
+    using System.ComponentModel;
+    using System.Drawing.Design;
+    using System.Windows.Forms;
+
+    /// <summary>Edits a cell border in a dialog: the line style and colour of its four sides. OK gives a new Border.</summary>
+    public partial class BorderEditor : UITypeEditor
+    {
+        public override UITypeEditorEditStyle GetEditStyle(ITypeDescriptorContext context)
+        {
+            return UITypeEditorEditStyle.Modal;
+        }
+
+        public override object EditValue(ITypeDescriptorContext context, IServiceProvider provider, object value)
+        {
+            using (var dialog = new BorderDialog(value as BorderBase))
+                return dialog.ShowDialog() == DialogResult.OK ? dialog.Border : value;
+        }
+    }
+
+    internal sealed class BorderDialog : Form
+    {
+        private static readonly Color[] Colors = { Color.Black, Color.Red, Color.Blue, Color.Green, Color.Gray };
+        private readonly ComboBox _style = new ComboBox { Location = new Point(90, 12), Width = 150, DropDownStyle = ComboBoxStyle.DropDownList };
+        private readonly ComboBox _color = new ComboBox { Location = new Point(90, 42), Width = 150, DropDownStyle = ComboBoxStyle.DropDownList };
+
+        public BorderDialog(BorderBase current)
+        {
+            Text = "Border";
+            FormBorderStyle = FormBorderStyle.FixedDialog;
+            StartPosition = FormStartPosition.CenterParent;
+            ClientSize = new Size(256, 110);
+            foreach (LineStyle s in Enum.GetValues(typeof(LineStyle))) if (!_style.Items.Contains(s)) _style.Items.Add(s);
+            foreach (Color c in Colors) _color.Items.Add(c);
+            _style.SelectedItem = current == null || current.Top.Style == LineStyle.None ? LineStyle.Thin : current.Top.Style;
+            if (_style.SelectedIndex < 0) _style.SelectedItem = LineStyle.Thin;
+            _color.SelectedItem = current == null || !_color.Items.Contains(current.Top.Color) ? Color.Black : current.Top.Color;
+            var ok = new Button { Text = "OK", DialogResult = DialogResult.OK, Location = new Point(84, 76) };
+            var cancel = new Button { Text = "Cancel", DialogResult = DialogResult.Cancel, Location = new Point(165, 76) };
+            Controls.AddRange(new Control[] { new Label { Text = "Line style:", Location = new Point(12, 15), AutoSize = true }, _style,
+                new Label { Text = "Color:", Location = new Point(12, 45), AutoSize = true }, _color, ok, cancel });
+            AcceptButton = ok;
+            CancelButton = cancel;
+        }
+
+        internal ComboBox StyleBox { get { return _style; } }
+        internal ComboBox ColorBox { get { return _color; } }
+
+        public BorderBase Border { get { return new Border((LineStyle)_style.SelectedItem, (Color)_color.SelectedItem); } }
+    }
+}

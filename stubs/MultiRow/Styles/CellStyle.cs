@@ -7,6 +7,7 @@ namespace GrapeCity.Win.MultiRow
     /// <summary>How a cell looks: colours, font, format and alignment of its text, and its border.</summary>
     public partial class CellStyle
     {
+        [System.ComponentModel.Editor(typeof(BorderEditor), typeof(System.Drawing.Design.UITypeEditor))]
         public BorderBase Border { get; set; }
         public Color BackColor { get; set; }
         public Color ForeColor { get; set; }

@@ -1,0 +1,292 @@
+Imports System.Drawing
+Imports System.Reflection
+Imports GrapeCity.Win.MultiRow
+Imports Demo2008
+Imports Demo2008.Demo
+
+''' <summary>Part 010: a demo page opened from the browser (MainForm) as a user opens it, by its title.</summary>
+Friend NotInheritable Class DemoPage
+    Implements IDisposable
+
+    Public ReadOnly Form As New MainForm()
+    Public ReadOnly Page As DemoBaseUserControl
+
+    Public Sub New(title As String)
+        Form.Show()
+        Dim tree = Form.Controls.OfType(Of TreeView)().First()
+        tree.SelectedNode = tree.Nodes.Cast(Of TreeNode)().SelectMany(Function(f) f.Nodes.Cast(Of TreeNode)()).First(Function(n) n.Text = title)
+        Pump()
+        Page = Form.CurrentDemo
+        Assert.Equal(title, Page.Title)
+    End Sub
+
+    ''' <summary>A control or component of the page by its designer name (WithEvents fields are held as _name).</summary>
+    Public Function Item(Of T)(name As String) As T
+        Dim flags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
+        Dim field = Page.GetType().GetField(name, flags)
+        If field Is Nothing Then field = Page.GetType().GetField("_" & name, flags)
+        Return CType(field.GetValue(Page), T)
+    End Function
+
+    Public ReadOnly Property Grid As GcMultiRow
+        Get
+            Return Item(Of GcMultiRow)("gcMultiRow1")
+        End Get
+    End Property
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Form.Close()
+        Form.Dispose()
+    End Sub
+End Class
+
+''' <summary>Mouse and keys on a grid, and answers to the page's modal windows.</summary>
+Friend Module GridInput
+    Private Function Invoke(target As Object, name As String, ParamArray args As Object()) As Object
+        Dim method = target.GetType().GetMethods(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public) _
+            .First(Function(m) m.Name = name AndAlso m.GetParameters().Length = args.Length)
+        Return method.Invoke(target, args)
+    End Function
+
+    ''' <summary>Where the grid draws a cell, in control pixels.</summary>
+    Public Function Bounds(grid As GcMultiRow, cell As Cell) As Rectangle
+        Dim r = CType(Invoke(grid, "GetCellDisplayRectangle", cell), Rectangle)
+        Dim z = grid.ZoomFactor
+        Return New Rectangle(CInt(r.X * z), CInt(r.Y * z), CInt(r.Width * z), CInt(r.Height * z))
+    End Function
+
+    ''' <summary>Presses and releases the left button on a cell (by default at its centre; else this far from its left edge).</summary>
+    Public Sub Click(grid As GcMultiRow, cell As Cell, Optional x As Integer = -1, Optional clicks As Integer = 1)
+        Dim r = Bounds(grid, cell)
+        Dim p As New Point(If(x < 0, r.X + r.Width \ 2, r.X + x), r.Y + r.Height \ 2)
+        Dim e As New MouseEventArgs(MouseButtons.Left, clicks, p.X, p.Y, 0)
+        Invoke(grid, "OnMouseDown", e)
+        Invoke(grid, "OnMouseUp", e)
+        Pump(2)
+    End Sub
+
+    ''' <summary>A key as the grid gets it: shortcut keys first, then KeyDown.</summary>
+    Public Sub Press(grid As Control, keyData As Keys)
+        Dim msg = Message.Create(grid.Handle, &H100, CType(CInt(keyData And Keys.KeyCode), IntPtr), IntPtr.Zero)
+        Dim args As Object() = {msg, keyData}
+        If Not CBool(Invoke(grid, "ProcessCmdKey", args)) Then Invoke(grid, "OnKeyDown", New KeyEventArgs(keyData))
+        Pump(2)
+    End Sub
+
+    Public Sub TypeChar(grid As Control, c As Char)
+        Invoke(grid, "OnKeyPress", New KeyPressEventArgs(c))
+    End Sub
+
+    ''' <summary>Edits the current cell: starts editing, puts the text in the editor.</summary>
+    Public Sub TypeInto(grid As GcMultiRow, text As String)
+        Assert.True(grid.BeginEdit(True))
+        grid.EditingControl.Text = text
+    End Sub
+
+    ''' <summary>Runs an action; the first modal window it opens is handed to answer (which closes it).</summary>
+    Public Sub Answer(action As Action, answer As Action(Of Form))
+        Dim done = False
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick,
+            Sub()
+                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    If f.Modal AndAlso Not done Then
+                        done = True
+                        answer(f)
+                    End If
+                Next
+            End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Stop()
+            timer.Dispose()
+        End Try
+        Assert.True(done, "no window opened")
+    End Sub
+
+    ''' <summary>Clicks the button of a window by its text.</summary>
+    Public Sub ClickButton(f As Control, text As String)
+        Dim all = New List(Of Control)
+        Dim walk As Action(Of Control) = Sub(c)
+                                             all.Add(c)
+                                             For Each child As Control In c.Controls
+                                                 walk(child)
+                                             Next
+                                         End Sub
+        walk(f)
+        all.OfType(Of Button)().First(Function(b) b.Text = text).PerformClick()
+    End Sub
+
+    ''' <summary>The rows shown (not filtered out), without the new row.</summary>
+    Public Function ShownRows(grid As GcMultiRow) As List(Of Row)
+        Return grid.Rows.Where(Function(r) r.Visible AndAlso Not r.IsNewRow).ToList()
+    End Function
+
+    ''' <summary>The cell of a row bound to a field.</summary>
+    Public Function Bound(row As Section, field As String) As Cell
+        Return row.Cells.First(Function(c) c.DataField = field)
+    End Function
+End Module
+
+''' <summary>Demo pages of the Appearance folder.</summary>
+Public Class Demo2008AppearanceTests
+    <Fact>
+    Public Sub AlternatingRows_OddRowsTakeTheChosenColours()
+        Using p As New DemoPage("Alternating Rows")
+            Dim grid = p.Grid
+            Assert.Equal(30, ShownRows(grid).Count)
+            Assert.Equal(Color.FromArgb(255, 255, 192), grid.Rows(1).Cells(1).InheritedStyle.BackColor)
+            Assert.Equal(Color.FromArgb(0, 0, 192), grid.Rows(1).Cells(1).InheritedStyle.ForeColor)
+            Assert.NotEqual(Color.FromArgb(255, 255, 192), grid.Rows(0).Cells(1).InheritedStyle.BackColor)
+
+            Dim dialog = p.Item(Of ColorDialog)("colorDialog1")
+            dialog.Color = Color.Red
+            Answer(Sub() p.Item(Of Button)("backColorButton").PerformClick(), Sub(f) ClickButton(f, "OK"))
+            Assert.Equal(Color.Red.ToArgb(), grid.Rows(3).Cells(1).InheritedStyle.BackColor.ToArgb())
+            Assert.Equal(Color.Red.ToArgb(), p.Item(Of Panel)("backColorPanel").BackColor.ToArgb())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CellBorders_EditorOkChangesTheExperimentCellBorder()
+        Using p As New DemoPage("Cell Borders")
+            Dim grid = p.Grid
+            Dim cell = grid.Rows(0).Cells("experimentCell")
+            Answer(Sub() Click(grid, cell),
+                   Sub(f)
+                       Dim styleBox = f.Controls.OfType(Of ComboBox)().First()
+                       styleBox.SelectedItem = LineStyle.Dashed
+                       ClickButton(f, "OK")
+                   End Sub)
+            Dim border = TryCast(grid.Rows(0).Cells("experimentCell").Style.Border, Border)
+            Assert.NotNull(border)
+            Assert.Equal(LineStyle.Dashed, border.Top.Style)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ConditionalCellStyle_EmployedDatesBeforeAndAfterTakeTheirColours()
+        Using p As New DemoPage("Conditional Cell Style")
+            Dim grid = p.Grid
+            Dim before = p.Item(Of DateTimePicker)("LessThanDateTime").Value
+            Dim after = p.Item(Of DateTimePicker)("GreaterThanDateTime").Value
+            Dim early = p.Item(Of Panel)("panel1").BackColor
+            Dim late = p.Item(Of Panel)("panel2").BackColor
+            For Each row In ShownRows(grid)
+                Dim cell = row.Cells("dateTimePickerCell1")
+                Dim d = CDate(cell.Value)
+                Dim back = cell.InheritedStyle.BackColor
+                If d < before Then
+                    Assert.Equal(early, back)
+                ElseIf d > after Then
+                    Assert.Equal(late, back)
+                Else
+                    Assert.NotEqual(early, back)
+                    Assert.NotEqual(late, back)
+                End If
+            Next
+            ' Moving the "before" date re-applies the styles: a date between the two takes the early colour.
+            Dim between = ShownRows(grid).First(Function(r) CDate(r.Cells("dateTimePickerCell1").Value).Year = 1991)
+            Assert.NotEqual(early, between.Cells("dateTimePickerCell1").InheritedStyle.BackColor)
+            p.Item(Of DateTimePicker)("LessThanDateTime").Value = New Date(1995, 1, 1)
+            Assert.Equal(early, grid.Rows(between.Index).Cells("dateTimePickerCell1").InheritedStyle.BackColor)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PatternAndGradient_SelectedCellsTakeTheChoiceAndResetRestores()
+        Using p As New DemoPage("Pattern and Gradient")
+            Dim grid = p.Grid
+            Assert.Equal(100, grid.RowCount)
+            Click(grid, grid.Rows(2).Cells(3))
+            p.Item(Of ComboBox)("gradientStyleCombo").SelectedItem = GradientStyle.Linear
+            Dim cell = grid.Rows(2).Cells(3)
+            Assert.Equal(GradientStyle.Linear, cell.Style.GradientStyle)
+            Assert.Equal(2, cell.Style.GradientColors.Length)
+            p.Item(Of Button)("buttonReset").PerformClick()
+            Assert.Equal(GradientStyle.None, grid.Rows(2).Cells(3).Style.GradientStyle)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub HighlightCurrentPosition_HeadersOfTheCurrentCellTurnFlat()
+        Using p As New DemoPage("Highlight Current Position")
+            Dim grid = p.Grid
+            Dim company = Bound(grid.Rows(2), "Company")
+            Click(grid, company)
+            Dim flat = Function() grid.ColumnHeaders(0).Cells.OfType(Of HeaderCell)().Where(Function(h) h.FlatStyle = FlatStyle.Flat).ToList()
+            Assert.Contains(flat(), Function(h) CStr(h.Value) = "Company")
+            Assert.Equal(FlatStyle.Flat, grid.Rows(2).Cells.OfType(Of RowHeaderCell)().First().FlatStyle)
+            Click(grid, Bound(grid.Rows(4), "UserName"))
+            Assert.DoesNotContain(flat(), Function(h) CStr(h.Value) = "Company")
+            Assert.NotEqual(FlatStyle.Flat, grid.Rows(2).Cells.OfType(Of RowHeaderCell)().First().FlatStyle)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NewRowCellStyle_OnlyTheNewRowIsYellow()
+        Using p As New DemoPage("New Row Cell Style")
+            Dim grid = p.Grid
+            Dim last = grid.Rows(grid.RowCount - 1)
+            Assert.True(last.IsNewRow)
+            Assert.Equal(Color.FromArgb(255, 255, 0), last.Cells(1).InheritedStyle.BackColor)
+            Assert.Equal(Color.White, grid.Rows(0).Cells(1).InheritedStyle.BackColor)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Office2007Style_SchemesSwitchHeadersScrollBarAndBorders()
+        Using p As New DemoPage("Office2007 Style")
+            Dim grid = p.Grid
+            Assert.Equal(100, grid.RowCount)
+            Assert.Equal(Office2007Style.Office2007Blue, grid.ScrollBarOffice2007Style)
+            p.Item(Of RadioButton)("blackRadioButton").Checked = True
+            Assert.Equal(Office2007Style.Office2007Black, grid.SplitOffice2007Style)
+            Assert.Equal(Office2007Style.Office2007Black, CType(grid.ColumnHeaders(0).Cells(1), HeaderCell).Office2007Style)
+            p.Item(Of RadioButton)("noneRadioButton").Checked = True
+            Assert.Equal(Office2007Style.None, grid.ScrollBarOffice2007Style)
+            Assert.Equal(LineStyle.None, grid.ColumnHeaders(0).Cells(1).Style.Border.Top.Style)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub OwnerDraw_HandlersPaintTheMailCells()
+        Using p As New DemoPage("Owner Draw")
+            Dim grid = p.Grid
+            Assert.Equal(40, ShownRows(grid).Count)
+            Dim painted As New List(Of String)
+            AddHandler grid.CellPainting, Sub(s, e) If e.Handled Then painted.Add(e.CellName)
+            Using bmp As New Bitmap(grid.Width, grid.Height)
+                grid.DrawToBitmap(bmp, New Rectangle(Point.Empty, grid.Size))
+            End Using
+            Assert.Contains("textBoxCell1", painted)
+            Assert.Contains("dateTimePickerCell3", painted)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Skin_ChoosingASkinChangesTheHeaderGradientAndRowBorder()
+        Using p As New DemoPage("Skin")
+            Dim grid = p.Grid
+            p.Item(Of RadioButton)("orangeRadioButton").Checked = True
+            Dim header = grid.ColumnHeaders(0).Cells(1).InheritedStyle
+            Assert.Equal(Color.FromArgb(255, 195, 103), header.GradientColors(1))
+            Assert.Equal(Color.FromArgb(255, 195, 103), grid.Rows(0).Cells(2).InheritedStyle.Border.Top.Color)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TextRotationAndVertical_OneRowOfStyledTexts()
+        Using p As New DemoPage("Text Rotation and Vertical")
+            Dim grid = p.Grid
+            Assert.Equal(1, grid.RowCount)
+            Dim styles = grid.Rows(0).Cells.Select(Function(c) c.InheritedStyle).ToList()
+            Assert.Contains(styles, Function(s) s.TextAngle = 90.0F)
+            Assert.Contains(styles, Function(s) s.TextVertical = MultiRowTriState.True)
+            Assert.Contains(styles, Function(s) s.TextEffect = TextEffect.Shadow)
+            Assert.True(GcMultiRow.UseVerticalUnderLine)
+        End Using
+    End Sub
+End Class
