@@ -426,7 +426,7 @@ namespace GrapeCity.Win.MultiRow
 
         internal void OnCellEditedValueChanged(Cell cell)
         {
-            Validate(cell, ValidateReasons.EditedFormattedValueChanged);
+            ValidateValue(cell, EditedFormattedValue(cell), ValidateReasons.EditedFormattedValueChanged);
             if (CellEditedFormattedValueChanged != null) CellEditedFormattedValueChanged(this, new CellEditedFormattedValueChangedEventArgs(cell));
         }
 
@@ -734,6 +734,12 @@ namespace GrapeCity.Win.MultiRow
                 _current.OnKeyDownInternal(new CellKeyEventArgs(_current, keyData));
             }
             IAction action;
+            if (!editorWants && _editingCell != null && keyData == Keys.Enter)
+            {
+                // Enter ends the edit, then runs the action registered for it, if any.
+                if (EndEdit() && _shortcutKeyManager.TryGetAction(keyData, out action)) action.Execute(this);
+                return true;
+            }
             if (!editorWants && _shortcutKeyManager.TryGetAction(keyData, out action))
             {
                 if (!EndEdit()) return true;

@@ -53,6 +53,7 @@ namespace GrapeCity.Win.MultiRow
                 _editingCell = cell;
                 cell.InitializeEditingControl(cell.RowIndex, cell.FormattedValue, cell.InheritedStyle);
                 editingCell.PrepareEditingCellForEdit(selectAll);
+                editingCell.EditingCellValueChanged += OnEditorDirtyStateChanged;
                 Invalidate();
                 return true;
             }
@@ -67,7 +68,9 @@ namespace GrapeCity.Win.MultiRow
             control.Bounds = Rectangle.Inflate(new Rectangle((int)(bounds.X * _zoomFactor), (int)(bounds.Y * _zoomFactor),
                 (int)(bounds.Width * _zoomFactor), (int)(bounds.Height * _zoomFactor)), -2, -2);
             Controls.Add(control);
-            cell.InitializeEditingControl(cell.RowIndex, cell.FormattedValue, cell.InheritedStyle);
+            CellStyle style = cell.InheritedStyle;
+            bool applied;
+            cell.InitializeEditingControl(cell.RowIndex, FormatForDisplay(cell, style, out applied), style);
             editor.PrepareEditingControlForEdit(selectAll);
             editor.DirtyStateChanged += OnEditorDirtyStateChanged;
             control.KeyDown += OnEditingControlKeyDown;
@@ -117,6 +120,8 @@ namespace GrapeCity.Win.MultiRow
                 control.Dispose();
                 if (hadFocus) Focus();
             }
+            var editingCell = cell as IEditingCell;
+            if (control == null && editingCell != null) editingCell.EditingCellValueChanged -= OnEditorDirtyStateChanged;
             cell.TerminateEditingControl(cell.RowIndex);
             Invalidate();
         }

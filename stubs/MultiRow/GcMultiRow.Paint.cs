@@ -57,8 +57,11 @@ namespace GrapeCity.Win.MultiRow
                 finally { g.Restore(state); }
                 if (e.Handled) return;
             }
+            // CellFormatting may change the style as well as the value, so it runs before anything is drawn.
+            bool applied = false;
+            object shown = cell == _editingCell && _editingControl != null ? "" : FormatForDisplay(cell, style, out applied);
             PaintCellBackground(g, cell, r, style);
-            PaintCellContent(g, cell, r, style);
+            PaintCellContent(g, cell, r, style, shown, applied);
             PaintCellBorder(g, cell, r, style);
             if (cell == _current)
                 using (var pen = new Pen(SystemColors.Highlight, 2f))
@@ -94,10 +97,15 @@ namespace GrapeCity.Win.MultiRow
         /// <summary>The cell's own drawing (check box, image, bar...), else its text as formatted; then validation marks and header glyphs.</summary>
         internal void PaintCellContent(Graphics g, Cell cell, Rectangle r, CellStyle style)
         {
+            bool applied = false;
+            object shown = cell == _editingCell && _editingControl != null ? "" : FormatForDisplay(cell, style, out applied);
+            PaintCellContent(g, cell, r, style, shown, applied);
+        }
+
+        private void PaintCellContent(Graphics g, Cell cell, Rectangle r, CellStyle style, object shown, bool applied)
+        {
             if (!cell.PaintContent(g, r, style))
             {
-                bool applied = false;
-                object shown = cell == _editingCell && _editingControl != null ? "" : FormatForDisplay(cell, style, out applied);
                 // Header and rich text cells show their own text unless a CellFormatting handler set it.
                 string text = (cell is HeaderCell || cell is RichTextBoxCell) && !applied && !(cell == _editingCell && _editingControl != null) ? cell.DisplayText
                     : Convert.ToString(shown, System.Globalization.CultureInfo.CurrentCulture);

@@ -23,22 +23,13 @@ namespace GrapeCity.Win.MultiRow
             DropDownWidth = 150;
         }
 
-        /// <summary>A list for the cell: "(Show All)", then with sortItems the two sort items, then with autoFilter one item per value.</summary>
-        public HeaderDropDownList(string cellName, bool sortItems, bool autoFilter) : this()
+        /// <summary>A list for the cell: with showAll "(Show All)", then with autoFilter one item per value.</summary>
+        public HeaderDropDownList(string cellName, bool showAll, bool autoFilter) : this()
         {
             CellName = cellName;
-            if (sortItems)
-            {
-                _items.Add(new DropDownSortItem(SortOrder.Ascending));
-                _items.Add(new DropDownSortItem(SortOrder.Descending));
-                _items.Add(new DropDownSeparatorItem());
-            }
-            _items.Add(new DropDownShowAllFilterItem());
-            if (autoFilter)
-            {
-                _items.Add(new DropDownSeparatorItem());
-                _items.Add(new DropDownAutoFilterItem());
-            }
+            if (showAll) _items.Add(new DropDownShowAllFilterItem());
+            if (showAll && autoFilter) _items.Add(new DropDownSeparatorItem());
+            if (autoFilter) _items.Add(new DropDownAutoFilterItem());
         }
 
         public string CellName { get; set; }

@@ -53,7 +53,8 @@ namespace GrapeCity.Win.MultiRow
         {
             decimal? x = CalculationBase.ToNumber(a), y = CalculationBase.ToNumber(b);
             if (x != null && y != null) return x.Value.CompareTo(y.Value);
-            return System.Collections.Comparer.Default.Compare(a, b);
+            if (a != null && b != null && a.GetType() == b.GetType() && a is IComparable) return ((IComparable)a).CompareTo(b);
+            return string.Compare(Convert.ToString(a, CultureInfo.CurrentCulture), Convert.ToString(b, CultureInfo.CurrentCulture), StringComparison.CurrentCulture);
         }
 
         internal static bool Meets(int comparison, ValidateComparisonOperator op)

@@ -22,10 +22,7 @@ Friend NotInheritable Class DemoPage
 
     ''' <summary>A control or component of the page by its designer name (WithEvents fields are held as _name).</summary>
     Public Function Item(Of T)(name As String) As T
-        Dim flags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
-        Dim field = Page.GetType().GetField(name, flags)
-        If field Is Nothing Then field = Page.GetType().GetField("_" & name, flags)
-        Return CType(field.GetValue(Page), T)
+        Return Member(Of T)(Page, name)
     End Function
 
     Public ReadOnly Property Grid As GcMultiRow
@@ -46,6 +43,14 @@ Friend Module GridInput
         Dim method = target.GetType().GetMethods(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public) _
             .First(Function(m) m.Name = name AndAlso m.GetParameters().Length = args.Length)
         Return method.Invoke(target, args)
+    End Function
+
+    ''' <summary>A Friend or Private field of an object (WithEvents fields are held as _name).</summary>
+    Public Function Member(Of T)(target As Object, name As String) As T
+        Dim flags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
+        Dim field = target.GetType().GetField(name, flags)
+        If field Is Nothing Then field = target.GetType().GetField("_" & name, flags)
+        Return CType(field.GetValue(target), T)
     End Function
 
     ''' <summary>Where the grid draws a cell, in control pixels.</summary>
@@ -287,6 +292,258 @@ Public Class Demo2008AppearanceTests
             Assert.Contains(styles, Function(s) s.TextVertical = MultiRowTriState.True)
             Assert.Contains(styles, Function(s) s.TextEffect = TextEffect.Shadow)
             Assert.True(GcMultiRow.UseVerticalUnderLine)
+        End Using
+    End Sub
+End Class
+
+''' <summary>Demo pages of the Behavior folder, and the custom date filter form.</summary>
+Public Class Demo2008BehaviorTests
+    Private Shared Function DropDown(grid As GcMultiRow, header As Cell) As ToolStripDropDown
+        Click(grid, header, header.Width - 5)
+        Return CType(GetType(GcMultiRow).GetProperty("DropDownMenu", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(grid), ToolStripDropDown)
+    End Function
+
+    Private Shared Function ItemTexts(menu As ToolStripDropDown) As List(Of String)
+        Return menu.Items.OfType(Of ToolStripMenuItem)().Select(Function(i) i.Text).ToList()
+    End Function
+
+    Private Shared Sub Choose(menu As ToolStripDropDown, text As String)
+        menu.Items.OfType(Of ToolStripMenuItem)().First(Function(i) i.Text = text).PerformClick()
+        menu.Close()
+        Pump(2)
+    End Sub
+
+    <Fact>
+    Public Sub EditingState_EditingStartsAsTheModeSays()
+        Using p As New DemoPage("Alway in Editing State")
+            Dim grid = p.Grid
+            Click(grid, Bound(grid.Rows(0), "Display"))
+            Assert.True(grid.IsCurrentCellInEditMode)
+
+            p.Item(Of RadioButton)("editProgrammaticallyCheckBox").Checked = True
+            Click(grid, Bound(grid.Rows(2), "Display"))
+            Press(grid, Keys.F2)
+            TypeChar(grid, "x"c)
+            Assert.False(grid.IsCurrentCellInEditMode)
+            p.Item(Of Button)("button1").PerformClick()
+            Assert.True(grid.IsCurrentCellInEditMode)
+
+            p.Item(Of RadioButton)("editOnShortcutKeyCheckBox").Checked = True
+            Click(grid, Bound(grid.Rows(3), "Display"))
+            TypeChar(grid, "x"c)
+            Assert.False(grid.IsCurrentCellInEditMode)
+            Press(grid, Keys.F2)
+            Assert.True(grid.IsCurrentCellInEditMode)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FilteringRow_RowsThatDontMatchTheFilterCellsHide()
+        Using p As New DemoPage("Filtering Row")
+            Dim grid = p.Grid
+            Dim filters = grid.ColumnHeaders(0)
+            Dim all = ShownRows(grid).Count
+            Assert.Equal(40, all)
+
+            grid.CurrentCell = filters.Cells("filteringTextBoxCell1")
+            TypeInto(grid, "report")
+            Press(grid, Keys.Enter)
+            Assert.NotEmpty(ShownRows(grid))
+            Assert.True(ShownRows(grid).All(Function(r) CStr(r.Cells(1).Value).ToLower().Contains("report")))
+            grid.CurrentCell = filters.Cells("filteringTextBoxCell1")
+            TypeInto(grid, "")
+            Press(grid, Keys.Enter)
+            Assert.Equal(all, ShownRows(grid).Count)
+
+            grid.CurrentCell = filters.Cells("filteringComboBoxCell1")
+            Assert.True(grid.BeginEdit(False))
+            CType(grid.EditingControl, ComboBox).SelectedItem = "1"
+            Press(grid, Keys.Enter)
+            Assert.True(ShownRows(grid).All(Function(r) CInt(r.Cells(2).Value) = 1))
+            grid.CurrentCell = filters.Cells("filteringComboBoxCell1")
+            grid.BeginEdit(False)
+            CType(grid.EditingControl, ComboBox).SelectedItem = "ShowAll"
+            Press(grid, Keys.Enter)
+            Assert.Equal(all, ShownRows(grid).Count)
+
+            ' The tri-state box turns from indeterminate (all) to unchecked (unread), checked (read), indeterminate.
+            Click(grid, filters.Cells("filteringCheckBoxCell1"))
+            Assert.True(ShownRows(grid).All(Function(r) Not CBool(r.Cells(3).Value)))
+            Click(grid, filters.Cells("filteringCheckBoxCell1"))
+            Assert.True(ShownRows(grid).All(Function(r) CBool(r.Cells(3).Value)))
+            Assert.True(ShownRows(grid).Count < all)
+            Click(grid, filters.Cells("filteringCheckBoxCell1"))
+            Assert.Equal(all, ShownRows(grid).Count)
+
+            grid.CurrentCell = filters.Cells("filteringDateTimeComboBoxCell1")
+            grid.BeginEdit(False)
+            CType(grid.EditingControl, ComboBox).SelectedItem = "2002-6-5 ～ 2002-6-15"
+            Press(grid, Keys.Enter)
+            Dim shown = ShownRows(grid)
+            Assert.NotEmpty(shown)
+            Assert.True(shown.Count < all)
+            Assert.True(shown.All(Function(r) CDate(r.Cells(4).Value) > New Date(2002, 6, 5) AndAlso CDate(r.Cells(4).Value) < New Date(2002, 6, 15)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Filtering_CompanyAndDateDropDownsFilterTheRows()
+        Using p As New DemoPage("Filtering")
+            Dim grid = p.Grid
+            Dim company = DropDown(grid, grid.ColumnHeaders(0)("Company"))
+            Assert.Equal({"(Show All)", "Acme", "Blue Sky", "Green Leaf", "Northwind", "Summit"}, ItemTexts(company).ToArray())
+            Choose(company, "Blue Sky")
+            Assert.Equal(6, ShownRows(grid).Count)
+            Assert.True(ShownRows(grid).All(Function(r) CStr(r.Cells("_Company").Value) = "Blue Sky"))
+            Choose(DropDown(grid, grid.ColumnHeaders(0)("Company")), "(Show All)")
+            Assert.Equal(30, ShownRows(grid).Count)
+
+            Dim dates = DropDown(grid, grid.ColumnHeaders(0)("EmployedDate"))
+            Dim texts = ItemTexts(dates)
+            Assert.Equal("(Show All)", texts(0))
+            Assert.Equal("(Custom...)", texts(1))
+            ' One range item per five-year span, starting at a year that divides by five.
+            Dim span = New Date(1995, 1, 1).ToString("d") & "～" & New Date(2000, 1, 1).ToString("d")
+            Assert.Equal(texts.Count, texts.Distinct().Count())
+            Assert.Contains(span, texts)
+            Choose(dates, span)
+            Assert.NotEmpty(ShownRows(grid))
+            Assert.True(ShownRows(grid).All(Function(r) CDate(r.Cells("_EmployedDate").Value) >= New Date(1995, 1, 1) AndAlso CDate(r.Cells("_EmployedDate").Value) <= New Date(2000, 1, 1)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CustomFilterFormForDate_OkFiltersTheInclusiveRangeAndCancelKeepsIt()
+        Using p As New DemoPage("Filtering")
+            Dim grid = p.Grid
+            Dim opened As Date() = Nothing
+            Answer(Sub() Choose(DropDown(grid, grid.ColumnHeaders(0)("EmployedDate")), "(Custom...)"),
+                   Sub(f)
+                       Dim fromPicker = Member(Of DateTimePicker)(f, "fromDateTimePicker")
+                       Dim toPicker = Member(Of DateTimePicker)(f, "toDateTimePicker")
+                       opened = {fromPicker.Value.Date, toPicker.Value.Date}
+                       fromPicker.Value = New Date(1991, 1, 1)
+                       toPicker.Value = New Date(1998, 11, 7)
+                       ClickButton(f, "OK")
+                   End Sub)
+            Assert.Equal({New Date(1991, 1, 1), New Date(2001, 1, 1)}, opened)
+            Dim shown = ShownRows(grid)
+            Dim inRange = Function(r As Row) CDate(r.Cells("_EmployedDate").Value) >= New Date(1991, 1, 1) AndAlso CDate(r.Cells("_EmployedDate").Value) <= New Date(1998, 11, 7)
+            Assert.True(shown.All(inRange))
+            Assert.Equal(grid.Rows.Where(inRange).Count(), shown.Count)
+            ' An employee hired on the last day of the range stays.
+            Assert.Contains(shown, Function(r) CDate(r.Cells("_EmployedDate").Value) = New Date(1998, 11, 7))
+
+            Answer(Sub() Choose(DropDown(grid, grid.ColumnHeaders(0)("EmployedDate")), "(Custom...)"),
+                   Sub(f)
+                       Member(Of DateTimePicker)(f, "toDateTimePicker").Value = New Date(2007, 1, 1)
+                       ClickButton(f, "Cancel")
+                   End Sub)
+            Assert.Equal(shown.Count, ShownRows(grid).Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ViewMode_SelectionAndEditingFollowTheMode()
+        Using p As New DemoPage("View Mode")
+            Dim grid = p.Grid
+            Click(grid, Bound(grid.Rows(1), "UserName"))
+            Assert.True(grid.SelectedCells.Count > 1)
+            Assert.True(grid.SelectedCells.All(Function(c) c.RowIndex = 1))
+            Press(grid, Keys.F2)
+            Assert.False(grid.IsCurrentCellInEditMode)
+
+            p.Item(Of RadioButton)("defaultCheckBox").Checked = True
+            Click(grid, Bound(grid.Rows(2), "UserName"))
+            Assert.Equal(1, grid.SelectedCells.Count)
+            Press(grid, Keys.F2)
+            Assert.True(grid.IsCurrentCellInEditMode)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ShortcutKeys_EnterDoesWhatTheChosenActionSays()
+        Using p As New DemoPage("Shortcut Keys")
+            Dim grid = p.Grid
+            Click(grid, grid.Rows(3).Cells(2))
+            Press(grid, Keys.Enter)
+            Assert.Equal(New CellPosition(3, 2), grid.CurrentCellPosition)
+            p.Item(Of RadioButton)("downRadioButton").Checked = True
+            Press(grid, Keys.Enter)
+            Assert.Equal(New CellPosition(4, 2), grid.CurrentCellPosition)
+            p.Item(Of RadioButton)("upRadioButton").Checked = True
+            Press(grid, Keys.Enter)
+            Assert.Equal(New CellPosition(3, 2), grid.CurrentCellPosition)
+
+            ' The editor sets Enter to move right.
+            Answer(Sub() p.Item(Of Button)("button1").PerformClick(),
+                   Sub(f)
+                       Dim boxes = f.Controls.OfType(Of ComboBox)().ToList()
+                       boxes(0).SelectedItem = Keys.Enter
+                       boxes(1).SelectedItem = SelectionActions.MoveRight
+                       Dim commit = boxes(1).GetType().GetMethod("OnSelectionChangeCommitted", BindingFlags.Instance Or BindingFlags.NonPublic)
+                       commit.Invoke(boxes(1), {EventArgs.Empty})
+                       ClickButton(f, "OK")
+                   End Sub)
+            Press(grid, Keys.Enter)
+            Assert.Equal(New CellPosition(3, 3), grid.CurrentCellPosition)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Sorting_HeadersOrderTheRows()
+        Using p As New DemoPage("Sorting")
+            Dim grid = p.Grid
+            Dim values = Function(name As String) ShownRows(grid).Select(Function(r) r.Cells(name).Value).ToList()
+            Click(grid, grid.ColumnHeaders(0)("stringLengthSortColumnHeaderCell"))
+            Dim widths = ShownRows(grid).Select(Function(r) TextRenderer.MeasureText(CStr(r.Cells("CompanyName").Value), grid.Font).Width).ToList()
+            Assert.Equal(widths.OrderBy(Function(w) w).ToList(), widths)
+            Click(grid, grid.ColumnHeaders(0)("stringLengthSortColumnHeaderCell"))
+            widths = ShownRows(grid).Select(Function(r) TextRenderer.MeasureText(CStr(r.Cells("CompanyName").Value), grid.Font).Width).ToList()
+            Assert.Equal(widths.OrderByDescending(Function(w) w).ToList(), widths)
+
+            Click(grid, grid.ColumnHeaders(0)("defaultSortColumnHeaderCell"))
+            Dim numbers = values("CompanyNo").Select(Function(v) CInt(v)).ToList()
+            Assert.Equal(numbers.OrderBy(Function(n) n).ToList(), numbers)
+            Choose(DropDown(grid, grid.ColumnHeaders(0)("defaultSortColumnHeaderCell")), "Sort Descending")
+            numbers = values("CompanyNo").Select(Function(v) CInt(v)).ToList()
+            Assert.Equal(numbers.OrderByDescending(Function(n) n).ToList(), numbers)
+
+            ' The shades of the zip codes move with their rows: light to dark.
+            Click(grid, grid.ColumnHeaders(0)("colorSortColumnHeaderCell"))
+            Dim alphas = ShownRows(grid).Select(Function(r) CInt(r.Cells("ZipCode").InheritedStyle.BackColor.A)).ToList()
+            Assert.Equal(alphas.OrderBy(Function(a) a).ToList(), alphas)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CellValidator_RangeRejects5000WithTheChosenNotification()
+        Using p As New DemoPage("Cell Validator")
+            Dim grid = p.Grid
+            p.Item(Of CheckBox)("lineNotify").Checked = False
+            p.Item(Of CheckBox)("cellStyleNotify").Checked = True
+            p.Item(Of CheckBox)("focusProcess").Checked = True
+            p.Item(Of Button)("button1").PerformClick()
+            Dim range = grid.Rows(0).Cells("_range")
+            grid.CurrentCell = range
+            TypeInto(grid, "5000")
+            grid.CurrentCell = grid.Rows(0).Cells("_includeList")
+            ' The focus stays on the invalid cell, drawn red.
+            Assert.Same(range, grid.CurrentCell)
+            Assert.Equal(Color.Red, range.InheritedStyle.BackColor)
+            TypeInto(grid, "500")
+            Dim compare = grid.Rows(0).Cells("_compareValue")
+            grid.CurrentCell = compare
+            Assert.Same(compare, grid.CurrentCell)
+            Assert.NotEqual(Color.Red, range.InheritedStyle.BackColor)
+
+            ' "Bigger than 10": 5 is rejected, 11 is taken.
+            TypeInto(grid, "5")
+            grid.CurrentCell = range
+            Assert.Same(compare, grid.CurrentCell)
+            TypeInto(grid, "11")
+            grid.CurrentCell = range
+            Assert.Same(range, grid.CurrentCell)
         End Using
     End Sub
 End Class

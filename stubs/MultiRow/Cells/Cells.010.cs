@@ -88,7 +88,8 @@ namespace GrapeCity.Win.MultiRow
                 foreach (object item in _items) combo.Items.Add(item);
                 combo.DropDownStyle = DropDownStyle == MultiRowComboBoxStyle.DropDownList ? ComboBoxStyle.DropDownList : ComboBoxStyle.DropDown;
             }
-            base.InitializeEditingControl(rowIndex, Value, style);
+            // The item shown (a CellFormatting handler may show another text than the value) is the one picked.
+            base.InitializeEditingControl(rowIndex, formattedValue != null && _items.Contains(formattedValue) ? formattedValue : Value, style);
         }
     }
 
@@ -151,7 +152,7 @@ namespace GrapeCity.Win.MultiRow
 
         internal override string DisplayText { get { return Text; } }
 
-        /// <summary>Unchecked → Checked → (Indeterminate →) Unchecked.</summary>
+        /// <summary>Unchecked → Checked → (Indeterminate →) Unchecked; an indeterminate box turns unchecked.</summary>
         internal void Toggle()
         {
             if (ReadOnly || (Section != null && Section.ReadOnly && !(Section is ColumnHeaderSection))) return;

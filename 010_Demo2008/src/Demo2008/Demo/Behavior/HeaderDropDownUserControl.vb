@@ -55,7 +55,7 @@ Public Class HeaderDropDownUserControl
         If TypeOf e.FilterValue Is DateTime Then
             Dim d As DateTime = CDate(e.FilterValue)
             e.DropDownCustomFilterItem = New RangeDateFilterItem( _
-                New DateTime(d.Year \ 5 * 5, 1, 1))
+                New DateTime((d.Year \ 5) * 5, 1, 1))
         End If
         ' Set for every value, including non-dates.
         e.Handled = True
