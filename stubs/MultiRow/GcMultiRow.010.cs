@@ -84,7 +84,8 @@ namespace GrapeCity.Win.MultiRow
         public bool AllowUserToDeleteRows { get; set; }
         /// <summary>Stored only.</summary>
         public bool AllowUserToResize { get; set; }
-        public bool AllowUserToZoom { get; set; }
+        /// <summary>Ctrl+wheel zooms.</summary>
+        public bool AllowUserToZoom { get; set; } = true;
         /// <summary>Keeps the values of unbound cells, by row and cell name, when another template is set.</summary>
         public bool RestoreValue { get; set; }
         /// <summary>Cell values come from CellValueNeeded and go to CellValuePushed.</summary>
@@ -95,7 +96,14 @@ namespace GrapeCity.Win.MultiRow
         public ViewMode ViewMode { get; set; }
         /// <summary>Stored only: scrolling moves by rows.</summary>
         public ScrollMode ScrollMode { get; set; }
-        public ScrollBars ScrollBars { get; set; }
+        private ScrollBars _scrollBars = ScrollBars.Both;
+
+        /// <summary>Which scroll bars may show; the grid scrolls by code and keys either way.</summary>
+        public ScrollBars ScrollBars
+        {
+            get { return _scrollBars; }
+            set { _scrollBars = value; UpdateScrollBar(); }
+        }
         /// <summary>Stored only (frozen cells and rows are not held in place when scrolling).</summary>
         public string FreezeLeftCellName { get; set; }
         public string FreezeRightCellName { get; set; }
@@ -156,10 +164,10 @@ namespace GrapeCity.Win.MultiRow
             }
         }
 
-        /// <summary>The width of the template's row.</summary>
+        /// <summary>The width of the template's row, unzoomed.</summary>
         public int SectionWidth
         {
-            get { return _template == null ? 0 : (int)(_template.Row.Width * _zoomFactor); }
+            get { return _template == null ? 0 : _template.Row.Width; }
         }
 
         public bool IsCurrentCellInEditMode { get { return _editingControl != null || _editingCell != null; } }
@@ -654,9 +662,8 @@ namespace GrapeCity.Win.MultiRow
             int y = 0;
             for (int i = 0; i < rowIndex; i++) if (_rows[i].Visible) y += _rows[i].Height;
             int max = Math.Max(0, _scrollBar.Maximum - _scrollBar.LargeChange);
-            y = Math.Min(y, Math.Max(max, 0));
-            if (!_scrollBar.Visible) y = 0;
-            if (_scrollBar.Value != y) _scrollBar.Value = Math.Max(0, y);
+            y = Math.Max(0, Math.Min(y, max));
+            if (_scrollBar.Value != y) _scrollBar.Value = y;
         }
 
         private void ScrollRowIntoView(Row row)
@@ -669,7 +676,7 @@ namespace GrapeCity.Win.MultiRow
             }
             int view = RowsArea.Height;
             if (y < _scrollY) _scrollBar.Value = y;
-            else if (y + row.Height > _scrollY + view && _scrollBar.Visible)
+            else if (y + row.Height > _scrollY + view)
                 _scrollBar.Value = Math.Min(Math.Max(0, _scrollBar.Maximum - _scrollBar.LargeChange), Math.Max(0, y + row.Height - view));
         }
 

@@ -232,7 +232,7 @@ namespace GrapeCity.Win.MultiRow
             int total = 0;
             foreach (Row row in _rows) if (row.Visible) total += row.Height;
             int view = RowsArea.Height;
-            _scrollBar.Visible = total > view;
+            _scrollBar.Visible = total > view && (ScrollBars == ScrollBars.Vertical || ScrollBars == ScrollBars.Both);
             _scrollBar.Maximum = Math.Max(0, total);
             _scrollBar.LargeChange = Math.Max(1, view);
             _scrollBar.SmallChange = _template == null ? 20 : Math.Max(1, _template.Row.Height);
@@ -250,7 +250,7 @@ namespace GrapeCity.Win.MultiRow
         protected override void OnMouseWheel(MouseEventArgs e)
         {
             base.OnMouseWheel(e);
-            if ((ModifierKeys & Keys.Control) != 0) { ZoomFactor = Math.Max(0.1f, Math.Min(4f, ZoomFactor + Math.Sign(e.Delta) * 0.1f)); return; }
+            if ((ModifierKeys & Keys.Control) != 0) { if (AllowUserToZoom) ZoomFactor = Math.Max(0.1f, Math.Min(4f, ZoomFactor + Math.Sign(e.Delta) * 0.1f)); return; }
             if (!_scrollBar.Visible) return;
             int max = Math.Max(0, _scrollBar.Maximum - _scrollBar.LargeChange);
             _scrollBar.Value = Math.Max(0, Math.Min(max, _scrollBar.Value - Math.Sign(e.Delta) * 3 * _scrollBar.SmallChange));

@@ -547,3 +547,182 @@ Public Class Demo2008BehaviorTests
         End Using
     End Sub
 End Class
+
+''' <summary>The demo page of the Binding folder.</summary>
+Public Class Demo2008BindingTests
+    <Fact>
+    Public Sub CellFormattingAndParsing_GenderShownThreeWaysAndPickingFemaleStoresF()
+        Using p As New DemoPage("Cell Formatting and Parsing")
+            Dim grid = p.Grid
+            Dim shown As New Dictionary(Of String, Object)
+            Dim backs As New Dictionary(Of String, Color)
+            AddHandler grid.CellFormatting,
+                Sub(s, e)
+                    If e.RowIndex = 0 Then
+                        shown(e.CellName) = e.Value
+                        backs(e.CellName) = e.CellStyle.BackColor
+                    End If
+                End Sub
+            Using bmp As New Bitmap(grid.Width, grid.Height)
+                grid.DrawToBitmap(bmp, New Rectangle(Point.Empty, grid.Size))
+            End Using
+            Dim users = p.Item(Of SampleDataSet)("sampleDataSet").User
+            Dim isFemale = users(0).Gender = "F"
+            Assert.Equal(If(isFemale, "Female", "Male"), shown("genderText"))
+            Assert.Equal(If(isFemale, Color.Yellow, Color.Orange), backs("genderColor"))
+            Assert.Equal(users(0).Gender, shown("textBoxCell3"))
+
+            ' Picking "Female" in a man's row stores "F" at once, before the edit ends.
+            Dim row = grid.Rows.First(Function(r) CStr(r.Cells("textBoxCell3").Value) = "M")
+            Click(grid, row.Cells("genderText"))
+            Assert.True(grid.BeginEdit(False))
+            Dim combo = CType(grid.EditingControl, ComboBox)
+            Assert.Equal("Male", combo.SelectedItem)
+            combo.SelectedItem = "Female"
+            Assert.True(grid.IsCurrentCellInEditMode)
+            Assert.Equal("F", users(row.Index).Gender)
+        End Using
+    End Sub
+End Class
+
+''' <summary>Demo pages of the Cells folder.</summary>
+Public Class Demo2008CellsTests
+    <Fact>
+    Public Sub CommonCellTypes_AllPaintSummaryFollowsTheNumberAndPopupOpensTheColorDialog()
+        Using p As New DemoPage("Common Cell Types")
+            Dim grid = p.Grid
+            Dim row = grid.Rows(0)
+            Using bmp As New Bitmap(grid.Width, grid.Height)
+                grid.DrawToBitmap(bmp, New Rectangle(Point.Empty, grid.Size))
+            End Using
+            Assert.Equal(300D, CDec(row.Cells("summaryCell1").Value))
+            Assert.StartsWith("{\rtf", CStr(row.Cells("richTextBoxCell1").Value))
+            Assert.IsAssignableFrom(Of Image)(row.Cells("imageCell1").Value)
+
+            grid.CurrentCell = row.Cells("numericUpDownCell1")
+            TypeInto(grid, "50")
+            Press(grid, Keys.Enter)
+            Assert.Equal(200D, CDec(row.Cells("summaryCell1").Value))
+
+            Dim popup = row.Cells("popupCell1")
+            Dim titles = AnswerDialogs(Sub() Click(grid, popup))
+            Assert.Single(titles)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CustomizedCell_BarsFollowClicksAndKeysListsEditOnDoubleClick()
+        Using p As New DemoPage("Customized Cell")
+            Dim grid = p.Grid
+            Assert.Equal(20, CInt(grid(0, "editedProgressBarCell1").Value))
+            Assert.Equal(60, CInt(grid(1, "editedProgressBarCell1").Value))
+            Assert.Equal("DoubleClick to edit", grid(2, "checkedListBoxCell1").InheritedStyle.NullValue)
+
+            ' A click at three quarters of the bar sets 75; "+" and Right add one each.
+            Dim bar = grid(0, "editedProgressBarCell1")
+            Click(grid, bar, bar.Width * 3 \ 4)
+            Assert.True(grid.IsCurrentCellInEditMode)
+            Press(grid, Keys.Add)
+            Press(grid, Keys.Right)
+            grid.CurrentCell = grid(1, "editedProgressBarCell1")
+            Assert.Equal(77, CInt(grid(0, "editedProgressBarCell1").Value))
+
+            ' A double-click opens the list with the cell's items checked.
+            Dim list = grid(1, "checkedListBoxCell1")
+            Click(grid, list)
+            Click(grid, list, clicks:=2)
+            Dim editor = CType(grid.EditingControl, CheckedListBox)
+            Assert.Equal({"Item1", "Item2", "Item3"}, editor.Items.Cast(Of Object)().Select(Function(i) CStr(i)).ToArray())
+            Assert.Equal({"Item2", "Item3"}, editor.CheckedItems.Cast(Of Object)().Select(Function(i) CStr(i)).ToArray())
+            editor.SetItemChecked(0, True)
+            grid.CurrentCell = grid(0, "checkedListBoxCell1")
+            Assert.Equal("Item1" & vbCrLf & "Item2" & vbCrLf & "Item3", grid(1, "checkedListBoxCell1").Value)
+        End Using
+    End Sub
+End Class
+
+''' <summary>Demo pages of the Data folder.</summary>
+Public Class Demo2008DataTests
+    <Fact>
+    Public Sub AddOrRemoveColumn_ValuesSurviveByNameAndButtonsStopAtTheLimits()
+        Using p As New DemoPage("Add or Remove Column")
+            Dim grid = p.Grid
+            Dim add = p.Item(Of Button)("addButton")
+            Dim remove = p.Item(Of Button)("removeButton")
+            Assert.Equal("(1, 2)", grid(0, 1).Value)
+            Assert.Equal("(19, 5)", grid(18, 4).Value)
+            grid.CurrentCellPosition = New CellPosition(3, 2)
+            add.PerformClick()
+            Assert.Equal(6, grid.Rows(0).Cells.Count)
+            Assert.Equal("Column5", grid.ColumnHeaders(0).Cells.Last().Value)
+            Assert.Equal("(1, 2)", grid(0, 1).Value)
+            Assert.Equal(New CellPosition(3, 2), grid.CurrentCellPosition)
+            While add.Enabled
+                add.PerformClick()
+            End While
+            Assert.Equal(11, grid.Rows(0).Cells.Count)
+            remove.PerformClick()
+            Assert.Equal("(19, 5)", grid(18, 4).Value)
+            While remove.Enabled
+                remove.PerformClick()
+            End While
+            Assert.Equal(1, grid.Rows(0).Cells.Count)
+            Assert.True(add.Enabled)
+        End Using
+    End Sub
+
+    Private Shared Function Employees() As IList
+        Dim type = GetType(Demo2008.Demo.Data.DataModeUserControl).Assembly.GetType("Demo2008.Demo.Data.EmployeeDatas")
+        Return CType(type.GetField("Datas").GetValue(Nothing), IList)
+    End Function
+
+    Private Shared Function FirstName(employee As Object) As String
+        Return CStr(employee.GetType().GetProperty("FirstName").GetValue(employee))
+    End Function
+
+    <Fact>
+    Public Sub DataMode_VirtualEditsAddsAndDeletesPersistAndEscCancels()
+        Using p As New DemoPage("Data Mode")
+            Assert.Equal(7, p.Item(Of GcMultiRow)("gcMultiRowDatabinding").Rows.Where(Function(r) Not r.IsNewRow).Count())
+            Assert.Equal("(2, 3)", p.Item(Of GcMultiRow)("gcMultiRowUnbound")(2, 3).Value)
+            p.Item(Of TabControl)("tabControl1").SelectedIndex = 2
+            Pump()
+            Dim grid = p.Item(Of GcMultiRow)("gcMultiRowVirtual")
+            Dim list = Employees()
+            Dim count = list.Count
+            Assert.Equal(count + 1, grid.RowCount)
+            Assert.Equal(FirstName(list(0)), grid(0, "_firstName").Value)
+
+            ' An edit is kept when the row is left.
+            grid.CurrentCell = grid(0, "_firstName")
+            TypeInto(grid, "Edited")
+            grid.CurrentCell = grid(1, "_firstName")
+            Assert.Equal("Edited", FirstName(list(0)))
+
+            ' Typing in the new row adds an employee when the row is left.
+            grid.CurrentCell = grid(count, "_firstName")
+            TypeInto(grid, "Added")
+            Press(grid, Keys.Enter)
+            Assert.Equal(count + 2, grid.RowCount)
+            grid.CurrentCell = grid(0, "_firstName")
+            Assert.Equal(count + 1, list.Count)
+            Assert.Equal("Added", FirstName(list(count)))
+
+            ' Esc in a row being edited takes the edit back.
+            grid.CurrentCell = grid(1, "_firstName")
+            TypeInto(grid, "Dropped")
+            Press(grid, Keys.Enter)
+            Press(grid, Keys.Escape)
+            grid.CurrentCell = grid(2, "_firstName")
+            Assert.NotEqual("Dropped", FirstName(list(1)))
+
+            ' Deleting the added row takes the employee away.
+            grid.AllowUserToDeleteRows = True
+            grid.CurrentCell = grid(count, "_firstName")
+            grid.ViewMode = ViewMode.Row
+            Press(grid, Keys.Delete)
+            Assert.Equal(count, list.Count)
+            list(0).GetType().GetProperty("FirstName").SetValue(list(0), "Marshall")
+        End Using
+    End Sub
+End Class

@@ -233,6 +233,15 @@ namespace GrapeCity.Win.MultiRow
         public int Minimum { get; set; }
         public int Maximum { get; set; }
 
+        public override Type FormattedValueType { get { return typeof(int); } }
+
+        /// <summary>The value as a whole number between Minimum and Maximum.</summary>
+        protected override object GetFormattedValue(object value)
+        {
+            decimal? number = CalculationBase.ToNumber(value);
+            return number == null ? Minimum : (int)Math.Max(Minimum, Math.Min(Maximum, number.Value));
+        }
+
         /// <summary>The value to draw; a cell being edited in place may draw another.</summary>
         internal override bool PaintContent(Graphics g, Rectangle r, CellStyle style)
         {
