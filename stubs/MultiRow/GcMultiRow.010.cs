@@ -661,8 +661,19 @@ namespace GrapeCity.Win.MultiRow
             rowIndex = Math.Max(0, Math.Min(_rows.Count - 1, rowIndex));
             int y = 0;
             for (int i = 0; i < rowIndex; i++) if (_rows[i].Visible) y += _rows[i].Height;
-            int max = Math.Max(0, _scrollBar.Maximum - _scrollBar.LargeChange);
-            y = Math.Max(0, Math.Min(y, max));
+            // Scrolling goes by rows: the last page starts at the first row from which the rest fit.
+            int view = RowsArea.Height, rest = 0, lastPageY = 0, top = 0;
+            foreach (Row r in _rows) if (r.Visible) top += r.Height;
+            lastPageY = top;
+            for (int i = _rows.Count - 1; i >= 0; i--)
+            {
+                if (!_rows[i].Visible) continue;
+                if (rest + _rows[i].Height > view) break;
+                rest += _rows[i].Height;
+                lastPageY -= _rows[i].Height;
+            }
+            int max = Math.Max(0, Math.Max(_scrollBar.Maximum - _scrollBar.LargeChange, lastPageY));
+            y = Math.Max(0, Math.Min(y, Math.Min(max, _scrollBar.Maximum)));
             if (_scrollBar.Value != y) _scrollBar.Value = y;
         }
 

@@ -726,3 +726,157 @@ Public Class Demo2008DataTests
         End Using
     End Sub
 End Class
+
+''' <summary>Demo pages of the Layout folder.</summary>
+Public Class Demo2008LayoutTests
+    <Fact>
+    Public Sub DenpyoTemplate_SlipFormScrollsByPixel()
+        Using p As New DemoPage("Denpyo Template")
+            Dim grid = p.Grid
+            Assert.Equal(ScrollMode.Pixel, grid.ScrollMode)
+            Dim cells = grid.ColumnHeaders.Sum(Function(s) s.Cells.Count) + grid.Rows.Sum(Function(r) r.Cells.Count)
+            Assert.True(cells >= 100, cells.ToString())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FreezeAndSplit_ViewportsAreAddedAndRemovedAndFreezeFollowsTheCurrentCell()
+        Using p As New DemoPage("Freeze and Split")
+            Dim grid = p.Grid
+            Assert.Equal(40, ShownRows(grid).Count)
+            Assert.Equal(2, grid.GetHorizontalViewportCount())
+            Assert.Equal(2, grid.GetVerticalViewportCount())
+            p.Item(Of Button)("button2").PerformClick()
+            Assert.Equal(1, grid.GetVerticalViewportCount())
+            p.Item(Of Button)("button3").PerformClick()
+            Assert.Equal(1, grid.GetHorizontalViewportCount())
+            p.Item(Of Button)("button1").PerformClick()
+            Assert.Equal(2, grid.GetVerticalViewportCount())
+            grid.CurrentCellPosition = New CellPosition(3, 2)
+            p.Item(Of Button)("button4").PerformClick()
+            Assert.Equal(2, grid.FreezeLeftCellIndex)
+            Assert.Equal(3, grid.FreezeTopRowCount)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RowHeaderAndFooter_SenderAndImportanceAreFrozenAndTheRestScrolls()
+        Using p As New DemoPage("Row Header and Footer")
+            Dim grid = p.Grid
+            Assert.Equal("Sender", grid.Rows(0).Cells(grid.FreezeLeftCellName).DataField)
+            Assert.Equal("Importance", grid.Rows(0).Cells(grid.FreezeRightCellName).DataField)
+            ' The row is wider than the grid, so it scrolls sideways.
+            Assert.True(grid.SectionWidth > grid.ClientSize.Width)
+            Assert.Contains(grid.Controls.OfType(Of HScrollBar)(), Function(b) b.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub StandardGrid_EightCaptionedColumnsRowHeaderAndZebraRows()
+        Using p As New DemoPage("Standard Grid")
+            Dim grid = p.Grid
+            Assert.Equal(20, ShownRows(grid).Count)
+            Assert.Equal({"FirstName", "FamilyName", "Gender", "ZipCode", "Address1", "Address2", "PhoneNo", "RegistrationDate"},
+                         Enumerable.Range(0, 8).Select(Function(i) CStr(grid.ColumnHeaders(0).Cells(i).Value)).ToArray())
+            Assert.IsType(Of RowHeaderCell)(grid.Rows(0).Cells(0))
+            Assert.Equal(p.Item(Of SampleDataSet)("sampleDataSet1").Customers(0).FirstName, Bound(grid.Rows(0), "FirstName").Value)
+            Assert.NotEqual(grid.Rows(0).Cells(1).InheritedStyle.BackColor, grid.Rows(1).Cells(1).InheritedStyle.BackColor)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Zoom_TrackBarAndCtrlWheelSetTheFactorAndTheLabelFollows()
+        Using p As New DemoPage("Zoom")
+            Dim grid = p.Grid
+            Dim label = p.Item(Of Label)("label1")
+            Assert.Equal(2.5F, grid.ZoomFactor)
+            Assert.Equal(2.5F.ToString("#0%"), label.Text)
+            Dim bar = p.Item(Of TrackBar)("trackBar1")
+            bar.Value = 10
+            bar.GetType().GetMethod("OnScroll", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(bar, {EventArgs.Empty})
+            Assert.Equal(0.55F, grid.ZoomFactor, 3)
+            Assert.Equal(0.55F.ToString("#0%"), label.Text)
+        End Using
+    End Sub
+End Class
+
+''' <summary>The demo page of the Others folder.</summary>
+Public Class Demo2008OthersTests
+    <Fact>
+    Public Sub SingleRow_ToolbarPagesThroughTheEmployeesOneAtATime()
+        Using p As New DemoPage("Single Row")
+            Dim grid = p.Grid
+            Dim bar = p.Item(Of VScrollBar)("vScrollBar1")
+            Dim strip = p.Item(Of ToolStrip)("toolStrip1")
+            Assert.Equal(29, bar.Maximum)
+            ' The grid is sized to one record.
+            Assert.True(grid.Height < 2 * CInt(grid.Rows(0).Height * grid.ZoomFactor), grid.Height.ToString())
+            strip.Items(2).PerformClick()
+            Assert.Equal(1, grid.CurrentCellPosition.RowIndex)
+            Assert.Equal(1, bar.Value)
+            strip.Items(3).PerformClick()
+            Assert.Equal(29, grid.CurrentCellPosition.RowIndex)
+            strip.Items(1).PerformClick()
+            Assert.Equal(28, grid.CurrentCellPosition.RowIndex)
+            strip.Items(0).PerformClick()
+            Assert.Equal(0, grid.CurrentCellPosition.RowIndex)
+            Assert.Equal(0, bar.Value)
+        End Using
+    End Sub
+End Class
+
+''' <summary>The demo page of the Performance folder, its splash form, and the browser itself.</summary>
+Public Class Demo2008PerformanceTests
+    <Fact>
+    Public Sub Rows100000_SplashIsCentredThenAHundredThousandRowsBind()
+        Dim splash As Form = Nothing
+        Dim splashBounds As Rectangle
+        Dim timer As New Timer With {.Interval = 1}
+        AddHandler timer.Tick,
+            Sub()
+                Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.GetType().Name = "CreatingDataForm")
+                If f IsNot Nothing AndAlso splash Is Nothing Then
+                    splash = f
+                    splashBounds = f.Bounds
+                End If
+            End Sub
+        timer.Start()
+        Using p As New DemoPage("100,000 Rows")
+            timer.Stop()
+            Dim grid = p.Grid
+            Assert.Equal(100000, grid.Rows.Where(Function(r) Not r.IsNewRow).Count())
+            Assert.Equal("Text99999", grid(99999, 1).Value)
+            Assert.NotNull(splash)
+            Assert.Equal(FormBorderStyle.None, splash.FormBorderStyle)
+            Assert.True(splash.IsDisposed)
+            Dim host = p.Page.Parent
+            Dim centre = host.PointToScreen(New Point(host.Width \ 2, host.Height \ 2))
+            Assert.InRange(splashBounds.X + splashBounds.Width \ 2, centre.X - 2, centre.X + 2)
+            Assert.InRange(splashBounds.Y + splashBounds.Height \ 2, centre.Y - 2, centre.Y + 2)
+            grid.CurrentCellPosition = New CellPosition(99999, 1)
+            Assert.Equal(99999, grid.CurrentCellPosition.RowIndex)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Browser_ListsTheDemoPagesByFolderAndShowsTheChosenOne()
+        Using form As New MainForm()
+            form.Show()
+            Pump()
+            Dim tree = form.Controls.OfType(Of TreeView)().First()
+            Assert.Equal({"Appearance", "Behavior", "Binding", "Cells", "Data", "Layout", "Others", "Performance"},
+                         tree.Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text).ToArray())
+            Assert.Equal({10, 7, 1, 2, 2, 5, 1, 1}, tree.Nodes.Cast(Of TreeNode)().Select(Function(n) n.Nodes.Count).ToArray())
+            tree.SelectedNode = tree.Nodes(5).Nodes.Cast(Of TreeNode)().First(Function(n) n.Text = "Zoom")
+            Pump()
+            Dim first = form.CurrentDemo
+            Assert.Equal("Zoom", first.Title)
+            Assert.True(first.Visible)
+            Assert.Contains("zoom", first.Description)
+            tree.SelectedNode = tree.Nodes(0).Nodes(0)
+            Pump()
+            Assert.True(first.IsDisposed)
+            Assert.Equal("Alternating Rows", form.CurrentDemo.Title)
+        End Using
+    End Sub
+End Class
