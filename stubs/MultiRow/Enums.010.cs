@@ -75,13 +75,6 @@ namespace GrapeCity.Win.MultiRow
         Default = 0,
     }
 
-    public enum HoverDirection
-    {
-        None = 0,
-        Top = 1,
-        Bottom = 2,
-    }
-
     public enum ImageCellLayout
     {
         None = 0,
@@ -196,17 +189,6 @@ namespace GrapeCity.Win.MultiRow
         Solid = 53,
     }
 
-    public enum MultiRowSelectionMode
-    {
-        None = 0,
-        Cell = 1,
-        CellSelect = 1,
-        CellRange = 2,
-        Row = 3,
-        ColumnHeader = 4,
-        Intersect = 5,
-    }
-
     public enum MultiRowTextImageRelation
     {
         Overlay = 0,
@@ -215,16 +197,6 @@ namespace GrapeCity.Win.MultiRow
         ImageBeforeText = 1,
         Beside = 1,
         TextBeforeImage = 2,
-    }
-
-    /// <summary>Office2007Silver is also written Silver.</summary>
-    public enum Office2007Style
-    {
-        None = 0,
-        Office2007Blue = 1,
-        Office2007Silver = 2,
-        Silver = 2,
-        Office2007Black = 3,
     }
 
     public enum ScrollMode

@@ -7,13 +7,11 @@ using System.Windows.Forms;
 namespace GrapeCity.Win.MultiRow
 {
     /// <summary>Where a cell event happened: a row (Scope Row, RowIndex) or a header/footer section (SectionIndex).</summary>
-    public partial class CellEventArgs : EventArgs
+    public partial class CellEventArgs
     {
-        public CellEventArgs(int rowIndex, int cellIndex, string cellName, CellScope scope, int sectionIndex)
+        public CellEventArgs(int rowIndex, int cellIndex, string cellName, CellScope scope, int sectionIndex) : this(rowIndex, cellName)
         {
-            RowIndex = rowIndex;
             CellIndex = cellIndex;
-            CellName = cellName;
             Scope = scope;
             SectionIndex = sectionIndex;
         }
@@ -22,9 +20,7 @@ namespace GrapeCity.Win.MultiRow
         {
         }
 
-        public int RowIndex { get; private set; }
         public int CellIndex { get; private set; }
-        public string CellName { get; private set; }
         public CellScope Scope { get; private set; }
         public int SectionIndex { get; private set; }
 

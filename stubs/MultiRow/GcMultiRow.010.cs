@@ -24,7 +24,6 @@ namespace GrapeCity.Win.MultiRow
         private int _lastFirstRow;
 
         public event EventHandler<CellPaintingEventArgs> CellPainting;
-        public event EventHandler<CellEventArgs> CellClick;
         public event EventHandler<CellEventArgs> CellDoubleClick;
         public event EventHandler<CellEventArgs> CellEnter;
         public event EventHandler SelectionChanged;

@@ -166,7 +166,6 @@ namespace GrapeCity.Win.MultiRow
             if (!cell.Selectable || !cell.Section.Selectable)
             {
                 EndEdit();
-                RaiseCellClick(cell);
                 return;
             }
             bool wasCurrent = cell == _current;
@@ -191,27 +190,13 @@ namespace GrapeCity.Win.MultiRow
                 else if (wasCurrent && cell.EditType != null && CanEditInViewMode && EditMode == EditMode.EditOnKeystrokeOrShortcutKey) BeginEdit(false);
             }
             cell.OnMouseDownInternal(CellMouseArgs(cell, e));
-            var check = cell as CheckBoxCell;
-            if (check != null && CanEditInViewMode && e.Button == MouseButtons.Left) check.Toggle();
-            RaiseCellClick(cell);
             Invalidate();
-        }
-
-        protected override void OnMouseMove(MouseEventArgs e)
-        {
-            base.OnMouseMove(e);
-            if (_current != null && e.Button != MouseButtons.None) _current.OnMouseMoveInternal(CellMouseArgs(_current, e));
         }
 
         protected override void OnMouseUp(MouseEventArgs e)
         {
             base.OnMouseUp(e);
             if (_current != null) _current.OnMouseUpInternal(CellMouseArgs(_current, e));
-        }
-
-        private void RaiseCellClick(Cell cell)
-        {
-            if (CellClick != null) CellClick(this, new CellEventArgs(cell));
         }
 
         private void ClearSelection()

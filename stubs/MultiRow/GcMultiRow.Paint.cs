@@ -35,6 +35,7 @@ namespace GrapeCity.Win.MultiRow
                 g.FillRectangle(back, bounds);
             foreach (Cell cell in section.Cells)
                 PaintCell(g, cell, new Rectangle(bounds.Location + (Size)cell.Location, cell.Size));
+            if (section.Border != null) section.Border.Draw(g, bounds);
         }
 
         /// <summary>CellPainting first (a handler may draw the cell itself); then the background, the content, the border and the current-cell frame.</summary>
@@ -104,22 +105,19 @@ namespace GrapeCity.Win.MultiRow
 
         private void PaintCellContent(Graphics g, Cell cell, Rectangle r, CellStyle style, object shown, bool applied)
         {
+            cell.PaintContent(g, r);
             if (!cell.PaintContent(g, r, style))
             {
-                // Header and rich text cells show their own text unless a CellFormatting handler set it.
-                string text = (cell is HeaderCell || cell is RichTextBoxCell) && !applied && !(cell == _editingCell && _editingControl != null) ? cell.DisplayText
+                // A cell shows its own text (a check box its caption, rich text its plain text) unless CellFormatting changed it.
+                bool editing = cell == _editingCell && _editingControl != null;
+                string text = !applied && !editing && Equals(shown, cell.FormattedValue) ? cell.DisplayText
                     : Convert.ToString(shown, System.Globalization.CultureInfo.CurrentCulture);
                 if (string.IsNullOrEmpty(text) && style.NullValue != null && (cell.Value == null || cell.Value is DBNull)) text = Convert.ToString(style.NullValue);
                 if (!string.IsNullOrEmpty(text)) DrawCellText(g, cell, r, style, text);
             }
             if (cell.InvalidLineColor != null)
                 using (var pen = new Pen(cell.InvalidLineColor.Value, 2f)) g.DrawLine(pen, r.Left + 1, r.Bottom - 2, r.Right - 2, r.Bottom - 2);
-            if (cell.InvalidIconTip != null)
-            {
-                var mark = new Rectangle(r.Right - 14, r.Top + (r.Height - 12) / 2, 12, 12);
-                g.FillEllipse(Brushes.Red, mark);
-                g.DrawString("!", SystemFonts.DefaultFont, Brushes.White, mark.X + 3, mark.Y - 1);
-            }
+            PaintErrorIcon(g, cell, r);
             var header = cell as ColumnHeaderCell;
             if (header != null)
             {
@@ -155,8 +153,9 @@ namespace GrapeCity.Win.MultiRow
                 if (style.Multiline != MultiRowTriState.True && style.WordWrap != MultiRowTriState.True) format.FormatFlags |= StringFormatFlags.NoWrap;
                 format.Trimming = StringTrimming.EllipsisCharacter;
                 Padding padding = style.Padding;
-                Rectangle textBounds = Rectangle.Inflate(new Rectangle(r.Left + padding.Left + style.TextIndent, r.Top + padding.Top,
-                    r.Width - padding.Horizontal - style.TextIndent, r.Height - padding.Vertical), -2, -1);
+                Rectangle area = cell.TextArea(r);
+                Rectangle textBounds = Rectangle.Inflate(new Rectangle(area.Left + padding.Left + style.TextIndent, area.Top + padding.Top,
+                    area.Width - padding.Horizontal - style.TextIndent, area.Height - padding.Vertical), -2, -1);
                 GraphicsState state = g.Save();
                 RectangleF layout = textBounds;
                 if (style.TextVertical == MultiRowTriState.True)

@@ -294,7 +294,6 @@ namespace GrapeCity.Win.MultiRow
                 ShowHeaderDropDown(header);
             else if (header != null && header.SortMode == SortMode.Automatic)
                 SortByHeader(header);
-            RaiseCellClick(cell);
             Invalidate();
         }
 

@@ -8,10 +8,6 @@ namespace GrapeCity.Win.MultiRow
 {
     public partial class Template
     {
-        private readonly NamedCellStyleDictionary _namedCellStyles = new NamedCellStyleDictionary();
-
-        /// <summary>Styles a NamedCellStyle of a cell stands for, by name.</summary>
-        public NamedCellStyleDictionary NamedCellStyles { get { return _namedCellStyles; } }
         private CellStyle _columnHeadersDefaultHeaderCellStyle, _rowsDefaultHeaderCellStyle, _columnFootersDefaultHeaderCellStyle;
 
         /// <summary>Applied to the header cells of the column header sections.</summary>

@@ -10,25 +10,21 @@ using System.Windows.Forms;
 
 namespace GrapeCity.Win.MultiRow
 {
-    public partial class CellValidatorCollection : Collection<CellValidator>
+    /// <summary>The actions of a validator.</summary>
+    public partial class ValidateActionCollection : CellValidateActionCollection
     {
     }
 
-    public partial class ValidateActionCollection : Collection<CellValidateAction>
-    {
-    }
-
-    /// <summary>Checks a cell's value; its Actions tell of an invalid value for the reasons they name.</summary>
     public abstract partial class CellValidator
     {
-        private readonly ValidateActionCollection _actions = new ValidateActionCollection();
-
-        public ValidateActionCollection Actions { get { return _actions; } }
         /// <summary>The type the value must convert to (null: any).</summary>
         public Type RequiredType { get; set; }
 
-        /// <summary>Whether the value is valid for the cell.</summary>
-        protected internal abstract bool IsValid(object value, Cell cell);
+        /// <summary>Whether a value (the cell's, or one being edited) keeps the rule.</summary>
+        internal virtual bool IsValidValue(object value, Cell cell)
+        {
+            return IsValid(cell);
+        }
 
         /// <summary>The value as RequiredType; false when it doesn't convert. Empty values convert to null.</summary>
         internal bool TryConvert(object value, out object converted)
@@ -77,7 +73,12 @@ namespace GrapeCity.Win.MultiRow
         public object MinValue { get; set; }
         public object MaxValue { get; set; }
 
-        protected internal override bool IsValid(object value, Cell cell)
+        protected internal override bool IsValid(Cell cell)
+        {
+            return IsValidValue(cell.Value, cell);
+        }
+
+        internal override bool IsValidValue(object value, Cell cell)
         {
             object v;
             if (!TryConvert(value, out v)) return false;
@@ -91,7 +92,12 @@ namespace GrapeCity.Win.MultiRow
     {
         public string[] Candidates { get; set; }
 
-        protected internal override bool IsValid(object value, Cell cell)
+        protected internal override bool IsValid(Cell cell)
+        {
+            return IsValidValue(cell.Value, cell);
+        }
+
+        internal override bool IsValidValue(object value, Cell cell)
         {
             string text = Convert.ToString(value, CultureInfo.CurrentCulture);
             return string.IsNullOrEmpty(text) || (Candidates ?? new string[0]).Contains(text);
@@ -103,7 +109,12 @@ namespace GrapeCity.Win.MultiRow
     {
         public string[] Candidates { get; set; }
 
-        protected internal override bool IsValid(object value, Cell cell)
+        protected internal override bool IsValid(Cell cell)
+        {
+            return IsValidValue(cell.Value, cell);
+        }
+
+        internal override bool IsValidValue(object value, Cell cell)
         {
             string text = Convert.ToString(value, CultureInfo.CurrentCulture);
             return string.IsNullOrEmpty(text) || !(Candidates ?? new string[0]).Contains(text);
@@ -113,7 +124,12 @@ namespace GrapeCity.Win.MultiRow
     /// <summary>Valid when the value converts to RequiredType.</summary>
     public partial class RequiredTypeValidator : CellValidator
     {
-        protected internal override bool IsValid(object value, Cell cell)
+        protected internal override bool IsValid(Cell cell)
+        {
+            return IsValidValue(cell.Value, cell);
+        }
+
+        internal override bool IsValidValue(object value, Cell cell)
         {
             object v;
             return TryConvert(value, out v);
@@ -123,7 +139,12 @@ namespace GrapeCity.Win.MultiRow
     /// <summary>Valid when there is a value.</summary>
     public partial class RequiredFieldValidator : CellValidator
     {
-        protected internal override bool IsValid(object value, Cell cell)
+        protected internal override bool IsValid(Cell cell)
+        {
+            return IsValidValue(cell.Value, cell);
+        }
+
+        internal override bool IsValidValue(object value, Cell cell)
         {
             return value != null && !(value is DBNull) && Convert.ToString(value, CultureInfo.CurrentCulture) != "";
         }
@@ -136,7 +157,12 @@ namespace GrapeCity.Win.MultiRow
         public object ComparedValue { get; set; }
         public decimal DifferenceValue { get; set; }
 
-        protected internal override bool IsValid(object value, Cell cell)
+        protected internal override bool IsValid(Cell cell)
+        {
+            return IsValidValue(cell.Value, cell);
+        }
+
+        internal override bool IsValidValue(object value, Cell cell)
         {
             object v;
             if (!TryConvert(value, out v)) return false;
@@ -145,27 +171,6 @@ namespace GrapeCity.Win.MultiRow
             decimal? number = CalculationBase.ToNumber(target);
             if (number != null) target = number.Value + DifferenceValue;
             return Meets(Compare(v, target), ComparedOperator);
-        }
-    }
-
-    /// <summary>Valid when the value compares to the value of the cell ComparedCellName of the same row as ComparedOperator says.</summary>
-    public partial class CompareCellValidator : CellValidator
-    {
-        public ValidateComparisonOperator ComparedOperator { get; set; }
-        public string ComparedCellName { get; set; }
-        public decimal DifferenceValue { get; set; }
-
-        protected internal override bool IsValid(object value, Cell cell)
-        {
-            object v;
-            if (!TryConvert(value, out v)) return false;
-            if (v == null || cell.Section == null || ComparedCellName == null) return true;
-            Cell other = cell.Section.Cells.FirstOrDefault(c => c.Name == ComparedCellName);
-            if (other == null) return true;
-            object target = other.Value;
-            decimal? number = CalculationBase.ToNumber(target);
-            if (number == null) return true;
-            return Meets(Compare(v, number.Value + DifferenceValue), ComparedOperator);
         }
     }
 
@@ -188,7 +193,12 @@ namespace GrapeCity.Win.MultiRow
 
         public Collection<PairChar> PairChars { get { return _pairChars; } }
 
-        protected internal override bool IsValid(object value, Cell cell)
+        protected internal override bool IsValid(Cell cell)
+        {
+            return IsValidValue(cell.Value, cell);
+        }
+
+        internal override bool IsValidValue(object value, Cell cell)
         {
             string text = Convert.ToString(value, CultureInfo.CurrentCulture) ?? "";
             var open = new System.Collections.Generic.Stack<char>();
@@ -207,7 +217,12 @@ namespace GrapeCity.Win.MultiRow
     /// <summary>Valid when the text holds no surrogate characters.</summary>
     public partial class SurrogateCharValidator : CellValidator
     {
-        protected internal override bool IsValid(object value, Cell cell)
+        protected internal override bool IsValid(Cell cell)
+        {
+            return IsValidValue(cell.Value, cell);
+        }
+
+        internal override bool IsValidValue(object value, Cell cell)
         {
             string text = Convert.ToString(value, CultureInfo.CurrentCulture) ?? "";
             return !text.Any(char.IsSurrogate);
@@ -219,7 +234,12 @@ namespace GrapeCity.Win.MultiRow
     {
         public string Expression { get; set; }
 
-        protected internal override bool IsValid(object value, Cell cell)
+        protected internal override bool IsValid(Cell cell)
+        {
+            return IsValidValue(cell.Value, cell);
+        }
+
+        internal override bool IsValidValue(object value, Cell cell)
         {
             string text = Convert.ToString(value, CultureInfo.CurrentCulture);
             return string.IsNullOrEmpty(text) || string.IsNullOrEmpty(Expression) || Regex.IsMatch(text, "^(?:" + Expression + ")$");
@@ -229,15 +249,16 @@ namespace GrapeCity.Win.MultiRow
     /// <summary>Tells of an invalid value, for the reasons in DoActionReason (CellValidating unless set).</summary>
     public abstract partial class CellValidateAction
     {
-        protected CellValidateAction()
+        private ValidateReasons _reasons = ValidateReasons.CellValidating;
+
+        public ValidateReasons DoActionReason
         {
-            DoActionReason = ValidateReasons.CellValidating;
+            get { return _reasons; }
+            set { _reasons = value; }
         }
 
-        public ValidateReasons DoActionReason { get; set; }
-
-        /// <summary>Shows (invalid) or clears (valid) the notice on the cell; false asks the grid to keep the focus.</summary>
-        internal abstract bool Apply(Cell cell, bool invalid);
+        /// <summary>True when an invalid value keeps the focus on the cell.</summary>
+        internal virtual bool KeepsFocus { get { return false; } }
     }
 
     /// <summary>Underlines the invalid cell.</summary>
@@ -250,10 +271,9 @@ namespace GrapeCity.Win.MultiRow
 
         public Color LineColor { get; set; }
 
-        internal override bool Apply(Cell cell, bool invalid)
+        protected internal override void Notify(Cell cell, bool invalid)
         {
             cell.InvalidLineColor = invalid ? LineColor : (Color?)null;
-            return true;
         }
     }
 
@@ -262,22 +282,9 @@ namespace GrapeCity.Win.MultiRow
     {
         public CellStyle InvalidCellStyle { get; set; }
 
-        internal override bool Apply(Cell cell, bool invalid)
+        protected internal override void Notify(Cell cell, bool invalid)
         {
             cell.InvalidStyle = invalid ? InvalidCellStyle : null;
-            return true;
-        }
-    }
-
-    /// <summary>Shows an error mark with IconTip in the invalid cell.</summary>
-    public partial class IconNotify : CellValidateAction
-    {
-        public string IconTip { get; set; }
-
-        internal override bool Apply(Cell cell, bool invalid)
-        {
-            cell.InvalidIconTip = invalid ? (IconTip ?? "") : null;
-            return true;
         }
     }
 
@@ -287,10 +294,9 @@ namespace GrapeCity.Win.MultiRow
         /// <summary>How many times the grid has beeped, for whoever checks.</summary>
         internal static int Beeps { get; private set; }
 
-        internal override bool Apply(Cell cell, bool invalid)
+        protected internal override void Notify(Cell cell, bool invalid)
         {
             if (invalid) { Beeps++; SystemSounds.Beep.Play(); }
-            return true;
         }
     }
 
@@ -299,11 +305,10 @@ namespace GrapeCity.Win.MultiRow
     {
         public string ToolTipText { get; set; }
 
-        internal override bool Apply(Cell cell, bool invalid)
+        protected internal override void Notify(Cell cell, bool invalid)
         {
             GcMultiRow grid = cell.GcMultiRow;
             if (grid != null) grid.ShowValidationTip(cell, invalid ? ToolTipText : null);
-            return true;
         }
     }
 
@@ -312,9 +317,10 @@ namespace GrapeCity.Win.MultiRow
     {
         public bool PreventFocusLeave { get; set; }
 
-        internal override bool Apply(Cell cell, bool invalid)
+        internal override bool KeepsFocus { get { return PreventFocusLeave; } }
+
+        protected internal override void Notify(Cell cell, bool invalid)
         {
-            return !(invalid && PreventFocusLeave);
         }
     }
 
@@ -347,9 +353,13 @@ namespace GrapeCity.Win.MultiRow
             bool keep = true;
             foreach (CellValidator validator in cell.Validators)
             {
-                bool invalid = !validator.IsValid(value, cell);
+                bool invalid = !validator.IsValidValue(value, cell);
                 foreach (CellValidateAction action in validator.Actions)
-                    if ((action.DoActionReason & reason) != 0 && !action.Apply(cell, invalid)) keep = false;
+                {
+                    if ((action.DoActionReason & reason) == 0) continue;
+                    action.Notify(cell, invalid);
+                    if (invalid && action.KeepsFocus) keep = false;
+                }
             }
             Invalidate();
             return keep;

@@ -60,13 +60,14 @@ Friend Module GridInput
         Return New Rectangle(CInt(r.X * z), CInt(r.Y * z), CInt(r.Width * z), CInt(r.Height * z))
     End Function
 
-    ''' <summary>Presses and releases the left button on a cell (by default at its centre; else this far from its left edge).</summary>
+    ''' <summary>Presses, releases and so clicks the left button on a cell (by default at its centre; else this far from its left edge).</summary>
     Public Sub Click(grid As GcMultiRow, cell As Cell, Optional x As Integer = -1, Optional clicks As Integer = 1)
         Dim r = Bounds(grid, cell)
         Dim p As New Point(If(x < 0, r.X + r.Width \ 2, r.X + x), r.Y + r.Height \ 2)
         Dim e As New MouseEventArgs(MouseButtons.Left, clicks, p.X, p.Y, 0)
         Invoke(grid, "OnMouseDown", e)
         Invoke(grid, "OnMouseUp", e)
+        Invoke(grid, "OnMouseClick", e)
         Pump(2)
     End Sub
 

@@ -9,8 +9,6 @@ namespace GrapeCity.Win.MultiRow
 {
     public abstract partial class Cell
     {
-        private CellValidatorCollection _validators;
-
         public int Width { get { return Size.Width; } set { Size = new Size(value, Size.Height); } }
         public int Height { get { return Size.Height; } set { Size = new Size(Size.Width, value); } }
         /// <summary>Stored only.</summary>
@@ -18,11 +16,6 @@ namespace GrapeCity.Win.MultiRow
         /// <summary>Stored only.</summary>
         public MultiRowSelectionMode SelectionMode { get; set; }
         public string ToolTipText { get; set; }
-
-        public CellValidatorCollection Validators
-        {
-            get { return _validators ?? (_validators = new CellValidatorCollection()); }
-        }
 
         /// <summary>Repaints the cell.</summary>
         public void Invalidate()
@@ -67,8 +60,6 @@ namespace GrapeCity.Win.MultiRow
         internal CellStyle InvalidStyle { get; set; }
         /// <summary>A LineNotify action underlines the cell while its value is invalid.</summary>
         internal Color? InvalidLineColor { get; set; }
-        /// <summary>An IconNotify action shows an error mark with this tip while the value is invalid.</summary>
-        internal string InvalidIconTip { get; set; }
 
         protected virtual void OnCellFormatting(CellFormattingEventArgs e)
         {

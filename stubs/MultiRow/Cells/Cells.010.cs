@@ -111,20 +111,13 @@ namespace GrapeCity.Win.MultiRow
         public IEnumerator GetEnumerator() { return _list.GetEnumerator(); }
     }
 
-    /// <summary>A check box; a click on it (or Space) turns it. Values are TrueValue/FalseValue when set, else Boolean (CheckState with ThreeState).</summary>
-    public partial class CheckBoxCell : Cell
+    /// <summary>The check box's states: TrueValue/FalseValue when set, else Boolean (CheckState with ThreeState).</summary>
+    public partial class CheckBoxCell
     {
-        public CheckBoxCell()
-        {
-            CheckAlign = ContentAlignment.MiddleLeft;
-        }
-
-        public ContentAlignment CheckAlign { get; set; }
         public object TrueValue { get; set; }
         public object FalseValue { get; set; }
         public object IndeterminateValue { get; set; }
         public bool ThreeState { get; set; }
-        public string Text { get; set; }
 
         public override Type FormattedValueType { get { return ThreeState ? typeof(CheckState) : typeof(bool); } }
 
@@ -136,8 +129,8 @@ namespace GrapeCity.Win.MultiRow
                 object value = Value;
                 if (value == null || value is DBNull) return ThreeState ? CheckState.Indeterminate : CheckState.Unchecked;
                 if (value is CheckState) return (CheckState)value;
-                if (TrueValue != null && Equals(Convert.ToString(value, CultureInfo.InvariantCulture), Convert.ToString(TrueValue, CultureInfo.InvariantCulture))) return CheckState.Checked;
-                if (FalseValue != null && Equals(Convert.ToString(value, CultureInfo.InvariantCulture), Convert.ToString(FalseValue, CultureInfo.InvariantCulture))) return CheckState.Unchecked;
+                if (TrueValue != null && Convert.ToString(value, CultureInfo.InvariantCulture) == Convert.ToString(TrueValue, CultureInfo.InvariantCulture)) return CheckState.Checked;
+                if (FalseValue != null && Convert.ToString(value, CultureInfo.InvariantCulture) == Convert.ToString(FalseValue, CultureInfo.InvariantCulture)) return CheckState.Unchecked;
                 if (value is bool) return (bool)value ? CheckState.Checked : CheckState.Unchecked;
                 return ThreeState ? CheckState.Indeterminate : CheckState.Unchecked;
             }
@@ -150,40 +143,21 @@ namespace GrapeCity.Win.MultiRow
             return state == CheckState.Checked;
         }
 
-        internal override string DisplayText { get { return Text; } }
-
-        /// <summary>Unchecked → Checked → (Indeterminate →) Unchecked; an indeterminate box turns unchecked.</summary>
-        internal void Toggle()
+        /// <summary>The value for the state after a click: Unchecked → Checked → (Indeterminate →) Unchecked.</summary>
+        internal object NextValue()
         {
-            if (ReadOnly || (Section != null && Section.ReadOnly && !(Section is ColumnHeaderSection))) return;
-            CheckState next = CheckState == CheckState.Unchecked ? CheckState.Checked
-                : CheckState == CheckState.Checked && ThreeState ? CheckState.Indeterminate : CheckState.Unchecked;
-            object value;
-            if (next == CheckState.Checked) value = TrueValue ?? (object)true;
-            else if (next == CheckState.Unchecked) value = FalseValue ?? (object)false;
-            else value = IndeterminateValue;
-            if (ThreeState && TrueValue == null && FalseValue == null) value = next;
-            Value = value;
-            if (GcMultiRow != null) GcMultiRow.OnCellEditedValueChanged(this);
-        }
-
-        internal override bool PaintContent(Graphics g, Rectangle r, CellStyle style)
-        {
-            var box = new Rectangle(0, 0, 13, 13);
-            int a = (int)CheckAlign;
-            box.X = (a & 0x444) != 0 ? r.Right - 15 : (a & 0x222) != 0 ? r.Left + (r.Width - 13) / 2 : r.Left + 2;
-            box.Y = a >= 0x100 ? r.Bottom - 15 : a >= 0x10 ? r.Top + (r.Height - 13) / 2 : r.Top + 2;
             CheckState state = CheckState;
-            ControlPaint.DrawCheckBox(g, box, state == CheckState.Checked ? ButtonState.Checked : state == CheckState.Indeterminate ? ButtonState.Checked | ButtonState.Inactive : ButtonState.Normal);
-            if (!string.IsNullOrEmpty(Text))
-                TextRenderer.DrawText(g, Text, style.Font ?? GcMultiRow.Font, new Rectangle(box.Right + 2, r.Top, Math.Max(0, r.Right - box.Right - 2), r.Height),
-                    style.ForeColor.IsEmpty ? SystemColors.ControlText : style.ForeColor, TextFormatFlags.VerticalCenter | TextFormatFlags.Left);
-            return true;
+            CheckState next = state == CheckState.Unchecked ? CheckState.Checked
+                : state == CheckState.Checked && ThreeState ? CheckState.Indeterminate : CheckState.Unchecked;
+            if (ThreeState && TrueValue == null && FalseValue == null) return next;
+            if (next == CheckState.Checked) return TrueValue ?? (object)true;
+            if (next == CheckState.Unchecked) return FalseValue ?? (object)false;
+            return IndeterminateValue;
         }
     }
 
     /// <summary>Shows an Image value, or image bytes (a bound Photo field).</summary>
-    public partial class ImageCell : Cell
+    public partial class ImageCell
     {
         public ImageCellLayout ImageLayout { get; set; }
 
@@ -201,23 +175,6 @@ namespace GrapeCity.Win.MultiRow
                 try { return Image.FromStream(new MemoryStream(bytes)); }
                 catch (ArgumentException) { return null; }
             }
-        }
-
-        internal override bool PaintContent(Graphics g, Rectangle r, CellStyle style)
-        {
-            Image image = Image;
-            if (image == null) return true;
-            Rectangle target = r;
-            if (ImageLayout == ImageCellLayout.Zoom)
-            {
-                float scale = Math.Min((float)r.Width / image.Width, (float)r.Height / image.Height);
-                var size = new Size((int)(image.Width * scale), (int)(image.Height * scale));
-                target = new Rectangle(r.Left + (r.Width - size.Width) / 2, r.Top + (r.Height - size.Height) / 2, size.Width, size.Height);
-            }
-            else if (ImageLayout != ImageCellLayout.Stretch)
-                target = new Rectangle(r.Left + (r.Width - image.Width) / 2, r.Top + (r.Height - image.Height) / 2, image.Width, image.Height);
-            g.DrawImage(image, target);
-            return true;
         }
     }
 
@@ -269,19 +226,6 @@ namespace GrapeCity.Win.MultiRow
         }
     }
 
-    /// <summary>A push button showing its value.</summary>
-    public partial class ButtonCell : Cell
-    {
-        protected override bool DefaultReadOnly { get { return true; } }
-
-        internal override bool PaintContent(Graphics g, Rectangle r, CellStyle style)
-        {
-            ControlPaint.DrawButton(g, Rectangle.Inflate(r, -1, -1), ButtonState.Normal);
-            TextRenderer.DrawText(g, DisplayText, style.Font ?? GcMultiRow.Font, r, SystemColors.ControlText, TextFormatFlags.VerticalCenter | TextFormatFlags.HorizontalCenter);
-            return true;
-        }
-    }
-
     /// <summary>Rich text (RTF); shown as its plain text and edited in a rich text box.</summary>
     public partial class RichTextBoxCell : Cell
     {
@@ -299,21 +243,6 @@ namespace GrapeCity.Win.MultiRow
                     catch (ArgumentException) { return rtf; }
                 }
             }
-        }
-    }
-
-    /// <summary>Text edited through a mask ("000-0000").</summary>
-    public partial class MaskedTextBoxCell : Cell
-    {
-        public string Mask { get; set; }
-
-        public override Type EditType { get { return typeof(MaskedTextBoxEditingControl); } }
-
-        protected internal override void InitializeEditingControl(int rowIndex, object formattedValue, CellStyle style)
-        {
-            var box = GcMultiRow == null ? null : GcMultiRow.EditingControl as MaskedTextBox;
-            if (box != null) box.Mask = Mask ?? "";
-            base.InitializeEditingControl(rowIndex, formattedValue, style);
         }
     }
 

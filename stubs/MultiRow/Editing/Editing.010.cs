@@ -283,41 +283,4 @@ namespace GrapeCity.Win.MultiRow
             return key != Keys.Escape && key != Keys.Tab && key != Keys.Enter;
         }
     }
-
-    /// <summary>The masked text box over a MaskedTextBoxCell being edited.</summary>
-    public partial class MaskedTextBoxEditingControl : MaskedTextBox, IEditingControl
-    {
-        public GcMultiRow GcMultiRow { get; set; }
-        public int RowIndex { get; set; }
-        public float ZoomFactor { get; set; }
-        public Cursor EditingPanelCursor { get { return Cursors.IBeam; } }
-        public event EventHandler DirtyStateChanged;
-
-        public object FormattedValue
-        {
-            get { return Text; }
-            set { Text = Convert.ToString(value, CultureInfo.CurrentCulture) ?? ""; }
-        }
-
-        protected override void OnTextChanged(EventArgs e)
-        {
-            base.OnTextChanged(e);
-            if (DirtyStateChanged != null) DirtyStateChanged(this, EventArgs.Empty);
-        }
-
-        public void ApplyCellStyleToEditingControl(CellStyle cellStyle)
-        {
-        }
-
-        public void PrepareEditingControlForEdit(bool selectAll)
-        {
-            if (selectAll) SelectAll();
-        }
-
-        public bool WantsInputKey(Keys keyData)
-        {
-            Keys key = keyData & Keys.KeyCode;
-            return key != Keys.Enter && key != Keys.Escape && key != Keys.Tab;
-        }
-    }
 }

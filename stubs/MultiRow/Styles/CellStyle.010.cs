@@ -27,16 +27,12 @@ namespace GrapeCity.Win.MultiRow
         /// <summary>Stored only.</summary>
         public LineAdjustment LineAdjustment { get; set; }
         public Padding Margin { get; set; }
-        public Padding Padding { get; set; }
         /// <summary>Shown in place of an empty value.</summary>
         public object NullValue { get; set; }
-        /// <summary>Degrees, counter-clockwise.</summary>
-        public float TextAngle { get; set; }
         /// <summary>Shadow, inset and raised text are drawn with an offset copy of the text.</summary>
         public TextEffect TextEffect { get; set; }
         public MultiRowTextImageRelation TextImageRelation { get; set; }
         public int TextIndent { get; set; }
-        public MultiRowTriState WordWrap { get; set; }
 
         public CellStyle()
         {
@@ -46,7 +42,8 @@ namespace GrapeCity.Win.MultiRow
         /// <summary>The style to apply for the given cell: this one, or what a named, conditional or dynamic style stands for.</summary>
         internal virtual CellStyle Resolve(Cell cell)
         {
-            return this;
+            GcMultiRow grid = cell.GcMultiRow;
+            return Resolve(cell.Section != null && cell.Section.Template != null ? cell.Section.Template : grid == null ? null : grid.Template);
         }
 
         /// <summary>Copies every value the given style sets over this one's.</summary>
@@ -88,36 +85,12 @@ namespace GrapeCity.Win.MultiRow
         }
     }
 
-    /// <summary>Stands for the style of that name in the grid's Template.NamedCellStyles, looked up when the cell is drawn.</summary>
-    public partial class NamedCellStyle : CellStyle
+    public partial class NamedCellStyleDictionary
     {
-        public NamedCellStyle()
+        public void Add(string name, CellStyle cellStyle)
         {
+            _styles[name] = cellStyle;
         }
-
-        public NamedCellStyle(string name)
-        {
-            Name = name;
-        }
-
-        public string Name { get; set; }
-
-        internal override CellStyle Resolve(Cell cell)
-        {
-            GcMultiRow grid = cell.GcMultiRow;
-            CellStyle named;
-            if (grid == null || grid.Template == null || Name == null || !grid.Template.NamedCellStyles.TryGetValue(Name, out named) || named == this)
-                return this;
-            var result = new CellStyle();
-            result.MergeFrom(named.Resolve(cell));
-            result.MergeFrom(this);
-            return result;
-        }
-    }
-
-    /// <summary>The named styles of a template.</summary>
-    public partial class NamedCellStyleDictionary : Dictionary<string, CellStyle>
-    {
     }
 
     /// <summary>Applies each item's style whose condition the cell's value meets, over its own values.</summary>
