@@ -110,7 +110,7 @@ namespace GrapeCity.Win.MultiRow
             {
                 // A cell shows its own text (a check box its caption, rich text its plain text) unless CellFormatting changed it.
                 bool editing = cell == _editingCell && _editingControl != null;
-                string text = !applied && !editing && Equals(shown, cell.FormattedValue) ? cell.DisplayText
+                string text = cell.FormattedValueType != typeof(string) || (!applied && !editing && Equals(shown, cell.FormattedValue)) ? cell.DisplayText
                     : Convert.ToString(shown, System.Globalization.CultureInfo.CurrentCulture);
                 if (string.IsNullOrEmpty(text) && style.NullValue != null && (cell.Value == null || cell.Value is DBNull)) text = Convert.ToString(style.NullValue);
                 if (!string.IsNullOrEmpty(text)) DrawCellText(g, cell, r, style, text);
