@@ -829,13 +829,24 @@ End Class
 ''' <summary>The demo page of the Performance folder, its splash form, and the browser itself.</summary>
 Public Class Demo2008PerformanceTests
     <Fact>
-    Public Sub Rows100000_SplashIsCentredThenAHundredThousandRowsBind()
+    Public Sub Rows100000_AHundredThousandRowsBindAndScroll()
+        Using p As New DemoPage("100,000 Rows")
+            Dim grid = p.Grid
+            Assert.Equal(100000, grid.Rows.Where(Function(r) Not r.IsNewRow).Count())
+            Assert.Equal("Text99999", grid(99999, 1).Value)
+            grid.CurrentCellPosition = New CellPosition(99999, 1)
+            Assert.Equal(99999, grid.CurrentCellPosition.RowIndex)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CreatingDataForm_BorderlessSplashCentredOnTheHostAndClosedWhenTheDataIsBuilt()
         Dim splash As Form = Nothing
         Dim splashBounds As Rectangle
         Dim timer As New Timer With {.Interval = 1}
         AddHandler timer.Tick,
             Sub()
-                Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) x.GetType().Name = "CreatingDataForm")
+                Dim f = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(x) TypeOf x Is Demo2008.Demo.Performance.CreatingDataForm)
                 If f IsNot Nothing AndAlso splash Is Nothing Then
                     splash = f
                     splashBounds = f.Bounds
@@ -844,9 +855,6 @@ Public Class Demo2008PerformanceTests
         timer.Start()
         Using p As New DemoPage("100,000 Rows")
             timer.Stop()
-            Dim grid = p.Grid
-            Assert.Equal(100000, grid.Rows.Where(Function(r) Not r.IsNewRow).Count())
-            Assert.Equal("Text99999", grid(99999, 1).Value)
             Assert.NotNull(splash)
             Assert.Equal(FormBorderStyle.None, splash.FormBorderStyle)
             Assert.True(splash.IsDisposed)
@@ -854,8 +862,6 @@ Public Class Demo2008PerformanceTests
             Dim centre = host.PointToScreen(New Point(host.Width \ 2, host.Height \ 2))
             Assert.InRange(splashBounds.X + splashBounds.Width \ 2, centre.X - 2, centre.X + 2)
             Assert.InRange(splashBounds.Y + splashBounds.Height \ 2, centre.Y - 2, centre.Y + 2)
-            grid.CurrentCellPosition = New CellPosition(99999, 1)
-            Assert.Equal(99999, grid.CurrentCellPosition.RowIndex)
         End Using
     End Sub
 
