@@ -696,6 +696,35 @@ namespace GrapeCity.Win.MultiRow
             get { int h = _template == null ? 21 : Math.Max(1, _template.Row.Height); return Math.Max(1, RowsArea.Height / h); }
         }
 
+        // ---- frozen cells ----
+
+        /// <summary>Where a cell of a section drawn at sectionBounds lies, frozen cells held in place.</summary>
+        private Rectangle CellBounds(Cell cell, Rectangle sectionBounds)
+        {
+            return new Rectangle(sectionBounds.X + cell.Location.X + FrozenShift(cell), sectionBounds.Y + cell.Location.Y, cell.Size.Width, cell.Size.Height);
+        }
+
+        /// <summary>
+        /// How far a cell is moved back from where horizontal scrolling puts it: the cells up to FreezeLeftCellName stay at
+        /// the left, those from FreezeRightCellName on at the right edge; 0 for the others.
+        /// </summary>
+        private int FrozenShift(Cell cell)
+        {
+            if (_scrollX == 0 || _template == null) return 0;
+            Cell left = FindTemplateCell(FreezeLeftCellName), right = FindTemplateCell(FreezeRightCellName);
+            if (left != null && cell.Location.X + cell.Size.Width <= left.Location.X + left.Size.Width) return _scrollX;
+            if (right != null && cell.Location.X >= right.Location.X)
+                return _scrollX - Math.Max(0, _template.Row.Width - LogicalClientSize.Width);
+            return 0;
+        }
+
+        private Cell FindTemplateCell(string name)
+        {
+            if (string.IsNullOrEmpty(name)) return null;
+            foreach (Cell c in _template.Row.Cells) if (c.Name == name) return c;
+            return null;
+        }
+
         // ---- split viewports (counted, not drawn separately) ----
 
         /// <summary>Adds a split: a viewport more in that direction. Throws when the grid is too small for it.</summary>

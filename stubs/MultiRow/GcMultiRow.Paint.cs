@@ -33,8 +33,16 @@ namespace GrapeCity.Win.MultiRow
         {
             using (var back = new SolidBrush(section.BackColor.IsEmpty ? SystemColors.Window : section.BackColor))
                 g.FillRectangle(back, bounds);
+            // Frozen cells are drawn last, over the cells that scroll under them.
             foreach (Cell cell in section.Cells)
-                PaintCell(g, cell, new Rectangle(bounds.Location + (Size)cell.Location, cell.Size));
+                if (FrozenShift(cell) == 0) PaintCell(g, cell, CellBounds(cell, bounds));
+            foreach (Cell cell in section.Cells)
+            {
+                if (FrozenShift(cell) == 0) continue;
+                Rectangle r = CellBounds(cell, bounds);
+                using (var back = new SolidBrush(section.BackColor.IsEmpty ? SystemColors.Window : section.BackColor)) g.FillRectangle(back, r);
+                PaintCell(g, cell, r);
+            }
             if (section.Border != null) section.Border.Draw(g, bounds);
         }
 

@@ -217,7 +217,7 @@ namespace GrapeCity.Win.MultiRow
         {
             foreach (var pair in SectionBounds())
                 if (pair.Key == cell.Section)
-                    return new Rectangle(pair.Value.Location + (Size)cell.Location, cell.Size);
+                    return CellBounds(cell, pair.Value);
             return Rectangle.Empty;
         }
 
@@ -227,12 +227,14 @@ namespace GrapeCity.Win.MultiRow
             Rectangle rowsArea = RowsArea;
             foreach (var pair in SectionBounds())
             {
-                if (!pair.Value.Contains(point) || (pair.Key is Row && !rowsArea.Contains(point))) continue;
-                for (int i = pair.Key.Cells.Count - 1; i >= 0; i--)
-                {
-                    Cell cell = pair.Key.Cells[i];
-                    if (new Rectangle(pair.Value.Location + (Size)cell.Location, cell.Size).Contains(point)) return cell;
-                }
+                if (point.Y < pair.Value.Top || point.Y >= pair.Value.Bottom || (pair.Key is Row && !rowsArea.Contains(point))) continue;
+                // Frozen cells lie over the others.
+                for (int pass = 0; pass < 2; pass++)
+                    for (int i = pair.Key.Cells.Count - 1; i >= 0; i--)
+                    {
+                        Cell cell = pair.Key.Cells[i];
+                        if ((FrozenShift(cell) != 0) == (pass == 0) && CellBounds(cell, pair.Value).Contains(point)) return cell;
+                    }
             }
             return null;
         }

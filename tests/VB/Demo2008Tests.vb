@@ -766,9 +766,20 @@ Public Class Demo2008LayoutTests
             Dim grid = p.Grid
             Assert.Equal("Sender", grid.Rows(0).Cells(grid.FreezeLeftCellName).DataField)
             Assert.Equal("Importance", grid.Rows(0).Cells(grid.FreezeRightCellName).DataField)
-            ' The row is wider than the grid, so it scrolls sideways.
-            Assert.True(grid.SectionWidth > grid.ClientSize.Width)
-            Assert.Contains(grid.Controls.OfType(Of HScrollBar)(), Function(b) b.Visible)
+            ' The row is wider than the grid: scrolled sideways, the middle moves and the frozen cells stay put.
+            Dim row = grid.Rows(0)
+            Dim sender = Bounds(grid, Bound(row, "Sender"))
+            Dim subject = Bounds(grid, Bound(row, "Subject"))
+            Dim bar = grid.Controls.OfType(Of HScrollBar)().Single(Function(b) b.Visible)
+            bar.Value = 100
+            Pump(2)
+            Dim importance = Bounds(grid, Bound(row, "Importance"))
+            Assert.InRange(importance.Right, 0, grid.ClientSize.Width)
+            bar.Value = bar.Maximum - bar.LargeChange
+            Pump(2)
+            Assert.Equal(sender, Bounds(grid, Bound(row, "Sender")))
+            Assert.True(Bounds(grid, Bound(row, "Subject")).X < subject.X)
+            Assert.Equal(importance, Bounds(grid, Bound(row, "Importance")))
         End Using
     End Sub
 
