@@ -77,7 +77,6 @@ namespace GrapeCity.Win.MultiRow
             _cell = cell;
             Graphics = graphics;
             CellBounds = bounds;
-            ClipBounds = bounds;
             CellStyle = style;
             Value = value;
             FormattedValue = formattedValue;
@@ -85,7 +84,6 @@ namespace GrapeCity.Win.MultiRow
 
         public Graphics Graphics { get; private set; }
         public Rectangle CellBounds { get; private set; }
-        public Rectangle ClipBounds { get; private set; }
         public CellStyle CellStyle { get; private set; }
         public object Value { get; private set; }
         public object FormattedValue { get; private set; }
@@ -103,10 +101,6 @@ namespace GrapeCity.Win.MultiRow
             _grid.PaintCellBorder(Graphics, _cell, CellBounds, CellStyle);
         }
 
-        public void PaintContent(Rectangle clipBounds)
-        {
-            _grid.PaintCellContent(Graphics, _cell, CellBounds, CellStyle);
-        }
     }
 
     public partial class CellKeyEventArgs : CellEventArgs
@@ -117,7 +111,6 @@ namespace GrapeCity.Win.MultiRow
         }
 
         public Keys KeyData { get; private set; }
-        public Keys KeyCode { get { return KeyData & Keys.KeyCode; } }
     }
 
     /// <summary>A mouse event on a cell; Location is relative to the cell's top-left corner.</summary>
@@ -133,8 +126,6 @@ namespace GrapeCity.Win.MultiRow
         public MouseButtons Button { get; private set; }
         public int Clicks { get; private set; }
         public Point Location { get; private set; }
-        public int X { get { return Location.X; } }
-        public int Y { get { return Location.Y; } }
     }
 
     public partial class CellValueEventArgs : CellEventArgs
@@ -159,22 +150,18 @@ namespace GrapeCity.Win.MultiRow
 
     public partial class SortCompareEventArgs : EventArgs
     {
-        internal SortCompareEventArgs(int cellIndex, string cellName, int rowIndex1, int rowIndex2, object value1, object value2)
+        internal SortCompareEventArgs(int cellIndex, string cellName, int rowIndex1, int rowIndex2)
         {
             CellIndex = cellIndex;
             CellName = cellName;
             RowIndex1 = rowIndex1;
             RowIndex2 = rowIndex2;
-            CellValue1 = value1;
-            CellValue2 = value2;
         }
 
         public int CellIndex { get; private set; }
         public string CellName { get; private set; }
         public int RowIndex1 { get; private set; }
         public int RowIndex2 { get; private set; }
-        public object CellValue1 { get; private set; }
-        public object CellValue2 { get; private set; }
         public int SortResult { get; set; }
         /// <summary>True when the handler has set SortResult.</summary>
         public bool Handled { get; set; }

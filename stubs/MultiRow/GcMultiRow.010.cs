@@ -24,8 +24,6 @@ namespace GrapeCity.Win.MultiRow
         private int _lastFirstRow;
 
         public event EventHandler<CellPaintingEventArgs> CellPainting;
-        public event EventHandler<CellEventArgs> CellDoubleClick;
-        public event EventHandler<CellEventArgs> CellEnter;
         public event EventHandler SelectionChanged;
         public event EventHandler<CellFormattingEventArgs> CellFormatting;
         public event EventHandler<CellParsingEventArgs> CellParsing;
@@ -187,11 +185,6 @@ namespace GrapeCity.Win.MultiRow
             _rows[rowIndex].Cells[cellName].Value = value;
         }
 
-        public object GetValue(int rowIndex, int cellIndex)
-        {
-            return _rows[rowIndex].Cells[cellIndex].Value;
-        }
-
         /// <summary>The cells that are selected, in row order.</summary>
         public IList<Cell> SelectedCells
         {
@@ -243,11 +236,7 @@ namespace GrapeCity.Win.MultiRow
         {
             if (previous != null && _current != null && previous.Section != _current.Section && previous.Section is Row)
                 OnRowLeft((Row)previous.Section);
-            if (_current != null)
-            {
-                _current.OnEnterInternal(new CellEventArgs(_current));
-                if (CellEnter != null) CellEnter(this, new CellEventArgs(_current));
-            }
+            if (_current != null) _current.OnEnterInternal(new CellEventArgs(_current));
             if (SelectionChanged != null) SelectionChanged(this, EventArgs.Empty);
             if (_current != null && EditMode == EditMode.EditOnEnter && CanEditInViewMode) BeginEdit(true);
         }
@@ -539,7 +528,7 @@ namespace GrapeCity.Win.MultiRow
             if (item.Comparer != null) return item.Comparer.Compare(v1, v2);
             if (SortCompare != null)
             {
-                var e = new SortCompareEventArgs(cellIndex, item.CellName, indexOf[a], indexOf[b], v1, v2);
+                var e = new SortCompareEventArgs(cellIndex, item.CellName, indexOf[a], indexOf[b]);
                 SortCompare(this, e);
                 if (e.Handled) return e.SortResult;
             }
@@ -863,7 +852,6 @@ namespace GrapeCity.Win.MultiRow
 
         public int RowIndex { get { return _set ? _rowIndex : -1; } }
         public int CellIndex { get { return _set ? _cellIndex : -1; } }
-        public bool IsEmpty { get { return !_set; } }
 
         public static bool operator ==(CellPosition a, CellPosition b)
         {

@@ -104,13 +104,6 @@ namespace GrapeCity.Win.MultiRow
         }
 
         /// <summary>The cell's own drawing (check box, image, bar...), else its text as formatted; then validation marks and header glyphs.</summary>
-        internal void PaintCellContent(Graphics g, Cell cell, Rectangle r, CellStyle style)
-        {
-            bool applied = false;
-            object shown = cell == _editingCell && _editingControl != null ? "" : FormatForDisplay(cell, style, out applied);
-            PaintCellContent(g, cell, r, style, shown, applied);
-        }
-
         private void PaintCellContent(Graphics g, Cell cell, Rectangle r, CellStyle style, object shown, bool applied)
         {
             cell.PaintContent(g, r);

@@ -264,16 +264,9 @@ namespace GrapeCity.Win.MultiRow
     /// <summary>Underlines the invalid cell.</summary>
     public partial class LineNotify : CellValidateAction
     {
-        public LineNotify()
-        {
-            LineColor = Color.Red;
-        }
-
-        public Color LineColor { get; set; }
-
         protected internal override void Notify(Cell cell, bool invalid)
         {
-            cell.InvalidLineColor = invalid ? LineColor : (Color?)null;
+            cell.InvalidLineColor = invalid ? Color.Red : (Color?)null;
         }
     }
 
@@ -291,12 +284,9 @@ namespace GrapeCity.Win.MultiRow
     /// <summary>Beeps on an invalid value.</summary>
     public partial class SoundNotify : CellValidateAction
     {
-        /// <summary>How many times the grid has beeped, for whoever checks.</summary>
-        internal static int Beeps { get; private set; }
-
         protected internal override void Notify(Cell cell, bool invalid)
         {
-            if (invalid) { Beeps++; SystemSounds.Beep.Play(); }
+            if (invalid) SystemSounds.Beep.Play();
         }
     }
 
@@ -328,12 +318,8 @@ namespace GrapeCity.Win.MultiRow
     {
         private ToolTip _validationTip;
 
-        /// <summary>The text of the validation tip shown now, or null.</summary>
-        internal string ValidationTipText { get; private set; }
-
         internal void ShowValidationTip(Cell cell, string text)
         {
-            ValidationTipText = text;
             if (_validationTip == null) _validationTip = new ToolTip();
             if (text == null) { _validationTip.Hide(this); return; }
             Rectangle r = GetCellDisplayRectangle(cell);

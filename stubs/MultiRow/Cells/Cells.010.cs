@@ -20,7 +20,6 @@ namespace GrapeCity.Win.MultiRow
         public decimal Minimum { get; set; }
         public decimal Maximum { get; set; }
         public int DecimalPlaces { get; set; }
-        public bool ThousandsSeparator { get; set; }
         /// <summary>Stored only.</summary>
         public CellButtonVisibility ShowSpinButton { get; set; }
 
@@ -37,7 +36,7 @@ namespace GrapeCity.Win.MultiRow
             if (value == null || value is DBNull || !string.IsNullOrEmpty(Style.Format)) return base.GetFormattedValue(value);
             decimal? number = CalculationBase.ToNumber(value);
             if (number == null) return base.GetFormattedValue(value);
-            return number.Value.ToString((ThousandsSeparator ? "N" : "F") + DecimalPlaces.ToString(CultureInfo.InvariantCulture), CultureInfo.CurrentCulture);
+            return number.Value.ToString("F" + DecimalPlaces.ToString(CultureInfo.InvariantCulture), CultureInfo.CurrentCulture);
         }
 
         protected internal override object ParseFormattedValue(object formattedValue)
@@ -116,7 +115,6 @@ namespace GrapeCity.Win.MultiRow
     {
         public object TrueValue { get; set; }
         public object FalseValue { get; set; }
-        public object IndeterminateValue { get; set; }
         public bool ThreeState { get; set; }
 
         public override Type FormattedValueType { get { return ThreeState ? typeof(CheckState) : typeof(bool); } }
@@ -152,7 +150,7 @@ namespace GrapeCity.Win.MultiRow
             if (ThreeState && TrueValue == null && FalseValue == null) return next;
             if (next == CheckState.Checked) return TrueValue ?? (object)true;
             if (next == CheckState.Unchecked) return FalseValue ?? (object)false;
-            return IndeterminateValue;
+            return null;
         }
     }
 

@@ -37,7 +37,6 @@ namespace GrapeCity.Win.MultiRow
         public int BorderSize { get; set; }
         public Color MouseDownBackColor { get; set; }
         public Color MouseOverBackColor { get; set; }
-        public Color CheckedBackColor { get; set; }
 
         internal object Clone()
         {

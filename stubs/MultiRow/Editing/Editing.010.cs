@@ -29,7 +29,6 @@ namespace GrapeCity.Win.MultiRow
     /// <summary>Something a shortcut key does to a grid.</summary>
     public partial interface IAction
     {
-        bool CanExecute(GcMultiRow target);
         void Execute(GcMultiRow target);
         string DisplayName { get; }
     }
@@ -46,14 +45,9 @@ namespace GrapeCity.Win.MultiRow
 
         public string DisplayName { get; private set; }
 
-        public bool CanExecute(GcMultiRow target)
-        {
-            return target != null;
-        }
-
         public void Execute(GcMultiRow target)
         {
-            if (CanExecute(target)) _execute(target);
+            if (target != null) _execute(target);
         }
 
         public override string ToString()
