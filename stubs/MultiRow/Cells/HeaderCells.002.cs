@@ -1,27 +1,17 @@
-// Stand-in for an outside library (GrapeCity.Win.MultiRow grid) that can't be had: header cell looks (part 002).
+// Stand-in for an outside library (GrapeCity.Win.MultiRow grid) that can't be had: header cell looks (part 002); HeaderCell.Office2007Style holds them.
 namespace GrapeCity.Win.MultiRow
 {
+    /// <summary>Office2007Silver is also written Silver.</summary>
     public enum Office2007Style
     {
         None = 0,
         Medium = 1,
+        Office2007Blue = 2,
+        Office2007Silver = 3,
+        Silver = 3,
+        Office2007Black = 4,
     }
 
-    public partial class ColumnHeaderCell
-    {
-        /// <summary>Stored only.</summary>
-        public Office2007Style Office2007Style { get; set; }
-    }
 
-    public partial class CornerHeaderCell
-    {
-        /// <summary>Stored only.</summary>
-        public Office2007Style Office2007Style { get; set; }
-    }
 
-    public partial class RowHeaderCell
-    {
-        /// <summary>Stored only.</summary>
-        public Office2007Style Office2007Style { get; set; }
-    }
 }

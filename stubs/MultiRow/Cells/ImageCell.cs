@@ -11,7 +11,7 @@ namespace GrapeCity.Win.MultiRow
 
         internal override void PaintContent(Graphics g, Rectangle bounds)
         {
-            var image = Value as Image;
+            Image image = Image; // an Image value, or image bytes
             if (image == null) return;
             Rectangle room = Rectangle.Inflate(bounds, -2, -2);
             float scale = Math.Min(1f, Math.Min((float)room.Width / image.Width, (float)room.Height / image.Height));
