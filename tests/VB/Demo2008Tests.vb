@@ -316,7 +316,7 @@ Public Class Demo2008BehaviorTests
 
     <Fact>
     Public Sub EditingState_EditingStartsAsTheModeSays()
-        Using p As New DemoPage("Alway in Editing State")
+        Using p As New DemoPage("Always in Editing State")
             Dim grid = p.Grid
             Click(grid, Bound(grid.Rows(0), "Display"))
             Assert.True(grid.IsCurrentCellInEditMode)

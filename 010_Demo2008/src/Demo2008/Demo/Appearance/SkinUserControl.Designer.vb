@@ -104,7 +104,7 @@ Partial Class SkinUserControl
         Me.purpleRadioButton.Name = "purpleRadioButton"
         Me.purpleRadioButton.Size = New System.Drawing.Size(38, 22)
         Me.purpleRadioButton.TabIndex = 4
-        Me.purpleRadioButton.Text = "Puple"
+        Me.purpleRadioButton.Text = "Purple"
         Me.purpleRadioButton.UseVisualStyleBackColor = False
         '
         'gcMultiRow1

@@ -145,7 +145,7 @@ Namespace Demo2008.Demo.Behavior
 			Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
 			Me.Description = "Shows different ways to enter editing status."
 			Me.Name = "EditingStateUserControl"
-			Me.Title = "Alway in Editing State"
+			Me.Title = "Always in Editing State"
 			Me.panelMain.ResumeLayout(False)
 			Me.groupBox1.ResumeLayout(False)
 			Me.groupBox1.PerformLayout()

@@ -177,7 +177,7 @@ Partial Public NotInheritable Class ValidationTemplate
         linenotify9.DoActionReason = CType(33, GrapeCity.Win.MultiRow.ValidateReasons)
         surrogateCharValidator1.Actions.Add(linenotify9)
         Me._surrogateChar.Validators.Add(surrogateCharValidator1)
-        Me._surrogateChar.Value = "Input a surrogote char"
+        Me._surrogateChar.Value = "Input a surrogate char"
         Me._regularExpression.Location = New System.Drawing.Point(123, 252)
         Me._regularExpression.Name = "_regularExpression"
         Me._regularExpression.Size = New System.Drawing.Size(286, 28)

@@ -89,7 +89,7 @@ Partial Class ValidationUserControl
         Me.cancelRow.Name = "cancelRow"
         Me.cancelRow.Size = New System.Drawing.Size(123, 22)
         Me.cancelRow.TabIndex = 7
-        Me.cancelRow.Text = "RetoreValue"
+        Me.cancelRow.Text = "RestoreValue"
         Me.cancelRow.UseVisualStyleBackColor = True
         '
         'cancelEdit

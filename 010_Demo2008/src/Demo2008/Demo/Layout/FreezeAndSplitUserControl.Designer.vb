@@ -134,7 +134,7 @@ Partial Class FreezeAndSplitUserControl
         'FreezeAndSplitUserControl
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.Description = "Click button to add or remove split line, or change freeeze line's position to cu" & _
+        Me.Description = "Click button to add or remove split line, or change freeze line's position to cu" & _
             "rrent cell."
         Me.Name = "FreezeAndSplitUserControl"
         Me.Title = "Freeze and Split"

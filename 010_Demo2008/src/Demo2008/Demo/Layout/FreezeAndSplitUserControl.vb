@@ -3,7 +3,7 @@ Imports GrapeCity.Win.MultiRow
 Namespace Demo2008.Demo.Layout
 #If Not Samples_For_User Then
 ''' <summary>
-''' Click button to add or remove split line, or change freeeze line's position to current cell.
+''' Click button to add or remove split line, or change freeze line's position to current cell.
 ''' </summary>
 #End If
 Public Class FreezeAndSplitUserControl
