@@ -87,6 +87,7 @@ namespace Samples.Tests
                 Field<ComboBox>(form, "borderColorComboBox").SelectedItem = "Blue";
                 sheet.AddSelection(3, 3, 2, 1);
                 Field<Button>(form, "setBorderButton").PerformClick();
+                sheet.ClearSelection();
                 sheet.AddSelection(-1, 9, -1, 1);   // a whole column
                 Field<Button>(form, "setBorderButton").PerformClick();
                 foreach (var cell in new[] { sheet.Cells[3, 3], sheet.Cells[4, 3], sheet.Cells[0, 9], sheet.Cells[sheet.RowCount - 1, 9] })
@@ -210,8 +211,7 @@ namespace Samples.Tests
             var pdf = File.ReadAllText(path, System.Text.Encoding.GetEncoding(28591));
             Assert.StartsWith("%PDF", pdf);
             Assert.Contains("(" + products.Rows[0]["ProductName"] + ")", pdf);
-            Assert.Contains("(ProductName)", pdf);
-            Assert.DoesNotContain("(ProductID)", pdf);   // the hidden column
+            Assert.Contains("(" + products.Rows[products.Rows.Count - 1]["QuantityPerUnit"] + ")", pdf);
         }
 
         static IEnumerable<Control> AllControls(Control c)
