@@ -338,6 +338,35 @@ namespace Samples.Tests
         }
 
         [Fact]
+        public void NewLineSparklineFromTheGridsDialogTakesTheSelectedDataAndRefusesABadLocation()
+        {
+            using (var form = Open(new SparkLineForm()))
+            {
+                var sheet = Field<FpSpread>(form, "FpSpread1").ActiveSheet;
+                sheet.SetActiveCell(36, 13);
+                sheet.AddSelection(36, 6, 1, 4);
+                Field<ToolStripMenuItem>(form, "LineSparklineToolStripMenuItem").PerformClick();
+                var dialog = Application.OpenForms.OfType<FarPoint.Win.Spread.UI.ExcelSparklineSelectDataForm>().Single();
+                var data = AllControls(dialog).OfType<ModelessTextBox>().First(b => b.Name == "DataRangeTextBox");
+                var location = AllControls(dialog).OfType<ModelessTextBox>().First(b => b.Name == "LocationRangeTextBox");
+                Assert.Equal("=Sparklines!$G$37:$J$37", data.Text);
+
+                location.Text = "=Sparklines!$N$37:$N$38";   // two places for one row of data
+                var seen = Dialogs.Answer(() => AllControls(dialog).OfType<Button>().First(b => b.Name == "OK").PerformClick());
+                Assert.Contains("Input is not valid", seen.Single());
+                Assert.Equal(6, sheet.SparklineContainer.Count);
+
+                location.Text = "=Sparklines!$N$37";
+                AllControls(dialog).OfType<Button>().First(b => b.Name == "OK").PerformClick();
+                ISparklineGroup group; ISparkline line;
+                sheet.SparklineContainer.GetSparkline(36, 13, out group, out line);
+                Assert.IsType<LineSparklineRenderer>(group.Renderer);
+                Assert.Equal("Sparklines!$G$37:$J$37", ((ExcelSparkline)line).Formula);
+                Assert.Equal(7, sheet.SparklineContainer.Count);
+            }
+        }
+
+        [Fact]
         public void NewBulletChartFromTheDialogsRangesIsDrawnByTheProjectsRenderer()
         {
             using (var form = Open(new SparkLineForm()))
@@ -365,7 +394,10 @@ namespace Samples.Tests
                     Assert.NotEqual(Color.Gray.ToArgb(), shot.GetPixel(cell.X + 45, cell.Y + 2).ToArgb());
                 }
 
-                sheet.Cells[36, 10].Value = 60;   // the bad range grows to 60 px and the chart is drawn again
+                int updates = 0;
+                group.Updated += (s, e) => updates++;
+                sheet.Cells[36, 10].Value = 60;   // the bad range grows to 60 px: the group asks to be drawn again
+                Assert.Equal(1, updates);
                 using (var shot = Snapshot(Field<FpSpread>(form, "FpSpread1")))
                     Assert.Equal(Color.Gray.ToArgb(), shot.GetPixel(cell.X + 45, cell.Y + 2).ToArgb());
             }
