@@ -338,6 +338,49 @@ namespace Samples.Tests
         }
 
         [Fact]
+        public void CustomVerticalAxisMinimumIsTypedInItsDialog()
+        {
+            using (var form = Open(new SparkLineForm()))
+            {
+                var sheet = Field<FpSpread>(form, "FpSpread1").ActiveSheet;
+                sheet.SetActiveCell(4, 10);
+                OpenMenu(form);
+                string shown = null;
+                var seen = Dialogs.Answer(() => Field<ToolStripMenuItem>(form, "MinimumCustomToolStripMenuItem").PerformClick(), dialog =>
+                {
+                    var box = Field<TextBox>(dialog, "textBox1");
+                    shown = box.Text;
+                    box.Text = "-5";
+                    dialog.AcceptButton.PerformClick();
+                    return true;
+                });
+                Assert.Contains("Specify Custom Axis Minimum", seen.Single());
+                Assert.Equal("0", shown);
+                ISparklineGroup group; ISparkline line;
+                sheet.SparklineContainer.GetSparkline(4, 10, out group, out line);
+                var setting = (ExcelSparklineSetting)group.Setting;
+                Assert.Equal(-5.0, setting.ManualMin);
+                Assert.Equal(SparklineAxisMinMax.Custom, setting.MinAxisType);
+            }
+        }
+
+        [Fact]
+        public void SwitchRowColumnMakesEachSparklineOfTheGroupReadAColumn()
+        {
+            using (var form = Open(new SparkLineForm()))
+            {
+                var sheet = Field<FpSpread>(form, "FpSpread1").ActiveSheet;
+                sheet.SetActiveCell(26, 10);
+                OpenMenu(form);
+                Field<ToolStripMenuItem>(form, "SwitchRowColumnToolStripMenuItem").PerformClick();
+                ISparklineGroup group; ISparkline line;
+                sheet.SparklineContainer.GetSparkline(26, 10, out group, out line);
+                Assert.Equal("Sparklines!$G$27:$G$30", ((ExcelSparkline)group[0]).Formula);
+                Assert.Equal("Sparklines!$J$27:$J$30", ((ExcelSparkline)group[3]).Formula);
+            }
+        }
+
+        [Fact]
         public void NewLineSparklineFromTheGridsDialogTakesTheSelectedDataAndRefusesABadLocation()
         {
             using (var form = Open(new SparkLineForm()))
