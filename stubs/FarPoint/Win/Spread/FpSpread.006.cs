@@ -359,6 +359,12 @@ namespace FarPoint.Win.Spread
 
         void PaintColumn(Graphics g, SheetView s, int column, int x, int width, int top, int bottom)
         {
+            for (int hr = 0, hy = 0; hr < s.ColumnHeader.RowCount && s.ColumnHeader.Visible; hr++)
+            {
+                int hh = (int)s.RowHeight(SheetView.Area.ColumnHeader, hr);
+                PaintHeaderCell(g, s, new Rectangle(x, hy, width, hh), s.HeaderText(hr, column), s.HeaderInfo(hr, column, false), Font);
+                hy += hh;
+            }
             int y = top;
             for (int r = topRow; r < s.RowCount && y < bottom; r++)
             {
