@@ -57,16 +57,21 @@ namespace Samples.Tests
         [Fact]
         public void LauncherOpensEachDemo()
         {
+            var before = Application.OpenForms.Cast<Form>().ToList();
             var launcher = Open(new SpreadWinDemo.Launcher());
+            before.Add(launcher);
+            var opened = new List<Form>();
             try
             {
                 foreach (Button b in launcher.Controls) b.PerformClick();
-                var open = Application.OpenForms.Cast<Form>().Where(f => f != launcher).Select(f => f.GetType().Name).OrderBy(n => n).ToArray();
-                Assert.Equal(new[] { "Borders", "ConditionalFormat", "Filtering", "Formulas", "FreezingRowsColumns", "PDFExport", "SparkLineForm" }, open);
+                opened = Application.OpenForms.Cast<Form>().Except(before).ToList();
+                Assert.Equal(new[] { "Borders", "ConditionalFormat", "Filtering", "Formulas", "FreezingRowsColumns", "PDFExport", "SparkLineForm" },
+                    opened.Select(f => f.GetType().Name).OrderBy(n => n).ToArray());
             }
             finally
             {
-                foreach (var f in Application.OpenForms.Cast<Form>().ToArray()) f.Close();
+                foreach (var f in opened) f.Close();
+                launcher.Close();
             }
         }
 
