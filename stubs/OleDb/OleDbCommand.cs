@@ -60,7 +60,7 @@ namespace System.Data.OleDb
             if (Connection == null || Connection.Sqlite == null) throw new InvalidOperationException("The connection is not open.");
             var cmd = Connection.Sqlite.CreateCommand();
             List<string> columns;
-            cmd.CommandText = AccessSql.Translate(CommandText, out columns);
+            cmd.CommandText = AccessSql.DateLike(AccessSql.Translate(CommandText, out columns), Connection.ColumnTypes);
             for (int i = 0; i < Parameters.Count; i++)
             {
                 string column = i < columns.Count ? columns[i] : null, type = null;
@@ -134,6 +134,17 @@ namespace System.Data.OleDb
             return text;
         }
 
+        /// <summary>LIKE on a date column compares the date's text, as Jet gives it (see JetDateText).</summary>
+        public static string DateLike(string sql, Dictionary<string, string> columnTypes)
+        {
+            return Regex.Replace(sql, @"([\w\]]+)(\s+like\s)", m =>
+            {
+                string type;
+                return columnTypes.TryGetValue(m.Groups[1].Value.Trim('[', ']'), out type) && (type.Contains("DATE") || type.Contains("TIME"))
+                    ? "jetdatetext(" + m.Groups[1].Value + ")" + m.Groups[2].Value : m.Value;
+            }, RegexOptions.IgnoreCase);
+        }
+
         /// <summary>
         /// A parameter value as Jet stores it in a column of the given declared type: dates in one sortable text form
         /// (text bound to a date column is read as a date first), currency to four decimals.
@@ -148,6 +159,19 @@ namespace System.Data.OleDb
             if ((columnType == "CURRENCY" || columnType == "MONEY") && (value is double || value is decimal || value is float))
                 return Math.Round(Convert.ToDecimal(value), 4, MidpointRounding.AwayFromZero);
             return value ?? DBNull.Value;
+        }
+    }
+
+    /// <summary>A date's text as Jet gives it in the current culture: the short date, and the time unless it is midnight.</summary>
+    [SqliteFunction(Name = "jetdatetext", Arguments = 1, FuncType = FunctionType.Scalar)]
+    internal class JetDateText : SqliteFunction
+    {
+        public override object Invoke(object[] args)
+        {
+            DateTime d;
+            if (!DateTime.TryParseExact(Convert.ToString(args[0], CultureInfo.InvariantCulture), AccessSql.DateFormat, CultureInfo.InvariantCulture, DateTimeStyles.None, out d))
+                return args[0];
+            return d.ToString(d.TimeOfDay == TimeSpan.Zero ? "d" : "G", CultureInfo.CurrentCulture);
         }
     }
 }

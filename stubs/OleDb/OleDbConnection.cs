@@ -18,6 +18,8 @@ namespace System.Data.OleDb
         readonly string dataSource;
         SqliteConnection sqlite;
 
+        static OleDbConnection() { SqliteFunction.RegisterFunction(typeof(JetDateText)); }
+
         public OleDbConnection(string connectionString)
         {
             ConnectionString = connectionString;

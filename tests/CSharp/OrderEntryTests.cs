@@ -97,7 +97,7 @@ namespace Samples.Tests
         }
 
         /// <summary>Picks a customer in Enter Order and enters two lines, Ground shipping, 8.5% tax, a salesperson and the payment.</summary>
-        void EnterOrder(string paidBy = "Cash")
+        void EnterOrder(string paidBy = "Cash", string salesPerson = "Janet Leverling")
         {
             var found = Search("mnuEnterOrder", 0, 1, "Around");
             Grid.DoubleClick(found, 0, 2);
@@ -111,14 +111,16 @@ namespace Samples.Tests
             var payment = Spread("ssPayment");
             Grid.Pick(payment, 0, 1, "Ground");
             Grid.Type(Spread("ssTotal"), 1, 1, "8.5");
-            Grid.Pick(payment, 1, 1, "Janet Leverling");
+            Grid.Pick(payment, 1, 1, salesPerson);
             Grid.Pick(payment, 2, 1, paidBy);
         }
 
         [Fact]
         public void EnterOrderSavesItAndOpensItsInvoice()
         {
-            EnterOrder();
+            Query("Insert Into Employees (EmployeeID, FirstName, LastName) VALUES (4, 'Dennis', 'O''Neil')");
+            EnterOrder(salesPerson: "Dennis O'Neil");
+            Assert.Equal(new[] { "Ground", "2-Day", "Overnight" }, ((FarPoint.Win.Spread.CellType.ComboBoxCellType)Spread("ssPayment").Sheets[0].Cells[0, 1].CellType).Items);
             var products = Spread("ssProducts").Sheets[0];
             Assert.Equal("Cabernet Sauvignon 2001", products.GetValue(0, 2));
             Assert.Equal(32.40, (double)products.GetValue(0, 5), 6);
@@ -142,7 +144,7 @@ namespace Samples.Tests
             Assert.Equal(3, order["CustomerID"]);
             Assert.Equal("Around the Horn", order["BillCompany"]);
             Assert.Equal("Ground", order["ShipMethod"]);
-            Assert.Equal("Janet Leverling", order["SalesPerson"]);
+            Assert.Equal("Dennis O'Neil", order["SalesPerson"]);
             Assert.Equal("Cash", order["PaymentMethod"]);
             Assert.Equal(DateTime.Today, order["OrderDate"]);
             Assert.Equal(41.90m, order["OrderSubTotal"]);
@@ -165,7 +167,8 @@ namespace Samples.Tests
             Assert.Equal(3.5615m, invoice.GetValue(51, 6));
             Assert.Equal(61.46m, invoice.GetValue(53, 6));
             Assert.Equal(0m, invoice.GetValue(55, 6));
-            Assert.Equal("Janet Leverling", invoice.GetValue(53, 1));
+            Assert.Equal("Dennis O'Neil", invoice.GetValue(53, 1));
+            Assert.Equal(DateTime.Today.ToShortDateString(), invoice.GetValue(1, 6));
             Assert.Equal("Cabernet Sauvignon 2001", invoice.GetValue(21, 2));
             Assert.Equal(32.40m, invoice.GetValue(21, 6));
         }
@@ -204,6 +207,29 @@ namespace Samples.Tests
         }
 
         [Fact]
+        public void SaveListsTheMissingPaymentDetails()
+        {
+            EnterOrder("Visa");
+            var seen = Dialogs.Answer(() => Click("btnSavePrint"));
+            Assert.Contains("You did not enter the Card Expiration Date", Assert.Single(seen));
+            Assert.Contains("You did not enter the Cardholder name", seen[0]);
+
+            Grid.Pick(Spread("ssPayment"), 2, 1, "Check");
+            seen = Dialogs.Answer(() => Click("btnSavePrint"));
+            Assert.Contains("You did not enter a Payment Number", Assert.Single(seen));
+            Assert.Equal(3, Query("Select * from Orders").Rows.Count);
+        }
+
+        [Fact]
+        public void LinesChangedAfterPayingLeaveNoBalance()
+        {
+            EnterOrder();
+            Grid.Type(Spread("ssProducts"), 0, 3, "0");             // 45.50 + 3.8675 + 16
+            var totals = Spread("ssTotal").Sheets[0];
+            Assert.Equal(new[] { 65.37, 65.37, 0 }, new[] { 3, 4, 5 }.Select(r => Math.Round(Convert.ToDouble(totals.GetValue(r, 2)), 6)).ToArray());
+        }
+
+        [Fact]
         public void CancelAnOrderBeingEnteredStoresNothing()
         {
             EnterOrder();
@@ -218,7 +244,8 @@ namespace Samples.Tests
         [Fact]
         public void FindAndViewAnOrderShowsWhatIsStored()
         {
-            var found = Search("mnuFindOrder", 0, 1, "Around");
+            FpSpread found = null;
+            Assert.Empty(Dialogs.Answer(() => found = Search("mnuFindOrder", 3, 1, "01/13/2006")));
             Assert.Equal(new[] { "3" }, Column(found, 0));
             Grid.DoubleClick(found, 0, 0);
 
@@ -251,6 +278,7 @@ namespace Samples.Tests
             Grid.Type(Spread("ssProducts"), 0, 0, "5");            // Merlot 2 -> 5 cases
             Assert.Equal(20.0, Spread("ssTotal").Sheets[0].GetValue(2, 2));   // the freight follows: Ground, 6 cases
             Grid.Pick(Spread("ssPayment"), 0, 1, "2-Day");          // 6 cases: 15 + 5 x 5
+            Grid.Pick(Spread("ssPayment"), 2, 1, "Check");          // the payment number is left empty
             var seen = Dialogs.Answer(() => Click("btnSavePrint"));
 
             Assert.StartsWith("invoice: Print Invoice #1", Assert.Single(seen));
@@ -260,9 +288,10 @@ namespace Samples.Tests
             Assert.Equal(7.1825m, order["OrderTax"]);                // the rate stays 8.5%
             Assert.Equal(40m, order["Freight"]);
             Assert.Equal(131.68m, order["OrderTotal"]);
-            Assert.Equal(131.68m, order["AmtPaid"]);                // Cash pays the total
+            Assert.Equal(131.68m, order["AmtPaid"]);                // a check pays the total
             Assert.Equal(0m, order["BalanceDue"]);
-            Assert.Equal("Cash", order["PaymentMethod"]);
+            Assert.Equal("Check", order["PaymentMethod"]);
+            Assert.Equal("", order["PaymentNumber"]);
             var lines = Query("Select * from OrderDetails where OrderNum = 1 order by ProductID desc");
             Assert.Equal(2, lines.Rows.Count);
             Assert.Equal(5, lines.Rows[0]["Quantity"]);
@@ -321,6 +350,12 @@ namespace Samples.Tests
             Assert.Equal(new object[] { "Chop-suey Chinese", "Yang Wang", "Owner", "Hauptstr. 29", "Hof", "Bern", "BE", "3012", "Switzerland", "0452-076545", "0452-076546", "yang@chopsuey.example" },
                 Enumerable.Range(2, 12).Select(c => row[c]).ToArray());
             Assert.Equal(0.05, (double)row["discount"], 6);
+
+            Grid.Type(Spread("ssCust"), 3, 1, "Manager");             // a second save updates the row it added
+            seen = Dialogs.Answer(() => Click("btnSave"));
+            Assert.Contains("The Customer has been updated.", Assert.Single(seen));
+            Assert.Equal(7, Query("Select * from Customers").Rows.Count);
+            Assert.Equal("Manager", Query("Select * from Customers where ID = 7").Rows[0]["ContactTitle"]);
         }
 
         [Fact]
@@ -376,6 +411,10 @@ namespace Samples.Tests
             Assert.Equal(128.0, (double)sheet.GetValue(2, 2), 6);
             Assert.Equal(292.29, (double)sheet.GetValue(2, 4), 6);
             Assert.Equal(System.Drawing.Color.LightGray, sheet.Rows[2].BackColor);
+
+            sheet = RunReport("Daily Sales", "01/13/2006").Sheets[0];   // no end date: up to now
+            Assert.Equal(2, sheet.RowCount);
+            Assert.Equal(new DateTime(2006, 1, 13), sheet.GetValue(0, 0));
         }
         [Fact]
         public void ExcelArchiveOpensTheChosenWorkbook()

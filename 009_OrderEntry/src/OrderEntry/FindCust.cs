@@ -416,7 +416,9 @@ namespace OrderEntry
             string strOut = null;
             //added 1-12-06 ADDED .tostring() !!! long integers != int
             System.Object o = ssSearch.Sheets[0].GetValue(row, col);
-            strText = o == null ? null : o.ToString();
+            // A date is matched by its day: the database compares a date as its text, which leaves
+            // out a midnight time.
+            strText = o == null ? null : o is DateTime ? ((DateTime) o).ToShortDateString() : o.ToString();
             if (strText != null) {
                 if (searchtype == 0) {
                     strOut = FieldName + " like '" + strText.Replace("'", "''") + "%' and ";

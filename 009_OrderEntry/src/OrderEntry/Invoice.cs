@@ -189,9 +189,9 @@ namespace OrderEntry
 			// they're handled outside the "for" loop, which handles the
 			// item details.
 			ssInvoice.Sheets[0].SetValue(0, 6, dt.Rows[row]["Orderid"]);
-			// Removes the text "12:00:00" from the date's string form so a midnight time is not
-			// shown; other times stay.
-			ssInvoice.Sheets[0].SetValue(1, 6, dt.Rows[row]["OrderDate"].ToString().Replace("12:00:00", ""));
+			// A midnight time is not shown; other times stay.
+			DateTime orderdate = Convert.ToDateTime(dt.Rows[row]["OrderDate"]);
+			ssInvoice.Sheets[0].SetValue(1, 6, orderdate.TimeOfDay == TimeSpan.Zero ? orderdate.ToShortDateString() : orderdate.ToString());
 			ssInvoice.Sheets[0].SetValue(2, 6, dt.Rows[row]["CustomerID"]);
 			ssInvoice.Sheets[0].SetValue(7, 3, dt.Rows[row]["PaymentNumber"]);
 

@@ -342,7 +342,8 @@ namespace OrderEntry
         }
 
         /// <summary>
-        /// Adds a new record with the same field order as the update, minus the id.
+        /// Adds a new record with the same field order as the update, minus the id; the new id is
+        /// kept, so a later save updates that record.
         /// </summary>
         public void SaveNewCustomer()
         {
@@ -361,7 +362,7 @@ namespace OrderEntry
 
                     // Phone is read with as string, so an empty phone cell passes null instead of
                     // throwing, unlike the other text fields.
-                    objCustomers.AddCustomer(ssCust.Sheets[0].GetValue(1, 1).ToString(), ssCust.Sheets[0].GetValue(2, 1).ToString(),
+                    custid = objCustomers.AddCustomer(ssCust.Sheets[0].GetValue(1, 1).ToString(), ssCust.Sheets[0].GetValue(2, 1).ToString(),
                                             ssCust.Sheets[0].GetValue(3, 1).ToString(), ssCust.Sheets[0].GetValue(1, 3).ToString(),
                                             ssCust.Sheets[0].GetValue(2, 3).ToString(), ssCust.Sheets[0].GetValue(3, 3).ToString(),
                                             ssCust.Sheets[0].GetValue(4, 3).ToString(), ssCust.Sheets[0].GetValue(5, 3).ToString(),

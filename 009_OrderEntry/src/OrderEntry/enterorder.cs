@@ -790,8 +790,8 @@ namespace OrderEntry
 			ComboBoxCellType ComboBox1 = new ComboBoxCellType();
 			
 			//Populate the combo box from a string array
-			string[] items = new string[4];
-			string[] itemsdata = new string[4];
+			string[] items = new string[3];
+			string[] itemsdata = new string[3];
 			
 			// Each shipping name is paired with an item data code, but the handlers and the save
 			// methods use the displayed text, which CalculateShippingCosts compares against these
@@ -1372,8 +1372,8 @@ namespace OrderEntry
 		}
 		
 		/// <summary>
-		/// When the tax rate or freight changes outside of loading, Amount Paid is recomputed from
-		/// the current payment method so the total and balance stay in step.
+		/// When the subtotal, tax rate or freight changes outside of loading, Amount Paid is
+		/// recomputed from the current payment method so the total and balance stay in step.
 		/// </summary>
 		private void ssTotal_Sheet1_CellChanged(System.Object sender, FarPoint.Win.Spread.SheetViewEventArgs e)
 		{
@@ -1382,8 +1382,8 @@ namespace OrderEntry
             if (!(loadingform))
             {
                 // The & operator binds tighter than |, so this reads (rate cell) or (freight
-                // cell).
-                if (e.Column == 1 & e.Row == 1 | e.Column == 2 & e.Row == 2)
+                // cell) or (subtotal cell).
+                if (e.Column == 1 & e.Row == 1 | e.Column == 2 & e.Row == 2 | e.Column == 2 & e.Row == 0)
                 {
                     GetPayment((ssPayment.Sheets[0].GetValue(2, 1) == null ? null : ((object) ssPayment.Sheets[0].GetValue(2, 1)).ToString()));
                 }
@@ -1494,7 +1494,7 @@ namespace OrderEntry
 			// a single space.
 			if (pmtrows == 4) 
 			{
-				pmtNum = ((object) ssPayment.Sheets[0].GetValue(3, 1)).ToString();
+				pmtNum = ssPayment.Sheets[0].GetValue(3, 1) as string;
 				if ((pmtNum == null)) 
 				{
 					errmsg += "- You did not enter a Payment Number" + (char) 13;
@@ -1502,9 +1502,9 @@ namespace OrderEntry
 			} 
 			else if (pmtrows == 6) 
 			{
-				pmtNum = ((object) ssPayment.Sheets[0].GetValue(3, 1)).ToString();
-				cardExp = ((object) ssPayment.Sheets[0].GetValue(4, 1)).ToString();
-				cardName = ((object) ssPayment.Sheets[0].GetValue(5, 1)).ToString();
+				pmtNum = Convert.ToString(ssPayment.Sheets[0].GetValue(3, 1));
+				cardExp = ssPayment.Sheets[0].GetValue(4, 1) as string;
+				cardName = ssPayment.Sheets[0].GetValue(5, 1) as string;
 				if ((cardExp == null)) 
 				{
 					errmsg += "- You did not enter the Card Expiration Date" + (char) 13;
@@ -1697,13 +1697,13 @@ namespace OrderEntry
 			// read; the rest stay a single space.
 			if (pmtrows == 4) 
 			{
-				pmtNum = ((object) ssPayment.Sheets[0].GetValue(3, 1)).ToString();
+				pmtNum = ssPayment.Sheets[0].GetValue(3, 1) as string;
 			} 
 			else if (pmtrows == 6) 
 			{
-				pmtNum = ((object) ssPayment.Sheets[0].GetValue(3, 1)).ToString();
-				cardExp = ((object) ssPayment.Sheets[0].GetValue(4, 1)).ToString();
-				cardName = ((object) ssPayment.Sheets[0].GetValue(5, 1)).ToString();
+				pmtNum = ssPayment.Sheets[0].GetValue(3, 1) as string;
+				cardExp = ssPayment.Sheets[0].GetValue(4, 1) as string;
+				cardName = ssPayment.Sheets[0].GetValue(5, 1) as string;
 			}
 
 			decimal freight = Convert.ToDecimal((object) ssTotal.Sheets[0].GetValue(2, 2));
@@ -1788,8 +1788,8 @@ namespace OrderEntry
 		}
 		
 		/// <summary>
-		/// Returns a single space for null or empty input and doubles every apostrophe, so "it's"
-		/// becomes "it''s".
+		/// Returns a single space for null or empty input, else the text as it is: it goes to the
+		/// database as a parameter, so "it's" stays "it's".
 		/// </summary>
 		public string correctstring(string str)
 		{
@@ -1805,7 +1805,7 @@ namespace OrderEntry
 				str = " ";
 			}
             
-			sqlstr = str.Replace("'", "''");
+			sqlstr = str;
 			return sqlstr;
 		}
 		

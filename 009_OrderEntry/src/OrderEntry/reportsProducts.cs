@@ -555,11 +555,11 @@ namespace OrderEntry
 
 			try
 			{
-					// A date cell that was never filled returns null, and ToString then throws.
-					// The catch falls back to the range from 01/01/1980 to now, which also applies
-					// to Product Sales, whose date rows are hidden.
-					begindate = ssReport.Sheets[0].GetValue(2,1).ToString();
-					enddate = ssReport.Sheets[0].GetValue(3,1).ToString();
+					// A date cell that was never filled returns null, which the checks below turn
+					// into 01/01/1980 for the begin and now for the end; this also applies to
+					// Product Sales, whose date rows are hidden.
+					begindate = ssReport.Sheets[0].GetValue(2,1) == null ? null : ssReport.Sheets[0].GetValue(2,1).ToString();
+					enddate = ssReport.Sheets[0].GetValue(3,1) == null ? null : ssReport.Sheets[0].GetValue(3,1).ToString();
 
 			}
 			catch 
