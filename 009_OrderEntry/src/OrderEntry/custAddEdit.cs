@@ -214,7 +214,7 @@ namespace OrderEntry
             // The header span added just above merges the single header row across all four
             // columns, so this one gradient cell and the column-0 label fill the whole header.
             ssCust.Sheets[0].ColumnHeader.Cells[0, 0].CellType = this.GreenGradientHeader;
-            ssCust.Sheets[0].Columns[0].Label = "Enter the Cutomer Details";
+            ssCust.Sheets[0].Columns[0].Label = "Enter the Customer Details";
 
             // rowLabel locks row 0, the id row, which is also hidden below.
             ns = new NamedStyle("rowLabel");
