@@ -214,7 +214,7 @@ namespace OrderEntry
             // The header span added just above merges the single header row across all four
             // columns, so this one gradient cell and the column-0 label fill the whole header.
             ssCust.Sheets[0].ColumnHeader.Cells[0, 0].CellType = this.GreenGradientHeader;
-            ssCust.Sheets[0].Columns[0].Label = "Enter the Cutomer Details";
+            ssCust.Sheets[0].Columns[0].Label = "Enter the Customer Details";
 
             // rowLabel locks row 0, the id row, which is also hidden below.
             ns = new NamedStyle("rowLabel");
@@ -342,7 +342,8 @@ namespace OrderEntry
         }
 
         /// <summary>
-        /// Adds a new record with the same field order as the update, minus the id.
+        /// Adds a new record with the same field order as the update, minus the id; the new id is
+        /// kept, so a later save updates that record.
         /// </summary>
         public void SaveNewCustomer()
         {
@@ -361,7 +362,7 @@ namespace OrderEntry
 
                     // Phone is read with as string, so an empty phone cell passes null instead of
                     // throwing, unlike the other text fields.
-                    objCustomers.AddCustomer(ssCust.Sheets[0].GetValue(1, 1).ToString(), ssCust.Sheets[0].GetValue(2, 1).ToString(),
+                    custid = objCustomers.AddCustomer(ssCust.Sheets[0].GetValue(1, 1).ToString(), ssCust.Sheets[0].GetValue(2, 1).ToString(),
                                             ssCust.Sheets[0].GetValue(3, 1).ToString(), ssCust.Sheets[0].GetValue(1, 3).ToString(),
                                             ssCust.Sheets[0].GetValue(2, 3).ToString(), ssCust.Sheets[0].GetValue(3, 3).ToString(),
                                             ssCust.Sheets[0].GetValue(4, 3).ToString(), ssCust.Sheets[0].GetValue(5, 3).ToString(),
