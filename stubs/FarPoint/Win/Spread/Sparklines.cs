@@ -179,7 +179,7 @@ namespace FarPoint.Win.Spread
 
         /// <summary>The sheet whose container holds the sparkline's group; its formula is read there.</summary>
         internal SheetView Owner { get; set; }
-        public ExcelSparkline(int row, int column, string formula) { this.row = row; this.column = column; this.formula = formula; }
+        internal ExcelSparkline(int row, int column, string formula) { this.row = row; this.column = column; this.formula = formula; }
 
         public int Row { get { return row; } set { row = value; OnUpdated(); } }
         public int Column { get { return column; } set { column = value; OnUpdated(); } }
@@ -298,7 +298,7 @@ namespace FarPoint.Win.Spread
         ISparklineRenderer renderer = new LineSparklineRenderer();
 
         public ExcelSparklineGroup() { }
-        public ExcelSparklineGroup(ExcelSparklineSetting setting, ISparklineRenderer renderer) { this.setting = setting; this.renderer = renderer; }
+        internal ExcelSparklineGroup(ExcelSparklineSetting setting, ISparklineRenderer renderer) { this.setting = setting; this.renderer = renderer; }
 
         internal SheetView Sheet { get; set; }
 

@@ -25,7 +25,7 @@ namespace FarPoint.Win.Spread.DrawingSpace
     public abstract partial class PSShape
     {
         protected PSShape() { BackColor = Color.White; ForeColor = Color.Black; }
-        public Rectangle Bounds { get; private set; }
+        internal Rectangle Bounds { get; private set; }
         public Color BackColor { get; set; }
         public Color ForeColor { get; set; }
         public bool FlipHorizontal { get; set; }
