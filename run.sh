@@ -5,7 +5,8 @@ cd "$(dirname "$0")"
 part="${1:-}"; shift
 case "$part" in
   004) exe=004_FarPointWinSpreadDesignDesigner/src/bin/Debug/net48/FarPointWinSpreadDesignDesigner.exe ;;
-  006) exe=006_SpreadWinDemo/src/bin/Debug/net48/SpreadWinDemo.exe ;;
+  006) exe=006_SpreadWinDemo/src/bin/Debug/net48/SpreadWinDemo.exe   # without a locale, amounts show in dollars as the demo means
+       case "${LANG:-C}" in C|C.*|POSIX) export LANG=en_US.UTF-8 ;; esac ;;
   007) exe=007_DenpyoA/src/bin/Debug/net48/DenpyoA.exe ;;
   009) exe=009_OrderEntry/src/bin/Debug/net48/OrderEntry.exe
        # Config reads the database folder from HKCR\FarPoint.Win.Spread\Common7, value v7.20.20132.1 (Mono keeps HKCR

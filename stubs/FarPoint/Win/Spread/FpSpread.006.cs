@@ -127,7 +127,7 @@ namespace FarPoint.Win.Spread
                 ShowFilterMenu(s, column, e.Location);
                 return true;
             }
-            if (e.Button != MouseButtons.Left) return false;
+            if (e.Button != MouseButtons.Left || row < -1 || column < -1) return false;
             bool add = (ModifierKeys & Keys.Control) != 0 && s.SelectionPolicy == SelectionPolicy.MultiRange;
             if (!add) s.ClearSelection();
             if (row == -1 && column == -1) { s.AddSelection(-1, -1, -1, -1); anchorRow = anchorColumn = -2; }

@@ -282,8 +282,9 @@ namespace FarPoint.Win.Spread
             Focus();
             int row, column;
             var s = ActiveSheet;
-            if (s == null || !HitTest(e.Location, out row, out column)) return;
-            if (MouseDownExtra(e, row, column)) return;
+            if (s == null) return;
+            bool hit = HitTest(e.Location, out row, out column);
+            if (MouseDownExtra(e, hit ? row : -2, hit ? column : -2) || !hit) return;
             if (row == -1 && column >= 0)
             {
                 var col = s.Columns[column];
