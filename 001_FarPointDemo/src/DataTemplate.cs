@@ -174,7 +174,7 @@ namespace FarPoint.Demo
             listSpread.ActiveSheet.Columns[11].Width = listSpread.ActiveSheet.GetPreferredColumnWidth(11);
 
             // Inserting at 0 moves every bound column, with its tag and width, one place to the
-            // right; the delete handler relies on OrderID then sitting at index 1.
+            // right.
             this.listSpread.ActiveSheet.Columns.Add(0, 1);
             this.listSpread.ActiveSheet.ColumnHeader.Cells[0, 0].Text = " ";
             this.listSpread.ActiveSheet.Columns[0].Tag = "Flag";
@@ -255,6 +255,11 @@ namespace FarPoint.Demo
                 dtOrders = FarPoint.Demo.FpNorthWind.Orders.Select(tstxtSearch.Text);
                 dtOrders.PrimaryKey = new DataColumn[] { dtOrders.Columns["OrderID"] };
                 PerformDataBinding();
+                // The rebinding drops any grouping, and the count follows the new table.
+                ClearGroups();
+                showInGroupsToolStripMenuItem.Checked = false;
+                StatusBarInvalidate(dtOrders.Rows.Count);
+                ((CurrencyManager)this.listSpread.BindingContext[dtOrders]).ListChanged += new ListChangedEventHandler(currencyManager_ListChanged);
                
             }
             time += timer1.Interval;
@@ -411,15 +416,15 @@ namespace FarPoint.Demo
             }
             else if (e.ListChangedType == ListChangedType.ItemAdded)
             {
-                this.StatusBarInvalidate(dtOrders.Rows.Count + 1);
+                this.StatusBarInvalidate(dtOrders.Rows.Count);
             }
         }
 
 
        
         /// <summary>
-        /// Needs a selection and an OK in the confirmation box. The order id is read from column 1
-        /// of the active row, which is OrderID once the flag column sits at index 0.
+        /// Needs a selection and an OK in the confirmation box. The order id is read from the
+        /// active row's column tagged OrderID, wherever that column has been moved.
         /// </summary>
         private void tsbtnDel_Click(object sender, EventArgs e)
         {
@@ -427,7 +432,7 @@ namespace FarPoint.Demo
             {
                 try
                 {
-                    int orderid = Convert.ToInt32(listSpread.ActiveSheet.Cells[listSpread.ActiveSheet.ActiveRowIndex, 1].Value);
+                    int orderid = Convert.ToInt32(listSpread.ActiveSheet.Cells[listSpread.ActiveSheet.ActiveRowIndex, listSpread.ActiveSheet.Columns["OrderID"].Index].Value);
 
                     // The row leaves the bound table first, so the grid and the status bar update
                     // at once. The database calls then delete the order's detail rows before the
@@ -486,7 +491,7 @@ namespace FarPoint.Demo
         /// </summary>
         private void tsbtnEdit_Click(object sender, EventArgs e)
         {
-            if (listSpread.ActiveSheet.SelectionCount >= 0)
+            if (listSpread.ActiveSheet.SelectionCount > 0)
             {
                 if (!this.listSpread.ActiveSheet.Columns["Flag"].Visible)
                 {

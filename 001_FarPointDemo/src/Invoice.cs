@@ -549,6 +549,8 @@ namespace FarPoint.Demo
 		{
 			// Row 12 is the value row below the navy order header; B12 spans two columns, so the
 			// salesperson goes in D12.
+			// H3 beside "Date:" is the invoice's date.
+			fpSpread1.ActiveSheet.Cells["H3"].Value = DateTime.Today;
 			fpSpread1.ActiveSheet.Cells["A12"].Value = orderID;
 			fpSpread1.ActiveSheet.Cells["B12"].Value = customerID;
 			fpSpread1.ActiveSheet.Cells["D12"].Value = salesPerson;
@@ -671,6 +673,7 @@ namespace FarPoint.Demo
 					pReader = new Process();
 					pReader.StartInfo.FileName = sfDlg.FileName;
 					pReader.StartInfo.WindowStyle = System.Diagnostics.ProcessWindowStyle.Normal;
+					pReader.Start();
 				}
 				catch
 				{

@@ -321,6 +321,8 @@ namespace FarPoint.Demo
             {
                 // This needs at least one employee row, or setting index 0 throws.
                 salesCombo.SelectedIndex = 0;
+                // A new order is not shipped yet: the minimum date stands for no ship date, as in Edit.
+                dateShipped.Value = DateTimePicker.MinimumDateTime;
                 btnPrint.Visible = false;
                 //Set order id
                 labelOrderID.Text = "* " + FpNorthWind.Orders.GetNextOrderID().ToString();
@@ -343,10 +345,10 @@ namespace FarPoint.Demo
                 // Rows.Find returns null when no row has this key, and the lines below index the
                 // result directly.
                 order = dtOrders.Rows.Find(orderID);
-                billCombo.Text = order["Customer"].ToString();
-                // The order's Customer value becomes the combo text and is then used as a
-                // CustomerID key into dtCustomers.
-                customers = dtCustomers.Rows.Find(billCombo.Text);
+                // The order's Customer value is a CustomerID key into dtCustomers; the combo
+                // selects that customer's row.
+                customers = dtCustomers.Rows.Find(order["Customer"]);
+                billCombo.SelectedIndex = dtCustomers.Rows.IndexOf(customers);
                 
                 txtBillAddress.Text = customers["Address"].ToString();
                 txtBillCity.Text = customers["City"].ToString();

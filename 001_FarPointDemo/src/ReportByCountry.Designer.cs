@@ -143,7 +143,7 @@ namespace FarPoint.Demo
             this.Controls.Add(this.fpSpread1);
             this.Icon = ((System.Drawing.Icon)(resources.GetObject("$this.Icon")));
             this.Name = "ReportByCountry";
-            this.Text = "Print Invoice";
+            this.Text = "Employee Sales by Country";
             ((System.ComponentModel.ISupportInitialize)(this.fpSpread1)).EndInit();
             ((System.ComponentModel.ISupportInitialize)(this.fpSpread1_Sheet1)).EndInit();
             this.ResumeLayout(false);

@@ -93,7 +93,7 @@ namespace FarPoint.Demo
         {
             // Uses the shared sfDlg field, with a default file name offered to the user.
             sfDlg.Filter = "PDF Files | *.pdf";
-            sfDlg.FileName = "invoice.pdf";
+            sfDlg.FileName = "report.pdf";
             if (sfDlg.ShowDialog() == DialogResult.OK)
             {
                 PrintInfo pInf = new PrintInfo();
@@ -210,7 +210,8 @@ namespace FarPoint.Demo
                     fullname = ((Object[])salesTriple[i])[1].ToString();
                     fpSpread1.ActiveSheet.Cells[fpSpread1.ActiveSheet.RowCount - 1, 2].Value = fullname;
                     // is exceeded goal row
-                    fpSpread1.ActiveSheet.Cells[fpSpread1.ActiveSheet.RowCount - 1, 4].Value = "Exceeded Goal!";
+                    // Element 2 tells whether the salesperson exceeded the goal.
+                    fpSpread1.ActiveSheet.Cells[fpSpread1.ActiveSheet.RowCount - 1, 4].Value = (bool)((Object[])salesTriple[i])[2] ? "Exceeded Goal!" : null;
                     fpSpread1.ActiveSheet.Cells[fpSpread1.ActiveSheet.RowCount - 1, 4].Font = new Font("Tahoma", 10, FontStyle.Italic);
                     fpSpread1.ActiveSheet.Cells[fpSpread1.ActiveSheet.RowCount - 1, 4].HorizontalAlignment = CellHorizontalAlignment.Right;
                     fpSpread1.ActiveSheet.Cells[fpSpread1.ActiveSheet.RowCount - 1, 4].ForeColor = Color.Red;
