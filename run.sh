@@ -1,11 +1,12 @@
 #!/usr/bin/env bash
 # Starts one program of the project under Mono, in Xvfb when no display is set: ./run.sh PART [arguments]
-# PART is the part's number (004, ...). Builds first when the program is not built yet.
+# PART is the part's number (001, 004, ...). Builds first when the program is not built yet.
 cd "$(dirname "$0")"
 part="${1:-}"; shift
 case "$part" in
+  001) exe=001_FarPointDemo/src/bin/Debug/net48/FpWinEntry.exe ;;
   004) exe=004_FarPointWinSpreadDesignDesigner/src/bin/Debug/net48/FarPointWinSpreadDesignDesigner.exe ;;
-  *) echo "usage: ./run.sh 004 [arguments]" >&2; exit 2 ;;
+  *) echo "usage: ./run.sh 001|004 [arguments]" >&2; exit 2 ;;
 esac
 [ -f "$exe" ] || dotnet build FarPointSamples.slnx -nologo -v q || exit 1
 export MONO_IOMAP=all
