@@ -31,7 +31,8 @@ namespace FarPoint.Demo
             // One item per country that orders ship to; picking one opens that country's report.
             foreach (string country in FpNorthWind.Report.GetAllCountries())
                 menuReport.DropDownItems.Add(country, null, new EventHandler(menuCountry_Click));
-            menuSkin.DropDownItems.Add("&Apply Skin", null, new EventHandler(menuApplySkin_Click));
+            for (int i = 0; i < 4; i++)
+                menuSkin.DropDownItems.Add("Skin &" + (i + 1), null, new EventHandler(menuApplySkin_Click)).Tag = i;
             menuExit.Click += delegate { Close(); };
             menuStrip.Items.AddRange(new ToolStripItem[] { menuOrders, menuCategories, menuReport, menuSkin, menuWindow, menuExit });
             menuStrip.MdiWindowListItem = menuWindow;
@@ -65,7 +66,7 @@ namespace FarPoint.Demo
         }
 
         /// <summary>
-        /// Hands a skin to every child window that supports one.
+        /// Hands the picked built-in skin to every child window that supports one.
         /// </summary>
         private void menuApplySkin_Click(object sender, EventArgs e)
         {
@@ -74,7 +75,7 @@ namespace FarPoint.Demo
                 ISkinSupport skinned = child as ISkinSupport;
                 if (skinned != null)
                 {
-                    skinned.ApplySpreadSkin(new SpreadSkin());
+                    skinned.ApplySpreadSkin(DefaultSkins.GetAt((int)((ToolStripItem)sender).Tag));
                     skinned.ApplySheetSkin(new SheetSkin());
                 }
             }

@@ -76,7 +76,7 @@ namespace FarPoint.Win.Spread
         public string Formula
         {
             get { var i = First(false); return i == null || i.Formula == null ? "" : i.Formula.Text; }
-            set { for (int r = r1; r <= r2; r++) for (int c = c1; c <= c2; c++) sheet.SetFormula(sheet.CellInfo(r, c, true), value); }
+            set { for (int r = r1; r <= r2; r++) for (int c = c1; c <= c2; c++) sheet.SetFormula(sheet.CellInfo(r, c, true), sheet.FormulaText(value, r, c)); }
         }
 
         public object Tag

@@ -15,7 +15,7 @@ namespace FarPoint.Win.Spread
 
     public enum InputMapMode { WhenFocused = 0, WhenAncestorOfFocused = 1 }
 
-    public enum PrintHeader { Default = 0, Show = 1, Hide = 2 }
+    public enum PrintHeader { Default = 0, Show = 1, Hide = 2, PrintOnce = 3 }
 
     [System.Flags]
     public enum ButtonDrawModes { Always = 0, CurrentCell = 1, CurrentColumn = 2, CurrentRow = 4 }

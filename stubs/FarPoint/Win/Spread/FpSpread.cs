@@ -100,6 +100,7 @@ namespace FarPoint.Win.Spread
             var e = new PrintEventArgs();
             var b = BeginPrint; if (b != null) b(this, e);
             if (e.Cancel) return;
+            PrintTo(sheets[sheet]);
             var end = EndPrint; if (end != null) end(this, e);
         }
 

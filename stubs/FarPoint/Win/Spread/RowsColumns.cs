@@ -105,7 +105,7 @@ namespace FarPoint.Win.Spread
         public string Formula
         {
             get { var i = Info(first, false); return i == null || i.Formula == null ? "" : i.Formula.Text; }
-            set { for (int c = first; c <= last; c++) sheet.SetFormula(Info(c, true), value); }
+            set { for (int c = first; c <= last; c++) sheet.SetFormula(Info(c, true), sheet.FormulaText(value, 0, c)); }
         }
 
         public Color BackColor { get { var i = Info(first, false); return i == null ? Color.Empty : i.Style.BackColor ?? Color.Empty; } set { Each(i => i.Style.BackColor = value); } }

@@ -47,7 +47,10 @@ namespace FarPoint.Win.Spread
         /// <summary>Back to a new sheet: 500 rows, 26 columns, no values, styles, spans or formulas.</summary>
         public void Reset()
         {
+            var old = data as DefaultSheetDataModel;
             data = new DefaultSheetDataModel(DefaultRowCount, DefaultColumnCount);
+            if (old != null) ((DefaultSheetDataModel)data).changed = old.changed;   // handlers of the values' changes stay
+            ResetBinding();
             cells = new Dictionary<long, Info>(); headerCells = new Dictionary<long, Info>();
             rows = new Dictionary<int, Info>(); columns = new Dictionary<int, Info>(); headerRows = new Dictionary<int, Info>();
             formulaValues = new Dictionary<long, object>();
@@ -113,13 +116,15 @@ namespace FarPoint.Win.Spread
             set
             {
                 var m = new DefaultSheetDataModel();
+                int columnCount = ColumnCount;
                 m.DataSource = value;
+                var old = data as DefaultSheetDataModel;
+                if (old != null) m.changed = old.changed;
+                m.Owner = this;
+                m.AllowAddNew = DataAllowAddNew;
+                if (!AutoGenerateColumns && m.BoundView != null) { m.ColumnCount = columnCount; m.UnbindAll(); }
                 columns.Clear(); cells.Clear(); formulaValues.Clear();
                 data = m;
-                var view = m.BoundView;
-                if (view != null)
-                    for (int c = 0; c < view.Table.Columns.Count; c++)
-                        HeaderInfo(0, c, true).Text = view.Table.Columns[c].ColumnName;
                 activeRow = activeColumn = 0;
                 Recalculate(true);
                 Changed();
@@ -374,7 +379,10 @@ namespace FarPoint.Win.Spread
         {
             var i = HeaderInfo(row, column, false);
             if (i != null && i.Text != null) return i.Text;
-            return row == ColumnHeader.RowCount - 1 ? ColumnName(column) : "";
+            var m = data as DefaultSheetDataModel;
+            string field = m == null || row != ColumnHeader.RowCount - 1 ? null : m.FieldName(column);
+            if (field != null) return field;   // a bound column is labelled with its field's name
+            return row == ColumnHeader.RowCount - 1 && ColumnHeader.AutoText != HeaderAutoText.Blank ? ColumnName(column) : "";
         }
 
         internal static string ColumnName(int column)
@@ -385,10 +393,13 @@ namespace FarPoint.Win.Spread
         }
 
         /// <summary>The width the column needs to show its header and every value in full.</summary>
-        public float GetPreferredColumnWidth(int column)
+        public float GetPreferredColumnWidth(int column) { return GetPreferredColumnWidth(column, false); }
+
+        /// <summary>The width the column needs to show every value, and its header unless ignoreHeaders.</summary>
+        public float GetPreferredColumnWidth(int column, bool ignoreHeaders)
         {
             var font = FpSpread != null ? FpSpread.Font : System.Windows.Forms.Control.DefaultFont;
-            int w = System.Windows.Forms.TextRenderer.MeasureText(HeaderText(ColumnHeader.RowCount - 1, column), font).Width;
+            int w = ignoreHeaders ? 0 : System.Windows.Forms.TextRenderer.MeasureText(HeaderText(ColumnHeader.RowCount - 1, column), font).Width;
             for (int r = 0; r < RowCount; r++)
             {
                 var text = GetText(r, column);
@@ -406,7 +417,8 @@ namespace FarPoint.Win.Spread
             if (m == null) return;
             if (m.BoundView != null)
             {
-                m.BoundView.Sort = "[" + m.BoundView.Table.Columns[column].ColumnName + "]" + (ascending ? " ASC" : " DESC");
+                if (m.Field(column) < 0) return;
+                m.BoundView.Sort = "[" + m.FieldName(column) + "]" + (ascending ? " ASC" : " DESC");
                 Recalculate(false); Changed();
                 return;
             }

@@ -75,13 +75,14 @@ namespace FarPoint.Win.Spread.CellType
             if (value is string && !IsNumberText((string)value)) return (string)value;
             var nf = (NumberFormatInfo)CultureInfo.CurrentCulture.NumberFormat.Clone();
             if (!ShowSeparator) nf.CurrencyGroupSeparator = "";
+            nf.CurrencySymbol = CurrencySymbol;
             return ToDouble(value).ToString("C" + DecimalPlaces, nf);
         }
 
         public override object Parse(string text)
         {
             if (string.IsNullOrEmpty(text)) return null;
-            var t = text.Replace(CultureInfo.CurrentCulture.NumberFormat.CurrencySymbol, "").Trim();
+            var t = text.Replace(CurrencySymbol, "").Trim();
             double d;
             return TryNumber(t, out d) ? (object)d : text;
         }

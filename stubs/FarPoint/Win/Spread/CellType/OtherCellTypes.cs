@@ -11,7 +11,7 @@ namespace FarPoint.Win.Spread.CellType
     {
         public override string Format(object value)
         {
-            if (value is DateTime) return ((DateTime)value).ToString("d", CultureInfo.CurrentCulture);
+            if (value is DateTime) return FormatDate((DateTime)value);
             return base.Format(value);
         }
 

@@ -33,14 +33,14 @@ namespace FarPoint.Win.Spread.Model
 
         public int RowCount
         {
-            get { return rowCount; }
+            get { return view != null ? view.Count + (AllowAddNew ? 1 : 0) : rowCount; }
             set { rowCount = Math.Max(0, value); }
         }
 
         public int ColumnCount
         {
             get { return columnCount; }
-            set { columnCount = Math.Max(0, value); }
+            set { columnCount = Math.Max(0, value); TrimFields(); }
         }
 
         /// <summary>A DataTable or DataView whose rows and columns the model shows.</summary>
@@ -49,8 +49,10 @@ namespace FarPoint.Win.Spread.Model
             get { return view == null ? null : (object)view; }
             set
             {
+                var old = view;
                 view = value as DataView ?? (value is DataTable ? ((DataTable)value).DefaultView : null);
                 if (value is DataSet && ((DataSet)value).Tables.Count > 0) view = ((DataSet)value).Tables[0].DefaultView;
+                Watch(old);
                 values.Clear();
                 if (view != null) { rowCount = view.Count; columnCount = view.Table.Columns.Count; }
             }
@@ -62,20 +64,27 @@ namespace FarPoint.Win.Spread.Model
 
         public object GetValue(int row, int column)
         {
-            if (view != null && row < view.Count && column < view.Table.Columns.Count) return view[row][column];
+            int f = Field(column);
+            if (f >= 0 && row < view.Count) { var bound = view[row][f]; return bound is DBNull ? null : bound; }
             object v;
             return values.TryGetValue(Key(row, column), out v) ? v : null;
         }
 
         public void SetValue(int row, int column, object value)
         {
-            if (view != null && row < view.Count && column < view.Table.Columns.Count)
+            int f = Field(column);
+            if (f >= 0 && row < view.Count)
+                view[row][f] = value ?? DBNull.Value;
+            else if (f >= 0 && row == view.Count && AllowAddNew)
             {
-                view[row][column] = value ?? DBNull.Value;
-                return;
+                if (value == null) return;
+                var added = view.AddNew();   // the add-new row becomes a source row
+                added[f] = value;
+                added.EndEdit();
             }
-            if (value == null) values.Remove(Key(row, column));
+            else if (value == null) values.Remove(Key(row, column));
             else values[Key(row, column)] = value;
+            OnChanged(SheetDataModelEventType.CellsUpdated, row, column);
         }
 
         /// <summary>Puts the rows in the given order (entry i: the old index of new row i); bound rows keep their source order.</summary>

@@ -1,0 +1,93 @@
+// Stand-in for an outside library (FarPoint.* grid) that can't be had: settings, combo events, printing to PDF and saving as Excel of the grid (part 001).
+using System;
+using System.Collections.Generic;
+using System.IO;
+using NPOI.HSSF.UserModel;
+using NPOI.SS.UserModel;
+using NPOI.SS.Util;
+
+namespace FarPoint.Win.Spread
+{
+    public partial class FpSpread
+    {
+        readonly SpreadScrollBar verticalScrollBar = new SpreadScrollBar();
+
+        /// <summary>The renderer of the grid's frame and buttons; null paints them plainly (the only way here).</summary>
+        public object InterfaceRenderer { get; set; }
+        /// <summary>Draws the frame of the active cell in place of the grid's own.</summary>
+        public IFocusIndicatorRenderer FocusRenderer { get; set; }
+        public SpreadScrollBar VerticalScrollBar { get { return verticalScrollBar; } }
+        /// <summary>Whether long text runs into empty neighbours; stored.</summary>
+        public bool AllowCellOverflow { get; set; }
+        public bool AllowUserFormulas { get; set; }
+        /// <summary>Whether the user may drag columns to other places; stored.</summary>
+        public bool AllowColumnMove { get; set; }
+        public string GroupBarText { get; set; }
+
+        /// <summary>Stored: the grid shows one viewport.</summary>
+        public void SetViewportLeftColumn(int rowViewportIndex, int columnViewportIndex, int column) { }
+
+        public void SetActiveViewport(int rowViewportIndex, int columnViewportIndex, int unused) { }
+
+        public void PrintSheet(SheetView sheet) { PrintSheet(sheets.IndexOf(sheet)); }
+
+        /// <summary>Raised when a combo cell's list opens; EditingControl is the cell's GeneralEditor.</summary>
+        public event EditorNotifyEventHandler ComboDropDown;
+        /// <summary>Raised when a combo cell's list closes; EditingControl is the cell's GeneralEditor.</summary>
+        public event EditorNotifyEventHandler ComboCloseUp;
+
+        internal void RaiseComboDropDown(System.Windows.Forms.Control editor) { Raise(ComboDropDown, editor); }
+        internal void RaiseComboCloseUp(System.Windows.Forms.Control editor) { Raise(ComboCloseUp, editor); }
+        internal void RaiseComboSelChange(System.Windows.Forms.Control list) { OnComboSelChange(Args(list)); }
+
+        void Raise(EditorNotifyEventHandler handler, System.Windows.Forms.Control editor) { if (handler != null) handler(this, Args(editor)); }
+
+        EditorNotifyEventArgs Args(System.Windows.Forms.Control control)
+        {
+            var s = ActiveSheet;
+            return new EditorNotifyEventArgs(GetRootWorkbook(), control, s == null ? 0 : s.ActiveRowIndex, s == null ? 0 : s.ActiveColumnIndex);
+        }
+
+        /// <summary>Saves every sheet's values as an Excel 97-2003 workbook (.xls): texts, numbers, dates, formula results and spans.</summary>
+        public bool SaveExcel(string fileName, FarPoint.Excel.ExcelSaveFlags flags)
+        {
+            StopCellEditing();
+            var book = new HSSFWorkbook();
+            var dateStyle = book.CreateCellStyle();
+            dateStyle.DataFormat = book.CreateDataFormat().GetFormat("yyyy-mm-dd");
+            foreach (var s in sheets)
+            {
+                var sheet = book.CreateSheet(string.IsNullOrEmpty(s.SheetName) ? "Sheet" + (book.NumberOfSheets + 1) : s.SheetName);
+                for (int r = 0; r < s.RowCount; r++)
+                {
+                    IRow row = null;
+                    for (int c = 0; c < s.ColumnCount && c < 256; c++)
+                    {
+                        var value = s.GetValue(r, c);
+                        if (value == null || value is DBNull || value is System.Drawing.Image) continue;
+                        if (row == null) row = sheet.CreateRow(r);
+                        var cell = row.CreateCell(c);
+                        if (value is DateTime) { cell.SetCellValue((DateTime)value); cell.CellStyle = dateStyle; }
+                        else if (value is bool) cell.SetCellValue((bool)value);
+                        else if (CellType.BaseCellType.IsNumeric(value)) cell.SetCellValue(Convert.ToDouble(value));
+                        else cell.SetCellValue(value.ToString());
+                    }
+                }
+                for (int c = 0; c < s.ColumnCount && c < 256; c++) sheet.SetColumnWidth(c, (int)Math.Min(255 * 256, s.ColumnWidth(c) / 7 * 256));
+                foreach (var span in s.Models.Span.All())
+                    if (span[2] > 1 || span[3] > 1)
+                        sheet.AddMergedRegion(new CellRangeAddress(span[0], span[0] + span[2] - 1, span[1], span[1] + span[3] - 1));
+            }
+            using (var stream = File.Create(fileName)) book.Write(stream);
+            return true;
+        }
+    }
+}
+
+namespace FarPoint.Win.Spread.Model
+{
+    public partial class SheetSpanModel
+    {
+        internal List<int[]> All() { return new List<int[]>(spans); }
+    }
+}
