@@ -412,7 +412,8 @@ namespace FarPoint.Demo
         {
             if (e.ListChangedType == ListChangedType.ItemDeleted)
             {
-                StatusBarInvalidate(dtOrders.Rows.Count);
+                // The deleted row leaves the table's Rows only after this event; the list's count is already right.
+                StatusBarInvalidate(((CurrencyManager)sender).Count);
             }
             else if (e.ListChangedType == ListChangedType.ItemAdded)
             {

@@ -118,7 +118,8 @@ namespace FarPoint.Win.Spread.CellType
         void DropDown()
         {
             var grid = Grid;
-            if (grid == null || popup != null) return;
+            if (popup != null) { CloseUp(); return; }
+            if (grid == null) return;
             var list = type.List;
             list.CellClick -= List_CellClick;
             list.CellClick += List_CellClick;
@@ -131,7 +132,6 @@ namespace FarPoint.Win.Spread.CellType
             };
             list.Dock = DockStyle.Fill;
             popup.Controls.Add(list);
-            popup.Deactivate += (s, e) => CloseUp();
             popup.Show(FindForm());
         }
 
@@ -141,6 +141,7 @@ namespace FarPoint.Win.Spread.CellType
             var grid = Grid;
             var list = type.List;
             var sheet = grid.ActiveSheet;
+            list.ActiveSheet.SetActiveCell(e.Row, Math.Max(0, e.Column));
             list.ActiveSheet.ClearSelection();
             list.ActiveSheet.AddSelection(e.Row, 0, 1, list.ActiveSheet.ColumnCount);
             Show(type.ValueOfListRow(e.Row), "");

@@ -1,0 +1,386 @@
+using System;
+using System.Collections.Generic;
+using System.Data;
+using System.Globalization;
+using System.IO;
+using System.Linq;
+using System.Reflection;
+using System.Text;
+using System.Threading;
+using System.Windows.Forms;
+using FarPoint.Demo;
+using FarPoint.Win.Spread;
+using FarPoint.Win.Spread.CellType;
+using FarPoint.Win.Spread.Model;
+using NPOI.HSSF.UserModel;
+using Xunit;
+
+namespace Samples.Tests
+{
+    /// <summary>
+    /// Part 001 (FpWinEntry): each test starts the main window as Program.Main makes it, on a fresh database made from
+    /// Data/Northwind.sql, and works the forms as a user would.
+    /// </summary>
+    public class FarPointDemoTests : IDisposable
+    {
+        readonly string folder = Path.Combine(Path.GetTempPath(), "fpdemo-" + Guid.NewGuid().ToString("N"));
+        readonly CultureInfo culture = Thread.CurrentThread.CurrentCulture;
+        MainForm main;
+
+        public FarPointDemoTests()
+        {
+            Directory.CreateDirectory(folder);
+            FpNorthWind.Database.FilePath = Path.Combine(folder, "Northwind.db");
+            Thread.CurrentThread.CurrentCulture = new CultureInfo("en-US");
+            main = new MainForm();
+            main.Show();
+            Pump(100);
+        }
+
+        public void Dispose()
+        {
+            main.Dispose();
+            Thread.CurrentThread.CurrentCulture = culture;
+            try { Directory.Delete(folder, true); } catch (IOException) { }
+        }
+
+        [Fact]
+        public void OrdersListShowsAllOrdersSearchNarrowsItAndItSortsAndGroupsByAColumn()
+        {
+            var list = main.MdiChildren.OfType<DataTemplate>().Single();
+            var sheet = Field<FpSpread>(list, "listSpread").ActiveSheet;
+            Assert.Equal("30 items were listed.", Field<ToolStripLabel>(list, "toolStripLabel2").Text);
+            Assert.Equal(30, sheet.RowCount);
+            Assert.Equal(10248, sheet.Cells[0, sheet.Columns["OrderID"].Index].Value);
+
+            Field<ToolStripTextBox>(list, "tstxtSearch").Text = "USA";
+            Pump(700);
+            int country = sheet.Columns["ShipCountry"].Index;
+            Assert.Equal(9, sheet.RowCount);
+            Assert.Equal("9 items were listed.", Field<ToolStripLabel>(list, "toolStripLabel2").Text);
+            Assert.All(Enumerable.Range(0, 9), r => Assert.Equal("USA", sheet.Cells[r, country].Value));
+
+            int freight = sheet.Columns["Freight"].Index;
+            ClickHeader(Field<FpSpread>(list, "listSpread"), freight);
+            Field<ToolStripMenuItem>(list, "sortDescendingToolStripMenuItem").PerformClick();
+            var amounts = Enumerable.Range(0, 9).Select(r => Convert.ToDecimal(sheet.Cells[r, freight].Value)).ToList();
+            Assert.Equal(amounts.OrderByDescending(a => a), amounts);
+
+            Field<ToolStripMenuItem>(list, "toolStripMenuItemShipCity").PerformClick();
+            var grouped = Assert.IsType<GroupDataModel>(sheet.Models.Data);
+            int city = sheet.Columns["ShipCity"].Index;
+            var headers = Enumerable.Range(0, sheet.RowCount).Where(grouped.IsGroupHeader).Select(r => sheet.Cells[r, city].Text).ToList();
+            Assert.Equal(new[] { "Eugene (4 items)", "Portland (5 items)" }, headers);
+
+            Field<ToolStripMenuItem>(list, "showInGroupsToolStripMenuItem").PerformClick();
+            Assert.IsType<DefaultSheetDataModel>(sheet.Models.Data);
+            Assert.Equal(9, sheet.RowCount);
+        }
+
+        [Fact]
+        public void AddedOrderComputesItsLinesAndIsStoredAndListed()
+        {
+            var list = main.MdiChildren.OfType<DataTemplate>().Single();
+            Field<ToolStripButton>(list, "tsbtnAdd").PerformClick();
+            var order = main.MdiChildren.OfType<Orders>().Single();
+            Assert.Equal("* 10278", Field<Label>(order, "labelOrderID").Text);
+            Assert.Equal("Alpha Foods", Field<TextBox>(order, "txtShipTo").Text);
+            Assert.Equal("Nora, Adams", Field<ComboBox>(order, "salesCombo").Text);
+
+            var grid = Field<FpSpread>(order, "listSpread");
+            PickProduct(grid, 0, "Aniseed Syrup");
+            Assert.Equal(10m, grid.ActiveSheet.Cells[0, 1].Value);
+            grid.ActiveSheet.Cells[0, 2].Text = "3";
+            grid.ActiveSheet.Cells[0, 3].Text = "15%";
+            Assert.Equal("$25.50", grid.ActiveSheet.Cells[0, 4].Text);
+            PickProduct(grid, 1, "Amber Ale");
+            Assert.Equal("$39.50", Field<TextBox>(order, "txtSub").Text);
+
+            var freight = Field<TextBox>(order, "txtFreight");
+            freight.Text = "12.5";
+            Raise(freight, "OnLeave", EventArgs.Empty);
+            Assert.Equal("$12.50", freight.Text);
+            Assert.Equal("$52.00", Field<TextBox>(order, "txtTotal").Text);
+
+            var seen = Dialogs.Answer(() => Field<Button>(order, "btnOK").PerformClick());
+            Assert.Contains(seen, s => s.Contains("New order has been entered."));
+            Assert.True(order.IsDisposed);
+            var sheet = Field<FpSpread>(list, "listSpread").ActiveSheet;
+            Assert.Equal(31, sheet.RowCount);
+            Assert.Equal(10278, sheet.Cells[30, sheet.Columns["OrderID"].Index].Value);
+            Assert.Equal("31 items were listed.", Field<ToolStripLabel>(list, "toolStripLabel2").Text);
+
+            var stored = FpNorthWind.Orders.GetOrderByID(10278);
+            Assert.Equal("ALPHA", stored["Customer"]);
+            Assert.Equal(12.5m, stored["Freight"]);
+            Assert.Equal(DBNull.Value, stored["ShippedDate"]);
+            var lines = FpNorthWind.OrderDetails.FindOrderDetailsExc(10278);
+            Assert.Equal(new object[] { 4, 2 }, lines.Rows.Cast<DataRow>().Select(r => r["ProductID"]).ToArray());
+            Assert.Equal(0.15, (double)lines.Rows[0]["Discount"], 6);
+        }
+
+        [Fact]
+        public void OrderWithoutACustomerIsNotSaved()
+        {
+            var list = main.MdiChildren.OfType<DataTemplate>().Single();
+            Field<ToolStripButton>(list, "tsbtnAdd").PerformClick();
+            var order = main.MdiChildren.OfType<Orders>().Single();
+            Field<ComboBox>(order, "billCombo").SelectedIndex = -1;
+            Field<TextBox>(order, "txtShipTo").Text = "Someone";
+
+            var seen = Dialogs.Answer(() => Field<Button>(order, "btnOK").PerformClick());
+
+            Assert.Contains(seen, s => s.Contains("Please select the Bill info."));
+            Assert.False(order.IsDisposed);
+            Assert.Equal(30, FpNorthWind.Orders.SelectAll().Rows.Count);
+        }
+
+        [Fact]
+        public void EditedOrderIsSavedAndADeletedOrderIsGoneAfterReopening()
+        {
+            var list = main.MdiChildren.OfType<DataTemplate>().Single();
+            var grid = Field<FpSpread>(list, "listSpread");
+            int row = RowOf(grid.ActiveSheet, "OrderID", 10250);
+            ClickCell(grid, row);
+            Field<ToolStripButton>(list, "tsbtnEdit").PerformClick();
+            var order = main.MdiChildren.OfType<Orders>().Single();
+            var saved = FpNorthWind.Orders.GetOrderByID(10250);
+            Assert.Equal("10250", Field<Label>(order, "labelOrderID").Text);
+            Assert.Equal("CORNE", ((DataRowView)Field<ComboBox>(order, "billCombo").SelectedItem)["CustomerID"]);
+            var shipper = new Dictionary<string, string> { { "Speedy Express", "radioSpeedy" }, { "United Package", "radioUnited" }, { "Federal Shipping", "radioFederal" } };
+            Assert.True(Field<RadioButton>(order, shipper[(string)saved["Shipper"]]).Checked);
+            Assert.Equal(FpNorthWind.OrderDetails.FindOrderDetailsExc(10250).Rows.Count, Field<FpSpread>(order, "listSpread").ActiveSheet.RowCount - 1);
+
+            var freight = Field<TextBox>(order, "txtFreight");
+            freight.Text = "99";
+            Raise(freight, "OnLeave", EventArgs.Empty);
+            var seen = Dialogs.Answer(() => Field<Button>(order, "btnOK").PerformClick());
+            Assert.Contains(seen, s => s.Contains("Your modification has been saved."));
+            Assert.Equal(99m, FpNorthWind.Orders.GetOrderByID(10250)["Freight"]);
+            Assert.Equal(99m, grid.ActiveSheet.Cells[row, grid.ActiveSheet.Columns["Freight"].Index].Value);
+            Assert.Equal(saved["Shipper"], FpNorthWind.Orders.GetOrderByID(10250)["Shipper"]);
+
+            ClickCell(grid, row);
+            Dialogs.Answer(() => Field<ToolStripButton>(list, "tsbtnDel").PerformClick(), f => Press(f, "OK"));
+            Assert.Equal(29, grid.ActiveSheet.RowCount);
+            Assert.Equal("29 items were listed.", Field<ToolStripLabel>(list, "toolStripLabel2").Text);
+            Assert.Null(FpNorthWind.Orders.GetOrderByID(10250));
+            Assert.Equal(0, FpNorthWind.OrderDetails.FindOrderDetailsExc(10250).Rows.Count);
+
+            list.Close();
+            MenuItem("&Orders").PerformClick();
+            var reopened = Field<FpSpread>(main.MdiChildren.OfType<DataTemplate>().Single(), "listSpread").ActiveSheet;
+            Assert.Equal(29, reopened.RowCount);
+            Assert.Equal(-1, RowOf(reopened, "OrderID", 10250));
+        }
+
+        [Fact]
+        public void InvoiceShowsTheOrderLinesAndTotalsAndSavesThemAsPdfAndExcel()
+        {
+            var list = main.MdiChildren.OfType<DataTemplate>().Single();
+            var grid = Field<FpSpread>(list, "listSpread");
+            ClickCell(grid, RowOf(grid.ActiveSheet, "OrderID", 10250));
+            Field<ToolStripButton>(list, "tsbtnEdit").PerformClick();
+            var order = main.MdiChildren.OfType<Orders>().Single();
+            var lines = FpNorthWind.OrderDetails.FindOrderDetailsExc(10250).Rows.Cast<DataRow>().ToList();
+            decimal subtotal = lines.Sum(l => (decimal)l["UnitPrice"] * (int)l["Quantity"] * (1 - (decimal)(double)l["Discount"]));
+            decimal freight = (decimal)FpNorthWind.Orders.GetOrderByID(10250)["Freight"];
+            string pdf = Path.Combine(folder, "invoice.pdf"), xls = Path.Combine(folder, "invoice.xls");
+            SheetView invoice = null;
+
+            Dialogs.Answer(() => Field<Button>(order, "btnPrint").PerformClick(), f =>
+            {
+                if (f is Invoice)
+                {
+                    invoice = Field<FpSpread>(f, "fpSpread1").ActiveSheet;
+                    f.BeginInvoke(new Action(() =>
+                    {
+                        Field<Button>(f, "btnPrintPdf").PerformClick();
+                        Field<Button>(f, "btnExportExcel").PerformClick();
+                        f.Close();
+                    }));
+                    return true;
+                }
+                return SaveAs(f, File.Exists(pdf) ? xls : pdf);
+            });
+
+            int n = lines.Count;
+            for (int i = 0; i < n; i++)
+            {
+                Assert.Equal(lines[i]["ProductID"], invoice.Cells[15 + i, 0].Value);
+                Assert.Equal((int)lines[i]["Quantity"], Convert.ToInt32(invoice.Cells[15 + i, 4].Value));
+            }
+            Assert.Equal("Subtotal:", invoice.Cells[22 + n, 6].Text);
+            Assert.Equal((double)subtotal, Convert.ToDouble(invoice.Cells[22 + n, 7].Value), 6);
+            Assert.Equal((double)(subtotal + freight), Convert.ToDouble(invoice.Cells[24 + n, 7].Value), 6);
+            Assert.Equal(DateTime.Today, invoice.Cells["H3"].Value);
+
+            var text = Encoding.GetEncoding("ISO-8859-1").GetString(File.ReadAllBytes(pdf));
+            Assert.StartsWith("%PDF", text);
+            Assert.Contains(invoice.Cells[22 + n, 7].Text, text);
+            Assert.Contains(invoice.Cells[24 + n, 7].Text, text);
+            var excel = Values(xls).OfType<double>().Select(d => Math.Round(d, 6)).ToList();
+            Assert.Contains(Math.Round((double)subtotal, 6), excel);
+            Assert.Contains(Math.Round((double)(subtotal + freight), 6), excel);
+            Assert.Contains("INVOICE", Values(xls));
+        }
+
+        [Fact]
+        public void CategoryShowsItsDescriptionAndOneBlockPerProduct()
+        {
+            MenuItem("&Categories").PerformClick();
+            var form = main.MdiChildren.OfType<Categories>().Single();
+            var sheet = Field<FpSpread>(form, "fpSpread1").ActiveSheet;
+            Assert.Equal("Soft drinks, coffees, teas, beers and ales", sheet.Cells[1, 1].Value);
+            Assert.IsAssignableFrom<System.Drawing.Image>(sheet.Cells[1, 5].Value);
+
+            Field<ComboBox>(form, "cboCategories").SelectedItem = "Seafood";
+
+            Assert.Equal("Seaweed and fish", sheet.Cells[1, 1].Value);
+            var products = FpNorthWind.Products.GetProductsByCategory("Seafood");
+            Assert.Equal(3, products.Rows.Count);
+            for (int i = 0; i < 3; i++)
+            {
+                Assert.Equal(products.Rows[i]["ProductName"], sheet.Cells[7 + 6 * i, 2].Value);
+                Assert.Equal(products.Rows[i]["UnitPrice"], sheet.Cells[9 + 6 * i, 6].Value);
+            }
+            Assert.True(sheet.Rows[23].Visible);
+            Assert.False(sheet.Rows[24].Visible);
+        }
+
+        [Fact]
+        public void SalesReportGivesAmountsPerSalespersonAddingToTheCountryTotalAndSavesThem()
+        {
+            MenuItem("Sales &Report by Country").DropDownItems.Cast<ToolStripItem>().Single(i => i.Text == "USA").PerformClick();
+            var report = main.MdiChildren.OfType<ReportByCountry>().Single();
+            Assert.Equal("Employee Sales by Country", report.Text);
+            var sheet = Field<FpSpread>(report, "fpSpread1").ActiveSheet;
+            var rows = Enumerable.Range(0, sheet.RowCount).ToList();
+            var subtotals = rows.Where(r => (sheet.Cells[r, 1].Value as string ?? "").StartsWith("Total for ")).ToList();
+            int total = rows.Single(r => (string)sheet.Cells[r, 0].Value == "Total for USA");
+            decimal countryTotal = (decimal)FpNorthWind.Report.GetCountryTotals()["USA"];
+            Assert.True(subtotals.Count > 1);
+            Assert.Equal(countryTotal, subtotals.Sum(r => Convert.ToDecimal(sheet.Cells[r, 3].Value)));
+            Assert.Equal(countryTotal, Convert.ToDecimal(sheet.Cells[total, 3].Value));
+            Assert.Equal(1.0, subtotals.Sum(r => (double)sheet.Cells[r, 5].Value), 9);
+            var triple = FpNorthWind.Report.GetSalesTriple();
+            foreach (int r in rows.Where(r => (string)sheet.Cells[r, 1].Value == "Sales person: "))
+            {
+                var entry = triple.Values.Cast<object[]>().Single(v => (string)v[1] == (string)sheet.Cells[r, 2].Value);
+                Assert.Equal((bool)entry[2] ? "Exceeded Goal!" : null, sheet.Cells[r, 4].Value);
+            }
+
+            string pdf = Path.Combine(folder, "report.pdf"), xls = Path.Combine(folder, "report.xls");
+            string offered = null;
+            Dialogs.Answer(() => Field<Button>(report, "btnPrintPdf").PerformClick(), f => { offered = FileNameBox(f).Text; return SaveAs(f, pdf); });
+            Dialogs.Answer(() => Field<Button>(report, "btnExportExcel").PerformClick(), f => SaveAs(f, xls));
+            Assert.Equal("report.pdf", offered);
+            var text = Encoding.GetEncoding("ISO-8859-1").GetString(File.ReadAllBytes(pdf));
+            Assert.Contains("Total for USA", text);
+            Assert.Contains(sheet.Cells[total, 3].Text, text);
+            var excel = Values(xls);
+            Assert.Contains("Total for USA", excel);
+            Assert.Contains(Math.Round((double)countryTotal, 6), excel.OfType<double>().Select(d => Math.Round(d, 6)));
+        }
+
+        static void Pump(int ms)
+        {
+            var end = DateTime.Now.AddMilliseconds(ms);
+            do { Application.DoEvents(); Thread.Sleep(10); } while (DateTime.Now < end);
+        }
+
+        static T Field<T>(object owner, string name)
+        {
+            return (T)owner.GetType().GetField(name, BindingFlags.NonPublic | BindingFlags.Instance).GetValue(owner);
+        }
+
+        static void Raise(object target, string method, EventArgs e)
+        {
+            var m = target.GetType().GetMethod(method, BindingFlags.NonPublic | BindingFlags.Instance, null, new[] { e.GetType() }, null);
+            m.Invoke(target, new object[] { e });
+        }
+
+        ToolStripMenuItem MenuItem(string text)
+        {
+            return main.MainMenuStrip.Items.OfType<ToolStripMenuItem>().Single(i => i.Text == text);
+        }
+
+        static int RowOf(SheetView sheet, string tag, object value)
+        {
+            int column = sheet.Columns[tag].Index;
+            for (int r = 0; r < sheet.RowCount; r++)
+                if (Equals(sheet.Cells[r, column].Value, value)) return r;
+            return -1;
+        }
+
+        /// <summary>A left click on a data cell of the orders list (column 1), as the grid reports it.</summary>
+        static void ClickCell(FpSpread grid, int row)
+        {
+            Raise(grid, "OnCellClick", new CellClickEventArgs(grid.GetRootWorkbook(), row, 1, 0, 0, MouseButtons.Left, false, false));
+        }
+
+        static void ClickHeader(FpSpread grid, int column)
+        {
+            Raise(grid, "OnCellClick", new CellClickEventArgs(grid.GetRootWorkbook(), 0, column, 0, 0, MouseButtons.Right, true, false));
+        }
+
+        /// <summary>Opens the product cell's drop-down in the given row and clicks the product's row in the list.</summary>
+        static void PickProduct(FpSpread grid, int row, string product)
+        {
+            grid.ActiveSheet.SetActiveCell(row, 0);
+            Assert.True(grid.StartCellEditing());
+            var editor = (GeneralEditor)grid.EditingControl;
+            editor.Controls.OfType<Button>().Single().PerformClick();
+            var list = (FpSpread)editor.SubEditor;
+            int at = Enumerable.Range(0, list.ActiveSheet.RowCount).Single(r => list.ActiveSheet.Cells[r, 1].Text == product);
+            Raise(list, "OnCellClick", new CellClickEventArgs(list.GetRootWorkbook(), at, 1, 0, 0, MouseButtons.Left, false, false));
+            Assert.Null(grid.EditingControl);
+        }
+
+        static IEnumerable<Control> All(Control c)
+        {
+            foreach (Control child in c.Controls)
+            {
+                yield return child;
+                foreach (var grandChild in All(child)) yield return grandChild;
+            }
+        }
+
+        static bool Press(Form f, string button)
+        {
+            var b = All(f).OfType<Button>().FirstOrDefault(x => x.Text.Replace("&", "") == button);
+            if (b == null) return false;
+            b.PerformClick();
+            return true;
+        }
+
+        static ComboBox FileNameBox(Form f)
+        {
+            return All(f).OfType<ComboBox>().FirstOrDefault(c => c.GetType() == typeof(ComboBox) && c.DropDownStyle != ComboBoxStyle.DropDownList);
+        }
+
+        /// <summary>Answers a save dialog with the given path.</summary>
+        static bool SaveAs(Form f, string path)
+        {
+            var name = FileNameBox(f);
+            if (name == null) return false;
+            name.Text = path;
+            return Press(f, "Save");
+        }
+
+        /// <summary>Every value in the cells of an Excel file.</summary>
+        static List<object> Values(string xls)
+        {
+            var values = new List<object>();
+            using (var stream = File.OpenRead(xls))
+            {
+                var book = new HSSFWorkbook(stream);
+                for (int s = 0; s < book.NumberOfSheets; s++)
+                    foreach (NPOI.SS.UserModel.IRow row in book.GetSheetAt(s))
+                        foreach (var cell in row.Cells)
+                            values.Add(cell.CellType == NPOI.SS.UserModel.CellType.Numeric ? (object)cell.NumericCellValue : cell.ToString());
+            }
+            return values;
+        }
+    }
+}
