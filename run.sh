@@ -7,7 +7,9 @@ case "$part" in
   001) exe=001_FarPointDemo/src/bin/Debug/net48/FpWinEntry.exe ;;
   004) exe=004_FarPointWinSpreadDesignDesigner/src/bin/Debug/net48/FarPointWinSpreadDesignDesigner.exe ;;
   007) exe=007_DenpyoA/src/bin/Debug/net48/DenpyoA.exe ;;
-  *) echo "usage: ./run.sh 001|004|007 [arguments]" >&2; exit 2 ;;
+  011) exe=011_GcFileTimeStamp/src/bin/Debug/net48/GcFileTimeStamp.exe ;;
+  example) exe=examples/TemplateViewer/bin/Debug/net48/TemplateViewer.exe ;;
+  *) echo "usage: ./run.sh 001|004|007|011|example [arguments]" >&2; exit 2 ;;
 esac
 [ -f "$exe" ] || dotnet build FarPointSamples.slnx -nologo -v q || exit 1
 export MONO_IOMAP=all

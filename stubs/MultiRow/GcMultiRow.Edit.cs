@@ -47,7 +47,7 @@ namespace GrapeCity.Win.MultiRow
             _editingCell = cell;
             control.Bounds = System.Drawing.Rectangle.Inflate(GetCellDisplayRectangle(cell), -2, -2);
             Controls.Add(control);
-            cell.InitializeEditingControl(cell.RowIndex, cell.FormattedValue, cell.Style);
+            cell.InitializeEditingControl(cell.RowIndex, cell.FormattedValue, cell.EffectiveStyle);
             editor.PrepareEditingControlForEdit(selectAll);
             control.KeyDown += OnEditingControlKeyDown;
             control.Leave += OnEditingControlLeave;
