@@ -1,3 +1,4 @@
+using System.Collections.Generic;
 using System.Reflection;
 using Xunit;
 
@@ -9,7 +10,12 @@ namespace Samples.Tests
         public void StartShowsTheLicenceMessageAndReturnsWithoutADesigner()
         {
             var exe = Assembly.Load("FarPointWinSpreadDesignDesigner");
-            var seen = Dialogs.Answer(() => exe.EntryPoint.Invoke(null, null));
+            var context = System.ComponentModel.LicenseManager.CurrentContext;
+            List<string> seen;
+            // The refused check leaves the design-time licence context in place (the program ends there); the
+            // grids the other tests make need the run-time one back.
+            try { seen = Dialogs.Answer(() => exe.EntryPoint.Invoke(null, null)); }
+            finally { System.ComponentModel.LicenseManager.CurrentContext = context; }
 
             Assert.Single(seen);
             Assert.Contains("No licence was found", seen[0]);
