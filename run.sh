@@ -4,7 +4,8 @@
 cd "$(dirname "$0")"
 part="${1:-}"; shift
 case "$part" in
-  001) exe=001_FarPointDemo/src/bin/Debug/net48/FpWinEntry.exe ;;
+  001) exe=001_FarPointDemo/src/bin/Debug/net48/FpWinEntry.exe   # without a locale, amounts show in dollars as the demo means
+       case "${LANG:-C}" in C|C.*|POSIX) export LANG=en_US.UTF-8 ;; esac ;;
   004) exe=004_FarPointWinSpreadDesignDesigner/src/bin/Debug/net48/FarPointWinSpreadDesignDesigner.exe ;;
   007) exe=007_DenpyoA/src/bin/Debug/net48/DenpyoA.exe ;;
   011) exe=011_GcFileTimeStamp/src/bin/Debug/net48/GcFileTimeStamp.exe ;;

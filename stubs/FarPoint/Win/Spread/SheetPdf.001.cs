@@ -21,7 +21,7 @@ namespace FarPoint.Win.Spread
     /// <summary>
     /// Writes a sheet's shown text to a PDF file: its visible rows and columns from the top left to the last cell that
     /// holds a value, laid out by their sizes (scaled to the page width), with the cells' fonts, alignment and spans.
-    /// The text is kept readable in the file (WinAnsi, uncompressed).
+    /// Cells with a colour other than white are filled with it. The text is kept readable in the file (WinAnsi, uncompressed).
     /// </summary>
     internal static class SheetPdf
     {
@@ -44,6 +44,7 @@ namespace FarPoint.Win.Spread
                     if (s.RowVisible(r) && s.ColumnVisible(c) && s.GetValue(r, c) != null) { lastRow = r; lastColumn = Math.Max(lastColumn, c); }
             var doc = new PdfDocument();
             doc.Options.CompressContentStreams = false;
+            doc.Options.NoCompression = true;
             const double margin = 36;
             PdfPage page = null;
             XGraphics g = null;
@@ -83,9 +84,11 @@ namespace FarPoint.Win.Spread
 
         static void DrawCell(XGraphics g, SheetView s, int r, int c, XRect rect, Font defaultFont, double scale)
         {
+            var a = s.GetAppearance(r, c, defaultFont);
+            if (a.BackColor.ToArgb() != System.Drawing.Color.White.ToArgb())
+                g.DrawRectangle(new XSolidBrush(XColor.FromArgb(a.BackColor.ToArgb())), rect);
             var text = s.GetText(r, c);
             if (string.IsNullOrEmpty(text)) return;
-            var a = s.GetAppearance(r, c, defaultFont);
             var f = a.Font ?? defaultFont;
             var style = f.Bold ? (f.Italic ? XFontStyleEx.BoldItalic : XFontStyleEx.Bold) : f.Italic ? XFontStyleEx.Italic : XFontStyleEx.Regular;
             var font = new XFont("DejaVu Sans", Math.Max(4, f.SizeInPoints * scale), style, new XPdfFontOptions(PdfFontEncoding.WinAnsi));

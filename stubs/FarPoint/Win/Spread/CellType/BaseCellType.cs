@@ -87,7 +87,10 @@ namespace FarPoint.Win.Spread.CellType
     {
         public override void PaintCell(Graphics g, Rectangle r, Appearance appearance, object value, bool isSelected, bool isLocked, float zoomFactor)
         {
-            base.PaintCell(g, r, appearance, value, isSelected, isLocked, zoomFactor);
+            if (!Multiline && !WordWrap) { base.PaintCell(g, r, appearance, value, isSelected, isLocked, zoomFactor); return; }
+            using (var back = new SolidBrush(appearance.BackColor)) g.FillRectangle(back, r);
+            System.Windows.Forms.TextRenderer.DrawText(g, Format(value), appearance.Font ?? System.Windows.Forms.Control.DefaultFont, Rectangle.Inflate(r, -2, -1),
+                appearance.ForeColor, System.Windows.Forms.TextFormatFlags.WordBreak | System.Windows.Forms.TextFormatFlags.NoPrefix);
         }
     }
 }

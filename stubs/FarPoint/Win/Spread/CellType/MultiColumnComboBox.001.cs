@@ -51,7 +51,8 @@ namespace FarPoint.Win.Spread.CellType
 
         public override void PaintCell(Graphics g, Rectangle r, Appearance appearance, object value, bool isSelected, bool isLocked, float zoomFactor)
         {
-            base.PaintCell(g, r, appearance, value, isSelected, isLocked, zoomFactor);
+            using (var back = new SolidBrush(appearance.BackColor)) g.FillRectangle(back, r);
+            DrawText(g, r, appearance, Format(value), appearance.ForeColor, false);   // the item's text, not its stored number
             ControlPaint.DrawComboButton(g, new Rectangle(r.Right - 14, r.Y + 1, 13, r.Height - 2), ButtonState.Flat);
         }
 
@@ -95,7 +96,7 @@ namespace FarPoint.Win.Spread.CellType
     {
         readonly MultiColumnComboBoxCellType type;
         readonly TextBox text = new TextBox { ReadOnly = true, BorderStyle = BorderStyle.None, Dock = DockStyle.Fill };
-        readonly Button drop = new Button { Text = "\u25BC", Dock = DockStyle.Right, Width = 18, FlatStyle = System.Windows.Forms.FlatStyle.Flat, TabStop = false };
+        readonly Button drop = new Button { Dock = DockStyle.Right, Width = 16, TabStop = false };
         Form popup;
 
         internal GeneralEditor(MultiColumnComboBoxCellType type)
@@ -104,6 +105,7 @@ namespace FarPoint.Win.Spread.CellType
             Controls.Add(text);
             Controls.Add(drop);
             drop.Click += (s, e) => DropDown();
+            drop.Paint += (s, e) => ControlPaint.DrawComboButton(e.Graphics, drop.ClientRectangle, ButtonState.Normal);
         }
 
         /// <summary>The grid of the drop-down list.</summary>
