@@ -53,8 +53,11 @@ namespace Samples.Tests
             Assert.Equal(30, sheet.RowCount);
             Assert.Equal(10248, sheet.Cells[0, sheet.Columns["OrderID"].Index].Value);
 
+            Field<ToolStripMenuItem>(list, "toolStripMenuItemCustomer").PerformClick();
+            Assert.IsType<GroupDataModel>(sheet.Models.Data);
             Field<ToolStripTextBox>(list, "tstxtSearch").Text = "USA";
             Pump(700);
+            Assert.False(Field<ToolStripMenuItem>(list, "showInGroupsToolStripMenuItem").Checked);
             int country = sheet.Columns["ShipCountry"].Index;
             Assert.Equal(9, sheet.RowCount);
             Assert.Equal("9 items were listed.", Field<ToolStripLabel>(list, "toolStripLabel2").Text);
