@@ -15,6 +15,7 @@ namespace FarPoint.Win.Spread
         BaseCellType editorType;
         int editRow, editColumn;
         bool editorDirty, fillingEditor;
+        object editorValue;   // the cell's value the editor shows
 
         void InitView()
         {
@@ -238,7 +239,7 @@ namespace FarPoint.Win.Spread
                 {
                     if (!s.RowVisible(r)) continue;
                     int rh = (int)s.RowHeight(SheetView.Area.Cells, r);
-                    PaintHeaderCell(g, s, new Rectangle(0, ry, rw, rh), (r + 1).ToString(), null, font);
+                    PaintHeaderCell(g, s, new Rectangle(0, ry, rw, rh), s.RowHeader.Cells[r, 0].Text, s.AreaInfo(SheetView.Area.RowHeader, r, 0, false), font);
                     ry += rh;
                 }
                 if (hh > 0) PaintHeaderCell(g, s, new Rectangle(0, 0, rw, hh), "", null, font);
@@ -428,7 +429,8 @@ namespace FarPoint.Win.Spread
             if (ctl == null) return false;
             editor = ctl; editorType = type; editRow = r; editColumn = c; editorDirty = false;
             fillingEditor = true;
-            type.SetEditorValue(ctl, s.GetValue(r, c));
+            editorValue = s.GetValue(r, c);
+            type.SetEditorValue(ctl, editorValue);
             fillingEditor = false;
             ctl.Font = a.Font;
             ctl.TextChanged += Editor_Changed;
@@ -451,6 +453,19 @@ namespace FarPoint.Win.Spread
 
         void Editor_Changed(object sender, EventArgs e) { if (!fillingEditor) editorDirty = true; }
 
+        /// <summary>A value set in code into the cell being edited shows in its editor, unless the user has typed there.</summary>
+        void RefreshEditor()
+        {
+            var sheet = ActiveSheet;
+            if (editor == null || editorDirty || fillingEditor || sheet == null || editRow >= sheet.RowCount || editColumn >= sheet.ColumnCount) return;
+            var value = sheet.GetValue(editRow, editColumn);
+            if (object.Equals(value, editorValue)) return;
+            editorValue = value;
+            fillingEditor = true;
+            try { editorType.SetEditorValue(editor, value); }
+            finally { fillingEditor = false; }
+        }
+
         /// <summary>A pick in a combo editor raises ComboSelChange, then stores the choice in the cell.</summary>
         void Combo_SelectedIndexChanged(object sender, EventArgs e)
         {
@@ -461,6 +476,7 @@ namespace FarPoint.Win.Spread
             if (sender != editor || s != ActiveSheet || r >= s.RowCount || c >= s.ColumnCount) return;
             var value = editorType.GetEditorValue(editor);
             editorDirty = false;
+            editorValue = value;
             if (!object.Equals(s.GetValue(r, c), value)) s.SetValue(r, c, value);
         }
 
