@@ -48,6 +48,17 @@ namespace FarPoint.Win.Spread
             return new EditorNotifyEventArgs(GetRootWorkbook(), control, s == null ? 0 : s.ActiveRowIndex, s == null ? 0 : s.ActiveColumnIndex);
         }
 
+        /// <summary>Paints a group header row of a grouped sheet as one band with its text; false for other rows.</summary>
+        bool PaintGroupHeader(System.Drawing.Graphics g, SheetView s, int row, System.Drawing.Rectangle band, System.Drawing.Font font)
+        {
+            var grouped = s.Models.Data as Model.GroupDataModel;
+            if (grouped == null || !grouped.IsGroupHeader(row)) return false;
+            var a = new Appearance { BackColor = s.GroupBarBackColor.IsEmpty ? System.Drawing.SystemColors.Control : s.GroupBarBackColor, Font = new System.Drawing.Font(font, System.Drawing.FontStyle.Bold) };
+            using (var back = new System.Drawing.SolidBrush(a.BackColor)) g.FillRectangle(back, band);
+            CellType.BaseCellType.DrawText(g, band, a, grouped.HeaderText(row), a.ForeColor, false);
+            return true;
+        }
+
         /// <summary>Saves every sheet's values as an Excel 97-2003 workbook (.xls): texts, numbers, dates, formula results and spans.</summary>
         public bool SaveExcel(string fileName, FarPoint.Excel.ExcelSaveFlags flags)
         {

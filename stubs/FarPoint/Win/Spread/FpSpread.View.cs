@@ -181,6 +181,7 @@ namespace FarPoint.Win.Spread
             {
                 if (!s.RowVisible(r)) continue;
                 int rh = (int)s.RowHeight(SheetView.Area.Cells, r);
+                if (PaintGroupHeader(g, s, r, new Rectangle(rw, y, view.Width - rw, rh), font)) { y += rh; continue; }
                 int x = rw;
                 for (int c = leftColumn; c < s.ColumnCount && x < view.Width; c++)
                 {
@@ -190,7 +191,7 @@ namespace FarPoint.Win.Spread
                     if (span == null || (span[0] == r && span[1] == c))
                     {
                         var rect = span == null ? new Rectangle(x, y, cw, rh) : CellRectangle(s, r, c);
-                        bool selected = s.OperationMode == OperationMode.SingleSelect && r == s.ActiveRowIndex;
+                        bool selected = (s.OperationMode == OperationMode.SingleSelect && r == s.ActiveRowIndex) || s.IsSelected(r, c);
                         var a = s.GetAppearance(r, c, font);
                         if (selected) { a.BackColor = SystemColors.Highlight; a.ForeColor = SystemColors.HighlightText; }
                         var type = s.GetCellType(r, c);
@@ -249,7 +250,10 @@ namespace FarPoint.Win.Spread
             {
                 var ar = CellRectangle(s, s.ActiveRowIndex, s.ActiveColumnIndex);
                 if (!ar.IsEmpty && s.OperationMode != OperationMode.SingleSelect)
-                    using (var pen = new Pen(Color.Black, 2)) g.DrawRectangle(pen, ar.X + 1, ar.Y + 1, ar.Width - 2, ar.Height - 2);
+                {
+                    if (FocusRenderer != null) FocusRenderer.Paint(g, ar.X, ar.Y, ar.Width, ar.Height, true, true, true, true);
+                    else using (var pen = new Pen(Color.Black, 2)) g.DrawRectangle(pen, ar.X + 1, ar.Y + 1, ar.Width - 2, ar.Height - 2);
+                }
             }
             gridPen.Dispose(); vGridPen.Dispose();
         }
@@ -289,6 +293,7 @@ namespace FarPoint.Win.Spread
                 return;
             }
             if (row < 0 || column < 0) return;
+            if (s.OperationMode == OperationMode.RowMode) s.ClearSelection();   // a click starts a new selection
             s.SetActiveCell(row, column);
             OnCellClick(new CellClickEventArgs(GetRootWorkbook(), row, column, e.X, e.Y, e.Button, false, false));
             if (s.GetCellType(row, column) is ButtonCellType && s.OperationMode != OperationMode.ReadOnly)

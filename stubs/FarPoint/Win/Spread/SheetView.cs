@@ -384,7 +384,7 @@ namespace FarPoint.Win.Spread
         {
             var i = HeaderInfo(row, column, false);
             if (i != null && i.Text != null) return i.Text;
-            var m = data as DefaultSheetDataModel;
+            var m = (data is IGroupSupport ? ((IGroupSupport)data).TargetModel : data) as DefaultSheetDataModel;
             string field = m == null || row != ColumnHeader.RowCount - 1 ? null : m.FieldName(column);
             if (field != null) return field;   // a bound column is labelled with its field's name
             return row == ColumnHeader.RowCount - 1 && ColumnHeader.AutoText != HeaderAutoText.Blank ? ColumnName(column) : "";

@@ -195,6 +195,8 @@ namespace FarPoint.Win.Spread.Model
 
         List<int> Map { get { if (map == null || groupedRows != target.RowCount) Regroup(); return map; } }
 
+        internal string HeaderText(int row) { return IsGroupHeader(row) ? headers[-Map[row] - 1] : null; }
+
         /// <summary>True for a group header row.</summary>
         public bool IsGroupHeader(int row) { return row >= 0 && row < Map.Count && Map[row] < 0; }
 
