@@ -13,9 +13,10 @@ case "$part" in
        # under /etc/mono/registry): the program's folder, where fpWine.sql is and fpWine.mdb is made from it.
        key=/etc/mono/registry/ClassesRoot/farpoint.win.spread/common7
        mkdir -p "$key" && printf '<values>\n<value name="v7.20.20132.1"\ntype="string">%s/</value>\n</values>\n' "$PWD/${exe%/*}" > "$key/values.xml" ;;
+  010) exe=010_Demo2008/src/bin/Debug/net48/Demo2008.exe ;;
   011) exe=011_GcFileTimeStamp/src/bin/Debug/net48/GcFileTimeStamp.exe ;;
   example) exe=examples/TemplateViewer/bin/Debug/net48/TemplateViewer.exe ;;
-  *) echo "usage: ./run.sh 001|004|007|009|011|example [arguments]" >&2; exit 2 ;;
+  *) echo "usage: ./run.sh 001|004|007|009|010|011|example [arguments]" >&2; exit 2 ;;
 esac
 [ -f "$exe" ] || dotnet build FarPointSamples.slnx -nologo -v q || exit 1
 export MONO_IOMAP=all

@@ -10,18 +10,6 @@ namespace GrapeCity.Win.MultiRow
         private ToolTip _errorTip;
         private Cell _errorTipCell;
 
-        /// <summary>Whether the new row is shown after the data rows (the default).</summary>
-        public bool AllowUserToAddRows
-        {
-            get { return _allowUserToAddRows; }
-            set
-            {
-                if (value == _allowUserToAddRows) return;
-                _allowUserToAddRows = value;
-                RebuildRows();
-            }
-        }
-
         /// <summary>A click on a cell; a check box cell that can be edited has turned its value over first.</summary>
         public event EventHandler<CellEventArgs> CellClick;
 
@@ -35,18 +23,19 @@ namespace GrapeCity.Win.MultiRow
         {
             base.OnMouseClick(e);
             if (e.Button != MouseButtons.Left) return;
-            Cell cell = HitTest(e.Location);
+            Cell cell = HitTest(ToLogical(e.Location));
             if (cell == null) return;
             var checkBox = cell as CheckBoxCell;
-            if (checkBox != null && !checkBox.ReadOnly && !checkBox.Section.ReadOnly) checkBox.Toggle();
-            OnCellClick(new CellEventArgs(cell.RowIndex, cell.Name));
+            if (checkBox != null && !checkBox.ReadOnly && (!checkBox.Section.ReadOnly || checkBox.Section is ColumnHeaderSection) && CanEditInViewMode) checkBox.Toggle();
+            OnCellClick(new CellEventArgs(cell));
         }
 
         /// <summary>Shows the tip of the error icon of the cell under the pointer.</summary>
         protected override void OnMouseMove(MouseEventArgs e)
         {
             base.OnMouseMove(e);
-            Cell cell = HitTest(e.Location);
+            if (_current != null && e.Button != MouseButtons.None) _current.OnMouseMoveInternal(CellMouseArgs(_current, e));
+            Cell cell = HitTest(ToLogical(e.Location));
             if (cell != null && cell.ErrorText == null) cell = null;
             if (cell == _errorTipCell) return;
             _errorTipCell = cell;

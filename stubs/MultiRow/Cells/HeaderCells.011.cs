@@ -1,22 +1,23 @@
 // Stand-in for an outside library (GrapeCity.Win.MultiRow grid) that can't be had: more column header cell settings.
 namespace GrapeCity.Win.MultiRow
 {
-    public partial class ColumnHeaderCell
-    {
-        /// <summary>Stored only.</summary>
-        public HoverDirection HoverDirection { get; set; }
-        /// <summary>Stored only.</summary>
-        public MultiRowSelectionMode SelectionMode { get; set; }
-    }
 
     public enum HoverDirection
     {
         None = 0,
+        Top = 1,
+        Bottom = 2,
     }
 
     public enum MultiRowSelectionMode
     {
         Default = 0,
+        None = 0,
         CellRange = 1,
+        Cell = 2,
+        CellSelect = 2,
+        Row = 3,
+        ColumnHeader = 4,
+        Intersect = 5,
     }
 }

@@ -6,10 +6,10 @@ namespace GrapeCity.Win.MultiRow
     /// <summary>A rule a cell's value is checked against whenever the value changes in a grid.</summary>
     public abstract partial class CellValidator
     {
-        private readonly CellValidateActionCollection _actions = new CellValidateActionCollection();
+        private readonly ValidateActionCollection _actions = new ValidateActionCollection();
 
         /// <summary>What is done to the cell when the value breaks the rule, and undone when it keeps it.</summary>
-        public CellValidateActionCollection Actions { get { return _actions; } }
+        public ValidateActionCollection Actions { get { return _actions; } }
 
         /// <summary>True when the cell's value keeps the rule.</summary>
         protected internal abstract bool IsValid(Cell cell);
@@ -47,7 +47,9 @@ namespace GrapeCity.Win.MultiRow
             foreach (CellValidator validator in _validators)
             {
                 bool broken = !validator.IsValid(this);
-                foreach (CellValidateAction action in validator.Actions) action.Notify(this, broken);
+                // A value set is a value committed: the actions for the reasons CellValidating and EndEdit run.
+                foreach (CellValidateAction action in validator.Actions)
+                    if ((action.DoActionReason & (ValidateReasons.CellValidating | ValidateReasons.EndEdit)) != 0) action.Notify(this, broken);
             }
         }
     }
