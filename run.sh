@@ -1,9 +1,11 @@
 #!/usr/bin/env bash
 # Starts one program of the project under Mono, in Xvfb when no display is set: ./run.sh PART [arguments]
-# PART is the part's number (004, ...). Builds first when the program is not built yet.
+# PART is the part's number (001, 004, ...). Builds first when the program is not built yet.
 cd "$(dirname "$0")"
 part="${1:-}"; shift
 case "$part" in
+  001) exe=001_FarPointDemo/src/bin/Debug/net48/FpWinEntry.exe   # without a locale, amounts show in dollars as the demo means
+       case "${LANG:-C}" in C|C.*|POSIX) export LANG=en_US.UTF-8 ;; esac ;;
   004) exe=004_FarPointWinSpreadDesignDesigner/src/bin/Debug/net48/FarPointWinSpreadDesignDesigner.exe ;;
   007) exe=007_DenpyoA/src/bin/Debug/net48/DenpyoA.exe ;;
   009) exe=009_OrderEntry/src/bin/Debug/net48/OrderEntry.exe
@@ -14,7 +16,7 @@ case "$part" in
   010) exe=010_Demo2008/src/bin/Debug/net48/Demo2008.exe ;;
   011) exe=011_GcFileTimeStamp/src/bin/Debug/net48/GcFileTimeStamp.exe ;;
   example) exe=examples/TemplateViewer/bin/Debug/net48/TemplateViewer.exe ;;
-  *) echo "usage: ./run.sh 004|007|009|010|011|example [arguments]" >&2; exit 2 ;;
+  *) echo "usage: ./run.sh 001|004|007|009|010|011|example [arguments]" >&2; exit 2 ;;
 esac
 [ -f "$exe" ] || dotnet build FarPointSamples.slnx -nologo -v q || exit 1
 export MONO_IOMAP=all
