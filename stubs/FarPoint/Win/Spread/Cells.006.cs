@@ -22,21 +22,6 @@ namespace FarPoint.Win.Spread
         /// <summary>Drops the cell's own border.</summary>
         public void ResetBorder() { Each(i => i.Style.Border = null); }
 
-        SheetSpanModel Spans { get { return area == SheetView.Area.ColumnHeader ? sheet.Models.ColumnHeaderSpan : area == SheetView.Area.RowHeader ? sheet.Models.RowHeaderSpan : sheet.Models.Span; } }
-
-        /// <summary>How many rows the cell spans (merges).</summary>
-        public int RowSpan
-        {
-            get { var s = Spans.Find(r1, c1); return s != null && s[0] == r1 && s[1] == c1 ? s[2] : 1; }
-            set { Spans.Add(r1, c1, Math.Max(1, value), ColumnSpan); sheet.Changed(); }
-        }
-
-        public int ColumnSpan
-        {
-            get { var s = Spans.Find(r1, c1); return s != null && s[0] == r1 && s[1] == c1 ? s[3] : 1; }
-            set { Spans.Add(r1, c1, RowSpan, Math.Max(1, value)); sheet.Changed(); }
-        }
-
         /// <summary>The .NET format a plain cell shows its value in ("n", "C", "P", "M/d/yyyy", ...).</summary>
         public string ParseFormatString
         {
@@ -75,22 +60,5 @@ namespace FarPoint.Win.Spread
     {
         NamedStyle defaultStyle = new NamedStyle("RowHeaderDefault");
         public NamedStyle DefaultStyle { get { return defaultStyle; } set { defaultStyle = value; sheet.Changed(); } }
-
-        /// <summary>The header's own column (one): its width is the row header's width.</summary>
-        public RowHeaderColumns Columns { get { return columns; } }
-        readonly RowHeaderColumns columns = new RowHeaderColumns();
-    }
-
-    public partial class RowHeaderColumns
-    {
-        readonly RowHeaderColumn column = new RowHeaderColumn();
-        public RowHeaderColumn this[int index] { get { return column; } }
-        public RowHeaderColumn Default { get { return column; } }
-    }
-
-    public partial class RowHeaderColumn
-    {
-        public float Width { get { return SheetView.DefaultRowHeaderWidth; } }
-        public bool Resizable { get; set; }
     }
 }

@@ -23,9 +23,6 @@ namespace FarPoint.Win.Spread
     public partial class FpSpread
     {
         public bool AllowSheetMove { get; set; }
-        public bool AllowCellOverflow { get; set; }
-        /// <summary>When set, text typed into a cell that starts with "=" becomes the cell's formula.</summary>
-        public bool AllowUserFormulas { get; set; }
         public bool TabStripInsertTab { get; set; }
         public ScrollBarTrackPolicy ScrollBarTrackPolicy { get; set; }
 
@@ -68,14 +65,12 @@ namespace FarPoint.Win.Spread
 
         #region printing
 
-        /// <summary>Printing of a sheet: with PrintToPdf its cells are written to the PDF file; PrintMessageBox tells the start and the end.</summary>
+        /// <summary>Printing of a sheet (to its PDF file with PrintToPdf); PrintMessageBox tells the start and the end.</summary>
         void PrintPages(SheetView sheet)
         {
             var h = PrintMessageBox;
             if (h != null) h(this, new PrintMessageBoxEventArgs(true));
-            var info = sheet.PrintInfo;
-            if (info != null && info.PrintToPdf && info.PdfWriteTo == PdfWriteTo.File && !string.IsNullOrEmpty(info.PdfFileName))
-                PdfWriter.Write(sheet, info.PdfFileName);
+            PrintTo(sheet);
             if (h != null) h(this, new PrintMessageBoxEventArgs(false));
         }
 

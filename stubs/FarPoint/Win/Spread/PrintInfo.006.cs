@@ -9,11 +9,8 @@ namespace FarPoint.Win.Spread
 
     public partial class PrintInfo
     {
-        /// <summary>When set, printing writes the sheet to PdfFileName instead of a printer.</summary>
-        public bool PrintToPdf { get; set; }
         public PdfWriteMode PdfWriteMode { get; set; }
         public PdfWriteTo PdfWriteTo { get; set; }
-        public string PdfFileName { get; set; }
         public NoPrinterPrintInfo NoPrinterSetting { get; set; }
         public float ZoomFactor { get; set; }
     }

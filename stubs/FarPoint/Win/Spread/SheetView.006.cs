@@ -54,44 +54,33 @@ namespace FarPoint.Win.Spread
             Formula.Functions[function.Name] = function.Call;
         }
 
-        public ReferenceStyle ReferenceStyle { get; set; }
-
         #endregion
 
         #region selection
-
-        readonly List<CellRange> selections = new List<CellRange>();
 
         public SelectionPolicy SelectionPolicy { get; set; }
 
         internal event EventHandler SelectionChanged;
 
         /// <summary>Every selected block; -1 in Row or Column marks whole columns or rows.</summary>
-        public CellRange[] GetSelections() { return selections.ToArray(); }
+        public CellRange[] GetSelections()
+        {
+            return selections.ConvertAll(r => new CellRange(r.Y, r.X, r.Height, r.Width)).ToArray();
+        }
 
         /// <summary>The index-th selected block, or null.</summary>
-        public CellRange GetSelection(int index) { return index >= 0 && index < selections.Count ? selections[index] : null; }
-
-        public void AddSelection(int row, int column, int rowCount, int columnCount)
+        public CellRange GetSelection(int index)
         {
-            if (SelectionPolicy != SelectionPolicy.MultiRange) selections.Clear();
-            selections.Add(new CellRange(row, column, rowCount, columnCount));
-            SelectionsChanged();
+            if (index < 0 || index >= selections.Count) return null;
+            var r = selections[index];
+            return new CellRange(r.Y, r.X, r.Height, r.Width);
         }
 
         /// <summary>Replaces the last selected block (the one being dragged out).</summary>
         internal void ExtendSelection(int row, int column, int rowCount, int columnCount)
         {
             if (selections.Count > 0) selections.RemoveAt(selections.Count - 1);
-            selections.Add(new CellRange(row, column, rowCount, columnCount));
-            SelectionsChanged();
-        }
-
-        public void ClearSelection()
-        {
-            if (selections.Count == 0) return;
-            selections.Clear();
-            SelectionsChanged();
+            AddSelection(row, column, rowCount, columnCount);
         }
 
         void SelectionsChanged()

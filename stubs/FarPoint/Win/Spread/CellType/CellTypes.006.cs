@@ -8,7 +8,6 @@ namespace FarPoint.Win.Spread.CellType
     public partial class TextCellType
     {
         public int MaxLength { get; set; }
-        public bool WordWrap { get; set; }
     }
 
     public partial class CurrencyCellType

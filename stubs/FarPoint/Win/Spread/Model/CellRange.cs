@@ -19,8 +19,6 @@ namespace FarPoint.Win.Spread.Model
         }
     }
 
-    public enum ReferenceStyle { A1 = 0, R1C1 = 1 }
-
     /// <summary>Range: one block (the default); MultiRange: several blocks (Ctrl+click adds one).</summary>
     public enum SelectionPolicy { Range = 0, MultiRange = 1 }
 }
