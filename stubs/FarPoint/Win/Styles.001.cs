@@ -9,7 +9,12 @@ namespace FarPoint.Win
     /// <summary>Whether the grid paints with the system's visual styles; stored, not drawn.</summary>
     public enum VisualStyles { Auto = 0, On = 1, Off = 2 }
 
-    public enum ComplexBorderSideStyle { None = 0, ThinLine = 1, MediumLine = 2, ThickLine = 3, DoubleLine = 4, DotSingleLine = 5, DashSingleLine = 6 }
+    public enum ComplexBorderSideStyle
+    {
+        None = 0, ThinLine = 1, MediumLine = 2, ThickLine = 3, DoubleLine = 4, DotSingleLine = 5, DashSingleLine = 6,
+        Thin = 7, Mediumed = 8, Heavy = 9, VeryHeavy = 10, Double = 11, Dotted = 12, SingleDash = 13, DashDot1 = 14, DotDash = 15,
+        DashDotDot1 = 16, MediumedDash = 17, MediumDashDotDot = 18, SlantedDashDot = 19
+    }
 
     /// <summary>One side of a ComplexBorder: a line style, its colour and width.</summary>
     public partial class ComplexBorderSide
@@ -20,20 +25,21 @@ namespace FarPoint.Win
         public ComplexBorderSide(ComplexBorderSideStyle style, Color color)
         {
             Style = style; Color = color;
-            Width = style == ComplexBorderSideStyle.None ? 0 : style == ComplexBorderSideStyle.MediumLine ? 2 : style == ComplexBorderSideStyle.ThickLine ? 3 : 1;
+            Width = WidthOf(style);
         }
         public ComplexBorderSideStyle Style { get; private set; }
         public Color Color { get; private set; }
         public int Width { get; private set; }
 
-        internal void Draw(Graphics g, int x1, int y1, int x2, int y2)
+        /// <summary>Draws the side from (x1, y1) to (x2, y2); a double style draws two thin lines, the second moved inward by (dx, dy) twice.</summary>
+        internal void Draw(Graphics g, int x1, int y1, int x2, int y2, int dx, int dy)
         {
             if (Width <= 0) return;
-            using (var pen = new Pen(Color, Width))
+            bool twin = Style == ComplexBorderSideStyle.Double || Style == ComplexBorderSideStyle.DoubleLine;
+            using (var pen = new Pen(Color, twin ? 1 : Width) { DashStyle = Dash })
             {
-                if (Style == ComplexBorderSideStyle.DotSingleLine) pen.DashStyle = System.Drawing.Drawing2D.DashStyle.Dot;
-                if (Style == ComplexBorderSideStyle.DashSingleLine) pen.DashStyle = System.Drawing.Drawing2D.DashStyle.Dash;
                 g.DrawLine(pen, x1, y1, x2, y2);
+                if (twin) g.DrawLine(pen, x1 + 2 * dx, y1 + 2 * dy, x2 + 2 * dx, y2 + 2 * dy);
             }
         }
     }
@@ -51,12 +57,15 @@ namespace FarPoint.Win
         public ComplexBorderSide Right { get; private set; }
         public ComplexBorderSide Bottom { get; private set; }
 
-        public void Paint(Graphics g, Rectangle r)
+        public Inset Inset { get { return new Inset(Left == null ? 0 : Left.Width, Top == null ? 0 : Top.Width, Right == null ? 0 : Right.Width, Bottom == null ? 0 : Bottom.Width); } }
+
+        public void Paint(Graphics g, int x, int y, int width, int height)
         {
-            if (Left != null) Left.Draw(g, r.Left, r.Top, r.Left, r.Bottom - 1);
-            if (Top != null) Top.Draw(g, r.Left, r.Top, r.Right - 1, r.Top);
-            if (Right != null) Right.Draw(g, r.Right - 1, r.Top, r.Right - 1, r.Bottom - 1);
-            if (Bottom != null) Bottom.Draw(g, r.Left, r.Bottom - 1, r.Right - 1, r.Bottom - 1);
+            var r = new Rectangle(x, y, width, height);
+            if (Left != null) Left.Draw(g, r.Left, r.Top, r.Left, r.Bottom - 1, 1, 0);
+            if (Top != null) Top.Draw(g, r.Left, r.Top, r.Right - 1, r.Top, 0, 1);
+            if (Right != null) Right.Draw(g, r.Right - 1, r.Top, r.Right - 1, r.Bottom - 1, -1, 0);
+            if (Bottom != null) Bottom.Draw(g, r.Left, r.Bottom - 1, r.Right - 1, r.Bottom - 1, 0, -1);
         }
     }
 
@@ -73,8 +82,11 @@ namespace FarPoint.Win
         public bool Right { get; private set; }
         public bool Bottom { get; private set; }
 
-        public void Paint(Graphics g, Rectangle r)
+        public Inset Inset { get { return new Inset(Left ? 3 : 0, Top ? 3 : 0, Right ? 3 : 0, Bottom ? 3 : 0); } }
+
+        public void Paint(Graphics g, int x, int y, int width, int height)
         {
+            var r = new Rectangle(x, y, width, height);
             using (var pen = new Pen(Color))
                 for (int k = 0; k <= 2; k += 2)
                 {

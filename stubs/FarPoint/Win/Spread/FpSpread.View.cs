@@ -53,7 +53,7 @@ namespace FarPoint.Win.Spread
             if (!s.ColumnHeader.Visible) return 0;
             float h = 0;
             for (int r = 0; r < s.ColumnHeader.RowCount; r++) h += s.RowHeight(SheetView.Area.ColumnHeader, r);
-            return (int)h;
+            return (int)h + BarHeight(s);
         }
 
         int RowHeaderWidth(SheetView s) { return s.RowHeader.Visible ? (int)SheetView.DefaultRowHeaderWidth : 0; }
@@ -197,12 +197,12 @@ namespace FarPoint.Win.Spread
                         var type = s.GetCellType(r, c);
                         var state = g.Save();
                         g.SetClip(rect);
-                        type.PaintCell(g, rect, a, s.GetValue(r, c), selected, s.IsLocked(r, c), Zoom);
+                        type.PaintCell(g, rect, a, s.PaintValue(r, c, a), selected, s.IsLocked(r, c), Zoom);
                         g.Restore(state);
                         g.DrawLine(gridPen, rect.Left, rect.Bottom - 1, rect.Right - 1, rect.Bottom - 1);
                         g.DrawLine(vGridPen, rect.Right - 1, rect.Top, rect.Right - 1, rect.Bottom - 1);
                         var border = s.Style(r, c, b => b.Border, null);
-                        if (border != null) border.Paint(g, rect);
+                        if (border != null) border.Paint(g, rect.X, rect.Y, rect.Width, rect.Height);
                     }
                     x += cw;
                 }
@@ -223,9 +223,10 @@ namespace FarPoint.Win.Spread
                         var span = s.Models.ColumnHeaderSpan.Find(hr, c);
                         if (span == null || (span[0] == hr && span[1] == c))
                         {
-                            int w = cw;
+                            int w = cw, sh = h;
                             if (span != null) { w = 0; for (int k = c; k < c + span[3] && k < s.ColumnCount; k++) if (s.ColumnVisible(k)) w += (int)s.ColumnWidth(k); }
-                            PaintHeaderCell(g, s, new Rectangle(x, hy, w, h), s.HeaderText(hr, c), s.HeaderInfo(hr, c, false), font);
+                            if (span != null) { sh = 0; for (int k = hr; k < hr + span[2] && k < s.ColumnHeader.RowCount; k++) sh += (int)s.RowHeight(SheetView.Area.ColumnHeader, k); }
+                            PaintHeaderCell(g, s, new Rectangle(x, hy, w, sh), s.HeaderText(hr, c), s.HeaderInfo(hr, c, false), font);
                         }
                         x += cw;
                     }
@@ -245,6 +246,7 @@ namespace FarPoint.Win.Spread
                 }
                 if (hh > 0) PaintHeaderCell(g, s, new Rectangle(0, 0, rw, hh), "", null, font);
             }
+            PaintExtra(g, s);
             // active cell
             if (Focused || ContainsFocus || editor != null)
             {
@@ -284,7 +286,9 @@ namespace FarPoint.Win.Spread
             Focus();
             int row, column;
             var s = ActiveSheet;
-            if (s == null || !HitTest(e.Location, out row, out column)) return;
+            if (s == null) return;
+            bool hit = HitTest(e.Location, out row, out column);
+            if (MouseDownExtra(e, hit ? row : -2, hit ? column : -2) || !hit) return;
             if (row == -1 && column >= 0)
             {
                 var col = s.Columns[column];
@@ -503,7 +507,7 @@ namespace FarPoint.Win.Spread
             var s = ActiveSheet;
             bool dirty = editorDirty;
             CloseEditor();
-            if (dirty && s != null && editRow < s.RowCount && editColumn < s.ColumnCount)
+            if (dirty && s != null && editRow < s.RowCount && editColumn < s.ColumnCount && !StoreUserFormula(s, editRow, editColumn, ctl.Text))
                 s.SetValue(editRow, editColumn, type.GetEditorValue(ctl));
             ctl.Dispose();
             return true;

@@ -30,8 +30,6 @@ namespace FarPoint.Win.Spread
         public bool AllowGroup { get; set; }
         public Color GroupBarBackColor { get; set; }
         public bool GroupBarVisible { get; set; }
-        /// <summary>Stored; the frozen columns scroll with the others here.</summary>
-        public int FrozenColumnCount { get; set; }
 
         /// <summary>When set (the default), binding a DataSource shows every source column; otherwise BindDataColumn picks them.</summary>
         public bool AutoGenerateColumns { get { return autoGenerateColumns; } set { autoGenerateColumns = value; } }
@@ -80,10 +78,10 @@ namespace FarPoint.Win.Spread
         public void AddSelection(int row, int column, int rowCount, int columnCount)
         {
             selections.Add(new Rectangle(column, row, columnCount, rowCount));
-            Changed();
+            SelectionsChanged();
         }
 
-        public void ClearSelection() { selections.Clear(); Changed(); }
+        public void ClearSelection() { selections.Clear(); SelectionsChanged(); }
 
         internal bool IsSelected(int row, int column)
         {

@@ -56,7 +56,7 @@ namespace FarPoint.Win.Spread
             formulaValues = new Dictionary<long, object>();
             rowHeaderCells = new Dictionary<long, Info>();
             Models = new SheetModels(this);
-            NamedStyles = new NamedStyleCollection();
+            NamedStyles = new NamedStyleCollection { Parent = () => FpSpread == null ? null : FpSpread.NamedStyles };
             DefaultStyle = new NamedStyle("Default");
             AlternatingRows = new AlternatingRows();
             ColumnHeader = new ColumnHeader(this);
@@ -151,6 +151,7 @@ namespace FarPoint.Win.Spread
             if (row < 0 || column < 0 || row >= RowCount || column >= ColumnCount) return;
             data.SetValue(row, column, value);
             var changed = Recalculate(false);
+            RecalculateWorkbook();
             Changed();
             if (!raise) return;
             OnCellChanged(row, column);
@@ -161,7 +162,7 @@ namespace FarPoint.Win.Spread
 
         public object GetTag(int row, int column) { var i = CellInfo(row, column, false); return i == null ? null : i.Tag; }
 
-        public string GetText(int row, int column) { return GetCellType(row, column).Format(GetValue(row, column)); }
+        public string GetText(int row, int column) { string t; return TryFormat(row, column, out t) ? t : GetCellType(row, column).Format(GetValue(row, column)); }
 
         public void SetText(int row, int column, string text) { SetValue(row, column, GetCellType(row, column).Parse(text)); }
 
@@ -205,6 +206,7 @@ namespace FarPoint.Win.Spread
             activeRow = Math.Max(0, Math.Min(row, RowCount - 1));
             activeColumn = Math.Max(0, Math.Min(column, ColumnCount - 1));
             Changed();
+            ActiveCellMoved();
         }
 
         #endregion
@@ -280,6 +282,7 @@ namespace FarPoint.Win.Spread
         {
             info.Formula = string.IsNullOrEmpty(text) ? null : Formula.Parse(text);
             var changed = Recalculate(false);
+            RecalculateWorkbook();
             Changed();
             foreach (var k in changed) OnCellChanged((int)(k >> 20), (int)(k & 0xFFFFF));
         }
@@ -357,6 +360,7 @@ namespace FarPoint.Win.Spread
             a.Font = Style(row, column, b => b.Font, font);
             a.HorizontalAlignment = StyleValue(row, column, b => b.HorizontalAlignment) ?? CellHorizontalAlignment.General;
             a.VerticalAlignment = StyleValue(row, column, b => b.VerticalAlignment) ?? CellVerticalAlignment.Center;
+            ApplyConditionalFormats(row, column, a);
             return a;
         }
 
