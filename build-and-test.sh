@@ -1,11 +1,12 @@
 #!/usr/bin/env bash
-# Installs what is missing (Mono, Xvfb), builds every project and runs both test projects under Mono.
+# Installs what is missing (Mono, Xvfb, the DejaVu fonts PDF export embeds), builds every project and runs both test projects under Mono.
 # Ends with the line "N passed, N failed"; exits non-zero when the build or a test fails.
 set -u
 cd "$(dirname "$0")"
 need=()
 command -v mono >/dev/null || need+=(mono-complete)
 command -v xvfb-run >/dev/null || need+=(xvfb xauth)
+[ -f /usr/share/fonts/truetype/dejavu/DejaVuSans-Oblique.ttf ] || need+=(fonts-dejavu-core fonts-dejavu-extra)   # PDF export
 if [ ${#need[@]} -gt 0 ]; then
   apt-get update -qq && DEBIAN_FRONTEND=noninteractive apt-get install -y -qq "${need[@]}" >/dev/null || exit 1
 fi
