@@ -12,12 +12,14 @@ if [ ${#need[@]} -gt 0 ]; then
 fi
 dotnet build FarPointSamples.slnx -nologo -v q || exit 1
 
+# Mono's file dialogs open in the desktop folder and stop on a message when it is missing: give them one.
+[ -d "${XDG_DESKTOP_DIR:-$HOME/Desktop}" ] || export XDG_DESKTOP_DIR="$(mktemp -d)"
 packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
 runner="$packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 passed=0; failed=0
 for dll in tests/CSharp/bin/Debug/net48/Samples.Tests.dll tests/VB/bin/Debug/net48/Samples.VB.Tests.dll; do
   log=$(mktemp)
-  xvfb-run -a -s "-screen 0 1280x1024x24" env MONO_IOMAP=all mono "$runner" "$dll" -parallel none -noappdomain -noshadow 2>&1 | tee "$log"
+  timeout 1800 xvfb-run -a -s "-screen 0 1280x1024x24" env MONO_IOMAP=all mono "$runner" "$dll" -parallel none -noappdomain -noshadow 2>&1 | tee "$log"
   total=$(grep -oE 'Total: [0-9]+(, Errors: [0-9]+, Failed: [0-9]+, Skipped: [0-9]+)?' "$log" | tail -1)
   if [ -z "$total" ]; then
     failed=$((failed + 1))   # the runner did not finish: count the assembly as one failure

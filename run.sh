@@ -21,6 +21,8 @@ case "$part" in
   *) echo "usage: ./run.sh 001|004|006|007|009|010|011|example [arguments]" >&2; exit 2 ;;
 esac
 [ -f "$exe" ] || dotnet build FarPointSamples.slnx -nologo -v q || exit 1
+# Mono's file dialogs open in the desktop folder and stop on a message when it is missing: give them one.
+[ -d "${XDG_DESKTOP_DIR:-$HOME/Desktop}" ] || export XDG_DESKTOP_DIR="$(mktemp -d)"
 export MONO_IOMAP=all
 if [ -z "${DISPLAY:-}" ]; then
   exec xvfb-run -a -s "-screen 0 1280x1024x24" mono "$exe" "$@"
