@@ -184,10 +184,10 @@ namespace FarPoint.Win.Spread
         #region painting
 
         /// <summary>Paints what lies over the cells: frozen bands, sparklines, selections, notes, shapes, filter buttons and sheet tabs.</summary>
-        void PaintExtra(Graphics g, SheetView s)
+        void PaintExtra(Graphics g, SheetView s, Pen gridPen, Pen vGridPen)
         {
             if (AllowCellOverflow) PaintOverflow(g, s);
-            PaintFrozen(g, s);
+            PaintFrozen(g, s, gridPen, vGridPen);
             if (s.SparklineContainer.Count > 0) s.SparklineContainer.Paint(g, (r, c) => CellRectangle(s, r, c));
             using (var b = new SolidBrush(Color.FromArgb(50, SystemColors.Highlight)))
                 foreach (var sel in s.GetSelections())
@@ -297,7 +297,7 @@ namespace FarPoint.Win.Spread
         }
 
         /// <summary>Frozen rows and columns stay in place: leading ones are drawn again at the top and left when scrolled away, trailing ones at the bottom and right.</summary>
-        void PaintFrozen(Graphics g, SheetView s)
+        void PaintFrozen(Graphics g, SheetView s, Pen gridPen, Pen vGridPen)
         {
             var view = ViewSize;
             int hh = HeaderHeight(s), rw = RowHeaderWidth(s);
@@ -305,7 +305,7 @@ namespace FarPoint.Win.Spread
             if (s.FrozenRowCount > 0 && topRow > 0)
             {
                 int y = hh;
-                for (int r = 0; r < s.FrozenRowCount; r++) { if (!s.RowVisible(r)) continue; int h = (int)s.RowHeight(SheetView.Area.Cells, r); PaintRow(g, s, r, y, h); y += h; }
+                for (int r = 0; r < s.FrozenRowCount; r++) { if (!s.RowVisible(r)) continue; int h = (int)s.RowHeight(SheetView.Area.Cells, r); PaintRow(g, s, r, y, h, gridPen, vGridPen); y += h; }
                 g.DrawLine(Pens.Black, rw, y - 1, view.Width, y - 1);
             }
             if (s.FrozenTrailingRowCount > 0)
@@ -314,12 +314,12 @@ namespace FarPoint.Win.Spread
                 for (int r = s.RowCount - s.FrozenTrailingRowCount; r < s.RowCount; r++) if (s.RowVisible(r)) h += (int)s.RowHeight(SheetView.Area.Cells, r);
                 int y = Math.Min(bottom - h, hh + RowsHeight(s, topRow, s.RowCount - s.FrozenTrailingRowCount));
                 g.DrawLine(Pens.Black, rw, y, view.Width, y);
-                for (int r = s.RowCount - s.FrozenTrailingRowCount; r < s.RowCount; r++) { if (!s.RowVisible(r)) continue; int rh = (int)s.RowHeight(SheetView.Area.Cells, r); PaintRow(g, s, r, y, rh); y += rh; }
+                for (int r = s.RowCount - s.FrozenTrailingRowCount; r < s.RowCount; r++) { if (!s.RowVisible(r)) continue; int rh = (int)s.RowHeight(SheetView.Area.Cells, r); PaintRow(g, s, r, y, rh, gridPen, vGridPen); y += rh; }
             }
             if (s.FrozenColumnCount > 0 && leftColumn > 0)
             {
                 int x = rw;
-                for (int c = 0; c < s.FrozenColumnCount; c++) { if (!s.ColumnVisible(c)) continue; int w = (int)s.ColumnWidth(c); PaintColumn(g, s, c, x, w, hh, bottom); x += w; }
+                for (int c = 0; c < s.FrozenColumnCount; c++) { if (!s.ColumnVisible(c)) continue; int w = (int)s.ColumnWidth(c); PaintColumn(g, s, c, x, w, hh, bottom, gridPen, vGridPen); x += w; }
                 g.DrawLine(Pens.Black, x - 1, hh, x - 1, bottom);
             }
             if (s.FrozenTrailingColumnCount > 0)
@@ -328,7 +328,7 @@ namespace FarPoint.Win.Spread
                 for (int c = s.ColumnCount - s.FrozenTrailingColumnCount; c < s.ColumnCount; c++) if (s.ColumnVisible(c)) w += (int)s.ColumnWidth(c);
                 int x = Math.Min(view.Width - w, ColumnX(s, s.ColumnCount - s.FrozenTrailingColumnCount));
                 g.DrawLine(Pens.Black, x, hh, x, bottom);
-                for (int c = s.ColumnCount - s.FrozenTrailingColumnCount; c < s.ColumnCount; c++) { if (!s.ColumnVisible(c)) continue; int cw = (int)s.ColumnWidth(c); PaintColumn(g, s, c, x, cw, hh, bottom); x += cw; }
+                for (int c = s.ColumnCount - s.FrozenTrailingColumnCount; c < s.ColumnCount; c++) { if (!s.ColumnVisible(c)) continue; int cw = (int)s.ColumnWidth(c); PaintColumn(g, s, c, x, cw, hh, bottom, gridPen, vGridPen); x += cw; }
             }
         }
 
@@ -339,7 +339,7 @@ namespace FarPoint.Win.Spread
             return h;
         }
 
-        void PaintRow(Graphics g, SheetView s, int row, int y, int height)
+        void PaintRow(Graphics g, SheetView s, int row, int y, int height, Pen gridPen, Pen vGridPen)
         {
             int x = RowHeaderWidth(s);
             PaintHeaderCell(g, s, new Rectangle(0, y, x, height), (row + 1).ToString(), null, Font);
@@ -347,12 +347,12 @@ namespace FarPoint.Win.Spread
             {
                 if (!s.ColumnVisible(c)) continue;
                 int w = (int)s.ColumnWidth(c);
-                PaintOneCell(g, s, row, c, new Rectangle(x, y, w, height));
+                PaintOneCell(g, s, row, c, new Rectangle(x, y, w, height), false, gridPen, vGridPen);
                 x += w;
             }
         }
 
-        void PaintColumn(Graphics g, SheetView s, int column, int x, int width, int top, int bottom)
+        void PaintColumn(Graphics g, SheetView s, int column, int x, int width, int top, int bottom, Pen gridPen, Pen vGridPen)
         {
             for (int hr = 0, hy = 0; hr < s.ColumnHeader.RowCount && s.ColumnHeader.Visible; hr++)
             {
@@ -365,22 +365,9 @@ namespace FarPoint.Win.Spread
             {
                 if (!s.RowVisible(r)) continue;
                 int h = (int)s.RowHeight(SheetView.Area.Cells, r);
-                PaintOneCell(g, s, r, column, new Rectangle(x, y, width, h));
+                PaintOneCell(g, s, r, column, new Rectangle(x, y, width, h), false, gridPen, vGridPen);
                 y += h;
             }
-        }
-
-        void PaintOneCell(Graphics g, SheetView s, int r, int c, Rectangle rect)
-        {
-            var a = s.GetAppearance(r, c, Font);
-            var state = g.Save();
-            g.SetClip(rect);
-            s.GetCellType(r, c).PaintCell(g, rect, a, s.PaintValue(r, c, a), false, s.IsLocked(r, c), Zoom);
-            g.Restore(state);
-            using (var pen = new Pen(s.HorizontalGridLine == null || s.HorizontalGridLine.Type == GridLineType.None ? Color.Transparent : s.HorizontalGridLine.Color))
-                g.DrawRectangle(pen, rect.X, rect.Y, rect.Width - 1, rect.Height - 1);
-            var border = s.Style(r, c, b => b.Border, null);
-            if (border != null) border.Paint(g, rect.X, rect.Y, rect.Width, rect.Height);
         }
 
         #endregion

@@ -192,17 +192,7 @@ namespace FarPoint.Win.Spread
                     {
                         var rect = span == null ? new Rectangle(x, y, cw, rh) : CellRectangle(s, r, c);
                         bool selected = (s.OperationMode == OperationMode.SingleSelect && r == s.ActiveRowIndex) || s.IsSelected(r, c);
-                        var a = s.GetAppearance(r, c, font);
-                        if (selected) { a.BackColor = SystemColors.Highlight; a.ForeColor = SystemColors.HighlightText; }
-                        var type = s.GetCellType(r, c);
-                        var state = g.Save();
-                        g.SetClip(rect);
-                        type.PaintCell(g, rect, a, s.PaintValue(r, c, a), selected, s.IsLocked(r, c), Zoom);
-                        g.Restore(state);
-                        g.DrawLine(gridPen, rect.Left, rect.Bottom - 1, rect.Right - 1, rect.Bottom - 1);
-                        g.DrawLine(vGridPen, rect.Right - 1, rect.Top, rect.Right - 1, rect.Bottom - 1);
-                        var border = s.Style(r, c, b => b.Border, null);
-                        if (border != null) border.Paint(g, rect.X, rect.Y, rect.Width, rect.Height);
+                        PaintOneCell(g, s, r, c, rect, selected, gridPen, vGridPen);
                     }
                     x += cw;
                 }
@@ -246,7 +236,7 @@ namespace FarPoint.Win.Spread
                 }
                 if (hh > 0) PaintHeaderCell(g, s, new Rectangle(0, 0, rw, hh), "", null, font);
             }
-            PaintExtra(g, s);
+            PaintExtra(g, s, gridPen, vGridPen);
             // active cell
             if (Focused || ContainsFocus || editor != null)
             {
@@ -258,6 +248,21 @@ namespace FarPoint.Win.Spread
                 }
             }
             gridPen.Dispose(); vGridPen.Dispose();
+        }
+
+        /// <summary>Paints a cell (a span's first cell with the span's rectangle): its type, clipped, highlighted when selected, then its grid lines below and right, then its border.</summary>
+        void PaintOneCell(Graphics g, SheetView s, int r, int c, Rectangle rect, bool selected, Pen gridPen, Pen vGridPen)
+        {
+            var a = s.GetAppearance(r, c, Font);
+            if (selected) { a.BackColor = SystemColors.Highlight; a.ForeColor = SystemColors.HighlightText; }
+            var state = g.Save();
+            g.SetClip(rect);
+            s.GetCellType(r, c).PaintCell(g, rect, a, s.PaintValue(r, c, a), selected, s.IsLocked(r, c), Zoom);
+            g.Restore(state);
+            g.DrawLine(gridPen, rect.Left, rect.Bottom - 1, rect.Right - 1, rect.Bottom - 1);
+            g.DrawLine(vGridPen, rect.Right - 1, rect.Top, rect.Right - 1, rect.Bottom - 1);
+            var border = s.Style(r, c, b => b.Border, null);
+            if (border != null) border.Paint(g, rect.X, rect.Y, rect.Width, rect.Height);
         }
 
         void PaintHeaderCell(Graphics g, SheetView s, Rectangle r, string text, SheetView.Info info, Font font)
