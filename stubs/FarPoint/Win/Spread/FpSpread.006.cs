@@ -288,8 +288,7 @@ namespace FarPoint.Win.Spread
             int r2 = range.Row == -1 ? s.RowCount - 1 : range.Row + range.RowCount - 1, c2 = range.Column == -1 ? s.ColumnCount - 1 : range.Column + range.ColumnCount - 1;
             r1 = Math.Max(r1, topRow); c1 = Math.Max(c1, leftColumn);
             if (r1 > r2 || c1 > c2) return Rectangle.Empty;
-            int x = ColumnX(s, c1), y = HeaderHeight(s);
-            for (int r = topRow; r < r1; r++) if (s.RowVisible(r)) y += (int)s.RowHeight(SheetView.Area.Cells, r);
+            int x = ColumnX(s, c1), y = HeaderHeight(s) + RowsHeight(s, topRow, r1);
             int w = 0, h = 0, view = ViewSize.Height;
             for (int c = c1; c <= c2 && x + w < ViewSize.Width; c++) if (s.ColumnVisible(c)) w += (int)s.ColumnWidth(c);
             for (int r = r1; r <= r2 && y + h < view; r++) if (s.RowVisible(r)) h += (int)s.RowHeight(SheetView.Area.Cells, r);
@@ -310,8 +309,7 @@ namespace FarPoint.Win.Spread
             }
             if (s.FrozenTrailingRowCount > 0)
             {
-                int h = 0;
-                for (int r = s.RowCount - s.FrozenTrailingRowCount; r < s.RowCount; r++) if (s.RowVisible(r)) h += (int)s.RowHeight(SheetView.Area.Cells, r);
+                int h = RowsHeight(s, s.RowCount - s.FrozenTrailingRowCount, s.RowCount);
                 int y = Math.Min(bottom - h, hh + RowsHeight(s, topRow, s.RowCount - s.FrozenTrailingRowCount));
                 g.DrawLine(Pens.Black, rw, y, view.Width, y);
                 for (int r = s.RowCount - s.FrozenTrailingRowCount; r < s.RowCount; r++) { if (!s.RowVisible(r)) continue; int rh = (int)s.RowHeight(SheetView.Area.Cells, r); PaintRow(g, s, r, y, rh, gridPen, vGridPen); y += rh; }

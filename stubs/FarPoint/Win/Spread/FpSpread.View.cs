@@ -62,9 +62,7 @@ namespace FarPoint.Win.Spread
         internal Rectangle CellRectangle(SheetView s, int row, int column)
         {
             if (row < topRow || column < leftColumn || !s.RowVisible(row) || !s.ColumnVisible(column)) return Rectangle.Empty;
-            int x = RowHeaderWidth(s), y = HeaderHeight(s);
-            for (int c = leftColumn; c < column; c++) if (s.ColumnVisible(c)) x += (int)s.ColumnWidth(c);
-            for (int r = topRow; r < row; r++) if (s.RowVisible(r)) y += (int)s.RowHeight(SheetView.Area.Cells, r);
+            int x = ColumnX(s, column), y = HeaderHeight(s) + RowsHeight(s, topRow, row);
             int w = (int)s.ColumnWidth(column), h = (int)s.RowHeight(SheetView.Area.Cells, row);
             var span = s.Models.Span.Find(row, column);
             if (span != null && span[0] == row && span[1] == column)
