@@ -55,7 +55,7 @@ namespace FarPoint.Win.Spread
             if (activeRow >= RowCount) activeRow = Math.Max(0, RowCount - 1);
             var changed = Recalculate(false);
             Changed();
-            foreach (var k in changed) OnCellChanged((int)(k >> 20), (int)(k & 0xFFFFF));
+            OnCellsChanged(changed);
         }
 
         public void AddColumns(int column, int count) { InsertColumns(column, count); }
@@ -106,7 +106,7 @@ namespace FarPoint.Win.Spread
             ShiftFormulas(at, count, true);
             var changed = Recalculate(true);
             Changed();
-            foreach (var k in changed) OnCellChanged((int)(k >> 20), (int)(k & 0xFFFFF));
+            OnCellsChanged(changed);
         }
 
         /// <summary>Inserts empty columns: the columns right of them move with their binding, values, labels, tags, widths and styles.</summary>

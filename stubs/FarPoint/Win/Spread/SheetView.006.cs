@@ -42,7 +42,7 @@ namespace FarPoint.Win.Spread
                     if (changed.Count == 0) continue;
                     any = true;
                     s.Changed();
-                    foreach (var k in changed) s.OnCellChanged((int)(k >> 20), (int)(k & 0xFFFFF));
+                    s.OnCellsChanged(changed);
                 }
                 if (!any) break;
             }

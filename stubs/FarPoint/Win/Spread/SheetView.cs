@@ -155,7 +155,7 @@ namespace FarPoint.Win.Spread
             Changed();
             if (!raise) return;
             OnCellChanged(row, column);
-            foreach (var k in changed) OnCellChanged((int)(k >> 20), (int)(k & 0xFFFFF));
+            OnCellsChanged(changed);
         }
 
         public void SetTag(int row, int column, object tag) { CellInfo(row, column, true).Tag = tag; }
@@ -188,6 +188,12 @@ namespace FarPoint.Win.Spread
         {
             var h = CellChanged;
             if (h != null) h(this, new SheetViewEventArgs(this, row, column, 1, 1));
+        }
+
+        /// <summary>Raises CellChanged for each cell of a list that Recalculate gave.</summary>
+        void OnCellsChanged(List<long> changed)
+        {
+            foreach (var k in changed) OnCellChanged((int)(k >> 20), (int)(k & 0xFFFFF));
         }
 
         #endregion
@@ -284,7 +290,7 @@ namespace FarPoint.Win.Spread
             var changed = Recalculate(false);
             RecalculateWorkbook();
             Changed();
-            foreach (var k in changed) OnCellChanged((int)(k >> 20), (int)(k & 0xFFFFF));
+            OnCellsChanged(changed);
         }
 
         #endregion
