@@ -243,6 +243,15 @@ namespace FarPoint.CalcEngine
             return CalcConvert.ToDouble(v);
         }
 
+        /// <summary>Reads an A1 cell reference ("B3", "$B$3") as a 0-based row and column.</summary>
+        internal static bool TryParseCell(string text, out int row, out int column)
+        {
+            Ref r;
+            bool ok = Ref.TryParse(text, out r);
+            row = r.RowAt(0); column = r.ColumnAt(0);
+            return ok;
+        }
+
         struct Ref
         {
             int row, column;

@@ -2,7 +2,6 @@
 using System;
 using System.Collections;
 using System.Collections.Generic;
-using System.Globalization;
 
 namespace FarPoint.CalcEngine
 {
@@ -57,9 +56,9 @@ namespace FarPoint.CalcEngine
             if (bang >= 0) text = text.Substring(bang + 1);
             var parts = text.Split(':');
             int r1, c1, r2, c2;
-            if (!Cell(parts[0], out r1, out c1)) return null;
+            if (!Formula.TryParseCell(parts[0].Trim(), out r1, out c1)) return null;
             if (parts.Length == 1) { r2 = r1; c2 = c1; }
-            else if (!Cell(parts[1], out r2, out c2)) return null;
+            else if (!Formula.TryParseCell(parts[1].Trim(), out r2, out c2)) return null;
             return new ExternalRangeExpression(dataModels != null && dataModels.Count > 0 ? dataModels[0] : null,
                 Math.Min(r1, r2), Math.Min(c1, c2), Math.Abs(r2 - r1) + 1, Math.Abs(c2 - c1) + 1);
         }
@@ -68,21 +67,7 @@ namespace FarPoint.CalcEngine
         public string Unparse(Expression expression, int baseRow, int baseColumn, bool useR1C1)
         {
             var e = expression as ExternalRangeExpression;
-            if (e == null) return "";
-            string first = "$" + FarPoint.Win.Spread.SheetView.ColumnName(e.Column) + "$" + (e.Row + 1);
-            if (e.RowCount == 1 && e.ColumnCount == 1) return first;
-            return first + ":$" + FarPoint.Win.Spread.SheetView.ColumnName(e.Column + e.ColumnCount - 1) + "$" + (e.Row + e.RowCount);
-        }
-
-        static bool Cell(string text, out int row, out int column)
-        {
-            row = column = 0;
-            text = text.Replace("$", "").Trim();
-            int i = 0;
-            while (i < text.Length && char.IsLetter(text[i])) { column = column * 26 + char.ToUpperInvariant(text[i]) - 'A' + 1; i++; }
-            if (i == 0 || !int.TryParse(text.Substring(i), NumberStyles.None, CultureInfo.InvariantCulture, out row) || row < 1) return false;
-            row--; column--;
-            return true;
+            return e == null ? "" : FarPoint.Win.Spread.ExcelSparklineGroup.Reference(e.Row, e.Column, e.RowCount, e.ColumnCount);
         }
     }
 }

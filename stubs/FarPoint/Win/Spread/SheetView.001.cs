@@ -183,7 +183,7 @@ namespace FarPoint.Win.Spread
         }
 
         /// <summary>R1C1 part: empty is the formula's own row or column, [n] is relative to it, n is absolute (1-based).</summary>
-        static int Part(string part, int own)
+        internal static int Part(string part, int own)
         {
             if (part.Length == 0) return own;
             if (part[0] == '[') return own + int.Parse(part.Substring(1, part.Length - 2), CultureInfo.InvariantCulture);

@@ -218,23 +218,11 @@ namespace FarPoint.Win.Spread
             var m = R1C1.Match(text);
             if (m.Success)
             {
-                r = Part(m.Groups[1].Value, row);
-                c = Part(m.Groups[2].Value, column);
+                r = SheetView.Part(m.Groups[1].Value, row);
+                c = SheetView.Part(m.Groups[2].Value, column);
                 return true;
             }
-            text = text.Replace("$", "");
-            int i = 0;
-            while (i < text.Length && char.IsLetter(text[i])) { c = c * 26 + char.ToUpperInvariant(text[i]) - 'A' + 1; i++; }
-            if (i == 0 || !int.TryParse(text.Substring(i), out r) || r < 1) return false;
-            r--; c--;
-            return true;
-        }
-
-        static int Part(string p, int own)
-        {
-            if (p.Length == 0) return own;
-            if (p[0] == '[') return own + int.Parse(p.Substring(1, p.Length - 2));
-            return int.Parse(p) - 1;
+            return FarPoint.CalcEngine.Formula.TryParseCell(text, out r, out c);
         }
 
         /// <summary>The numbers of the data block in order (empty or text cells give null).</summary>
@@ -370,9 +358,15 @@ namespace FarPoint.Win.Spread
 
         internal static string Reference(string sheetName, int row, int column, int rowCount, int columnCount)
         {
+            return sheetName + "!" + Reference(row, column, rowCount, columnCount);
+        }
+
+        /// <summary>A block as an absolute A1 reference: "$A$1", or "$A$1:$B$2".</summary>
+        internal static string Reference(int row, int column, int rowCount, int columnCount)
+        {
             string a = "$" + SheetView.ColumnName(column) + "$" + (row + 1);
             if (rowCount > 1 || columnCount > 1) a += ":$" + SheetView.ColumnName(column + columnCount - 1) + "$" + (row + rowCount);
-            return sheetName + "!" + a;
+            return a;
         }
 
         /// <summary>Opens the dialog that makes new sparklines of the type from a data range and a location range.</summary>
