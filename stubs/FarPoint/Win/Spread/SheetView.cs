@@ -160,8 +160,6 @@ namespace FarPoint.Win.Spread
 
         public void SetTag(int row, int column, object tag) { CellInfo(row, column, true).Tag = tag; }
 
-        public object GetTag(int row, int column) { var i = CellInfo(row, column, false); return i == null ? null : i.Tag; }
-
         public string GetText(int row, int column) { string t; return TryFormat(row, column, out t) ? t : GetCellType(row, column).Format(GetValue(row, column)); }
 
         public void SetText(int row, int column, string text) { SetValue(row, column, GetCellType(row, column).Parse(text)); }
@@ -201,7 +199,6 @@ namespace FarPoint.Win.Spread
         #region active cell
 
         public Row ActiveRow { get { return new Row(this, Area.Cells, activeRow, activeRow); } }
-        public Column ActiveColumn { get { return new Column(this, Area.Cells, activeColumn, activeColumn); } }
         public Cell ActiveCell { get { return new Cell(this, Area.Cells, activeRow, activeColumn, activeRow, activeColumn); } }
         public int ActiveRowIndex { get { return activeRow; } set { SetActiveCell(value, activeColumn); } }
         public int ActiveColumnIndex { get { return activeColumn; } set { SetActiveCell(activeRow, value); } }
