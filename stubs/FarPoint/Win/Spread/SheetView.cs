@@ -155,12 +155,10 @@ namespace FarPoint.Win.Spread
             Changed();
             if (!raise) return;
             OnCellChanged(row, column);
-            foreach (var k in changed) OnCellChanged((int)(k >> 20), (int)(k & 0xFFFFF));
+            OnCellsChanged(changed);
         }
 
         public void SetTag(int row, int column, object tag) { CellInfo(row, column, true).Tag = tag; }
-
-        public object GetTag(int row, int column) { var i = CellInfo(row, column, false); return i == null ? null : i.Tag; }
 
         public string GetText(int row, int column) { string t; return TryFormat(row, column, out t) ? t : GetCellType(row, column).Format(GetValue(row, column)); }
 
@@ -190,12 +188,17 @@ namespace FarPoint.Win.Spread
             if (h != null) h(this, new SheetViewEventArgs(this, row, column, 1, 1));
         }
 
+        /// <summary>Raises CellChanged for each cell of a list that Recalculate gave.</summary>
+        void OnCellsChanged(List<long> changed)
+        {
+            foreach (var k in changed) OnCellChanged((int)(k >> 20), (int)(k & 0xFFFFF));
+        }
+
         #endregion
 
         #region active cell
 
         public Row ActiveRow { get { return new Row(this, Area.Cells, activeRow, activeRow); } }
-        public Column ActiveColumn { get { return new Column(this, Area.Cells, activeColumn, activeColumn); } }
         public Cell ActiveCell { get { return new Cell(this, Area.Cells, activeRow, activeColumn, activeRow, activeColumn); } }
         public int ActiveRowIndex { get { return activeRow; } set { SetActiveCell(value, activeColumn); } }
         public int ActiveColumnIndex { get { return activeColumn; } set { SetActiveCell(activeRow, value); } }
@@ -284,7 +287,7 @@ namespace FarPoint.Win.Spread
             var changed = Recalculate(false);
             RecalculateWorkbook();
             Changed();
-            foreach (var k in changed) OnCellChanged((int)(k >> 20), (int)(k & 0xFFFFF));
+            OnCellsChanged(changed);
         }
 
         #endregion
