@@ -37,7 +37,7 @@ Friend NotInheritable Class DemoPage
     End Sub
 End Class
 
-''' <summary>Mouse and keys on a grid, and answers to the page's modal windows.</summary>
+''' <summary>Mouse and keys on a grid, and buttons of the page's modal windows.</summary>
 Friend Module GridInput
     Private Function Invoke(target As Object, name As String, ParamArray args As Object()) As Object
         Dim method = target.GetType().GetMethods(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public) _
@@ -89,29 +89,6 @@ Friend Module GridInput
         grid.EditingControl.Text = text
     End Sub
 
-    ''' <summary>Runs an action; the first modal window it opens is handed to answer (which closes it).</summary>
-    Public Sub Answer(action As Action, answer As Action(Of Form))
-        Dim done = False
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick,
-            Sub()
-                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    If f.Modal AndAlso Not done Then
-                        done = True
-                        answer(f)
-                    End If
-                Next
-            End Sub
-        timer.Start()
-        Try
-            action()
-        Finally
-            timer.Stop()
-            timer.Dispose()
-        End Try
-        Assert.True(done, "no window opened")
-    End Sub
-
     ''' <summary>Clicks the button of a window by its text.</summary>
     Public Sub ClickButton(f As Control, text As String)
         Dim all = New List(Of Control)
@@ -149,7 +126,7 @@ Public Class Demo2008AppearanceTests
 
             Dim dialog = p.Item(Of ColorDialog)("colorDialog1")
             dialog.Color = Color.Red
-            Answer(Sub() p.Item(Of Button)("backColorButton").PerformClick(), Sub(f) ClickButton(f, "OK"))
+            Assert.NotEmpty(AnswerDialogs(Sub() p.Item(Of Button)("backColorButton").PerformClick(), Sub(f) ClickButton(f, "OK")))
             Assert.Equal(Color.Red.ToArgb(), grid.Rows(3).Cells(1).InheritedStyle.BackColor.ToArgb())
             Assert.Equal(Color.Red.ToArgb(), p.Item(Of Panel)("backColorPanel").BackColor.ToArgb())
         End Using
@@ -160,12 +137,12 @@ Public Class Demo2008AppearanceTests
         Using p As New DemoPage("Cell Borders")
             Dim grid = p.Grid
             Dim cell = grid.Rows(0).Cells("experimentCell")
-            Answer(Sub() Click(grid, cell),
+            Assert.NotEmpty(AnswerDialogs(Sub() Click(grid, cell),
                    Sub(f)
                        Dim styleBox = f.Controls.OfType(Of ComboBox)().First()
                        styleBox.SelectedItem = LineStyle.Dashed
                        ClickButton(f, "OK")
-                   End Sub)
+                   End Sub))
             Dim border = TryCast(grid.Rows(0).Cells("experimentCell").Style.Border, Border)
             Assert.NotNull(border)
             Assert.Equal(LineStyle.Dashed, border.Top.Style)
@@ -418,7 +395,7 @@ Public Class Demo2008BehaviorTests
         Using p As New DemoPage("Filtering")
             Dim grid = p.Grid
             Dim opened As Date() = Nothing
-            Answer(Sub() Choose(DropDown(grid, grid.ColumnHeaders(0)("EmployedDate")), "(Custom...)"),
+            Assert.NotEmpty(AnswerDialogs(Sub() Choose(DropDown(grid, grid.ColumnHeaders(0)("EmployedDate")), "(Custom...)"),
                    Sub(f)
                        Dim fromPicker = Member(Of DateTimePicker)(f, "fromDateTimePicker")
                        Dim toPicker = Member(Of DateTimePicker)(f, "toDateTimePicker")
@@ -426,7 +403,7 @@ Public Class Demo2008BehaviorTests
                        fromPicker.Value = New Date(1991, 1, 1)
                        toPicker.Value = New Date(1998, 11, 7)
                        ClickButton(f, "OK")
-                   End Sub)
+                   End Sub))
             Assert.Equal({New Date(1991, 1, 1), New Date(2001, 1, 1)}, opened)
             Dim shown = ShownRows(grid)
             Dim inRange = Function(r As Row) CDate(r.Cells("_EmployedDate").Value) >= New Date(1991, 1, 1) AndAlso CDate(r.Cells("_EmployedDate").Value) <= New Date(1998, 11, 7)
@@ -435,11 +412,11 @@ Public Class Demo2008BehaviorTests
             ' An employee hired on the last day of the range stays.
             Assert.Contains(shown, Function(r) CDate(r.Cells("_EmployedDate").Value) = New Date(1998, 11, 7))
 
-            Answer(Sub() Choose(DropDown(grid, grid.ColumnHeaders(0)("EmployedDate")), "(Custom...)"),
+            Assert.NotEmpty(AnswerDialogs(Sub() Choose(DropDown(grid, grid.ColumnHeaders(0)("EmployedDate")), "(Custom...)"),
                    Sub(f)
                        Member(Of DateTimePicker)(f, "toDateTimePicker").Value = New Date(2007, 1, 1)
                        ClickButton(f, "Cancel")
-                   End Sub)
+                   End Sub))
             Assert.Equal(shown.Count, ShownRows(grid).Count)
         End Using
     End Sub
@@ -477,7 +454,7 @@ Public Class Demo2008BehaviorTests
             Assert.Equal(New CellPosition(3, 2), grid.CurrentCellPosition)
 
             ' The editor sets Enter to move right.
-            Answer(Sub() p.Item(Of Button)("button1").PerformClick(),
+            Assert.NotEmpty(AnswerDialogs(Sub() p.Item(Of Button)("button1").PerformClick(),
                    Sub(f)
                        Dim boxes = f.Controls.OfType(Of ComboBox)().ToList()
                        boxes(0).SelectedItem = Keys.Enter
@@ -485,7 +462,7 @@ Public Class Demo2008BehaviorTests
                        Dim commit = boxes(1).GetType().GetMethod("OnSelectionChangeCommitted", BindingFlags.Instance Or BindingFlags.NonPublic)
                        commit.Invoke(boxes(1), {EventArgs.Empty})
                        ClickButton(f, "OK")
-                   End Sub)
+                   End Sub))
             Press(grid, Keys.Enter)
             Assert.Equal(New CellPosition(3, 3), grid.CurrentCellPosition)
         End Using

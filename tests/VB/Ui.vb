@@ -8,8 +8,8 @@ Public Module Ui
         Next
     End Sub
 
-    ''' <summary>Runs an action; each modal window opened meanwhile is recorded by its caption and texts and closed.</summary>
-    Public Function AnswerDialogs(action As Action) As List(Of String)
+    ''' <summary>Runs an action; each modal window opened meanwhile is recorded by its caption and handed to answer (which closes it), or else closed.</summary>
+    Public Function AnswerDialogs(action As Action, Optional answer As Action(Of Form) = Nothing) As List(Of String)
         Dim seen As New List(Of String)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick,
@@ -18,7 +18,7 @@ Public Module Ui
                     If f.Modal AndAlso Not Equals(f.Tag, "answered") Then
                         f.Tag = "answered"
                         seen.Add(f.Text)
-                        f.Close()
+                        If answer Is Nothing Then f.Close() Else answer(f)
                     End If
                 Next
             End Sub
