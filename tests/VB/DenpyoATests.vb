@@ -30,19 +30,6 @@ Public Class DenpyoATests
         End Get
     End Property
 
-    ''' <summary>Clicks a cell twice (select, then edit), types the text and clicks another cell.</summary>
-    Private Sub TypeInto(cell As Cell, text As String, thenClick As Cell)
-        grid.CurrentCell = cell
-        Assert.True(grid.BeginEdit(True))
-        grid.EditingControl.Text = text
-        grid.CurrentCell = thenClick
-        Pump()
-    End Sub
-
-    Private Shared Function Shown(cell As Cell) As String
-        Return CStr(cell.FormattedValue)
-    End Function
-
     <Fact>
     Public Sub ShowVoucher_HeaderValuesRowsAndTotals()
         Assert.Equal("Purchase Voucher Type A", form.Text)

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports GrapeCity.Win.MultiRow
 Imports GcFileTimeStamp
 
@@ -60,26 +59,6 @@ Public Class GcFileTimeStampTests
         Return grid.Rows.Single(Function(r) CStr(r.Cells("TextBoxCell1").Value) = fileName)
     End Function
 
-    ''' <summary>Clicks a cell twice (select, then edit), types the text and clicks another cell.</summary>
-    Private Sub TypeInto(row As Row, cellName As String, text As String)
-        grid.CurrentCell = row.Cells(cellName)
-        Assert.True(grid.BeginEdit(True))
-        grid.EditingControl.Text = text
-        grid.CurrentCell = row.Cells("TextBoxCell1")
-        Pump()
-    End Sub
-
-    ''' <summary>Presses and releases the mouse in the middle of a cell of a row, as the user's click does.</summary>
-    Private Sub ClickCell(row As Row, cellName As String)
-        Dim cell = row.Cells(cellName)
-        Dim top = grid.ColumnHeaders.Sum(Function(s) s.Height) + grid.Rows.IndexOf(row) * row.Height
-        Dim args As New MouseEventArgs(MouseButtons.Left, 1, cell.Location.X + cell.Size.Width \ 2, top + cell.Location.Y + cell.Size.Height \ 2, 0)
-        For Each handler In {"OnMouseDown", "OnMouseUp", "OnMouseClick"}
-            GetType(Control).GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {args})
-        Next
-        Pump()
-    End Sub
-
     Private Shared Function Shown(row As Row, cellName As String) As String
         Return CStr(row.Cells(cellName).FormattedValue)
     End Function
@@ -131,12 +110,12 @@ Public Class GcFileTimeStampTests
         Dim row = RowOf("a.txt")
         Dim created = CDate(row.Cells("DateCreated").Value)
 
-        TypeInto(row, "DateUpdated", created.AddDays(-1).ToString("yyyy/MM/dd HH:mm:ss"))
+        TypeInto(row.Cells("DateUpdated"), created.AddDays(-1).ToString("yyyy/MM/dd HH:mm:ss"), row.Cells("TextBoxCell1"))
         Assert.Equal(created.AddDays(-1), row.Cells("DateUpdated").Value)
         Assert.Equal(WarningTip, row.Cells("DateUpdated").ErrorText)
         Assert.Null(RowOf("b.txt").Cells("DateUpdated").ErrorText)
 
-        TypeInto(row, "DateUpdated", created.AddDays(1).ToString("yyyy/MM/dd HH:mm:ss"))
+        TypeInto(row.Cells("DateUpdated"), created.AddDays(1).ToString("yyyy/MM/dd HH:mm:ss"), row.Cells("TextBoxCell1"))
         Assert.Equal(created.AddDays(1), row.Cells("DateUpdated").Value)
         Assert.Null(row.Cells("DateUpdated").ErrorText)
     End Sub
@@ -147,10 +126,10 @@ Public Class GcFileTimeStampTests
         Dim row = RowOf("d.txt")
         Dim updated = Date.Now.AddDays(2).Date.AddHours(16.5)
         Dim accessed = updated.AddHours(1)
-        TypeInto(row, "DateUpdated", updated.ToString("yyyy/MM/dd HH:mm:ss"))
-        TypeInto(row, "DateAccessed", accessed.ToString("yyyy/MM/dd HH:mm:ss"))
+        TypeInto(row.Cells("DateUpdated"), updated.ToString("yyyy/MM/dd HH:mm:ss"), row.Cells("TextBoxCell1"))
+        TypeInto(row.Cells("DateAccessed"), accessed.ToString("yyyy/MM/dd HH:mm:ss"), row.Cells("TextBoxCell1"))
 
-        ClickCell(row, "ButtonCell1")
+        Click(grid, row.Cells("ButtonCell1"))
 
         Dim file = Path.Combine(folder, "Sub", "d.txt")
         Assert.Equal(updated, IO.File.GetLastWriteTime(file))

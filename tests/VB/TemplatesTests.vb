@@ -24,15 +24,6 @@ Public Class TemplatesTests
         End If
     End Sub
 
-    ''' <summary>Selects a cell, types the text into its editor and moves to another cell.</summary>
-    Private Sub TypeInto(cell As Cell, text As String, thenGoTo As Cell)
-        grid.CurrentCell = cell
-        Assert.True(grid.BeginEdit(True))
-        grid.EditingControl.Text = text
-        grid.CurrentCell = thenGoTo
-        Pump()
-    End Sub
-
     ''' <summary>A left click (button down, then click) at a point of the first row, given in the row's own coordinates.</summary>
     Private Sub ClickRow(point As Point)
         Dim headers = grid.ColumnHeaders.Sum(Function(s) s.Height)
@@ -42,10 +33,6 @@ Public Class TemplatesTests
         Next
         Pump()
     End Sub
-
-    Private Shared Function Shown(cell As Cell) As String
-        Return CStr(cell.FormattedValue)
-    End Function
 
     <Fact>
     Public Sub OfficeLookAndFeel_HeaderLettersTwoLineRecordsNumberedRowsAndTypedValuesStay()
