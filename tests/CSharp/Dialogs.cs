@@ -1,5 +1,6 @@
 using System;
 using System.Collections.Generic;
+using System.Linq;
 using System.Windows.Forms;
 
 namespace Samples.Tests
@@ -32,6 +33,25 @@ namespace Samples.Tests
         static IEnumerable<Form> EnumerateForms()
         {
             foreach (Form f in Application.OpenForms) yield return f;
+        }
+
+        /// <summary>Every control inside a window, at any depth.</summary>
+        public static IEnumerable<Control> AllControls(Control c)
+        {
+            foreach (Control child in c.Controls)
+            {
+                yield return child;
+                foreach (var d in AllControls(child)) yield return d;
+            }
+        }
+
+        /// <summary>Clicks the window's button of that text (its access key aside); false when it has none.</summary>
+        public static bool Press(Form f, string button)
+        {
+            var b = AllControls(f).OfType<Button>().FirstOrDefault(x => x.Text.Replace("&", "") == button);
+            if (b == null) return false;
+            b.PerformClick();
+            return true;
         }
 
         /// <summary>The caption and the texts of a window's controls, joined.</summary>

@@ -164,7 +164,7 @@ namespace Samples.Tests
             Assert.Equal(saved["Shipper"], FpNorthWind.Orders.GetOrderByID(10250)["Shipper"]);
 
             ClickCell(grid, row);
-            Dialogs.Answer(() => Field<ToolStripButton>(list, "tsbtnDel").PerformClick(), f => Press(f, "OK"));
+            Dialogs.Answer(() => Field<ToolStripButton>(list, "tsbtnDel").PerformClick(), f => Dialogs.Press(f, "OK"));
             Assert.Equal(29, grid.ActiveSheet.RowCount);
             Assert.Equal("29 items were listed.", Field<ToolStripLabel>(list, "toolStripLabel2").Text);
             Assert.Null(FpNorthWind.Orders.GetOrderByID(10250));
@@ -340,26 +340,9 @@ namespace Samples.Tests
             Assert.Null(grid.EditingControl);
         }
 
-        static IEnumerable<Control> All(Control c)
-        {
-            foreach (Control child in c.Controls)
-            {
-                yield return child;
-                foreach (var grandChild in All(child)) yield return grandChild;
-            }
-        }
-
-        static bool Press(Form f, string button)
-        {
-            var b = All(f).OfType<Button>().FirstOrDefault(x => x.Text.Replace("&", "") == button);
-            if (b == null) return false;
-            b.PerformClick();
-            return true;
-        }
-
         static ComboBox FileNameBox(Form f)
         {
-            return All(f).OfType<ComboBox>().FirstOrDefault(c => c.GetType() == typeof(ComboBox) && c.DropDownStyle != ComboBoxStyle.DropDownList);
+            return Dialogs.AllControls(f).OfType<ComboBox>().FirstOrDefault(c => c.GetType() == typeof(ComboBox) && c.DropDownStyle != ComboBoxStyle.DropDownList);
         }
 
         /// <summary>Answers a save dialog with the given path.</summary>
@@ -368,7 +351,7 @@ namespace Samples.Tests
             var name = FileNameBox(f);
             if (name == null) return false;
             name.Text = path;
-            return Press(f, "Save");
+            return Dialogs.Press(f, "Save");
         }
 
         /// <summary>Every value in the cells of an Excel file.</summary>

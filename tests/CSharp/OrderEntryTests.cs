@@ -172,15 +172,6 @@ namespace Samples.Tests
             Assert.Equal("Cabernet Sauvignon 2001", invoice.GetValue(21, 2));
             Assert.Equal(32.40m, invoice.GetValue(21, 6));
         }
-        /// <summary>Answers a Yes/No message box with Yes.</summary>
-        static bool Yes(Form f)
-        {
-            var yes = f.Controls.OfType<Button>().FirstOrDefault(b => b.Text.Replace("&", "") == "Yes");
-            if (yes == null) return false;
-            yes.PerformClick();
-            return true;
-        }
-
         [Fact]
         public void EnterOrderPaidByCardOrCheckStoresThePaymentDetails()
         {
@@ -233,7 +224,7 @@ namespace Samples.Tests
         public void CancelAnOrderBeingEnteredStoresNothing()
         {
             EnterOrder();
-            var seen = Dialogs.Answer(() => Click("btnCancel"), Yes);
+            var seen = Dialogs.Answer(() => Click("btnCancel"), f => Dialogs.Press(f, "Yes"));
 
             Assert.Contains("Are you sure you want to cancel?", Assert.Single(seen));
             Assert.Empty(main.panel3.Controls);
@@ -434,9 +425,9 @@ namespace Samples.Tests
             var grid = RunReport("Excel Archive", answer: f =>
             {
                 var name = f.Controls.Find("fileNameComboBox", true).OfType<Control>().FirstOrDefault()
-                    ?? Descendants(f).OfType<ComboBox>().First(c => c.DropDownStyle == ComboBoxStyle.DropDown);
+                    ?? Dialogs.AllControls(f).OfType<ComboBox>().First(c => c.DropDownStyle == ComboBoxStyle.DropDown);
                 name.Text = file;
-                Descendants(f).OfType<Button>().First(b => b.Text.Replace("&", "") == "Open").PerformClick();
+                Dialogs.AllControls(f).OfType<Button>().First(b => b.Text.Replace("&", "") == "Open").PerformClick();
                 return true;
             });
 
@@ -444,15 +435,6 @@ namespace Samples.Tests
             Assert.Equal("Sales 2005", grid.Sheets[0].SheetName);
             Assert.Equal(new object[] { "Wine", "Cases" }, Row(grid.Sheets[0], 0));
             Assert.Equal(new object[] { "Merlot 2002", 42.0 }, Row(grid.Sheets[0], 1));
-        }
-
-        static IEnumerable<Control> Descendants(Control c)
-        {
-            foreach (Control child in c.Controls)
-            {
-                yield return child;
-                foreach (var d in Descendants(child)) yield return d;
-            }
         }
     }
 }

@@ -204,11 +204,11 @@ namespace Samples.Tests
 
                 var seen = Dialogs.Answer(() => Field<Button>(form, "btnExport").PerformClick(), dialog =>
                 {
-                    var label = AllControls(dialog).FirstOrDefault(c => c is Label && c.Text == "File name:");
+                    var label = Dialogs.AllControls(dialog).FirstOrDefault(c => c is Label && c.Text == "File name:");
                     if (label == null) return false;   // the question afterwards: answered No by closing it
-                    var name = AllControls(dialog).Where(c => c.GetType() == typeof(ComboBox)).OrderBy(c => Math.Abs(c.Top - label.Top)).First();
+                    var name = Dialogs.AllControls(dialog).Where(c => c.GetType() == typeof(ComboBox)).OrderBy(c => Math.Abs(c.Top - label.Top)).First();
                     name.Text = path;
-                    AllControls(dialog).OfType<Button>().First(b => b.Text.Replace("&", "") == "Save").PerformClick();
+                    Dialogs.AllControls(dialog).OfType<Button>().First(b => b.Text.Replace("&", "") == "Save").PerformClick();
                     return true;
                 });
                 Assert.Contains(seen, s => s.Contains("Would you like to view your PDF File now?"));
@@ -217,15 +217,6 @@ namespace Samples.Tests
             Assert.StartsWith("%PDF", pdf);
             Assert.Contains("(" + products.Rows[0]["ProductName"] + ")", pdf);
             Assert.Contains("(" + products.Rows[products.Rows.Count - 1]["QuantityPerUnit"] + ")", pdf);
-        }
-
-        static IEnumerable<Control> AllControls(Control c)
-        {
-            foreach (Control child in c.Controls)
-            {
-                yield return child;
-                foreach (var d in AllControls(child)) yield return d;
-            }
         }
 
         [Fact]
@@ -395,17 +386,17 @@ namespace Samples.Tests
                 sheet.AddSelection(36, 6, 1, 4);
                 Field<ToolStripMenuItem>(form, "LineSparklineToolStripMenuItem").PerformClick();
                 var dialog = Application.OpenForms.OfType<FarPoint.Win.Spread.UI.ExcelSparklineSelectDataForm>().Single();
-                var data = AllControls(dialog).OfType<ModelessTextBox>().First(b => b.Name == "DataRangeTextBox");
-                var location = AllControls(dialog).OfType<ModelessTextBox>().First(b => b.Name == "LocationRangeTextBox");
+                var data = Dialogs.AllControls(dialog).OfType<ModelessTextBox>().First(b => b.Name == "DataRangeTextBox");
+                var location = Dialogs.AllControls(dialog).OfType<ModelessTextBox>().First(b => b.Name == "LocationRangeTextBox");
                 Assert.Equal("=Sparklines!$G$37:$J$37", data.Text);
 
                 location.Text = "=Sparklines!$N$37:$N$38";   // two places for one row of data
-                var seen = Dialogs.Answer(() => AllControls(dialog).OfType<Button>().First(b => b.Name == "OK").PerformClick());
+                var seen = Dialogs.Answer(() => Dialogs.AllControls(dialog).OfType<Button>().First(b => b.Name == "OK").PerformClick());
                 Assert.Contains("Input is not valid", seen.Single());
                 Assert.Equal(6, sheet.SparklineContainer.Count);
 
                 location.Text = "=Sparklines!$N$37";
-                AllControls(dialog).OfType<Button>().First(b => b.Name == "OK").PerformClick();
+                Dialogs.AllControls(dialog).OfType<Button>().First(b => b.Name == "OK").PerformClick();
                 ISparklineGroup group; ISparkline line;
                 sheet.SparklineContainer.GetSparkline(36, 13, out group, out line);
                 Assert.IsType<LineSparklineRenderer>(group.Renderer);
