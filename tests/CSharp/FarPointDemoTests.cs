@@ -4,7 +4,6 @@ using System.Data;
 using System.Globalization;
 using System.IO;
 using System.Linq;
-using System.Reflection;
 using System.Text;
 using System.Threading;
 using System.Windows.Forms;
@@ -14,6 +13,7 @@ using FarPoint.Win.Spread.CellType;
 using FarPoint.Win.Spread.Model;
 using NPOI.HSSF.UserModel;
 using Xunit;
+using static Samples.Tests.Grid;
 
 namespace Samples.Tests
 {
@@ -290,17 +290,6 @@ namespace Samples.Tests
         {
             var end = DateTime.Now.AddMilliseconds(ms);
             do { Application.DoEvents(); Thread.Sleep(10); } while (DateTime.Now < end);
-        }
-
-        static T Field<T>(object owner, string name)
-        {
-            return (T)owner.GetType().GetField(name, BindingFlags.NonPublic | BindingFlags.Instance).GetValue(owner);
-        }
-
-        static void Raise(object target, string method, EventArgs e)
-        {
-            var m = target.GetType().GetMethod(method, BindingFlags.NonPublic | BindingFlags.Instance, null, new[] { e.GetType() }, null);
-            m.Invoke(target, new object[] { e });
         }
 
         ToolStripMenuItem MenuItem(string text)

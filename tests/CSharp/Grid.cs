@@ -58,6 +58,18 @@ namespace Samples.Tests
             spread.StopCellEditing();
         }
 
+        /// <summary>A field of an object, such as a form's designer-made control.</summary>
+        public static T Field<T>(object owner, string name)
+        {
+            return (T)owner.GetType().GetField(name, BindingFlags.NonPublic | BindingFlags.Public | BindingFlags.Instance).GetValue(owner);
+        }
+
+        /// <summary>Calls a control's protected On... method, as the user's action does.</summary>
+        public static void Raise(object target, string method, EventArgs e)
+        {
+            target.GetType().GetMethod(method, BindingFlags.NonPublic | BindingFlags.Instance, null, new[] { e.GetType() }, null).Invoke(target, new object[] { e });
+        }
+
         public static T Find<T>(Control root, string name) where T : Control
         {
             var found = root.Controls.Find(name, true);

@@ -3,28 +3,18 @@ using System.Collections.Generic;
 using System.Drawing;
 using System.IO;
 using System.Linq;
-using System.Reflection;
 using System.Windows.Forms;
 using FarPoint.Win;
 using FarPoint.Win.Spread;
 using SpreadWinDemo.SparkLineForm;
 using Xunit;
+using static Samples.Tests.Grid;
 
 namespace Samples.Tests
 {
     /// <summary>Part 006: the launcher and the seven demo forms, driven as a user would.</summary>
     public class SpreadWinDemoTests
     {
-        static T Field<T>(object o, string name)
-        {
-            return (T)o.GetType().GetField(name, BindingFlags.NonPublic | BindingFlags.Public | BindingFlags.Instance).GetValue(o);
-        }
-
-        static void Raise(Control c, string method, EventArgs e)
-        {
-            typeof(Control).GetMethod(method, BindingFlags.NonPublic | BindingFlags.Instance, null, new[] { e.GetType() }, null).Invoke(c, new object[] { e });
-        }
-
         static void Click(FpSpread spread, int x, int y)
         {
             Raise(spread, "OnMouseDown", new MouseEventArgs(MouseButtons.Left, 1, x, y, 0));
