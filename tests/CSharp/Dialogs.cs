@@ -54,6 +54,21 @@ namespace Samples.Tests
             return true;
         }
 
+        /// <summary>The file name box of a file dialog; null in any other window.</summary>
+        public static ComboBox FileNameBox(Form f)
+        {
+            return AllControls(f).OfType<ComboBox>().FirstOrDefault(c => c.GetType() == typeof(ComboBox) && c.DropDownStyle != ComboBoxStyle.DropDownList);
+        }
+
+        /// <summary>Answers a file dialog with the given path and its button (Save, Open); false in any other window.</summary>
+        public static bool ChooseFile(Form f, string path, string button)
+        {
+            var name = FileNameBox(f);
+            if (name == null) return false;
+            name.Text = path;
+            return Press(f, button);
+        }
+
         /// <summary>The caption and the texts of a window's controls, joined.</summary>
         public static string DialogText(Control c)
         {

@@ -204,7 +204,7 @@ namespace Samples.Tests
                     }));
                     return true;
                 }
-                return SaveAs(f, File.Exists(pdf) ? xls : pdf);
+                return Dialogs.ChooseFile(f, File.Exists(pdf) ? xls : pdf, "Save");
             });
 
             int n = lines.Count;
@@ -275,8 +275,8 @@ namespace Samples.Tests
 
             string pdf = Path.Combine(folder, "report.pdf"), xls = Path.Combine(folder, "report.xls");
             string offered = null;
-            Dialogs.Answer(() => Field<Button>(report, "btnPrintPdf").PerformClick(), f => { offered = FileNameBox(f).Text; return SaveAs(f, pdf); });
-            Dialogs.Answer(() => Field<Button>(report, "btnExportExcel").PerformClick(), f => SaveAs(f, xls));
+            Dialogs.Answer(() => Field<Button>(report, "btnPrintPdf").PerformClick(), f => { offered = Dialogs.FileNameBox(f).Text; return Dialogs.ChooseFile(f, pdf, "Save"); });
+            Dialogs.Answer(() => Field<Button>(report, "btnExportExcel").PerformClick(), f => Dialogs.ChooseFile(f, xls, "Save"));
             Assert.Equal("report.pdf", offered);
             var text = Encoding.GetEncoding("ISO-8859-1").GetString(File.ReadAllBytes(pdf));
             Assert.Contains("Total for USA", text);
@@ -327,20 +327,6 @@ namespace Samples.Tests
             int at = Enumerable.Range(0, list.ActiveSheet.RowCount).Single(r => list.ActiveSheet.Cells[r, 1].Text == product);
             Raise(list, "OnCellClick", new CellClickEventArgs(list.GetRootWorkbook(), at, 1, 0, 0, MouseButtons.Left, false, false));
             Assert.Null(grid.EditingControl);
-        }
-
-        static ComboBox FileNameBox(Form f)
-        {
-            return Dialogs.AllControls(f).OfType<ComboBox>().FirstOrDefault(c => c.GetType() == typeof(ComboBox) && c.DropDownStyle != ComboBoxStyle.DropDownList);
-        }
-
-        /// <summary>Answers a save dialog with the given path.</summary>
-        static bool SaveAs(Form f, string path)
-        {
-            var name = FileNameBox(f);
-            if (name == null) return false;
-            name.Text = path;
-            return Dialogs.Press(f, "Save");
         }
 
         /// <summary>Every value in the cells of an Excel file.</summary>

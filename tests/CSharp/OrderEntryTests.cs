@@ -422,14 +422,7 @@ namespace Samples.Tests
             using (var f = File.Create(file)) book.Write(f);
             folderFiles.Add(file);
 
-            var grid = RunReport("Excel Archive", answer: f =>
-            {
-                var name = f.Controls.Find("fileNameComboBox", true).OfType<Control>().FirstOrDefault()
-                    ?? Dialogs.AllControls(f).OfType<ComboBox>().First(c => c.DropDownStyle == ComboBoxStyle.DropDown);
-                name.Text = file;
-                Dialogs.AllControls(f).OfType<Button>().First(b => b.Text.Replace("&", "") == "Open").PerformClick();
-                return true;
-            });
+            var grid = RunReport("Excel Archive", answer: f => Dialogs.ChooseFile(f, file, "Open"));
 
             Assert.True(grid.Visible);
             Assert.Equal("Sales 2005", grid.Sheets[0].SheetName);

@@ -192,15 +192,8 @@ namespace Samples.Tests
                 Assert.True(sheet.Columns[8].AllowAutoFilter);
                 Assert.Equal(Color.AliceBlue, sheet.DefaultStyle.BackColor);
 
-                var seen = Dialogs.Answer(() => Field<Button>(form, "btnExport").PerformClick(), dialog =>
-                {
-                    var label = Dialogs.AllControls(dialog).FirstOrDefault(c => c is Label && c.Text == "File name:");
-                    if (label == null) return false;   // the question afterwards: answered No by closing it
-                    var name = Dialogs.AllControls(dialog).Where(c => c.GetType() == typeof(ComboBox)).OrderBy(c => Math.Abs(c.Top - label.Top)).First();
-                    name.Text = path;
-                    Dialogs.AllControls(dialog).OfType<Button>().First(b => b.Text.Replace("&", "") == "Save").PerformClick();
-                    return true;
-                });
+                // the question afterwards, which has no file name box, is answered No by closing it
+                var seen = Dialogs.Answer(() => Field<Button>(form, "btnExport").PerformClick(), dialog => Dialogs.ChooseFile(dialog, path, "Save"));
                 Assert.Contains(seen, s => s.Contains("Would you like to view your PDF File now?"));
             }
             var pdf = File.ReadAllText(path, System.Text.Encoding.GetEncoding(28591));
