@@ -4,7 +4,6 @@ using System.Data;
 using System.Globalization;
 using System.IO;
 using System.Linq;
-using System.Reflection;
 using System.Text;
 using System.Threading;
 using System.Windows.Forms;
@@ -14,6 +13,7 @@ using FarPoint.Win.Spread.CellType;
 using FarPoint.Win.Spread.Model;
 using NPOI.HSSF.UserModel;
 using Xunit;
+using static Samples.Tests.Grid;
 
 namespace Samples.Tests
 {
@@ -164,7 +164,7 @@ namespace Samples.Tests
             Assert.Equal(saved["Shipper"], FpNorthWind.Orders.GetOrderByID(10250)["Shipper"]);
 
             ClickCell(grid, row);
-            Dialogs.Answer(() => Field<ToolStripButton>(list, "tsbtnDel").PerformClick(), f => Press(f, "OK"));
+            Dialogs.Answer(() => Field<ToolStripButton>(list, "tsbtnDel").PerformClick(), f => Dialogs.Press(f, "OK"));
             Assert.Equal(29, grid.ActiveSheet.RowCount);
             Assert.Equal("29 items were listed.", Field<ToolStripLabel>(list, "toolStripLabel2").Text);
             Assert.Null(FpNorthWind.Orders.GetOrderByID(10250));
@@ -204,7 +204,7 @@ namespace Samples.Tests
                     }));
                     return true;
                 }
-                return SaveAs(f, File.Exists(pdf) ? xls : pdf);
+                return Dialogs.ChooseFile(f, File.Exists(pdf) ? xls : pdf, "Save");
             });
 
             int n = lines.Count;
@@ -275,8 +275,8 @@ namespace Samples.Tests
 
             string pdf = Path.Combine(folder, "report.pdf"), xls = Path.Combine(folder, "report.xls");
             string offered = null;
-            Dialogs.Answer(() => Field<Button>(report, "btnPrintPdf").PerformClick(), f => { offered = FileNameBox(f).Text; return SaveAs(f, pdf); });
-            Dialogs.Answer(() => Field<Button>(report, "btnExportExcel").PerformClick(), f => SaveAs(f, xls));
+            Dialogs.Answer(() => Field<Button>(report, "btnPrintPdf").PerformClick(), f => { offered = Dialogs.FileNameBox(f).Text; return Dialogs.ChooseFile(f, pdf, "Save"); });
+            Dialogs.Answer(() => Field<Button>(report, "btnExportExcel").PerformClick(), f => Dialogs.ChooseFile(f, xls, "Save"));
             Assert.Equal("report.pdf", offered);
             var text = Encoding.GetEncoding("ISO-8859-1").GetString(File.ReadAllBytes(pdf));
             Assert.Contains("Total for USA", text);
@@ -290,17 +290,6 @@ namespace Samples.Tests
         {
             var end = DateTime.Now.AddMilliseconds(ms);
             do { Application.DoEvents(); Thread.Sleep(10); } while (DateTime.Now < end);
-        }
-
-        static T Field<T>(object owner, string name)
-        {
-            return (T)owner.GetType().GetField(name, BindingFlags.NonPublic | BindingFlags.Instance).GetValue(owner);
-        }
-
-        static void Raise(object target, string method, EventArgs e)
-        {
-            var m = target.GetType().GetMethod(method, BindingFlags.NonPublic | BindingFlags.Instance, null, new[] { e.GetType() }, null);
-            m.Invoke(target, new object[] { e });
         }
 
         ToolStripMenuItem MenuItem(string text)
@@ -338,37 +327,6 @@ namespace Samples.Tests
             int at = Enumerable.Range(0, list.ActiveSheet.RowCount).Single(r => list.ActiveSheet.Cells[r, 1].Text == product);
             Raise(list, "OnCellClick", new CellClickEventArgs(list.GetRootWorkbook(), at, 1, 0, 0, MouseButtons.Left, false, false));
             Assert.Null(grid.EditingControl);
-        }
-
-        static IEnumerable<Control> All(Control c)
-        {
-            foreach (Control child in c.Controls)
-            {
-                yield return child;
-                foreach (var grandChild in All(child)) yield return grandChild;
-            }
-        }
-
-        static bool Press(Form f, string button)
-        {
-            var b = All(f).OfType<Button>().FirstOrDefault(x => x.Text.Replace("&", "") == button);
-            if (b == null) return false;
-            b.PerformClick();
-            return true;
-        }
-
-        static ComboBox FileNameBox(Form f)
-        {
-            return All(f).OfType<ComboBox>().FirstOrDefault(c => c.GetType() == typeof(ComboBox) && c.DropDownStyle != ComboBoxStyle.DropDownList);
-        }
-
-        /// <summary>Answers a save dialog with the given path.</summary>
-        static bool SaveAs(Form f, string path)
-        {
-            var name = FileNameBox(f);
-            if (name == null) return false;
-            name.Text = path;
-            return Press(f, "Save");
         }
 
         /// <summary>Every value in the cells of an Excel file.</summary>

@@ -3,28 +3,18 @@ using System.Collections.Generic;
 using System.Drawing;
 using System.IO;
 using System.Linq;
-using System.Reflection;
 using System.Windows.Forms;
 using FarPoint.Win;
 using FarPoint.Win.Spread;
 using SpreadWinDemo.SparkLineForm;
 using Xunit;
+using static Samples.Tests.Grid;
 
 namespace Samples.Tests
 {
     /// <summary>Part 006: the launcher and the seven demo forms, driven as a user would.</summary>
     public class SpreadWinDemoTests
     {
-        static T Field<T>(object o, string name)
-        {
-            return (T)o.GetType().GetField(name, BindingFlags.NonPublic | BindingFlags.Public | BindingFlags.Instance).GetValue(o);
-        }
-
-        static void Raise(Control c, string method, EventArgs e)
-        {
-            typeof(Control).GetMethod(method, BindingFlags.NonPublic | BindingFlags.Instance, null, new[] { e.GetType() }, null).Invoke(c, new object[] { e });
-        }
-
         static void Click(FpSpread spread, int x, int y)
         {
             Raise(spread, "OnMouseDown", new MouseEventArgs(MouseButtons.Left, 1, x, y, 0));
@@ -202,30 +192,14 @@ namespace Samples.Tests
                 Assert.True(sheet.Columns[8].AllowAutoFilter);
                 Assert.Equal(Color.AliceBlue, sheet.DefaultStyle.BackColor);
 
-                var seen = Dialogs.Answer(() => Field<Button>(form, "btnExport").PerformClick(), dialog =>
-                {
-                    var label = AllControls(dialog).FirstOrDefault(c => c is Label && c.Text == "File name:");
-                    if (label == null) return false;   // the question afterwards: answered No by closing it
-                    var name = AllControls(dialog).Where(c => c.GetType() == typeof(ComboBox)).OrderBy(c => Math.Abs(c.Top - label.Top)).First();
-                    name.Text = path;
-                    AllControls(dialog).OfType<Button>().First(b => b.Text.Replace("&", "") == "Save").PerformClick();
-                    return true;
-                });
+                // the question afterwards, which has no file name box, is answered No by closing it
+                var seen = Dialogs.Answer(() => Field<Button>(form, "btnExport").PerformClick(), dialog => Dialogs.ChooseFile(dialog, path, "Save"));
                 Assert.Contains(seen, s => s.Contains("Would you like to view your PDF File now?"));
             }
             var pdf = File.ReadAllText(path, System.Text.Encoding.GetEncoding(28591));
             Assert.StartsWith("%PDF", pdf);
             Assert.Contains("(" + products.Rows[0]["ProductName"] + ")", pdf);
             Assert.Contains("(" + products.Rows[products.Rows.Count - 1]["QuantityPerUnit"] + ")", pdf);
-        }
-
-        static IEnumerable<Control> AllControls(Control c)
-        {
-            foreach (Control child in c.Controls)
-            {
-                yield return child;
-                foreach (var d in AllControls(child)) yield return d;
-            }
         }
 
         [Fact]
@@ -395,17 +369,17 @@ namespace Samples.Tests
                 sheet.AddSelection(36, 6, 1, 4);
                 Field<ToolStripMenuItem>(form, "LineSparklineToolStripMenuItem").PerformClick();
                 var dialog = Application.OpenForms.OfType<FarPoint.Win.Spread.UI.ExcelSparklineSelectDataForm>().Single();
-                var data = AllControls(dialog).OfType<ModelessTextBox>().First(b => b.Name == "DataRangeTextBox");
-                var location = AllControls(dialog).OfType<ModelessTextBox>().First(b => b.Name == "LocationRangeTextBox");
+                var data = Dialogs.AllControls(dialog).OfType<ModelessTextBox>().First(b => b.Name == "DataRangeTextBox");
+                var location = Dialogs.AllControls(dialog).OfType<ModelessTextBox>().First(b => b.Name == "LocationRangeTextBox");
                 Assert.Equal("=Sparklines!$G$37:$J$37", data.Text);
 
                 location.Text = "=Sparklines!$N$37:$N$38";   // two places for one row of data
-                var seen = Dialogs.Answer(() => AllControls(dialog).OfType<Button>().First(b => b.Name == "OK").PerformClick());
+                var seen = Dialogs.Answer(() => Dialogs.AllControls(dialog).OfType<Button>().First(b => b.Name == "OK").PerformClick());
                 Assert.Contains("Input is not valid", seen.Single());
                 Assert.Equal(6, sheet.SparklineContainer.Count);
 
                 location.Text = "=Sparklines!$N$37";
-                AllControls(dialog).OfType<Button>().First(b => b.Name == "OK").PerformClick();
+                Dialogs.AllControls(dialog).OfType<Button>().First(b => b.Name == "OK").PerformClick();
                 ISparklineGroup group; ISparkline line;
                 sheet.SparklineContainer.GetSparkline(36, 13, out group, out line);
                 Assert.IsType<LineSparklineRenderer>(group.Renderer);

@@ -37,14 +37,8 @@ Friend NotInheritable Class DemoPage
     End Sub
 End Class
 
-''' <summary>Mouse and keys on a grid, and answers to the page's modal windows.</summary>
+''' <summary>Fields of a page, buttons of its modal windows, and the rows and cells of a grid.</summary>
 Friend Module GridInput
-    Private Function Invoke(target As Object, name As String, ParamArray args As Object()) As Object
-        Dim method = target.GetType().GetMethods(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public) _
-            .First(Function(m) m.Name = name AndAlso m.GetParameters().Length = args.Length)
-        Return method.Invoke(target, args)
-    End Function
-
     ''' <summary>A Friend or Private field of an object (WithEvents fields are held as _name).</summary>
     Public Function Member(Of T)(target As Object, name As String) As T
         Dim flags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
@@ -52,65 +46,6 @@ Friend Module GridInput
         If field Is Nothing Then field = target.GetType().GetField("_" & name, flags)
         Return CType(field.GetValue(target), T)
     End Function
-
-    ''' <summary>Where the grid draws a cell, in control pixels.</summary>
-    Public Function Bounds(grid As GcMultiRow, cell As Cell) As Rectangle
-        Dim r = CType(Invoke(grid, "GetCellDisplayRectangle", cell), Rectangle)
-        Dim z = grid.ZoomFactor
-        Return New Rectangle(CInt(r.X * z), CInt(r.Y * z), CInt(r.Width * z), CInt(r.Height * z))
-    End Function
-
-    ''' <summary>Presses, releases and so clicks the left button on a cell (by default at its centre; else this far from its left edge).</summary>
-    Public Sub Click(grid As GcMultiRow, cell As Cell, Optional x As Integer = -1, Optional clicks As Integer = 1)
-        Dim r = Bounds(grid, cell)
-        Dim p As New Point(If(x < 0, r.X + r.Width \ 2, r.X + x), r.Y + r.Height \ 2)
-        Dim e As New MouseEventArgs(MouseButtons.Left, clicks, p.X, p.Y, 0)
-        Invoke(grid, "OnMouseDown", e)
-        Invoke(grid, "OnMouseUp", e)
-        Invoke(grid, "OnMouseClick", e)
-        Pump(2)
-    End Sub
-
-    ''' <summary>A key as the grid gets it: shortcut keys first, then KeyDown.</summary>
-    Public Sub Press(grid As Control, keyData As Keys)
-        Dim msg = Message.Create(grid.Handle, &H100, CType(CInt(keyData And Keys.KeyCode), IntPtr), IntPtr.Zero)
-        Dim args As Object() = {msg, keyData}
-        If Not CBool(Invoke(grid, "ProcessCmdKey", args)) Then Invoke(grid, "OnKeyDown", New KeyEventArgs(keyData))
-        Pump(2)
-    End Sub
-
-    Public Sub TypeChar(grid As Control, c As Char)
-        Invoke(grid, "OnKeyPress", New KeyPressEventArgs(c))
-    End Sub
-
-    ''' <summary>Edits the current cell: starts editing, puts the text in the editor.</summary>
-    Public Sub TypeInto(grid As GcMultiRow, text As String)
-        Assert.True(grid.BeginEdit(True))
-        grid.EditingControl.Text = text
-    End Sub
-
-    ''' <summary>Runs an action; the first modal window it opens is handed to answer (which closes it).</summary>
-    Public Sub Answer(action As Action, answer As Action(Of Form))
-        Dim done = False
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick,
-            Sub()
-                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                    If f.Modal AndAlso Not done Then
-                        done = True
-                        answer(f)
-                    End If
-                Next
-            End Sub
-        timer.Start()
-        Try
-            action()
-        Finally
-            timer.Stop()
-            timer.Dispose()
-        End Try
-        Assert.True(done, "no window opened")
-    End Sub
 
     ''' <summary>Clicks the button of a window by its text.</summary>
     Public Sub ClickButton(f As Control, text As String)
@@ -149,7 +84,7 @@ Public Class Demo2008AppearanceTests
 
             Dim dialog = p.Item(Of ColorDialog)("colorDialog1")
             dialog.Color = Color.Red
-            Answer(Sub() p.Item(Of Button)("backColorButton").PerformClick(), Sub(f) ClickButton(f, "OK"))
+            Assert.NotEmpty(AnswerDialogs(Sub() p.Item(Of Button)("backColorButton").PerformClick(), Sub(f) ClickButton(f, "OK")))
             Assert.Equal(Color.Red.ToArgb(), grid.Rows(3).Cells(1).InheritedStyle.BackColor.ToArgb())
             Assert.Equal(Color.Red.ToArgb(), p.Item(Of Panel)("backColorPanel").BackColor.ToArgb())
         End Using
@@ -160,12 +95,12 @@ Public Class Demo2008AppearanceTests
         Using p As New DemoPage("Cell Borders")
             Dim grid = p.Grid
             Dim cell = grid.Rows(0).Cells("experimentCell")
-            Answer(Sub() Click(grid, cell),
+            Assert.NotEmpty(AnswerDialogs(Sub() Click(grid, cell),
                    Sub(f)
                        Dim styleBox = f.Controls.OfType(Of ComboBox)().First()
                        styleBox.SelectedItem = LineStyle.Dashed
                        ClickButton(f, "OK")
-                   End Sub)
+                   End Sub))
             Dim border = TryCast(grid.Rows(0).Cells("experimentCell").Style.Border, Border)
             Assert.NotNull(border)
             Assert.Equal(LineStyle.Dashed, border.Top.Style)
@@ -418,7 +353,7 @@ Public Class Demo2008BehaviorTests
         Using p As New DemoPage("Filtering")
             Dim grid = p.Grid
             Dim opened As Date() = Nothing
-            Answer(Sub() Choose(DropDown(grid, grid.ColumnHeaders(0)("EmployedDate")), "(Custom...)"),
+            Assert.NotEmpty(AnswerDialogs(Sub() Choose(DropDown(grid, grid.ColumnHeaders(0)("EmployedDate")), "(Custom...)"),
                    Sub(f)
                        Dim fromPicker = Member(Of DateTimePicker)(f, "fromDateTimePicker")
                        Dim toPicker = Member(Of DateTimePicker)(f, "toDateTimePicker")
@@ -426,7 +361,7 @@ Public Class Demo2008BehaviorTests
                        fromPicker.Value = New Date(1991, 1, 1)
                        toPicker.Value = New Date(1998, 11, 7)
                        ClickButton(f, "OK")
-                   End Sub)
+                   End Sub))
             Assert.Equal({New Date(1991, 1, 1), New Date(2001, 1, 1)}, opened)
             Dim shown = ShownRows(grid)
             Dim inRange = Function(r As Row) CDate(r.Cells("_EmployedDate").Value) >= New Date(1991, 1, 1) AndAlso CDate(r.Cells("_EmployedDate").Value) <= New Date(1998, 11, 7)
@@ -435,11 +370,11 @@ Public Class Demo2008BehaviorTests
             ' An employee hired on the last day of the range stays.
             Assert.Contains(shown, Function(r) CDate(r.Cells("_EmployedDate").Value) = New Date(1998, 11, 7))
 
-            Answer(Sub() Choose(DropDown(grid, grid.ColumnHeaders(0)("EmployedDate")), "(Custom...)"),
+            Assert.NotEmpty(AnswerDialogs(Sub() Choose(DropDown(grid, grid.ColumnHeaders(0)("EmployedDate")), "(Custom...)"),
                    Sub(f)
                        Member(Of DateTimePicker)(f, "toDateTimePicker").Value = New Date(2007, 1, 1)
                        ClickButton(f, "Cancel")
-                   End Sub)
+                   End Sub))
             Assert.Equal(shown.Count, ShownRows(grid).Count)
         End Using
     End Sub
@@ -477,7 +412,7 @@ Public Class Demo2008BehaviorTests
             Assert.Equal(New CellPosition(3, 2), grid.CurrentCellPosition)
 
             ' The editor sets Enter to move right.
-            Answer(Sub() p.Item(Of Button)("button1").PerformClick(),
+            Assert.NotEmpty(AnswerDialogs(Sub() p.Item(Of Button)("button1").PerformClick(),
                    Sub(f)
                        Dim boxes = f.Controls.OfType(Of ComboBox)().ToList()
                        boxes(0).SelectedItem = Keys.Enter
@@ -485,7 +420,7 @@ Public Class Demo2008BehaviorTests
                        Dim commit = boxes(1).GetType().GetMethod("OnSelectionChangeCommitted", BindingFlags.Instance Or BindingFlags.NonPublic)
                        commit.Invoke(boxes(1), {EventArgs.Empty})
                        ClickButton(f, "OK")
-                   End Sub)
+                   End Sub))
             Press(grid, Keys.Enter)
             Assert.Equal(New CellPosition(3, 3), grid.CurrentCellPosition)
         End Using
