@@ -80,20 +80,13 @@ namespace System.Data.OleDb
             {
                 if (columnTypes != null) return columnTypes;
                 var set = new Dictionary<string, string>(StringComparer.OrdinalIgnoreCase);
-                var tables = new List<string>();
                 using (var cmd = sqlite.CreateCommand())
                 {
-                    cmd.CommandText = "SELECT name FROM sqlite_master WHERE type = 'table'";
-                    using (var r = cmd.ExecuteReader()) while (r.Read()) tables.Add(r.GetString(0));
+                    cmd.CommandText = "SELECT c.name, c.type FROM sqlite_master t, pragma_table_info(t.name) c WHERE t.type = 'table'";
+                    using (var r = cmd.ExecuteReader())
+                        while (r.Read())
+                            set[Convert.ToString(r["name"])] = Convert.ToString(r["type"]).ToUpperInvariant();
                 }
-                foreach (var t in tables)
-                    using (var cmd = sqlite.CreateCommand())
-                    {
-                        cmd.CommandText = "PRAGMA table_info([" + t + "])";
-                        using (var r = cmd.ExecuteReader())
-                            while (r.Read())
-                                set[Convert.ToString(r["name"])] = Convert.ToString(r["type"]).ToUpperInvariant();
-                    }
                 return columnTypes = set;
             }
         }
