@@ -327,14 +327,15 @@ namespace FpNorthWind
         /// <summary>Per employee ID: { total sales, "First Last", whether the total exceeded the goal: the average total of all salespeople }.</summary>
         public static Hashtable GetSalesTriple()
         {
+            Hashtable totals = new Hashtable();
+            foreach (DataRow order in OrderTotals("").Rows)
+                totals[order["EmployeeID"]] = (totals.ContainsKey(order["EmployeeID"]) ? (decimal)totals[order["EmployeeID"]] : 0m) + (decimal)order["Total"];
             Hashtable sales = new Hashtable();
             DataTable employees = Employees.GetEmployees();
             decimal all = 0;
             foreach (DataRow employee in employees.Rows)
             {
-                decimal total = 0;
-                foreach (DataRow order in OrderTotals("WHERE o.EmployeeID = @p0", employee["EmployeeID"]).Rows)
-                    total += (decimal)order["Total"];
+                decimal total = totals.ContainsKey(employee["EmployeeID"]) ? (decimal)totals[employee["EmployeeID"]] : 0m;
                 all += total;
                 sales[employee["EmployeeID"]] = new object[] { total, employee["FirstName"] + " " + employee["LastName"], false };
             }
