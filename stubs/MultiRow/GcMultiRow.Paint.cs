@@ -106,7 +106,6 @@ namespace GrapeCity.Win.MultiRow
         /// <summary>The cell's own drawing (check box, image, bar...), else its text as formatted; then validation marks and header glyphs.</summary>
         private void PaintCellContent(Graphics g, Cell cell, Rectangle r, CellStyle style, object shown, bool applied)
         {
-            cell.PaintContent(g, r);
             if (!cell.PaintContent(g, r, style))
             {
                 // A cell shows its own text (a check box its caption, rich text its plain text) unless CellFormatting changed it.

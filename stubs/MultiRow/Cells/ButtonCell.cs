@@ -9,9 +9,10 @@ namespace GrapeCity.Win.MultiRow
     {
         internal override MultiRowContentAlignment DefaultTextAlign { get { return MultiRowContentAlignment.MiddleCenter; } }
 
-        internal override void PaintContent(Graphics g, Rectangle bounds)
+        internal override bool PaintContent(Graphics g, Rectangle bounds, CellStyle style)
         {
             ControlPaint.DrawButton(g, Rectangle.Inflate(bounds, -2, -2), ButtonState.Normal);
+            return false;
         }
     }
 }

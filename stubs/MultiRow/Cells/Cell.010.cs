@@ -102,7 +102,7 @@ namespace GrapeCity.Win.MultiRow
         {
         }
 
-        /// <summary>Draws what the cell shows other than text (a check box, a bar, an image); false leaves it to the text.</summary>
+        /// <summary>Draws what the cell shows other than text (a button face, a check box, a bar, an image); false has the text drawn over it.</summary>
         internal virtual bool PaintContent(Graphics g, Rectangle r, CellStyle style)
         {
             return false;

@@ -29,13 +29,14 @@ namespace GrapeCity.Win.MultiRow
             if (GcMultiRow != null) GcMultiRow.OnCellEditedValueChanged(this);
         }
 
-        internal override void PaintContent(Graphics g, Rectangle bounds)
+        internal override bool PaintContent(Graphics g, Rectangle bounds, CellStyle style)
         {
             int a = (int)CheckAlign;
             int x = (a & 0x444) != 0 ? bounds.Right - BoxSize - 3 : (a & 0x222) != 0 ? bounds.X + (bounds.Width - BoxSize) / 2 : bounds.X + 3;
             int y = a >= 0x100 ? bounds.Bottom - BoxSize - 3 : a >= 0x10 ? bounds.Y + (bounds.Height - BoxSize) / 2 : bounds.Y + 3;
             ControlPaint.DrawCheckBox(g, x, y, BoxSize, BoxSize, Checked ? ButtonState.Checked
                 : CheckState == CheckState.Indeterminate ? ButtonState.Checked | ButtonState.Inactive : ButtonState.Normal);
+            return false;
         }
 
         /// <summary>The caption takes the side of the cell that the box leaves free.</summary>

@@ -9,14 +9,15 @@ namespace GrapeCity.Win.MultiRow
     {
         internal override string DisplayText { get { return ""; } }
 
-        internal override void PaintContent(Graphics g, Rectangle bounds)
+        internal override bool PaintContent(Graphics g, Rectangle bounds, CellStyle style)
         {
             Image image = Image; // an Image value, or image bytes
-            if (image == null) return;
+            if (image == null) return false;
             Rectangle room = Rectangle.Inflate(bounds, -2, -2);
             float scale = Math.Min(1f, Math.Min((float)room.Width / image.Width, (float)room.Height / image.Height));
             int width = (int)(image.Width * scale), height = (int)(image.Height * scale);
             g.DrawImage(image, room.X + (room.Width - width) / 2, room.Y + (room.Height - height) / 2, width, height);
+            return false;
         }
     }
 }
