@@ -25,9 +25,6 @@ namespace GrapeCity.Win.MultiRow
         {
             Size = new Size(80, 20);
         }
-
-        /// <summary>Stored only.</summary>
-        public ResizeMode ResizeMode { get; set; }
     }
 
     public partial class CornerHeaderCell : HeaderCell
@@ -36,18 +33,11 @@ namespace GrapeCity.Win.MultiRow
         {
             Size = new Size(80, 20);
         }
-
-        /// <summary>Stored only.</summary>
-        public ResizeMode ResizeMode { get; set; }
-        /// <summary>Stored only.</summary>
-        public GutterStyles GutterStyles { get; set; }
     }
 
     /// <summary>The row's header: shows ValueFormat with "%1%" replaced by the row number.</summary>
     public partial class RowHeaderCell : HeaderCell
     {
-        /// <summary>Stored only.</summary>
-        public ResizeMode ResizeMode { get; set; }
         public string ValueFormat { get; set; }
 
         protected override object GetFormattedValue(object value)
