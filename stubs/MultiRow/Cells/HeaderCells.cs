@@ -10,7 +10,7 @@ namespace GrapeCity.Win.MultiRow
     {
         private static readonly Border HeaderBorder = new Border { Outline = new Line(LineStyle.Thin, SystemColors.ControlDark) };
 
-        /// <summary>Stored only.</summary>
+        /// <summary>A Flat header is filled with its FlatAppearance mouse-over colour (or a light highlight).</summary>
         public FlatStyle FlatStyle { get; set; }
 
         protected override bool DefaultReadOnly { get { return true; } }

@@ -5,11 +5,11 @@ namespace GrapeCity.Win.MultiRow
 {
     public partial class CellStyle
     {
-        /// <summary>Stored only.</summary>
+        /// <summary>The text is drawn turned by this many degrees.</summary>
         public float TextAngle { get; set; }
-        /// <summary>Stored only.</summary>
+        /// <summary>Space kept between the cell's edges and its text.</summary>
         public Padding Padding { get; set; }
-        /// <summary>Stored only; Multiline decides whether text wraps.</summary>
+        /// <summary>The text wraps when this or Multiline is True.</summary>
         public MultiRowTriState WordWrap { get; set; }
     }
 }
