@@ -10,7 +10,7 @@ command -v xvfb-run >/dev/null || need+=(xvfb xauth)
 if [ ${#need[@]} -gt 0 ]; then
   apt-get update -qq && DEBIAN_FRONTEND=noninteractive apt-get install -y -qq "${need[@]}" >/dev/null || exit 1
 fi
-dotnet build FarPointSamples.slnx -nologo -v q || exit 1
+dotnet build Samples.slnx -nologo -v q || exit 1
 
 # Mono's file dialogs open in the desktop folder and stop on a message when it is missing: give them one.
 [ -d "${XDG_DESKTOP_DIR:-$HOME/Desktop}" ] || export XDG_DESKTOP_DIR="$(mktemp -d)"
