@@ -1,6 +1,7 @@
 // Stand-in for an outside library (GrapeCity.Win.MultiRow grid) that can't be had: current cell, selection and editing.
 using System;
 using System.Drawing;
+using System.Linq;
 using System.Windows.Forms;
 
 namespace GrapeCity.Win.MultiRow
@@ -138,6 +139,23 @@ namespace GrapeCity.Win.MultiRow
             else if (e.KeyCode == Keys.Escape) { Validate(_editingCell, ValidateReasons.CancelEdit); CancelEdit(); e.SuppressKeyPress = true; }
         }
 
+        /// <summary>
+        /// Tab (Shift+Tab): the current cell moves to the next (previous) selectable cell, by TabIndex within a section,
+        /// the sections as shown, and scrolls into view; past the last (first) one the focus goes to the next (previous) control.
+        /// </summary>
+        internal void MoveToNextCell(bool forward)
+        {
+            var cells = _columnHeaders.Cast<Section>().Concat(_rows.Where(row => row.Visible)).Concat(_columnFooters).Where(s => s.Selectable)
+                .SelectMany(s => s.Cells.Where(c => c.Selectable && !(c is HeaderCell)).OrderBy(c => c.TabIndex)).ToList();
+            int i = cells.IndexOf(_current);
+            i = i < 0 ? (forward ? 0 : cells.Count - 1) : i + (forward ? 1 : -1);
+            if (i < 0 || i >= cells.Count) { if (Parent != null) Parent.SelectNextControl(this, forward, true, true, true); return; }
+            CurrentCell = cells[i];
+            Rectangle r = GetCellDisplayRectangle(cells[i]), area = RowsArea;
+            int dy = r.Top < area.Top ? r.Top - area.Top : r.Bottom > area.Bottom ? Math.Min(r.Top - area.Top, r.Bottom - area.Bottom) : 0;
+            if (cells[i].Section is Row && dy != 0) _scrollBar.Value = Math.Max(0, Math.Min(_scrollBar.Maximum - _scrollBar.LargeChange, _scrollY + dy));
+        }
+
         /// <summary>Where a point of the control lies in unzoomed grid units.</summary>
         private Point ToLogical(Point p)
         {
@@ -177,8 +195,10 @@ namespace GrapeCity.Win.MultiRow
             }
             else if ((modifiers & Keys.Control) != 0)
             {
-                cell.Selected = !(cell.Selected && AllowUserToReverseSelect);
+                bool reverse = cell.Selected && AllowUserToReverseSelect;
+                cell.Selected = true; // so that becoming current doesn't leave it the only selected cell
                 CurrentCell = _anchor = cell;
+                cell.Selected = !reverse;
             }
             else
             {
@@ -240,7 +260,9 @@ namespace GrapeCity.Win.MultiRow
             if (!CanEditInViewMode || (EditMode != EditMode.EditOnKeystrokeOrShortcutKey && EditMode != EditMode.EditOnKeystroke) || !BeginEdit(true)) return;
             var textBox = _editingControl as TextBoxBase;
             if (textBox == null) return;
-            textBox.SelectedText = e.KeyChar.ToString();
+            // The first key replaces the selected value (Mono's MaskedTextBox ignores SelectedText).
+            if (textBox is MaskedTextBox) { textBox.Text = e.KeyChar.ToString(); ((IEditingControl)textBox).PrepareEditingControlForEdit(false); }
+            else textBox.SelectedText = e.KeyChar.ToString();
             e.Handled = true;
         }
 

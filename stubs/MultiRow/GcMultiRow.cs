@@ -247,7 +247,8 @@ namespace GrapeCity.Win.MultiRow
             _scrollBar.Visible = total > view && (ScrollBars == ScrollBars.Vertical || ScrollBars == ScrollBars.Both);
             _scrollBar.Maximum = Math.Max(0, total);
             _scrollBar.LargeChange = Math.Max(1, view);
-            _scrollBar.SmallChange = _template == null ? 20 : Math.Max(1, _template.Row.Height);
+            // A step is a row, or a line of text where a row is taller than the view.
+            _scrollBar.SmallChange = _template == null ? 20 : Math.Max(1, _template.Row.Height > view ? Font.Height : _template.Row.Height);
             int max = Math.Max(0, total - view);
             if (_scrollY > max) _scrollBar.Value = _scrollY = max;
             UpdateHorizontalScrollBar();

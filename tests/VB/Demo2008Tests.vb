@@ -540,6 +540,15 @@ Public Class Demo2008CellsTests
             Press(grid, Keys.Enter)
             Assert.Equal(200D, CDec(row.Cells("summaryCell1").Value))
 
+            ' F2 on the empty mask cell puts the caret at its start.
+            grid.CurrentCell = row.Cells("maskedTextBoxCell1")
+            Press(grid, Keys.F2)
+            For Each c In "1234567"
+                TypeChar(grid.EditingControl, c)
+            Next
+            Press(grid, Keys.Enter)
+            Assert.Equal("123-4567", row.Cells("maskedTextBoxCell1").Value)
+
             Dim popup = row.Cells("popupCell1")
             Dim titles = AnswerDialogs(Sub() Click(grid, popup))
             Assert.Single(titles)

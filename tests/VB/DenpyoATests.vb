@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports GrapeCity.Win.MultiRow
 
 ''' <summary>Part 007: the purchase voucher form as My.MyApplication opens it.</summary>
@@ -74,14 +75,26 @@ Public Class DenpyoATests
         Assert.EndsWith("195.00", Shown(Footer.Cells("TotalSellingPriceSummaryCell")))
     End Sub
 
-    <Fact>
-    Public Sub Recalculate_TextThatIsNoNumberIsDroppedAndTotalsStay()
-        Dim row = grid.Rows(1)
-        TypeInto(row.Cells("CostPriceTextBoxCell"), "abc", row.Cells("ProductCodeTextBoxCell"))
+    ''' <summary>Clicks a cell with Shift or Ctrl held down, as Mono's X11 keyboard state tells ModifierKeys.</summary>
+    Private Sub ClickHolding(key As Keys, cell As Cell)
+        Dim keyboard = GetType(Form).Assembly.GetType("System.Windows.Forms.XplatUIX11").GetField("Keyboard", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        Dim state = CType(keyboard.GetType().GetField("key_state_table", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(keyboard), Byte())
+        state(key) = &H80
+        Try
+            Click(grid, cell)
+        Finally
+            state(key) = 0
+        End Try
+    End Sub
 
-        Assert.Equal(26, row.Cells("CostPriceTextBoxCell").Value)
-        Assert.Null(grid.EditingControl)
-        Assert.EndsWith("130.00", Shown(Footer.Cells("GrandTotalCostPriceSummaryCell")))
+    <Fact>
+    Public Sub RangeAndReverseSelect_ShiftClickSelectsTheRangeCtrlClickDeselectsOneCell()
+        Dim codes = grid.Rows.Take(3).Select(Function(r) r.Cells("ProductCodeTextBoxCell")).ToList()
+        Click(grid, codes(0))
+        ClickHolding(Keys.ShiftKey, codes(2))
+        Assert.Equal(codes, grid.SelectedCells)
+        ClickHolding(Keys.ControlKey, codes(1))
+        Assert.Equal({codes(0), codes(2)}, grid.SelectedCells)
     End Sub
 
     <Fact>

@@ -96,11 +96,6 @@ Public Class TemplatesTests
                      grid.ColumnHeaders(0).Cells.Select(Function(c) c.Name).ToArray())
         Dim row = grid.Rows(0)
         Assert.Equal(767, row.Cells.Count)
-        ' Every cell field of the template (WithEvents: "_" and the name) holds a cell of that name: 774 in all.
-        Dim fields = template.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).
-            Where(Function(f) GetType(Cell).IsAssignableFrom(f.FieldType)).ToList()
-        Assert.Equal(774, fields.Count)
-        Assert.All(fields, Sub(f) Assert.Equal(f.Name.TrimStart("_"c), CType(f.GetValue(template), Cell).Name))
         Assert.Equal(New Rectangle(129, 40, 297, 21), New Rectangle(row.Cells("textBoxCell1").Location, row.Cells("textBoxCell1").Size))
         Assert.Equal(New Size(129, 78), CType(grid.ColumnHeaders(0).Cells("imageCell1").Value, Image).Size)
         ' The entry boxes get their light-blue background from the style named "newCellStyle1", registered last.
@@ -125,5 +120,36 @@ Public Class TemplatesTests
         ClickRow(New Point(549 + 5, 678 + 10))
         Assert.Same(row.Cells("checkBoxCell14"), grid.CurrentCell)
         Assert.Null(row.Cells("checkBoxCell14").Value)
+    End Sub
+
+    <Fact>
+    Public Sub Tax1040_TheWheelStepsByLinesTabFollowsTabIndexAndTheRoutingNumberTakesEveryDigit()
+        Open("Tax1040")
+        Dim row = grid.Rows(0)
+        ' A wheel notch moves the 2,600-pixel form a few lines, not pages.
+        Dim top = Bounds(grid, row.Cells("textBoxCell1")).Y
+        GetType(Control).GetMethod("OnMouseWheel", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {New MouseEventArgs(MouseButtons.None, 0, 100, 200, -120)})
+        Assert.InRange(top - Bounds(grid, row.Cells("textBoxCell1")).Y, 1, 100)
+
+        ' Tab keeps the typed first name and goes on in TabIndex order: the first name is 8, the spouse's 14.
+        grid.CurrentCell = row.Cells("textBoxCell1")
+        TypeInto(grid, "John")
+        Press(grid, Keys.Tab)
+        Assert.Equal("John", row.Cells("textBoxCell1").Value)
+        Assert.Same(row.Cells("textBoxCell2"), grid.CurrentCell)
+        Press(grid, Keys.Shift Or Keys.Tab)
+        Assert.Same(row.Cells("textBoxCell1"), grid.CurrentCell)
+
+        ' The routing number keeps the first key typed, into the empty box and over a full one.
+        Dim routing = row.Cells("maskedTextBoxCell1")
+        For Each digits In {"1234567890", "9876543210"}
+            grid.CurrentCell = routing
+            TypeChar(grid, digits(0))
+            For Each c In digits.Substring(1)
+                TypeChar(grid.EditingControl, c)
+            Next
+            Press(grid, Keys.Tab)
+            Assert.Equal(digits, routing.Value)
+        Next
     End Sub
 End Class

@@ -81,7 +81,7 @@ namespace GrapeCity.Win.MultiRow
     {
         private readonly Dictionary<Keys, IAction> _actions = new Dictionary<Keys, IAction>();
 
-        /// <summary>The arrow keys move the current cell.</summary>
+        /// <summary>The arrow keys, Tab and Shift+Tab move the current cell.</summary>
         internal static ShortcutKeyManager CreateDefault()
         {
             var manager = new ShortcutKeyManager();
@@ -89,6 +89,8 @@ namespace GrapeCity.Win.MultiRow
             manager.Register(SelectionActions.MoveDown, Keys.Down);
             manager.Register(SelectionActions.MoveLeft, Keys.Left);
             manager.Register(SelectionActions.MoveRight, Keys.Right);
+            manager.Register(new GridAction("MoveToNextCell", g => g.MoveToNextCell(true)), Keys.Tab);
+            manager.Register(new GridAction("MoveToPreviousCell", g => g.MoveToNextCell(false)), Keys.Shift | Keys.Tab);
             return manager;
         }
 

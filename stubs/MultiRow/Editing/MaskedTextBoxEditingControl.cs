@@ -44,7 +44,7 @@ namespace GrapeCity.Win.MultiRow
         public void PrepareEditingControlForEdit(bool selectAll)
         {
             if (selectAll) SelectAll();
-            else SelectionStart = TextLength;
+            else SelectionStart = MaskedTextProvider.LastAssignedPosition + 1;
         }
 
         public bool WantsInputKey(Keys keyData)
