@@ -56,6 +56,7 @@ namespace FarPoint.Demo
         public DataTemplate(Form parent)
         {
             InitializeComponent();
+            tstxtSearch.TextBox.MinimumSize = tstxtSearch.Size;
             InitDataTables();
             AddEventHandlers();
             InitializeSpread();

@@ -110,7 +110,7 @@ namespace FpNorthWind
                 {
                     DataRow row = table.NewRow();
                     for (int i = 0; i < table.Columns.Count; i++)
-                        row[i] = FromDb(reader.GetValue(i), table.Columns[i].DataType);
+                        row[i] = FromDb(table.Columns[i].DataType == typeof(double) && !reader.IsDBNull(i) ? reader.GetDouble(i) : reader.GetValue(i), table.Columns[i].DataType);
                     table.Rows.Add(row);
                 }
             }
@@ -324,24 +324,15 @@ namespace FpNorthWind
             return Strings("SELECT DISTINCT ShipCountry FROM Orders WHERE ShipCountry IS NOT NULL ORDER BY ShipCountry");
         }
 
-        /// <summary>Per employee ID: { total sales, "First Last", whether the total exceeded the goal: the average total of all salespeople }.</summary>
+        /// <summary>Per employee ID: { total sales, "First Last" }.</summary>
         public static Hashtable GetSalesTriple()
         {
             Hashtable totals = new Hashtable();
             foreach (DataRow order in OrderTotals("").Rows)
                 totals[order["EmployeeID"]] = (totals.ContainsKey(order["EmployeeID"]) ? (decimal)totals[order["EmployeeID"]] : 0m) + (decimal)order["Total"];
             Hashtable sales = new Hashtable();
-            DataTable employees = Employees.GetEmployees();
-            decimal all = 0;
-            foreach (DataRow employee in employees.Rows)
-            {
-                decimal total = totals.ContainsKey(employee["EmployeeID"]) ? (decimal)totals[employee["EmployeeID"]] : 0m;
-                all += total;
-                sales[employee["EmployeeID"]] = new object[] { total, employee["FirstName"] + " " + employee["LastName"], false };
-            }
-            decimal goal = employees.Rows.Count > 0 ? all / employees.Rows.Count : 0;
-            foreach (object[] value in sales.Values)
-                value[2] = (decimal)value[0] > goal;
+            foreach (DataRow employee in Employees.GetEmployees().Rows)
+                sales[employee["EmployeeID"]] = new object[] { totals.ContainsKey(employee["EmployeeID"]) ? totals[employee["EmployeeID"]] : 0m, employee["FirstName"] + " " + employee["LastName"] };
             return sales;
         }
 

@@ -16,14 +16,11 @@ namespace FarPoint.Demo
         private ToolStripMenuItem menuCategories = new ToolStripMenuItem("&Categories");
         private ToolStripMenuItem menuReport = new ToolStripMenuItem("Sales &Report by Country");
         private ToolStripMenuItem menuSkin = new ToolStripMenuItem("&Skin");
-        private ToolStripMenuItem menuWindow = new ToolStripMenuItem("&Window");
-        private ToolStripMenuItem menuExit = new ToolStripMenuItem("E&xit");
 
         public MainForm()
         {
             Text = "Order Entry Demo";
             IsMdiContainer = true;
-            WindowState = FormWindowState.Maximized;
             Size = new System.Drawing.Size(1024, 768);
 
             menuOrders.Click += new EventHandler(menuOrders_Click);
@@ -33,9 +30,7 @@ namespace FarPoint.Demo
                 menuReport.DropDownItems.Add(country, null, new EventHandler(menuCountry_Click));
             for (int i = 0; i < 4; i++)
                 menuSkin.DropDownItems.Add("Skin &" + (i + 1), null, new EventHandler(menuApplySkin_Click)).Tag = i;
-            menuExit.Click += delegate { Close(); };
-            menuStrip.Items.AddRange(new ToolStripItem[] { menuOrders, menuCategories, menuReport, menuSkin, menuWindow, menuExit });
-            menuStrip.MdiWindowListItem = menuWindow;
+            menuStrip.Items.AddRange(new ToolStripItem[] { menuOrders, menuCategories, menuReport, menuSkin });
             MainMenuStrip = menuStrip;
             Controls.Add(menuStrip);
         }

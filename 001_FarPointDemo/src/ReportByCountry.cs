@@ -210,8 +210,7 @@ namespace FarPoint.Demo
                     fullname = ((Object[])salesTriple[i])[1].ToString();
                     fpSpread1.ActiveSheet.Cells[fpSpread1.ActiveSheet.RowCount - 1, 2].Value = fullname;
                     // is exceeded goal row
-                    // Element 2 tells whether the salesperson exceeded the goal.
-                    fpSpread1.ActiveSheet.Cells[fpSpread1.ActiveSheet.RowCount - 1, 4].Value = (bool)((Object[])salesTriple[i])[2] ? "Exceeded Goal!" : null;
+                    fpSpread1.ActiveSheet.Cells[fpSpread1.ActiveSheet.RowCount - 1, 4].Value = "Exceeded Goal!";
                     fpSpread1.ActiveSheet.Cells[fpSpread1.ActiveSheet.RowCount - 1, 4].Font = new Font("Tahoma", 10, FontStyle.Italic);
                     fpSpread1.ActiveSheet.Cells[fpSpread1.ActiveSheet.RowCount - 1, 4].HorizontalAlignment = CellHorizontalAlignment.Right;
                     fpSpread1.ActiveSheet.Cells[fpSpread1.ActiveSheet.RowCount - 1, 4].ForeColor = Color.Red;

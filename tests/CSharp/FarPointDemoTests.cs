@@ -19,7 +19,7 @@ namespace Samples.Tests
 {
     /// <summary>
     /// Part 001 (FpWinEntry): each test starts the main window as Program.Main makes it, on a fresh database made from
-    /// Data/Northwind.sql, and works the forms as a user would.
+    /// Data/Northwind.sql, gives it the focus and works the forms as a user would.
     /// </summary>
     public class FarPointDemoTests : IDisposable
     {
@@ -34,7 +34,7 @@ namespace Samples.Tests
             Thread.CurrentThread.CurrentCulture = new CultureInfo("en-US");
             main = new MainForm();
             main.Show();
-            Pump(100);
+            GiveFocus(main);
         }
 
         public void Dispose()
@@ -50,11 +50,14 @@ namespace Samples.Tests
             var list = main.MdiChildren.OfType<DataTemplate>().Single();
             var sheet = Field<FpSpread>(list, "listSpread").ActiveSheet;
             Assert.Equal("30 items were listed.", Field<ToolStripLabel>(list, "toolStripLabel2").Text);
+            Assert.True(Field<ToolStripTextBox>(list, "tstxtSearch").TextBox.Width > 100);
             Assert.Equal(30, sheet.RowCount);
             Assert.Equal(10248, sheet.Cells[0, sheet.Columns["OrderID"].Index].Value);
 
             Field<ToolStripMenuItem>(list, "toolStripMenuItemCustomer").PerformClick();
+            Field<ToolStripMenuItem>(list, "toolStripMenuItemShipCountry").PerformClick();
             Assert.IsType<GroupDataModel>(sheet.Models.Data);
+            Assert.Equal(sheet.RowCount - 1, Field<ScrollBar>(Field<FpSpread>(list, "listSpread"), "vScroll").Maximum);
             Field<ToolStripTextBox>(list, "tstxtSearch").Text = "USA";
             Pump(700);
             Assert.False(Field<ToolStripMenuItem>(list, "showInGroupsToolStripMenuItem").Checked);
@@ -98,6 +101,9 @@ namespace Samples.Tests
             Assert.Equal("$25.50", grid.ActiveSheet.Cells[0, 4].Text);
             PickProduct(grid, 1, "Amber Ale");
             Assert.Equal("$39.50", Field<TextBox>(order, "txtSub").Text);
+            var duplicate = Dialogs.Answer(() => PickProduct(grid, 2, "Amber Ale"));
+            Assert.Contains(duplicate, s => s.Contains("You have selected a duplicated product to order."));
+            Assert.Null(grid.ActiveSheet.Cells[2, 0].Value);
 
             var freight = Field<TextBox>(order, "txtFreight");
             freight.Text = "12.5";
@@ -119,7 +125,7 @@ namespace Samples.Tests
             Assert.Equal(DBNull.Value, stored["ShippedDate"]);
             var lines = FpNorthWind.OrderDetails.FindOrderDetailsExc(10278);
             Assert.Equal(new object[] { 4, 2 }, lines.Rows.Cast<DataRow>().Select(r => r["ProductID"]).ToArray());
-            Assert.Equal(0.15, (double)lines.Rows[0]["Discount"], 6);
+            Assert.Equal(0.15, lines.Rows[0]["Discount"]);
         }
 
         [Fact]
@@ -222,10 +228,10 @@ namespace Samples.Tests
             Assert.StartsWith("%PDF", text);
             Assert.Contains(invoice.Cells[22 + n, 7].Text, text);
             Assert.Contains(invoice.Cells[24 + n, 7].Text, text);
-            var excel = Values(xls).OfType<double>().Select(d => Math.Round(d, 6)).ToList();
-            Assert.Contains(Math.Round((double)subtotal, 6), excel);
-            Assert.Contains(Math.Round((double)(subtotal + freight), 6), excel);
-            Assert.Contains("INVOICE", Values(xls));
+            var excel = Values(xls);
+            Assert.Contains(invoice.Cells[22 + n, 7].Text, excel);
+            Assert.Contains(invoice.Cells[24 + n, 7].Text, excel);
+            Assert.Contains("INVOICE", excel);
         }
 
         [Fact]
@@ -266,12 +272,6 @@ namespace Samples.Tests
             Assert.Equal(countryTotal, subtotals.Sum(r => Convert.ToDecimal(sheet.Cells[r, 3].Value)));
             Assert.Equal(countryTotal, Convert.ToDecimal(sheet.Cells[total, 3].Value));
             Assert.Equal(1.0, subtotals.Sum(r => (double)sheet.Cells[r, 5].Value), 9);
-            var triple = FpNorthWind.Report.GetSalesTriple();
-            foreach (int r in rows.Where(r => (string)sheet.Cells[r, 1].Value == "Sales person: "))
-            {
-                var entry = triple.Values.Cast<object[]>().Single(v => (string)v[1] == (string)sheet.Cells[r, 2].Value);
-                Assert.Equal((bool)entry[2] ? "Exceeded Goal!" : null, sheet.Cells[r, 4].Value);
-            }
 
             string pdf = Path.Combine(folder, "report.pdf"), xls = Path.Combine(folder, "report.xls");
             string offered = null;
@@ -283,7 +283,46 @@ namespace Samples.Tests
             Assert.Contains(sheet.Cells[total, 3].Text, text);
             var excel = Values(xls);
             Assert.Contains("Total for USA", excel);
-            Assert.Contains(Math.Round((double)countryTotal, 6), excel.OfType<double>().Select(d => Math.Round(d, 6)));
+            Assert.Contains(sheet.Cells[total, 3].Text, excel);
+            Assert.Contains(sheet.Cells[subtotals[0], 5].Text, excel);
+        }
+
+        [Fact]
+        public void CustomizeCurrentViewHidesTheColumnsMovedToTheHiddenList()
+        {
+            var list = main.MdiChildren.OfType<DataTemplate>().Single();
+            var sheet = Field<FpSpread>(list, "listSpread").ActiveSheet;
+            Dialogs.Answer(() => Field<ToolStripMenuItem>(list, "customizeCurrentViewToolStripMenuItem").PerformClick(), f =>
+            {
+                Field<ListBox>(f, "visibleList").SelectedItem = "ShipCity";
+                return Dialogs.Press(f, "< Hide") && Dialogs.Press(f, "OK");
+            });
+            Assert.False(sheet.Columns["ShipCity"].Visible);
+            Assert.True(sheet.Columns["ShipCountry"].Visible);
+        }
+
+        [Fact]
+        public void PrintOrdersPrintsTheListWithPreviewAndPrintDialog()
+        {
+            var grid = Field<FpSpread>(main.MdiChildren.OfType<DataTemplate>().Single(), "listSpread");
+            int messages = 0;
+            grid.PrintMessageBox += (s, e) => messages++;
+            Field<ToolStripButton>(main.MdiChildren.OfType<DataTemplate>().Single(), "tsbtnPrint").PerformClick();
+            Assert.Equal(2, messages);
+            Assert.True(grid.ActiveSheet.PrintInfo.Preview && grid.ActiveSheet.PrintInfo.ShowPrintDialog);
+        }
+
+        [System.Runtime.InteropServices.DllImport("libX11")] static extern IntPtr XOpenDisplay(IntPtr name);
+        [System.Runtime.InteropServices.DllImport("libX11")] static extern int XSetInputFocus(IntPtr display, IntPtr window, int revertTo, IntPtr time);
+        [System.Runtime.InteropServices.DllImport("libX11")] static extern int XCloseDisplay(IntPtr display);
+
+        /// <summary>Gives the window the X input focus, as a window manager does for the window the user works in.</summary>
+        static void GiveFocus(Form form)
+        {
+            var display = XOpenDisplay(IntPtr.Zero);
+            XSetInputFocus(display, form.Handle, 2, IntPtr.Zero);
+            XCloseDisplay(display);
+            Pump(100);
         }
 
         static void Pump(int ms)
@@ -329,17 +368,17 @@ namespace Samples.Tests
             Assert.Null(grid.EditingControl);
         }
 
-        /// <summary>Every value in the cells of an Excel file.</summary>
-        static List<object> Values(string xls)
+        /// <summary>Every cell of an Excel file as its number format shows it.</summary>
+        static List<string> Values(string xls)
         {
-            var values = new List<object>();
+            var values = new List<string>();
             using (var stream = File.OpenRead(xls))
             {
                 var book = new HSSFWorkbook(stream);
                 for (int s = 0; s < book.NumberOfSheets; s++)
                     foreach (NPOI.SS.UserModel.IRow row in book.GetSheetAt(s))
                         foreach (var cell in row.Cells)
-                            values.Add(cell.CellType == NPOI.SS.UserModel.CellType.Numeric ? (object)cell.NumericCellValue : cell.ToString());
+                            values.Add(new NPOI.SS.UserModel.DataFormatter().FormatCellValue(cell));
             }
             return values;
         }

@@ -59,13 +59,18 @@ namespace FarPoint.Win.Spread
             return true;
         }
 
-        /// <summary>Saves every sheet's values as an Excel 97-2003 workbook (.xls): texts, numbers, dates, formula results and spans.</summary>
+        /// <summary>Saves every sheet's values as an Excel 97-2003 workbook (.xls): texts, numbers, dates, formula results and spans;
+        /// dates, amounts of currency cells and fractions of percent cells carry their number format.</summary>
         public bool SaveExcel(string fileName, FarPoint.Excel.ExcelSaveFlags flags)
         {
             StopCellEditing();
             var book = new HSSFWorkbook();
-            var dateStyle = book.CreateCellStyle();
-            dateStyle.DataFormat = book.CreateDataFormat().GetFormat("yyyy-mm-dd");
+            var styles = new Dictionary<string, ICellStyle>();
+            Func<string, ICellStyle> style = f =>
+            {
+                if (!styles.ContainsKey(f)) { styles[f] = book.CreateCellStyle(); styles[f].DataFormat = book.CreateDataFormat().GetFormat(f); }
+                return styles[f];
+            };
             foreach (var s in sheets)
             {
                 var sheet = book.CreateSheet(string.IsNullOrEmpty(s.SheetName) ? "Sheet" + (book.NumberOfSheets + 1) : s.SheetName);
@@ -78,9 +83,14 @@ namespace FarPoint.Win.Spread
                         if (value == null || value is DBNull || value is System.Drawing.Image) continue;
                         if (row == null) row = sheet.CreateRow(r);
                         var cell = row.CreateCell(c);
-                        if (value is DateTime) { cell.SetCellValue((DateTime)value); cell.CellStyle = dateStyle; }
+                        if (value is DateTime) { cell.SetCellValue((DateTime)value); cell.CellStyle = style("yyyy-mm-dd"); }
                         else if (value is bool) cell.SetCellValue((bool)value);
-                        else if (CellType.BaseCellType.IsNumeric(value)) cell.SetCellValue(Convert.ToDouble(value));
+                        else if (CellType.BaseCellType.IsNumeric(value))
+                        {
+                            cell.SetCellValue(Convert.ToDouble(value));
+                            var format = ExcelFormat(s.GetCellType(r, c));
+                            if (format != null) cell.CellStyle = style(format);
+                        }
                         else cell.SetCellValue(value.ToString());
                     }
                 }
@@ -91,6 +101,16 @@ namespace FarPoint.Win.Spread
             }
             using (var stream = File.Create(fileName)) book.Write(stream);
             return true;
+        }
+
+        /// <summary>The Excel number format of a currency or percent cell type with its decimals; null for other types.</summary>
+        static string ExcelFormat(CellType.BaseCellType type)
+        {
+            var n = type as CellType.NumberCellType;
+            if (!(n is CellType.CurrencyCellType || n is CellType.PercentCellType)) return null;
+            string decimals = n.DecimalPlaces > 0 ? "." + new string('0', n.DecimalPlaces) : "";
+            return n is CellType.PercentCellType ? "0" + decimals + "%"
+                : "\"" + ((CellType.CurrencyCellType)n).CurrencySymbol + "\"" + (n.ShowSeparator ? "#,##0" : "0") + decimals;
         }
     }
 }

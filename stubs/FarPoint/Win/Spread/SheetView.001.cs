@@ -50,6 +50,9 @@ namespace FarPoint.Win.Spread
             Recalculate(true); Changed();
         }
 
+        /// <summary>A model that rebuilt its rows (a GroupDataModel grouped again) is shown anew.</summary>
+        void Data_Changed(object sender, SheetDataModelEventArgs e) { if (e.Type == SheetDataModelEventType.ModelChanged) BoundRowsChanged(); }
+
         internal void BoundRowsChanged()
         {
             if (activeRow >= RowCount) activeRow = Math.Max(0, RowCount - 1);

@@ -95,7 +95,7 @@ namespace FarPoint.Win.Spread
         internal ISheetDataModel DataModel
         {
             get { return data; }
-            set { data = value ?? new DefaultSheetDataModel(0, 0); formulaValues.Clear(); Recalculate(true); Changed(); }
+            set { data.Changed -= Data_Changed; data = value ?? new DefaultSheetDataModel(0, 0); data.Changed += Data_Changed; formulaValues.Clear(); Recalculate(true); Changed(); }
         }
 
         public int RowCount

@@ -156,12 +156,12 @@ namespace FarPoint.Win.Spread.CellType
         void CloseUp()
         {
             if (popup == null) return;
+            var grid = Grid;
             var p = popup;
             popup = null;
             p.Controls.Remove(type.List);
             p.Close();
             p.Dispose();
-            var grid = Grid;
             if (grid != null) grid.RaiseComboCloseUp(this);
         }
 
