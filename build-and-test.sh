@@ -18,8 +18,8 @@ packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //'
 runner="$packages/xunit.runner.console/2.9.3/tools/net472/xunit.console.exe"
 passed=0; failed=0
 for dll in tests/CSharp/bin/Debug/net48/Samples.Tests.dll tests/VB/bin/Debug/net48/Samples.VB.Tests.dll; do
-  log=$(mktemp)
-  timeout 1800 xvfb-run -a -s "-screen 0 1280x1024x24" env MONO_IOMAP=all mono "$runner" "$dll" -parallel none -noappdomain -noshadow 2>&1 | tee "$log"
+  log=$(mktemp); r="${dll%/*}/xunit.console.exe"; [ -f "$r" ] || r="$runner"   # the C# tests' runner is in their build output
+  timeout 1800 xvfb-run -a -s "-screen 0 1280x1024x24" env MONO_IOMAP=all mono "$r" "$dll" -parallel none -noappdomain -noshadow 2>&1 | tee "$log"
   total=$(grep -oE 'Total: [0-9]+(, Errors: [0-9]+, Failed: [0-9]+, Skipped: [0-9]+)?' "$log" | tail -1)
   if [ -z "$total" ]; then
     failed=$((failed + 1))   # the runner did not finish: count the assembly as one failure

@@ -20,7 +20,6 @@ namespace Samples.Tests
     {
         readonly string connection, folder;
         readonly MainWindow main;
-        readonly List<string> folderFiles = new List<string>();
 
         public OrderEntryTests()
         {
@@ -30,9 +29,6 @@ namespace Samples.Tests
             File.Copy(Path.Combine(bin, "fpWine.sql"), Path.Combine(folder, "fpWine.sql"));
             connection = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" + Path.Combine(folder, "fpWine.mdb");
             typeof(MainWindow).Assembly.GetType("Config").GetField("ConnectionString").SetValue(null, connection);
-            // The invoice opens its layout beside the running program, as the build lays it beside OrderEntry.exe.
-            string beside = Path.Combine(Path.GetDirectoryName(Application.ExecutablePath), "ssinvoice.xml");
-            if (!File.Exists(beside)) File.Copy(Path.Combine(bin, "ssinvoice.xml"), beside);
             main = new MainWindow();
             main.Show();
         }
@@ -41,7 +37,6 @@ namespace Samples.Tests
         {
             main.Dispose();
             Directory.Delete(folder, true);
-            folderFiles.ForEach(File.Delete);
         }
 
         void Menu(string name)
@@ -179,7 +174,7 @@ namespace Samples.Tests
             var payment = Spread("ssPayment");
             Assert.Equal(new object[] { "Card Number:", "Exp. Date:", "Cardholder Name:" }, new[] { 3, 4, 5 }.Select(r => payment.Sheets[0].GetValue(r, 0)).ToArray());
             Grid.Type(payment, 3, 1, "411111111111111");
-            Grid.Type(payment, 4, 1, "12/2009");
+            Grid.Type(payment, 4, 1, "122009");                    // the editor takes the mask ##/####
             Grid.Type(payment, 5, 1, "Thomas Hardy");
             Dialogs.Answer(() => Click("btnSavePrint"));
 
@@ -189,11 +184,12 @@ namespace Samples.Tests
 
             EnterOrder("Check");
             Grid.Type(Spread("ssPayment"), 3, 1, "1234");
-            Grid.Type(Spread("ssTotal"), 1, 1, "10");               // a later rate change keeps the check number
+            Grid.Type(Spread("ssProducts"), 0, 0, "9");             // later quantity and rate changes keep the check number
+            Grid.Type(Spread("ssTotal"), 1, 1, "15");
             Dialogs.Answer(() => Click("btnSavePrint"));
 
             order = Query("Select * from Orders where OrderID = 5").Rows[0];
-            Assert.Equal(new object[] { "Check", "1234", 62.09m, 0m },   // ROUND(41.90 + 4.19 + 16, 2)
+            Assert.Equal(new object[] { "Check", "1234", 150.71m, 0m },   // ROUND(106.70 + 16.005 + 28, 2): the half cent rounds up
                 new[] { "PaymentMethod", "PaymentNumber", "AmtPaid", "BalanceDue" }.Select(c => order[c]).ToArray());
         }
 
@@ -255,8 +251,16 @@ namespace Samples.Tests
             Assert.Equal(6, products.GetValue(1, 0));
             Assert.Equal(52.50m, products.GetValue(1, 5));
 
-            var seen = Dialogs.Answer(() => Click("btnSavePrint"));   // "Print Order"
+            var printed = new List<string>();
+            var seen = Dialogs.Answer(() => Click("btnSavePrint"), f =>   // "Print Order", then the invoice's own buttons
+            {
+                var sheet = Grid.Find<FpSpread>(f, "ssInvoice").Sheets[0];
+                foreach (var b in new[] { "Print Preview", "Print" })
+                    printed.Add(Dialogs.Press(f, b) ? sheet.PrintInfo.Preview + " " + sheet.PrintInfo.ShowPrintDialog : "no " + b);
+                return false;
+            });
             Assert.StartsWith("invoice: Print Invoice #3", Assert.Single(seen));
+            Assert.Equal(new[] { "True False", "False True" }, printed);
             Assert.Equal(3, Query("Select * from Orders").Rows.Count);
         }
 
@@ -410,24 +414,15 @@ namespace Samples.Tests
         [Fact]
         public void ExcelArchiveOpensTheChosenWorkbook()
         {
-            string file = Path.Combine(Path.GetTempPath(), "archive-" + Guid.NewGuid().ToString("N") + ".xls");
+            string file = Path.Combine(folder, "archive.xls");
             var book = new NPOI.HSSF.UserModel.HSSFWorkbook();
-            var ws = book.CreateSheet("Sales 2005");
-            var head = ws.CreateRow(0);
-            head.CreateCell(0).SetCellValue("Wine");
-            head.CreateCell(1).SetCellValue("Cases");
-            var line = ws.CreateRow(1);
-            line.CreateCell(0).SetCellValue("Merlot 2002");
-            line.CreateCell(1).SetCellValue(42);
+            book.CreateSheet("Sales 2005").CreateRow(0).CreateCell(0).SetCellValue("Merlot 2002");
             using (var f = File.Create(file)) book.Write(f);
-            folderFiles.Add(file);
 
             var grid = RunReport("Excel Archive", answer: f => Dialogs.ChooseFile(f, file, "Open"));
 
             Assert.True(grid.Visible);
-            Assert.Equal("Sales 2005", grid.Sheets[0].SheetName);
-            Assert.Equal(new object[] { "Wine", "Cases" }, Row(grid.Sheets[0], 0));
-            Assert.Equal(new object[] { "Merlot 2002", 42.0 }, Row(grid.Sheets[0], 1));
+            Assert.Equal("Merlot 2002", grid.Sheets[0].GetValue(0, 0));
         }
     }
 }

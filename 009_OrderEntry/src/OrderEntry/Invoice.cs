@@ -26,6 +26,8 @@ namespace OrderEntry
 		private System.ComponentModel.IContainer components;
 		internal FarPoint.Win.Spread.FpSpread ssInvoice;
         internal FarPoint.Win.Spread.SheetView ssInvoice_Sheet1;
+		private System.Windows.Forms.Button Button1;
+		private System.Windows.Forms.Button Button2;
 		/// <summary>
 		/// Set only by the form-taking constructor; Load treats -1 as "not passed in".
 		/// </summary>
@@ -77,6 +79,8 @@ namespace OrderEntry
 		{
             this.ssInvoice = new FarPoint.Win.Spread.FpSpread();
             this.ssInvoice_Sheet1 = new FarPoint.Win.Spread.SheetView();
+            this.Button1 = new System.Windows.Forms.Button();
+            this.Button2 = new System.Windows.Forms.Button();
             ((System.ComponentModel.ISupportInitialize)(this.ssInvoice)).BeginInit();
             ((System.ComponentModel.ISupportInitialize)(this.ssInvoice_Sheet1)).BeginInit();
             this.SuspendLayout();
@@ -98,6 +102,24 @@ namespace OrderEntry
             this.ssInvoice_Sheet1.Reset();
             this.ssInvoice_Sheet1.SheetName = "Sheet1";
             // 
+            // Button1
+            // 
+            this.Button1.Location = new System.Drawing.Point(3, 3);
+            this.Button1.Name = "Button1";
+            this.Button1.Size = new System.Drawing.Size(100, 23);
+            this.Button1.TabIndex = 1;
+            this.Button1.Text = "Print Preview";
+            this.Button1.Click += new System.EventHandler(this.Button1_Click);
+            // 
+            // Button2
+            // 
+            this.Button2.Location = new System.Drawing.Point(109, 3);
+            this.Button2.Name = "Button2";
+            this.Button2.Size = new System.Drawing.Size(100, 23);
+            this.Button2.TabIndex = 2;
+            this.Button2.Text = "Print";
+            this.Button2.Click += new System.EventHandler(this.Button2_Click);
+            // 
             // invoice
             // 
             this.AutoScaleDimensions = new System.Drawing.SizeF(96F, 96F);
@@ -105,6 +127,9 @@ namespace OrderEntry
             this.BackColor = System.Drawing.Color.White;
             this.ClientSize = new System.Drawing.Size(672, 422);
             this.Controls.Add(this.ssInvoice);
+            this.Controls.Add(this.Button1);
+            this.Controls.Add(this.Button2);
+            this.Padding = new System.Windows.Forms.Padding(0, 29, 0, 0);
             this.Name = "invoice";
             this.Text = "Print Invoice";
             ((System.ComponentModel.ISupportInitialize)(this.ssInvoice)).EndInit();

@@ -35,8 +35,6 @@ namespace OrderEntry.fpOrderEntry
             orders.DropDownItems.Add(new ToolStripMenuItem("&Enter Order", null, (s, e) => ShowSearch(enumSearchType.EnterOrder)) { Name = "mnuEnterOrder" });
             orders.DropDownItems.Add(new ToolStripMenuItem("&Find Order", null, (s, e) => ShowSearch(enumSearchType.FindOrder)) { Name = "mnuFindOrder" });
             orders.DropDownItems.Add(new ToolStripMenuItem("E&dit Order", null, (s, e) => ShowSearch(enumSearchType.EditOrder)) { Name = "mnuEditOrder" });
-            orders.DropDownItems.Add(new ToolStripSeparator());
-            orders.DropDownItems.Add(new ToolStripMenuItem("E&xit", null, (s, e) => Close()) { Name = "mnuExit" });
             var customers = new ToolStripMenuItem("&Customers");
             customers.DropDownItems.Add(new ToolStripMenuItem("&Edit Customer", null, (s, e) => ShowSearch(enumSearchType.EditCust)) { Name = "mnuEditCust" });
             customers.DropDownItems.Add(new ToolStripMenuItem("&Add Customer", null, (s, e) => ShowAddCustomer()) { Name = "mnuAddCust" });

@@ -42,7 +42,7 @@ namespace FarPoint.CalcEngine
             new Dictionary<string, Func<List<object>, object>>(StringComparer.OrdinalIgnoreCase)
             {
                 { "SUM", args => { double s = 0; foreach (var a in Flatten(args)) s += CalcConvert.ToDouble(a); return s; } },
-                { "ROUND", args => Math.Round(CalcConvert.ToDouble(Single(args, 0)), (int)CalcConvert.ToDouble(Single(args, 1)), MidpointRounding.AwayFromZero) },
+                { "ROUND", args => (double)Math.Round((decimal)CalcConvert.ToDouble(Single(args, 0)), (int)CalcConvert.ToDouble(Single(args, 1)), MidpointRounding.AwayFromZero) },
             };
 
         static object Single(List<object> args, int i)

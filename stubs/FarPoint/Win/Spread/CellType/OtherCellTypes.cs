@@ -2,6 +2,7 @@
 using System;
 using System.Drawing;
 using System.Globalization;
+using System.Linq;
 using System.Windows.Forms;
 
 namespace FarPoint.Win.Spread.CellType
@@ -111,6 +112,12 @@ namespace FarPoint.Win.Spread.CellType
     public partial class MaskCellType : BaseCellType
     {
         public string Mask { get; set; }
+
+        /// <summary>The editor takes the mask: # a digit, every other character stands as it is.</summary>
+        public override Control GetEditorControl(Appearance appearance, float zoomFactor)
+        {
+            return new MaskedTextBox(string.Concat((Mask ?? "").Select(c => c == '#' ? "0" : "\\" + c))) { BorderStyle = BorderStyle.None };
+        }
 
         public override object Parse(string text)
         {
