@@ -1,5 +1,5 @@
 #!/usr/bin/env bash
-# Installs what is missing (Mono, Xvfb, the DejaVu fonts PDF export embeds), builds every project and runs both test projects under Mono.
+# Installs what is missing (Mono, Xvfb, the DejaVu fonts PDF export embeds, a PDF viewer and its opener), builds every project and runs both test projects under Mono.
 # Ends with the line "N passed, N failed"; exits non-zero when the build or a test fails.
 set -u
 cd "$(dirname "$0")"
@@ -7,6 +7,8 @@ need=()
 command -v mono >/dev/null || need+=(mono-complete)
 command -v xvfb-run >/dev/null || need+=(xvfb xauth)
 [ -f /usr/share/fonts/truetype/dejavu/DejaVuSans-Oblique.ttf ] || need+=(fonts-dejavu-core fonts-dejavu-extra)   # PDF export
+command -v xdg-open >/dev/null || need+=(xdg-utils)   # opens a written PDF (Process.Start) in the viewer below
+command -v mupdf >/dev/null || need+=(mupdf)
 if [ ${#need[@]} -gt 0 ]; then
   apt-get update -qq && DEBIAN_FRONTEND=noninteractive apt-get install -y -qq "${need[@]}" >/dev/null || exit 1
 fi

@@ -175,7 +175,7 @@ namespace FarPoint.CalcEngine
                     if (Peek() == '(') return Call(word);
                     if (pos < s.Length && s[pos] == '!') { pos++; return OnSheet(word, Primary()); }
                     Ref a;
-                    if (!Ref.TryParse(word, out a)) throw new FormatException("Unknown name in formula: " + word);
+                    if (!Ref.TryParse(word, out a)) return (cells, ro, co) => "#NAME?";
                     if (Peek() == ':')
                     {
                         pos++; SkipSpace();
@@ -213,7 +213,7 @@ namespace FarPoint.CalcEngine
             Node Call(string name)
             {
                 Func<List<object>, object> f;
-                if (!Functions.TryGetValue(name, out f)) throw new FormatException("Unknown function in formula: " + name);
+                if (!Functions.TryGetValue(name, out f)) f = values => "#NAME?";   // an unknown name gives the error value
                 Expect('(');
                 var args = new List<Node>();
                 if (Peek() != ')')

@@ -92,11 +92,39 @@ namespace FarPoint.Win.Spread
             return new Rectangle(2 + index * 90, bottom - TabHeight, 88, TabHeight);
         }
 
+        /// <summary>Where a column starts: leading frozen columns at the left, trailing ones at the right (or right after the columns before them), the others where the scrolling puts them (left of the view when scrolled past).</summary>
         int ColumnX(SheetView s, int column)
         {
-            int x = RowHeaderWidth(s);
-            for (int c = leftColumn; c < column; c++) if (s.ColumnVisible(c)) x += (int)s.ColumnWidth(c);
-            return x;
+            int rw = RowHeaderWidth(s), t = s.ColumnCount - s.FrozenTrailingColumnCount;
+            if (column < s.FrozenColumnCount) return rw + ColumnsWidth(s, 0, column);
+            if (column >= t) return Math.Min(ViewSize.Width - ColumnsWidth(s, t, s.ColumnCount), rw + ColumnsWidth(s, leftColumn, t)) + ColumnsWidth(s, t, column);
+            return rw + ColumnsWidth(s, leftColumn, column) - ColumnsWidth(s, column, leftColumn);
+        }
+
+        /// <summary>Where a row starts, as ColumnX says for columns.</summary>
+        int RowY(SheetView s, int row)
+        {
+            int hh = HeaderHeight(s), t = s.RowCount - s.FrozenTrailingRowCount;
+            if (row < s.FrozenRowCount) return hh + RowsHeight(s, 0, row);
+            if (row >= t) return Math.Min(ViewSize.Height - (TabsShown ? TabHeight : 0) - RowsHeight(s, t, s.RowCount), hh + RowsHeight(s, topRow, t)) + RowsHeight(s, t, row);
+            return hh + RowsHeight(s, topRow, row) - RowsHeight(s, row, topRow);
+        }
+
+        /// <summary>The rows that show, in the order they are painted, a later one over an earlier: the scrolled ones, then the leading and the trailing frozen ones.</summary>
+        IEnumerable<int> ShownRows(SheetView s)
+        {
+            int t = s.RowCount - s.FrozenTrailingRowCount;
+            for (int r = topRow, y = HeaderHeight(s); r < t && y < ViewSize.Height; y += RowsHeight(s, r, r + 1), r++) yield return r;
+            for (int r = 0; r < s.FrozenRowCount; r++) yield return r;
+            for (int r = t; r < s.RowCount; r++) yield return r;
+        }
+
+        IEnumerable<int> ShownColumns(SheetView s)
+        {
+            int t = s.ColumnCount - s.FrozenTrailingColumnCount;
+            for (int c = leftColumn, x = RowHeaderWidth(s); c < t && x < ViewSize.Width; x += ColumnsWidth(s, c, c + 1), c++) yield return c;
+            for (int c = 0; c < s.FrozenColumnCount; c++) yield return c;
+            for (int c = t; c < s.ColumnCount; c++) yield return c;
         }
 
         /// <summary>Where a column's filter is opened: its header button, or its cell in the filter bar; empty when it has none.</summary>
@@ -211,11 +239,14 @@ namespace FarPoint.Win.Spread
             int dx = RowHeaderWidth(s), dy = HeaderHeight(s);
             for (int c = 0; c < leftColumn; c++) if (s.ColumnVisible(c)) dx -= (int)s.ColumnWidth(c);
             for (int r = 0; r < topRow; r++) if (s.RowVisible(r)) dy -= (int)s.RowHeight(SheetView.Area.Cells, r);
+            var clip = g.Save();
+            g.IntersectClip(new Rectangle(RowHeaderWidth(s), HeaderHeight(s), ViewSize.Width, ViewSize.Height));   // shapes show over the cells only
             foreach (var shape in s.Shapes)
             {
                 var b = shape.Bounds;
                 shape.Paint(g, new Rectangle(b.X + dx, b.Y + dy, b.Width, b.Height));
             }
+            g.Restore(clip);
             for (int c = leftColumn; c < s.ColumnCount; c++)
             {
                 var target = FilterTarget(s, c);
@@ -309,24 +340,21 @@ namespace FarPoint.Win.Spread
             }
             if (s.FrozenTrailingRowCount > 0)
             {
-                int h = RowsHeight(s, s.RowCount - s.FrozenTrailingRowCount, s.RowCount);
-                int y = Math.Min(bottom - h, hh + RowsHeight(s, topRow, s.RowCount - s.FrozenTrailingRowCount));
+                int y = RowY(s, s.RowCount - s.FrozenTrailingRowCount);
                 g.DrawLine(Pens.Black, rw, y, view.Width, y);
                 for (int r = s.RowCount - s.FrozenTrailingRowCount; r < s.RowCount; r++) { if (!s.RowVisible(r)) continue; int rh = (int)s.RowHeight(SheetView.Area.Cells, r); PaintRow(g, s, r, y, rh, gridPen, vGridPen); y += rh; }
             }
             if (s.FrozenColumnCount > 0 && leftColumn > 0)
             {
                 int x = rw;
-                for (int c = 0; c < s.FrozenColumnCount; c++) { if (!s.ColumnVisible(c)) continue; int w = (int)s.ColumnWidth(c); PaintColumn(g, s, c, x, w, hh, bottom, gridPen, vGridPen); x += w; }
+                for (int c = 0; c < s.FrozenColumnCount; c++) { if (!s.ColumnVisible(c)) continue; int w = (int)s.ColumnWidth(c); PaintColumn(g, s, c, x, w, gridPen, vGridPen); x += w; }
                 g.DrawLine(Pens.Black, x - 1, hh, x - 1, bottom);
             }
             if (s.FrozenTrailingColumnCount > 0)
             {
-                int w = 0;
-                for (int c = s.ColumnCount - s.FrozenTrailingColumnCount; c < s.ColumnCount; c++) if (s.ColumnVisible(c)) w += (int)s.ColumnWidth(c);
-                int x = Math.Min(view.Width - w, ColumnX(s, s.ColumnCount - s.FrozenTrailingColumnCount));
+                int x = ColumnX(s, s.ColumnCount - s.FrozenTrailingColumnCount);
                 g.DrawLine(Pens.Black, x, hh, x, bottom);
-                for (int c = s.ColumnCount - s.FrozenTrailingColumnCount; c < s.ColumnCount; c++) { if (!s.ColumnVisible(c)) continue; int cw = (int)s.ColumnWidth(c); PaintColumn(g, s, c, x, cw, hh, bottom, gridPen, vGridPen); x += cw; }
+                for (int c = s.ColumnCount - s.FrozenTrailingColumnCount; c < s.ColumnCount; c++) { if (!s.ColumnVisible(c)) continue; int cw = (int)s.ColumnWidth(c); PaintColumn(g, s, c, x, cw, gridPen, vGridPen); x += cw; }
             }
         }
 
@@ -335,6 +363,13 @@ namespace FarPoint.Win.Spread
             int h = 0;
             for (int r = from; r < to; r++) if (s.RowVisible(r)) h += (int)s.RowHeight(SheetView.Area.Cells, r);
             return h;
+        }
+
+        static int ColumnsWidth(SheetView s, int from, int to)
+        {
+            int w = 0;
+            for (int c = from; c < to; c++) if (s.ColumnVisible(c)) w += (int)s.ColumnWidth(c);
+            return w;
         }
 
         void PaintRow(Graphics g, SheetView s, int row, int y, int height, Pen gridPen, Pen vGridPen)
@@ -350,7 +385,7 @@ namespace FarPoint.Win.Spread
             }
         }
 
-        void PaintColumn(Graphics g, SheetView s, int column, int x, int width, int top, int bottom, Pen gridPen, Pen vGridPen)
+        void PaintColumn(Graphics g, SheetView s, int column, int x, int width, Pen gridPen, Pen vGridPen)
         {
             for (int hr = 0, hy = 0; hr < s.ColumnHeader.RowCount && s.ColumnHeader.Visible; hr++)
             {
@@ -358,14 +393,8 @@ namespace FarPoint.Win.Spread
                 PaintHeaderCell(g, s, new Rectangle(x, hy, width, hh), s.HeaderText(hr, column), s.HeaderInfo(hr, column, false), Font);
                 hy += hh;
             }
-            int y = top;
-            for (int r = topRow; r < s.RowCount && y < bottom; r++)
-            {
-                if (!s.RowVisible(r)) continue;
-                int h = (int)s.RowHeight(SheetView.Area.Cells, r);
-                PaintOneCell(g, s, r, column, new Rectangle(x, y, width, h), false, gridPen, vGridPen);
-                y += h;
-            }
+            foreach (var r in ShownRows(s))
+                if (s.RowVisible(r)) PaintOneCell(g, s, r, column, new Rectangle(x, RowY(s, r), width, (int)s.RowHeight(SheetView.Area.Cells, r)), false, gridPen, vGridPen);
         }
 
         #endregion

@@ -61,8 +61,8 @@ namespace FarPoint.Win.Spread
         /// <summary>The unzoomed rectangle of a cell (a span's first cell gives the whole span), or empty when scrolled out.</summary>
         internal Rectangle CellRectangle(SheetView s, int row, int column)
         {
-            if (row < topRow || column < leftColumn || !s.RowVisible(row) || !s.ColumnVisible(column)) return Rectangle.Empty;
-            int x = ColumnX(s, column), y = HeaderHeight(s) + RowsHeight(s, topRow, row);
+            if ((row < topRow && row >= s.FrozenRowCount) || (column < leftColumn && column >= s.FrozenColumnCount) || !s.RowVisible(row) || !s.ColumnVisible(column)) return Rectangle.Empty;
+            int x = ColumnX(s, column), y = RowY(s, row);
             int w = (int)s.ColumnWidth(column), h = (int)s.RowHeight(SheetView.Area.Cells, row);
             var span = s.Models.Span.Find(row, column);
             if (span != null && span[0] == row && span[1] == column)
@@ -94,27 +94,9 @@ namespace FarPoint.Win.Spread
             int px = (int)(p.X / z), py = (int)(p.Y / z);
             int hh = HeaderHeight(s), rw = RowHeaderWidth(s);
             if (py < hh) row = -1;
-            else
-            {
-                int y = hh;
-                for (int r = topRow; r < s.RowCount; r++)
-                {
-                    if (!s.RowVisible(r)) continue;
-                    y += (int)s.RowHeight(SheetView.Area.Cells, r);
-                    if (py < y) { row = r; break; }
-                }
-            }
+            else foreach (var r in ShownRows(s)) { int y = RowY(s, r); if (s.RowVisible(r) && py >= y && py < y + (int)s.RowHeight(SheetView.Area.Cells, r)) row = r; }
             if (px < rw) column = -1;
-            else
-            {
-                int x = rw;
-                for (int c = leftColumn; c < s.ColumnCount; c++)
-                {
-                    if (!s.ColumnVisible(c)) continue;
-                    x += (int)s.ColumnWidth(c);
-                    if (px < x) { column = c; break; }
-                }
-            }
+            else foreach (var c in ShownColumns(s)) { int x = ColumnX(s, c); if (s.ColumnVisible(c) && px >= x && px < x + (int)s.ColumnWidth(c)) column = c; }
             if (row >= 0 && column >= 0)
             {
                 var span = s.Models.Span.Find(row, column);
@@ -186,11 +168,12 @@ namespace FarPoint.Win.Spread
                     if (!s.ColumnVisible(c)) continue;
                     int cw = (int)s.ColumnWidth(c);
                     var span = s.Models.Span.Find(r, c);
-                    if (span == null || (span[0] == r && span[1] == c))
+                    if (span == null || (Math.Max(span[0], topRow) == r && Math.Max(span[1], leftColumn) == c))   // a span from its first cell in view
                     {
-                        var rect = span == null ? new Rectangle(x, y, cw, rh) : CellRectangle(s, r, c);
-                        bool selected = (s.OperationMode == OperationMode.SingleSelect && r == s.ActiveRowIndex) || s.IsSelected(r, c);
-                        PaintOneCell(g, s, r, c, rect, selected, gridPen, vGridPen);
+                        int r0 = span == null ? r : span[0], c0 = span == null ? c : span[1];
+                        var rect = span == null ? new Rectangle(x, y, cw, rh) : new Rectangle(ColumnX(s, c0), RowY(s, r0), ColumnsWidth(s, c0, c0 + span[3]), RowsHeight(s, r0, r0 + span[2]));
+                        bool selected = (s.OperationMode == OperationMode.SingleSelect && r0 == s.ActiveRowIndex) || s.IsSelected(r0, c0);
+                        PaintOneCell(g, s, r0, c0, rect, selected, gridPen, vGridPen);
                     }
                     x += cw;
                 }
@@ -411,14 +394,14 @@ namespace FarPoint.Win.Spread
 
         void ScrollToActiveCell(SheetView s)
         {
-            if (s.ActiveRowIndex < topRow) topRow = s.ActiveRowIndex;
+            if (s.ActiveRowIndex < topRow && s.ActiveRowIndex >= s.FrozenRowCount) topRow = s.ActiveRowIndex;   // frozen cells show as they are
             else
             {
                 int h = ViewSize.Height - HeaderHeight(s), used = 0;
                 for (int r = topRow; r <= s.ActiveRowIndex; r++) if (s.RowVisible(r)) used += (int)s.RowHeight(SheetView.Area.Cells, r);
                 while (used > h && topRow < s.ActiveRowIndex) { if (s.RowVisible(topRow)) used -= (int)s.RowHeight(SheetView.Area.Cells, topRow); topRow++; }
             }
-            if (s.ActiveColumnIndex < leftColumn) leftColumn = s.ActiveColumnIndex;
+            if (s.ActiveColumnIndex < leftColumn && s.ActiveColumnIndex >= s.FrozenColumnCount) leftColumn = s.ActiveColumnIndex;
             LayoutView(); Invalidate();
         }
 

@@ -75,8 +75,9 @@ namespace FarPoint.Win.Spread
         public string SheetName { get; set; }
         public OperationMode OperationMode { get; set; }
         public Color GrayAreaBackColor { get; set; }
-        public GridLine HorizontalGridLine { get; set; }
-        public GridLine VerticalGridLine { get; set; }
+        GridLine hGrid, vGrid;
+        public GridLine HorizontalGridLine { get { return hGrid; } set { hGrid = value; Changed(); } }
+        public GridLine VerticalGridLine { get { return vGrid; } set { vGrid = value; Changed(); } }
         public float ZoomFactor { get; set; }
         public PrintInfo PrintInfo { get; set; }
         public NamedStyle DefaultStyle { get; set; }
@@ -340,11 +341,11 @@ namespace FarPoint.Win.Spread
             return null;
         }
 
-        static readonly TextCellType plainText = new TextCellType();
+        static readonly BaseCellType general = new GeneralCellType();
 
         public BaseCellType GetCellType(int row, int column)
         {
-            return Style(row, column, b => b.CellType, plainText);
+            return Style(row, column, b => b.CellType, general);
         }
 
         /// <summary>True when the cell can't be edited: it is locked, or the sheet is read-only.</summary>

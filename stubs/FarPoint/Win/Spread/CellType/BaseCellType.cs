@@ -82,6 +82,16 @@ namespace FarPoint.Win.Spread.CellType
         }
     }
 
+    /// <summary>The grid's default cell type, for cells that name none: typed text that reads as a number in the current culture is stored as a number.</summary>
+    internal sealed class GeneralCellType : BaseCellType
+    {
+        public override object Parse(string text)
+        {
+            double d;
+            return double.TryParse(text, NumberStyles.Float | NumberStyles.AllowThousands, CultureInfo.CurrentCulture, out d) ? d : base.Parse(text);
+        }
+    }
+
     /// <summary>Plain text: typed text is stored as a string.</summary>
     public partial class TextCellType : BaseCellType
     {
