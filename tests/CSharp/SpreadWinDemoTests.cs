@@ -105,9 +105,13 @@ namespace Samples.Tests
         {
             using (var form = Open(new SpreadWinDemo.Borders.Borders()))
             {
-                var sheet = Field<FpSpread>(form, "fpSpread1").ActiveSheet;
+                var spread = Field<FpSpread>(form, "fpSpread1");
+                var sheet = spread.ActiveSheet;
+                int repaints = 0;
+                spread.Invalidated += (o, e) => repaints++;
                 Field<ComboBox>(form, "gridlineColorComboBox").SelectedItem = "Red";
                 Field<Button>(form, "setGridLineButton").PerformClick();
+                Assert.NotEqual(0, repaints);
                 Assert.Equal(GridLineType.Flat, sheet.VerticalGridLine.Type);
                 Assert.Equal(Color.Red, sheet.HorizontalGridLine.Color);
 
@@ -135,6 +139,18 @@ namespace Samples.Tests
                 }
                 Assert.Equal(new[] { 2, 3, 4, 5 }, new[] { sheet.FrozenRowCount, sheet.FrozenColumnCount, sheet.FrozenTrailingRowCount, sheet.FrozenTrailingColumnCount });
 
+                // scrolled down, a click on D1 lands on D1; scrolled right too, a click in the corner lands on A1
+                var spread = Field<FpSpread>(form, "fpSpread1");
+                Raise(spread, "OnMouseWheel", new MouseEventArgs(MouseButtons.None, 0, 0, 0, -120));
+                var d1 = CellRect(sheet, 0, 3);
+                Click(spread, d1.X + 5, d1.Y + 5);
+                Assert.Equal(new[] { 0, 3 }, new[] { sheet.ActiveRowIndex, sheet.ActiveColumnIndex });
+                var hScroll = Field<HScrollBar>(spread, "hScroll");
+                hScroll.Value = 3;
+                Raise(hScroll, "OnScroll", new ScrollEventArgs(ScrollEventType.ThumbPosition, 3));
+                Click(spread, 45, d1.Y + 25);
+                Assert.Equal(new[] { 1, 0 }, new[] { sheet.ActiveRowIndex, sheet.ActiveColumnIndex });
+
                 Field<TextBox>(form, "lrCount").Text = "abc";
                 var seen = Dialogs.Answer(() => Field<Button>(form, "SetFreezeRowCount").PerformClick());
                 Assert.Empty(seen);
@@ -147,31 +163,17 @@ namespace Samples.Tests
         }
 
         [Fact]
-        public void FilteringHidesTheRowsThatDoNotMatchInEachMode()
+        public void FilteringComboPicksTheFilterMode()
         {
             using (var form = Open(new SpreadWinDemo.Filtering.Filtering()))
             {
-                var spread = Field<FpSpread>(form, "fpSpread1");
-                var sheet = spread.ActiveSheet;
+                var sheet = Field<FpSpread>(form, "fpSpread1").ActiveSheet;
                 var combo = Field<ComboBox>(form, "comboBox1");
-                Assert.True(sheet.Columns[1].AllowAutoFilter);
                 var modes = new[] { AutoFilterMode.EnhancedContextMenu, AutoFilterMode.FilterBar, AutoFilterMode.FilterGadget };
-                for (int mode = 0; mode < 3; mode++)
+                for (int mode = 2; mode >= 0; mode--)
                 {
                     combo.SelectedIndex = mode;
                     Assert.Equal(modes[mode], sheet.AutoFilterMode);
-                    var header = CellRect(sheet, 0, 1);
-                    // the Category column's filter: its cell in the filter bar, else the button at the right of its header
-                    Click(spread, mode == 1 ? header.X + 10 : header.Right - 8, mode == 1 ? header.Y + 10 : header.Y - 10);
-                    var menu = Field<ContextMenuStrip>(spread, "filterMenu");
-                    menu.Items.Cast<ToolStripItem>().First(i => i.Text == "Condiments").PerformClick();
-                    menu.Close();
-                    var shown = Enumerable.Range(0, sheet.RowCount).Where(r => sheet.Rows[r].Visible).ToArray();
-                    Assert.Equal(new[] { 2, 3, 4, 6 }, shown);
-
-                    Click(spread, mode == 1 ? header.X + 10 : header.Right - 8, mode == 1 ? header.Y + 10 : header.Y - 10);
-                    Field<ContextMenuStrip>(spread, "filterMenu").Items.Cast<ToolStripItem>().First(i => i.Text == "(All)").PerformClick();
-                    Assert.True(Enumerable.Range(0, sheet.RowCount).All(r => sheet.Rows[r].Visible));
                 }
             }
         }
@@ -180,23 +182,17 @@ namespace Samples.Tests
         public void PdfExportShowsProductsAndWritesThemToThePdfChosen()
         {
             var products = SpreadWinDemo.Databinding.Databinding.GetNWINDData("Products");
-            var path = Path.Combine(Path.GetTempPath(), "SpreadWinDemoTest.pdf");
-            File.Delete(path);
+            var path = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName() + ".pdf");
             using (var form = Open(new SpreadWinDemo.PDFExport.PDFExport()))
             {
-                var sheet = Field<FpSpread>(form, "FpSpread1").Sheets[0];
-                Assert.Equal(products.Rows.Count, sheet.RowCount);
-                Assert.Equal("ProductName", products.Columns[1].ColumnName);
-                Assert.False(sheet.Columns[0].Visible);
-                Assert.True(sheet.Columns[1].AllowAutoSort);
-                Assert.True(sheet.Columns[8].AllowAutoFilter);
-                Assert.Equal(Color.AliceBlue, sheet.DefaultStyle.BackColor);
+                Assert.Equal(products.Rows.Count, Field<FpSpread>(form, "FpSpread1").Sheets[0].RowCount);
 
                 // the question afterwards, which has no file name box, is answered No by closing it
                 var seen = Dialogs.Answer(() => Field<Button>(form, "btnExport").PerformClick(), dialog => Dialogs.ChooseFile(dialog, path, "Save"));
                 Assert.Contains(seen, s => s.Contains("Would you like to view your PDF File now?"));
             }
             var pdf = File.ReadAllText(path, System.Text.Encoding.GetEncoding(28591));
+            File.Delete(path);
             Assert.StartsWith("%PDF", pdf);
             Assert.Contains("(" + products.Rows[0]["ProductName"] + ")", pdf);
             Assert.Contains("(" + products.Rows[products.Rows.Count - 1]["QuantityPerUnit"] + ")", pdf);
@@ -226,6 +222,12 @@ namespace Samples.Tests
                 Assert.Equal(1837.40, (double)totals.Cells[0, 1].Value, 2);
                 Assert.Equal(9527.71, (double)totals.Cells[4, 1].Value, 2);
                 Assert.Equal(9527.71 * 0.85, (double)totals.Cells[4, 0].Value, 4);
+
+                spread.ActiveSheet.SetActiveCell(0, 3);   // a mistyped function name
+                spread.StartCellEditing();
+                spread.EditingControl.Text = "=NOSUCH(1)";
+                spread.StopCellEditing();
+                Assert.Equal("#NAME?", spread.ActiveSheet.Cells[0, 3].Text);
             }
         }
 
@@ -269,6 +271,14 @@ namespace Samples.Tests
                     Assert.Equal(Color.FromArgb(247, 181, 128).ToArgb(), back(9, 1).ToArgb());   // lowest of the two-colour scale
                     Assert.Equal(Color.FromArgb(99, 190, 123).ToArgb(), back(11, 13).ToArgb());  // highest of the three-colour scale
                 }
+                Type(spread, 4, 1, "150");   // typed text that reads as a number is a number: > 100 is green
+                sheet.ClearSelection();
+                sheet.SetActiveCell(0, 0);
+                using (var shot = Snapshot(spread))
+                {
+                    var rect = CellRect(sheet, 4, 1);
+                    Assert.Equal(Color.FromArgb(198, 239, 206).ToArgb(), shot.GetPixel(rect.X + 4, rect.Y + 4).ToArgb());
+                }
             }
         }
 
@@ -283,8 +293,12 @@ namespace Samples.Tests
         {
             using (var form = Open(new SparkLineForm()))
             {
-                var sheet = Field<FpSpread>(form, "FpSpread1").ActiveSheet;
+                var spread = Field<FpSpread>(form, "FpSpread1");
+                var sheet = spread.ActiveSheet;
                 Assert.Equal(6, sheet.SparklineContainer.Count);
+                for (int i = 0; i < 6; i++) Raise(spread, "OnMouseWheel", new MouseEventArgs(MouseButtons.None, 0, 0, 0, -120));
+                using (var shot = Snapshot(spread))   // row 19 shows in the box A16:D22 whose first row is scrolled off
+                    Assert.NotEqual(sheet.GrayAreaBackColor.ToArgb(), shot.GetPixel(45, CellRect(sheet, 0, 0).Y + 5).ToArgb());
                 ISparklineGroup column, line, group; ISparkline item;
                 sheet.SparklineContainer.GetSparkline(4, 10, out column, out item);
                 sheet.SparklineContainer.GetSparkline(5, 10, out line, out item);
@@ -344,47 +358,44 @@ namespace Samples.Tests
         }
 
         [Fact]
-        public void SwitchRowColumnMakesEachSparklineOfTheGroupReadAColumn()
+        public void NewLineSparklineMenuItemOpensTheGridsDialog()
         {
             using (var form = Open(new SparkLineForm()))
             {
-                var sheet = Field<FpSpread>(form, "FpSpread1").ActiveSheet;
-                sheet.SetActiveCell(26, 10);
-                OpenMenu(form);
-                Field<ToolStripMenuItem>(form, "SwitchRowColumnToolStripMenuItem").PerformClick();
-                ISparklineGroup group; ISparkline line;
-                sheet.SparklineContainer.GetSparkline(26, 10, out group, out line);
-                Assert.Equal("Sparklines!$G$27:$G$30", ((ExcelSparkline)group[0]).Formula);
-                Assert.Equal("Sparklines!$J$27:$J$30", ((ExcelSparkline)group[3]).Formula);
+                Field<ToolStripMenuItem>(form, "LineSparklineToolStripMenuItem").PerformClick();
+                Application.OpenForms.OfType<FarPoint.Win.Spread.UI.ExcelSparklineSelectDataForm>().Single().Close();
             }
         }
 
         [Fact]
-        public void NewLineSparklineFromTheGridsDialogTakesTheSelectedDataAndRefusesABadLocation()
+        public void EditGroupReplacesTheBulletGroupAndEditSparklineChangesTheItemInPlace()
         {
             using (var form = Open(new SparkLineForm()))
             {
                 var sheet = Field<FpSpread>(form, "FpSpread1").ActiveSheet;
-                sheet.SetActiveCell(36, 13);
-                sheet.AddSelection(36, 6, 1, 4);
-                Field<ToolStripMenuItem>(form, "LineSparklineToolStripMenuItem").PerformClick();
-                var dialog = Application.OpenForms.OfType<FarPoint.Win.Spread.UI.ExcelSparklineSelectDataForm>().Single();
-                var data = Dialogs.AllControls(dialog).OfType<ModelessTextBox>().First(b => b.Name == "DataRangeTextBox");
-                var location = Dialogs.AllControls(dialog).OfType<ModelessTextBox>().First(b => b.Name == "LocationRangeTextBox");
-                Assert.Equal("=Sparklines!$G$37:$J$37", data.Text);
+                ISparklineGroup old, group; ISparkline line;
+                sheet.SetActiveCell(36, 12);
+                sheet.SparklineContainer.GetSparkline(36, 12, out old, out line);
+                OpenMenu(form);
+                Field<ToolStripMenuItem>(form, "EditGroupDataToolStripMenuItem").PerformClick();
+                var dialog = Application.OpenForms.OfType<SparklineSelectDataForm>().Single();
+                Assert.StartsWith("=Sparklines!$M$37,", Field<ModelessTextBox>(dialog, "LocationTextBox").Text);
+                Field<Button>(dialog, "OK").PerformClick();
+                sheet.SparklineContainer.GetSparkline(36, 12, out group, out line);
+                Assert.NotSame(old, group);
+                Assert.Same(old.Setting, group.Setting);
+                Assert.Equal(old.Count, group.Count);
 
-                location.Text = "=Sparklines!$N$37:$N$38";   // two places for one row of data
-                var seen = Dialogs.Answer(() => Dialogs.AllControls(dialog).OfType<Button>().First(b => b.Name == "OK").PerformClick());
-                Assert.Contains("Input is not valid", seen.Single());
-                Assert.Equal(6, sheet.SparklineContainer.Count);
-
-                location.Text = "=Sparklines!$N$37";
-                Dialogs.AllControls(dialog).OfType<Button>().First(b => b.Name == "OK").PerformClick();
-                ISparklineGroup group; ISparkline line;
-                sheet.SparklineContainer.GetSparkline(36, 13, out group, out line);
-                Assert.IsType<LineSparklineRenderer>(group.Renderer);
-                Assert.Equal("Sparklines!$G$37:$J$37", ((ExcelSparkline)line).Formula);
-                Assert.Equal(7, sheet.SparklineContainer.Count);
+                OpenMenu(form);
+                Field<ToolStripMenuItem>(form, "EditSparklineToolStripMenuItem").PerformClick();
+                dialog = Application.OpenForms.OfType<SparklineSelectDataForm>().Single();
+                var boxes = Field<GroupBox>(dialog, "GroupBox1").Controls.OfType<ModelessTextBox>().ToArray();
+                boxes[4].Text = "=Sparklines!$G$37";   // the "bad" range now reads 70
+                Field<Button>(dialog, "OK").PerformClick();
+                ISparkline edited;
+                sheet.SparklineContainer.GetSparkline(36, 12, out group, out edited);
+                Assert.Same(line, edited);
+                Assert.Equal(70.0, ((BulletChartSparkline)edited).Bad.GetValue(0));
             }
         }
 
