@@ -25,11 +25,6 @@ namespace GrapeCity.Win.MultiRow
             }
         }
 
-        public void AddRange(params Cell[] cells)
-        {
-            foreach (Cell cell in cells) Add(cell);
-        }
-
         protected override void InsertItem(int index, Cell item)
         {
             item.Section = _owner;
@@ -47,16 +42,6 @@ namespace GrapeCity.Win.MultiRow
     public abstract partial class SectionCollection<T> : Collection<T> where T : Section
     {
         internal Template Template { get; set; }
-
-        public T this[string name]
-        {
-            get
-            {
-                T section = this.FirstOrDefault(s => s.Name == name);
-                if (section == null) throw new ArgumentException("No section named '" + name + "'.", "name");
-                return section;
-            }
-        }
 
         public void AddRange(params T[] sections)
         {

@@ -79,14 +79,12 @@ namespace GrapeCity.Win.MultiRow
             CellBounds = bounds;
             CellStyle = style;
             Value = value;
-            FormattedValue = formattedValue;
         }
 
         public Graphics Graphics { get; private set; }
         public Rectangle CellBounds { get; private set; }
         public CellStyle CellStyle { get; private set; }
         public object Value { get; private set; }
-        public object FormattedValue { get; private set; }
         public float ZoomFactor { get { return _grid == null ? 1f : _grid.ZoomFactor; } }
         /// <summary>True when the handler has painted the cell itself; the grid then paints nothing of it.</summary>
         public bool Handled { get; set; }
@@ -153,13 +151,11 @@ namespace GrapeCity.Win.MultiRow
         internal SortCompareEventArgs(int cellIndex, string cellName, int rowIndex1, int rowIndex2)
         {
             CellIndex = cellIndex;
-            CellName = cellName;
             RowIndex1 = rowIndex1;
             RowIndex2 = rowIndex2;
         }
 
         public int CellIndex { get; private set; }
-        public string CellName { get; private set; }
         public int RowIndex1 { get; private set; }
         public int RowIndex2 { get; private set; }
         public int SortResult { get; set; }
@@ -181,23 +177,13 @@ namespace GrapeCity.Win.MultiRow
     {
         public RowsAddedEventArgs(int rowIndex, int rowCount)
         {
-            RowIndex = rowIndex;
-            RowCount = rowCount;
         }
-
-        public int RowIndex { get; private set; }
-        public int RowCount { get; private set; }
     }
 
     public partial class RowsRemovedEventArgs : EventArgs
     {
         public RowsRemovedEventArgs(int rowIndex, int rowCount)
         {
-            RowIndex = rowIndex;
-            RowCount = rowCount;
         }
-
-        public int RowIndex { get; private set; }
-        public int RowCount { get; private set; }
     }
 }

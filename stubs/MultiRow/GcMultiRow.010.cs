@@ -180,11 +180,6 @@ namespace GrapeCity.Win.MultiRow
             _rows[rowIndex].Cells[cellIndex].Value = value;
         }
 
-        public void SetValue(int rowIndex, string cellName, object value)
-        {
-            _rows[rowIndex].Cells[cellName].Value = value;
-        }
-
         /// <summary>The cells that are selected, in row order.</summary>
         public IList<Cell> SelectedCells
         {

@@ -137,11 +137,6 @@ namespace GrapeCity.Win.MultiRow
             SortOrder = SortOrder.Ascending;
         }
 
-        public DropDownSortItem(SortOrder sortOrder)
-        {
-            SortOrder = sortOrder;
-        }
-
         public SortOrder SortOrder { get; set; }
 
         public override string Text

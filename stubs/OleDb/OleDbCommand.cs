@@ -14,11 +14,8 @@ namespace System.Data.OleDb
     /// <summary>A value bound to a '?' of a statement; parameters bind by position, their names are ignored.</summary>
     public class OleDbParameter
     {
-        public OleDbParameter() { }
-        public OleDbParameter(string name, object value) { ParameterName = name; Value = value; }
-        public OleDbParameter(string name, OleDbType type) { ParameterName = name; OleDbType = type; }
-        public string ParameterName { get; set; }
-        public OleDbType OleDbType { get; set; }
+        public OleDbParameter(string name, object value) { Value = value; }
+        public OleDbParameter(string name, OleDbType type) { }
         public object Value { get; set; }
     }
 
@@ -48,11 +45,6 @@ namespace System.Data.OleDb
                 var v = cmd.ExecuteScalar();
                 return v is long ? (object)checked((int)(long)v) : v ?? DBNull.Value;
             }
-        }
-
-        public int ExecuteNonQuery()
-        {
-            using (var cmd = Prepare()) return cmd.ExecuteNonQuery();
         }
 
         internal SqliteCommand Prepare()

@@ -22,12 +22,9 @@ namespace System.Data.OleDb
 
         public OleDbConnection(string connectionString)
         {
-            ConnectionString = connectionString;
             var m = Regex.Match(connectionString ?? "", @"Data Source\s*=\s*([^;]*)", RegexOptions.IgnoreCase);
             dataSource = m.Success ? m.Groups[1].Value.Trim().Trim('"') : "";
         }
-
-        public string ConnectionString { get; private set; }
 
         public ConnectionState State { get { return sqlite == null ? ConnectionState.Closed : ConnectionState.Open; } }
 
@@ -96,6 +93,5 @@ namespace System.Data.OleDb
     public class OleDbException : Exception
     {
         public OleDbException(string message) : base(message) { }
-        public OleDbException(string message, Exception inner) : base(message, inner) { }
     }
 }

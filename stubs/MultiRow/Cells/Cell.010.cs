@@ -10,7 +10,6 @@ namespace GrapeCity.Win.MultiRow
     public abstract partial class Cell
     {
         public int Width { get { return Size.Width; } set { Size = new Size(value, Size.Height); } }
-        public int Height { get { return Size.Height; } set { Size = new Size(Size.Width, value); } }
         /// <summary>Stored only.</summary>
         public ResizeMode ResizeMode { get; set; }
         /// <summary>Stored only.</summary>
@@ -164,7 +163,6 @@ namespace GrapeCity.Win.MultiRow
 
         /// <summary>A cell of the section by name or index.</summary>
         public Cell this[string name] { get { return Cells[name]; } }
-        public Cell this[int index] { get { return Cells[index]; } }
 
         /// <summary>A row hidden by a filter is not drawn.</summary>
         public bool Visible

@@ -103,10 +103,8 @@ namespace GrapeCity.Win.MultiRow
         }
 
         public int Count { get { return _list.Count; } }
-        public object this[int index] { get { return _list[index]; } }
         public int Add(object item) { return _list.Add(item); }
         public void AddRange(object[] items) { _list.AddRange(items); }
-        public void Clear() { _list.Clear(); }
         public IEnumerator GetEnumerator() { return _list.GetEnumerator(); }
     }
 
@@ -294,10 +292,6 @@ namespace GrapeCity.Win.MultiRow
             return true;
         }
 
-        protected virtual void OnTrackBarMouseDown(CellMouseEventArgs e)
-        {
-        }
-
         internal override void OnCellMouseDownInternal(CellMouseEventArgs e)
         {
             if (ReadOnly) return;
@@ -428,12 +422,6 @@ namespace GrapeCity.Win.MultiRow
     }
 
     public partial class DateTimePickerCell
-    {
-        /// <summary>Stored only.</summary>
-        public CellButtonVisibility ShowDropDownButton { get; set; }
-    }
-
-    public partial class TextBoxCell
     {
         /// <summary>Stored only.</summary>
         public CellButtonVisibility ShowDropDownButton { get; set; }

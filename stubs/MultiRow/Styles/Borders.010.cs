@@ -10,11 +10,6 @@ namespace GrapeCity.Win.MultiRow
         /// <summary>Diagonal lines; Border draws them, other kinds keep them.</summary>
         public Line DiagonalUp { get; set; }
         public Line DiagonalDown { get; set; }
-
-        public virtual object Clone()
-        {
-            return MemberwiseClone();
-        }
     }
 
     public partial class Border
@@ -44,12 +39,6 @@ namespace GrapeCity.Win.MultiRow
     {
         public RoundedBorder()
         {
-        }
-
-        public RoundedBorder(LineStyle style, Color color, float radius)
-        {
-            Outline = new Line(style, color);
-            AllCornerRadius = radius;
         }
 
         /// <summary>Sets the four corner radii at once.</summary>
@@ -84,33 +73,20 @@ namespace GrapeCity.Win.MultiRow
     /// <summary>The line drawn where frozen cells end.</summary>
     public partial class FreezeLines
     {
-        public FreezeLines()
-        {
-        }
-
         public FreezeLines(Line line)
         {
-            Line = line;
         }
-
-        public Line Line { get; set; }
     }
 
     /// <summary>Colour and width of the bars between split viewports.</summary>
     public partial class SplitStyle
     {
-        public SplitStyle()
-        {
-        }
-
         public SplitStyle(Color color, int width)
         {
             Color = color;
-            Width = width;
         }
 
         public Color Color { get; set; }
-        public int Width { get; set; }
     }
 }
 

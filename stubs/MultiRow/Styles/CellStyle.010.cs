@@ -114,10 +114,6 @@ namespace GrapeCity.Win.MultiRow
     /// <summary>A condition on the cell's value and the style applied while it holds.</summary>
     public partial class ConditionalCellStyleItem
     {
-        public ConditionalCellStyleItem()
-        {
-        }
-
         public ConditionalCellStyleItem(CellStyle cellStyle, ConditionalCellStyleOperator op, object value1)
         {
             CellStyle = cellStyle;
@@ -182,13 +178,11 @@ namespace GrapeCity.Win.MultiRow
         {
             GcMultiRow = cell.GcMultiRow;
             RowIndex = cell.RowIndex;
-            CellIndex = cell.CellIndex;
             CellScope = cell.Section is Row ? CellScope.Row : cell.Section is ColumnFooterSection ? CellScope.ColumnFooter : CellScope.ColumnHeader;
         }
 
         public GcMultiRow GcMultiRow { get; private set; }
         public int RowIndex { get; private set; }
-        public int CellIndex { get; private set; }
         public CellScope CellScope { get; private set; }
     }
 }

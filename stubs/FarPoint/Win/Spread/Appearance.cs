@@ -25,8 +25,7 @@ namespace FarPoint.Win.Spread
     /// <summary>A stored look that can be applied to a sheet; it only changes appearance, so it is kept, not drawn.</summary>
     public partial class SpreadSkin
     {
-        internal SpreadSkin(int index) { Index = index; }
-        public int Index { get; private set; }
+        internal SpreadSkin(int index) { }
         public void Apply(SheetView sheet) { sheet.Skin = this; }
     }
 

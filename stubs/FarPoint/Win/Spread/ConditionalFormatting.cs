@@ -21,11 +21,9 @@ namespace FarPoint.Win.Spread
     {
         public SpreadFontStyle(RegularBoldItalicFontStyle style, StrikeoutFontStyle strikeout, UnderlineFontStyle underline)
         {
-            RegularBoldItalic = style; Strikeout = strikeout; Underline = underline;
+            RegularBoldItalic = style;
         }
         public RegularBoldItalicFontStyle RegularBoldItalic { get; private set; }
-        public StrikeoutFontStyle Strikeout { get; private set; }
-        public UnderlineFontStyle Underline { get; private set; }
 
         internal Font Apply(Font font)
         {
@@ -35,9 +33,6 @@ namespace FarPoint.Win.Spread
 
     public partial interface IConditionalFormattingRule
     {
-        Color BackColor { get; set; }
-        Color ForeColor { get; set; }
-        SpreadFontStyle FontStyle { get; set; }
         int Priority { get; set; }
     }
 
@@ -79,8 +74,7 @@ namespace FarPoint.Win.Spread
 
     public partial class UnaryComparisonConditionalFormattingRule : ConditionalFormattingRule
     {
-        public UnaryComparisonConditionalFormattingRule(UnaryComparisonOperator op, object value, bool isFormula) { Operator = op; Value = value; }
-        public UnaryComparisonOperator Operator { get; private set; }
+        public UnaryComparisonConditionalFormattingRule(UnaryComparisonOperator op, object value, bool isFormula) { Value = value; }
         public object Value { get; private set; }
 
         internal override bool Holds(object value)
@@ -111,8 +105,7 @@ namespace FarPoint.Win.Spread
 
     public partial class TextConditionalFormattingRule : ConditionalFormattingRule
     {
-        public TextConditionalFormattingRule(TextConditionOperator op, string text, bool isFormula) { Operator = op; Text = text; }
-        public TextConditionOperator Operator { get; private set; }
+        public TextConditionalFormattingRule(TextConditionOperator op, string text, bool isFormula) { Text = text; }
         public string Text { get; private set; }
 
         internal override bool Holds(object value)
@@ -126,8 +119,7 @@ namespace FarPoint.Win.Spread
     /// <summary>Holds for a date (or a text read as a date of the current culture) in next week (the calendar week after today's).</summary>
     public partial class TimePeriodConditionalFormattingRule : ConditionalFormattingRule
     {
-        public TimePeriodConditionalFormattingRule(TimePeriod period) { Period = period; }
-        public TimePeriod Period { get; private set; }
+        public TimePeriodConditionalFormattingRule(TimePeriod period) { }
 
         internal override bool Holds(object value)
         {
@@ -211,8 +203,7 @@ namespace FarPoint.Win.Spread
     /// <summary>An icon in each cell by where its number falls (stored: the grid draws no icon).</summary>
     public partial class IconSetConditionalFormattingRule : ConditionalFormattingRule
     {
-        public IconSetConditionalFormattingRule(ConditionalFormattingIconSetStyle style) { IconSetStyle = style; }
-        public ConditionalFormattingIconSetStyle IconSetStyle { get; private set; }
+        public IconSetConditionalFormattingRule(ConditionalFormattingIconSetStyle style) { }
         internal override bool Holds(object value) { return false; }
     }
 }

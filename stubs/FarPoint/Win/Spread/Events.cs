@@ -13,13 +13,10 @@ namespace FarPoint.Win.Spread
     {
         public SheetViewEventArgs(SheetView sheet, int row, int column, int rowCount, int columnCount)
         {
-            Sheet = sheet; Row = row; Column = column; RowCount = rowCount; ColumnCount = columnCount;
+            Row = row; Column = column;
         }
-        public SheetView Sheet { get; private set; }
         public int Row { get; private set; }
         public int Column { get; private set; }
-        public int RowCount { get; private set; }
-        public int ColumnCount { get; private set; }
     }
 
     /// <summary>Something happened in a cell's editor (a combo pick, a button press).</summary>
@@ -27,9 +24,8 @@ namespace FarPoint.Win.Spread
     {
         public EditorNotifyEventArgs(SpreadView view, System.Windows.Forms.Control editingControl, int row, int column)
         {
-            View = view; EditingControl = editingControl; Row = row; Column = column;
+            EditingControl = editingControl; Row = row; Column = column;
         }
-        public SpreadView View { get; private set; }
         public System.Windows.Forms.Control EditingControl { get; private set; }
         public int Row { get; private set; }
         public int Column { get; private set; }
@@ -40,14 +36,10 @@ namespace FarPoint.Win.Spread
     {
         public CellClickEventArgs(SpreadView view, int row, int column, int x, int y, MouseButtons button, bool columnHeader, bool rowHeader)
         {
-            View = view; Row = row; Column = column; X = x; Y = y; Button = button; ColumnHeader = columnHeader; RowHeader = rowHeader;
+            Row = row; Column = column; ColumnHeader = columnHeader; RowHeader = rowHeader;
         }
-        public SpreadView View { get; private set; }
         public int Row { get; private set; }
         public int Column { get; private set; }
-        public int X { get; private set; }
-        public int Y { get; private set; }
-        public MouseButtons Button { get; private set; }
         public bool ColumnHeader { get; private set; }
         public bool RowHeader { get; private set; }
         public bool Cancel { get; set; }

@@ -2,7 +2,6 @@
 using System;
 using System.Collections.Generic;
 using System.ComponentModel;
-using System.Drawing.Printing;
 using System.Windows.Forms;
 
 namespace FarPoint.Win.Spread
@@ -73,8 +72,6 @@ namespace FarPoint.Win.Spread
         public event EditorNotifyEventHandler ButtonClicked;
         public event CellClickEventHandler CellClick;
         public event CellClickEventHandler CellDoubleClick;
-        public event PrintEventHandler BeginPrint;
-        public event PrintEventHandler EndPrint;
 
         protected virtual void OnComboSelChange(EditorNotifyEventArgs e) { var h = ComboSelChange; if (h != null) h(this, e); }
         protected virtual void OnButtonClicked(EditorNotifyEventArgs e) { var h = ButtonClicked; if (h != null) h(this, e); }
@@ -92,16 +89,12 @@ namespace FarPoint.Win.Spread
             return m;
         }
 
-        /// <summary>Prints a sheet as its PrintInfo says: raises BeginPrint and EndPrint and sends no page to a printer.</summary>
+        /// <summary>Prints a sheet as its PrintInfo says and sends no page to a printer.</summary>
         public void PrintSheet(int sheet)
         {
             if (sheet < 0 || sheet >= sheets.Count) throw new ArgumentOutOfRangeException("sheet");
             StopCellEditing();
-            var e = new PrintEventArgs();
-            var b = BeginPrint; if (b != null) b(this, e);
-            if (e.Cancel) return;
             PrintPages(sheets[sheet]);
-            var end = EndPrint; if (end != null) end(this, e);
         }
 
         /// <summary>Back to a new grid's settings; the first sheet stays, reset, and the others go.</summary>

@@ -42,9 +42,6 @@ namespace FarPoint.Win.Spread
     public partial class PrintMargin
     {
         public int Top { get; set; }
-        public int Bottom { get; set; }
-        public int Left { get; set; }
-        public int Right { get; set; }
     }
 
     public partial class PrintInfo

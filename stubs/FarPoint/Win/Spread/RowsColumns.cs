@@ -45,13 +45,9 @@ namespace FarPoint.Win.Spread
         public float Height { get { return sheet.RowHeight(area, first); } set { Each(i => i.Size = value); } }
         public bool Visible { get { var i = Info(first, false); return i == null || i.Visible; } set { Each(i => i.Visible = value); } }
         public Color BackColor { get { var i = Info(first, false); return i == null ? Color.Empty : i.Style.BackColor ?? Color.Empty; } set { Each(i => i.Style.BackColor = value); } }
-        public Color ForeColor { get { var i = Info(first, false); return i == null ? Color.Empty : i.Style.ForeColor ?? Color.Empty; } set { Each(i => i.Style.ForeColor = value); } }
-        public Font Font { get { var i = Info(first, false); return i == null ? null : i.Style.Font; } set { Each(i => i.Style.Font = value); } }
-        public bool Locked { get { var i = Info(first, false); return i != null && (i.Style.Locked ?? false); } set { Each(i => i.Style.Locked = value); } }
         public BaseCellType CellType { get { var i = Info(first, false); return i == null ? null : i.Style.CellType; } set { Each(i => i.Style.CellType = value); } }
         public string StyleName { get { var i = Info(first, false); return i == null ? null : i.Style.StyleName; } set { Each(i => i.Style.StyleName = value); } }
         public CellHorizontalAlignment HorizontalAlignment { get { var i = Info(first, false); return i == null ? CellHorizontalAlignment.General : i.Style.HorizontalAlignment ?? CellHorizontalAlignment.General; } set { Each(i => i.Style.HorizontalAlignment = value); } }
-        public CellVerticalAlignment VerticalAlignment { get { var i = Info(first, false); return i == null ? CellVerticalAlignment.General : i.Style.VerticalAlignment ?? CellVerticalAlignment.General; } set { Each(i => i.Style.VerticalAlignment = value); } }
     }
 
     /// <summary>The columns of a sheet: [i] one column, [i, j] columns i to j, [-1] (or Default) every column.</summary>

@@ -15,19 +15,14 @@ namespace FarPoint.Win.Spread
 
     public partial class ItemEventArgs : EventArgs
     {
-        public ItemEventArgs(object item) { Item = item; }
-        public object Item { get; private set; }
+        public ItemEventArgs(object item) { }
     }
 
     public partial class PropertyTrackChangedEventArgs : EventArgs
     {
         public PropertyTrackChangedEventArgs(string propertyName, object oldValue, object newValue)
         {
-            PropertyName = propertyName; OldValue = oldValue; NewValue = newValue;
         }
-        public string PropertyName { get; private set; }
-        public object OldValue { get; private set; }
-        public object NewValue { get; private set; }
     }
 
     public partial interface IPropertyChangedNotification
@@ -103,7 +98,6 @@ namespace FarPoint.Win.Spread
         internal SparklineContainer(SheetView sheet) { this.sheet = sheet; }
 
         public int Count { get { return groups.Count; } }
-        public ISparklineGroup this[int index] { get { return groups[index]; } }
 
         public void Add(ISparklineGroup group)
         {

@@ -25,14 +25,12 @@ namespace FarPoint.Win.Spread
     {
         internal readonly StyleBag Bag = new StyleBag();
 
-        public NamedStyle() { }
         public NamedStyle(string name) { Name = name; }
 
         public string Name { get; set; }
         public BaseCellType CellType { get { return Bag.CellType; } set { Bag.CellType = value; } }
         public bool Locked { get { return Bag.Locked ?? false; } set { Bag.Locked = value; } }
         public Color BackColor { get { return Bag.BackColor ?? Color.Empty; } set { Bag.BackColor = value; } }
-        public Color ForeColor { get { return Bag.ForeColor ?? Color.Empty; } set { Bag.ForeColor = value; } }
         public Font Font { get { return Bag.Font; } set { Bag.Font = value; } }
         public CellHorizontalAlignment HorizontalAlignment { get { return Bag.HorizontalAlignment ?? CellHorizontalAlignment.General; } set { Bag.HorizontalAlignment = value; } }
         public CellVerticalAlignment VerticalAlignment { get { return Bag.VerticalAlignment ?? CellVerticalAlignment.General; } set { Bag.VerticalAlignment = value; } }
@@ -47,7 +45,6 @@ namespace FarPoint.Win.Spread
         internal System.Func<NamedStyleCollection> Parent;
 
         public void Add(NamedStyle style) { styles[style.Name ?? ""] = style; }
-        public void Clear() { styles.Clear(); }
         public int Count { get { return styles.Count; } }
 
         public NamedStyle this[string name]

@@ -38,11 +38,8 @@ namespace FarPoint.Win.Spread.Chart
         public CellRangeSegmentData(SheetView sheetView, int row, int column, int rowCount, int columnCount, ChartDataSetting setting)
             : base(sheetView, row, column, rowCount, columnCount)
         {
-            Setting = setting;
             if (sheetView != null) sheetView.CellChanged += Sheet_CellChanged;
         }
-
-        public ChartDataSetting Setting { get; private set; }
 
         /// <summary>The value of the index-th cell: a number, or null when empty or not a number.</summary>
         public object GetValue(int index)

@@ -113,8 +113,6 @@ namespace FarPoint.Win.Spread.Model
             spans.Add(new[] { row, column, rowCount, columnCount });
         }
 
-        public void Clear() { spans.Clear(); }
-
         /// <summary>The block holding the cell as {row, column, rowCount, columnCount}, or null.</summary>
         public int[] Find(int row, int column)
         {
@@ -133,7 +131,6 @@ namespace FarPoint.Win.Spread.Model
             this.sheet = sheet;
             Span = new SheetSpanModel();
             ColumnHeaderSpan = new SheetSpanModel();
-            RowHeaderSpan = new SheetSpanModel();
         }
 
         /// <summary>The cell values; setting it swaps them in and leaves the sheet's styles, sizes and spans as they were.</summary>
@@ -145,6 +142,5 @@ namespace FarPoint.Win.Spread.Model
 
         public SheetSpanModel Span { get; private set; }
         public SheetSpanModel ColumnHeaderSpan { get; private set; }
-        public SheetSpanModel RowHeaderSpan { get; private set; }
     }
 }
