@@ -7,8 +7,6 @@ need=()
 command -v mono >/dev/null || need+=(mono-complete)
 command -v xvfb-run >/dev/null || need+=(xvfb xauth)
 [ -f /usr/share/fonts/truetype/dejavu/DejaVuSans-Oblique.ttf ] || need+=(fonts-dejavu-core fonts-dejavu-extra)   # PDF export
-command -v xdg-open >/dev/null || need+=(xdg-utils)   # opens a written PDF (Process.Start) in the viewer below
-command -v mupdf >/dev/null || need+=(mupdf)
 if [ ${#need[@]} -gt 0 ]; then
   apt-get update -qq && DEBIAN_FRONTEND=noninteractive apt-get install -y -qq "${need[@]}" >/dev/null || exit 1
 fi
