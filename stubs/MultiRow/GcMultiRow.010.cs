@@ -16,11 +16,15 @@ namespace GrapeCity.Win.MultiRow
         private float _zoomFactor = 1f;
         private int _scrollX;
         private HScrollBar _hScrollBar;
-        private CellStyle _defaultCellStyle = new CellStyle();
-        private CellStyle _alternatingRowsDefaultCellStyle = new CellStyle();
+        private CellStyle _defaultCellStyle;
+        private CellStyle _alternatingRowsDefaultCellStyle;
         private ShortcutKeyManager _shortcutKeyManager = ShortcutKeyManager.CreateDefault();
-        private int _horizontalViewports = 1;
-        private int _verticalViewports = 1;
+        // Split lines, in unzoomed units: the x of each vertical one and the y of each horizontal one, in order. The bands
+        // between them each keep a scroll position; _scrollX and _scrollY hold those of the bands in use (_bandX, _bandY):
+        // the active pane's, which the scroll bars and keys move, or while painting, the pane being drawn.
+        private readonly List<int> _splitX = new List<int>(), _splitY = new List<int>();
+        private readonly List<int> _bandScrollX = new List<int> { 0 }, _bandScrollY = new List<int> { 0 };
+        private int _bandX, _bandY;
         private int _lastFirstRow;
 
         public event EventHandler<CellPaintingEventArgs> CellPainting;
@@ -78,7 +82,8 @@ namespace GrapeCity.Win.MultiRow
             }
         }
 
-        public bool AllowUserToDeleteRows { get; set; }
+        /// <summary>Delete on a selected row removes it.</summary>
+        public bool AllowUserToDeleteRows { get; set; } = true;
         /// <summary>Stored only.</summary>
         public bool AllowUserToResize { get; set; }
         /// <summary>Ctrl+wheel zooms.</summary>
@@ -101,11 +106,16 @@ namespace GrapeCity.Win.MultiRow
             get { return _scrollBars; }
             set { _scrollBars = value; UpdateScrollBar(); }
         }
-        /// <summary>Stored only (frozen cells and rows are not held in place when scrolling).</summary>
+        /// <summary>The cells up to this one stay at the left while the rest scroll sideways.</summary>
         public string FreezeLeftCellName { get; set; }
+        /// <summary>The cells from this one on stay at the right.</summary>
         public string FreezeRightCellName { get; set; }
-        public int FreezeLeftCellIndex { get; set; }
-        public int FreezeTopRowCount { get; set; }
+        /// <summary>The cells left of the row's cell of this index stay at the left while the rest scroll sideways.</summary>
+        public int FreezeLeftCellIndex { get { return _freezeLeftCellIndex; } set { _freezeLeftCellIndex = value; Invalidate(); } }
+        /// <summary>This many first rows stay at the top while the rest scroll.</summary>
+        public int FreezeTopRowCount { get { return _freezeTopRowCount; } set { _freezeTopRowCount = value; Invalidate(); } }
+        private int _freezeLeftCellIndex, _freezeTopRowCount;
+        /// <summary>Stored only.</summary>
         public FreezeLines FreezeLines { get; set; }
         public SplitStyle SplitStyle { get; set; }
         /// <summary>Stored only.</summary>
@@ -115,15 +125,29 @@ namespace GrapeCity.Win.MultiRow
 
         public CellStyle DefaultCellStyle
         {
-            get { return _defaultCellStyle; }
-            set { _defaultCellStyle = value ?? new CellStyle(); Invalidate(); }
+            get { return _defaultCellStyle ?? (_defaultCellStyle = Watch(null, null)); }
+            set { _defaultCellStyle = Watch(_defaultCellStyle, value); Invalidate(); }
         }
 
         /// <summary>Applied to the odd rows (the second, fourth, ...).</summary>
         public CellStyle AlternatingRowsDefaultCellStyle
         {
-            get { return _alternatingRowsDefaultCellStyle; }
-            set { _alternatingRowsDefaultCellStyle = value ?? new CellStyle(); Invalidate(); }
+            get { return _alternatingRowsDefaultCellStyle ?? (_alternatingRowsDefaultCellStyle = Watch(null, null)); }
+            set { _alternatingRowsDefaultCellStyle = Watch(_alternatingRowsDefaultCellStyle, value); Invalidate(); }
+        }
+
+        /// <summary>The given style (or a new one) in place of the old: the grid draws again when it changes.</summary>
+        private CellStyle Watch(CellStyle old, CellStyle style)
+        {
+            if (old != null) old.Changed -= OnStyleChanged;
+            style = style ?? new CellStyle();
+            style.Changed += OnStyleChanged;
+            return style;
+        }
+
+        private void OnStyleChanged(object sender, EventArgs e)
+        {
+            Invalidate();
         }
 
         [Editor(typeof(ShortcutKeyManagerEditor), typeof(UITypeEditor))]
@@ -607,7 +631,7 @@ namespace GrapeCity.Win.MultiRow
         {
             if (_hScrollBar == null) return;
             int width = _template == null ? 0 : _template.Row.Width;
-            int view = (int)(Math.Max(0, ClientSize.Width - (_scrollBar.Visible ? _scrollBar.Width : 0)) / _zoomFactor);
+            int view = RowsArea.Width;
             bool show = width > view && ScrollBars != ScrollBars.None && ScrollBars != ScrollBars.Vertical;
             _hScrollBar.Visible = show;
             _hScrollBar.Maximum = Math.Max(0, width);
@@ -673,8 +697,9 @@ namespace GrapeCity.Win.MultiRow
                 if (r == row) break;
                 if (r.Visible) y += r.Height;
             }
-            int view = RowsArea.Height;
-            if (y < _scrollY) _scrollBar.Value = y;
+            if (row.Index < FreezeTopRowCount) return;
+            int view = RowsArea.Height, frozen = FrozenRowsHeight;
+            if (y - frozen < _scrollY) _scrollBar.Value = y - frozen;
             else if (y + row.Height > _scrollY + view)
                 _scrollBar.Value = Math.Min(Math.Max(0, _scrollBar.Maximum - _scrollBar.LargeChange), Math.Max(0, y + row.Height - view));
         }
@@ -694,17 +719,35 @@ namespace GrapeCity.Win.MultiRow
         }
 
         /// <summary>
-        /// How far a cell is moved back from where horizontal scrolling puts it: the cells up to FreezeLeftCellName stay at
-        /// the left, those from FreezeRightCellName on at the right edge; 0 for the others.
+        /// How far a cell is moved back from where horizontal scrolling puts it: the cells up to FreezeLeftCellName (or
+        /// left of the cell at FreezeLeftCellIndex) stay at the left, those from FreezeRightCellName on at the right edge;
+        /// 0 for the others.
         /// </summary>
         private int FrozenShift(Cell cell)
         {
             if (_scrollX == 0 || _template == null) return 0;
             Cell left = FindTemplateCell(FreezeLeftCellName), right = FindTemplateCell(FreezeRightCellName);
-            if (left != null && cell.Location.X + cell.Size.Width <= left.Location.X + left.Size.Width) return _scrollX;
+            CellCollection cells = _template.Row.Cells;
+            int leftEdge = left != null ? left.Location.X + left.Size.Width
+                : FreezeLeftCellIndex > 0 && FreezeLeftCellIndex < cells.Count ? cells[FreezeLeftCellIndex].Location.X : 0;
+            if (cell.Location.X + cell.Size.Width <= leftEdge) return _scrollX;
             if (right != null && cell.Location.X >= right.Location.X)
-                return _scrollX - Math.Max(0, _template.Row.Width - LogicalClientSize.Width);
+                return _scrollX - Math.Max(0, _template.Row.Width - RowsArea.Width);
             return 0;
+        }
+
+        /// <summary>The height of the rows that FreezeTopRowCount holds at the top.</summary>
+        private int FrozenRowsHeight
+        {
+            get { return _rows.Take(FreezeTopRowCount).Where(r => r.Visible).Sum(r => r.Height); }
+        }
+
+        /// <summary>Where a row may show in the pane in use: a frozen row anywhere in its rows area, the others below the frozen rows.</summary>
+        private Rectangle RowClip(Row row)
+        {
+            Rectangle area = RowsArea;
+            if (row.Index < FreezeTopRowCount) return area;
+            return Rectangle.FromLTRB(area.Left, Math.Min(area.Bottom, area.Top + FrozenRowsHeight), area.Right, area.Bottom);
         }
 
         private Cell FindTemplateCell(string name)
@@ -714,41 +757,99 @@ namespace GrapeCity.Win.MultiRow
             return null;
         }
 
-        // ---- split viewports (counted, not drawn separately) ----
+        // ---- split viewports ----
 
-        /// <summary>Adds a split: a viewport more in that direction. Throws when the grid is too small for it.</summary>
+        /// <summary>Splits the view at a position of the control: a horizontal line across the rows, or a vertical one. Throws when the grid is too small for it.</summary>
         public void InsertSplit(int position, Orientation orientation)
         {
             int size = orientation == Orientation.Horizontal ? Height : Width;
             if (position <= 0 || position >= size) throw new ArgumentOutOfRangeException("position");
-            if (orientation == Orientation.Horizontal) _verticalViewports++;
-            else _horizontalViewports++;
-            Invalidate();
+            AddSplit((int)(position / _zoomFactor), orientation);
         }
 
+        /// <summary>Takes away the split line of that index: the bands on both sides become one, at the first one's scroll position.</summary>
         public void RemoveSplit(int index, Orientation orientation)
         {
-            if (orientation == Orientation.Horizontal) { if (_verticalViewports > 1) _verticalViewports--; }
-            else if (_horizontalViewports > 1) _horizontalViewports--;
-            Invalidate();
+            UseBands(0, 0);
+            List<int> splits = orientation == Orientation.Horizontal ? _splitY : _splitX, scrolls = orientation == Orientation.Horizontal ? _bandScrollY : _bandScrollX;
+            if (index >= 0 && index < splits.Count) { splits.RemoveAt(index); scrolls.RemoveAt(index + 1); }
+            ActivateBands(0, 0);
         }
 
-        /// <summary>Adds a viewport in both directions.</summary>
+        /// <summary>Adds a viewport in both directions: splits the pane of those bands in the middle, across and down.</summary>
         public void AddViewport(int horizontalIndex, int verticalIndex)
         {
-            _horizontalViewports++;
-            _verticalViewports++;
-            Invalidate();
+            UseBands(horizontalIndex, verticalIndex);
+            Rectangle pane = RowsArea;
+            AddSplit((pane.Left + pane.Right) / 2, Orientation.Vertical);
+            AddSplit((pane.Top + pane.Bottom) / 2, Orientation.Horizontal);
         }
 
         public int GetHorizontalViewportCount()
         {
-            return _horizontalViewports;
+            return _splitX.Count + 1;
         }
 
         public int GetVerticalViewportCount()
         {
-            return _verticalViewports;
+            return _splitY.Count + 1;
+        }
+
+        /// <summary>Cuts the band at an unzoomed position in two; both halves keep its scroll position. The first pane becomes the active one.</summary>
+        private void AddSplit(int at, Orientation orientation)
+        {
+            UseBands(0, 0);
+            List<int> splits = orientation == Orientation.Horizontal ? _splitY : _splitX, scrolls = orientation == Orientation.Horizontal ? _bandScrollY : _bandScrollX;
+            int band = splits.Count(s => s <= at);
+            splits.Insert(band, at);
+            scrolls.Insert(band, scrolls[band]);
+            ActivateBands(0, 0);
+        }
+
+        /// <summary>Where band i of one direction starts (i = the number of bands: where the last ends), kept between first and last.</summary>
+        private static int BandEdge(List<int> splits, int i, int first, int last)
+        {
+            return i == 0 ? first : i > splits.Count ? last : Math.Max(first, Math.Min(last, splits[i - 1]));
+        }
+
+        /// <summary>Makes _scrollX and _scrollY those of the given bands, keeping the ones in use for later.</summary>
+        private void UseBands(int bandX, int bandY)
+        {
+            _bandScrollX[_bandX] = _scrollX;
+            _bandScrollY[_bandY] = _scrollY;
+            _bandX = bandX;
+            _bandY = bandY;
+            _scrollX = _bandScrollX[bandX];
+            _scrollY = _bandScrollY[bandY];
+        }
+
+        /// <summary>Makes the pane of the given bands the one the scroll bars and keys work on.</summary>
+        private void ActivateBands(int bandX, int bandY)
+        {
+            UseBands(bandX, bandY);
+            UpdateScrollBar();
+            _scrollBar.Value = Math.Min(_scrollY, _scrollBar.Maximum);
+            _hScrollBar.Value = Math.Min(_scrollX, _hScrollBar.Maximum);
+            Invalidate();
+        }
+
+        /// <summary>A press in another pane of a split view makes it the active one.</summary>
+        private void ActivatePaneAt(Point point)
+        {
+            int bandX = _splitX.Count(x => x <= point.X), bandY = point.Y < HeadersHeight ? _bandY : _splitY.Count(y => y <= point.Y);
+            if (bandX != _bandX || bandY != _bandY) ActivateBands(bandX, bandY);
+        }
+
+        /// <summary>The bars between the panes, in SplitStyle's colour and width.</summary>
+        private void PaintSplitBars(Graphics g)
+        {
+            int width = SplitStyle == null ? 4 : Math.Max(1, SplitStyle.Width);
+            Size size = LogicalClientSize;
+            using (var bar = new SolidBrush(SplitStyle == null || SplitStyle.Color.IsEmpty ? SystemColors.ControlDark : SplitStyle.Color))
+            {
+                foreach (int x in _splitX) g.FillRectangle(bar, x - width / 2, 0, width, size.Height);
+                foreach (int y in _splitY) g.FillRectangle(bar, 0, Math.Max(HeadersHeight, Math.Min(FootersTop, y)) - width / 2, size.Width, width);
+            }
         }
 
         // ---- keys ----

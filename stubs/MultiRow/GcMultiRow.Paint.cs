@@ -17,16 +17,31 @@ namespace GrapeCity.Win.MultiRow
             g.Clear(BackColor);
             // Everything is laid out in unzoomed units and drawn at ZoomFactor.
             g.ScaleTransform(_zoomFactor, _zoomFactor);
-            Rectangle rowsArea = RowsArea;
-            var all = new Rectangle(Point.Empty, LogicalClientSize);
-            foreach (var pair in SectionBounds())
+            // Each pane of a split view is drawn with the scroll positions of its bands.
+            int activeX = _bandX, activeY = _bandY;
+            try
             {
-                bool isRow = pair.Key is Row;
-                if (isRow && !pair.Value.IntersectsWith(rowsArea)) continue;
-                g.SetClip(isRow ? rowsArea : all);
-                PaintSection(g, pair.Key, pair.Value);
+                for (int bx = 0; bx <= _splitX.Count; bx++)
+                    for (int by = 0; by <= _splitY.Count; by++)
+                    {
+                        UseBands(bx, by);
+                        Rectangle rowsArea = RowsArea;
+                        var all = new Rectangle(rowsArea.Left, 0, rowsArea.Width, LogicalClientSize.Height);
+                        foreach (var pair in SectionBounds())
+                        {
+                            bool isRow = pair.Key is Row;
+                            if (isRow && !pair.Value.IntersectsWith(rowsArea)) continue;
+                            g.SetClip(isRow ? RowClip((Row)pair.Key) : all);
+                            PaintSection(g, pair.Key, pair.Value);
+                        }
+                    }
+            }
+            finally
+            {
+                UseBands(activeX, activeY);
             }
             g.ResetClip();
+            PaintSplitBars(g);
         }
 
         private void PaintSection(Graphics g, Section section, Rectangle bounds)

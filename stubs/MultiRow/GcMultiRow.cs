@@ -35,6 +35,7 @@ namespace GrapeCity.Win.MultiRow
             _scrollBar.ValueChanged += (s, e) => { EndEdit(); _scrollY = _scrollBar.Value; Invalidate(); OnVerticalScrolled(); };
             Controls.Add(_scrollBar);
             InitializeHorizontalScrollBar();
+            MouseDown += (s, e) => ActivatePaneAt(ToLogical(e.Location));
         }
 
         public Template Template
@@ -178,36 +179,39 @@ namespace GrapeCity.Win.MultiRow
         // Layout: header sections from the top, footer sections from the bottom, rows between, scrolled.
         private int HeadersHeight { get { int h = 0; foreach (Section s in _columnHeaders) h += s.Height; return h; } }
         private int FootersHeight { get { int h = 0; foreach (Section s in _columnFooters) h += s.Height; return h; } }
+        private int FootersTop { get { return Math.Max(HeadersHeight, LogicalClientSize.Height - FootersHeight); } }
+
+        /// <summary>The rows area of the pane whose bands are in use (all of it when the view is not split).</summary>
         private Rectangle RowsArea
         {
             get
             {
-                int top = HeadersHeight;
-                Size size = LogicalClientSize;
-                return new Rectangle(0, top, size.Width, Math.Max(0, size.Height - FootersHeight - top));
+                int top = HeadersHeight, width = LogicalClientSize.Width;
+                return Rectangle.FromLTRB(BandEdge(_splitX, _bandX, 0, width), BandEdge(_splitY, _bandY, top, FootersTop),
+                    BandEdge(_splitX, _bandX + 1, 0, width), BandEdge(_splitY, _bandY + 1, top, FootersTop));
             }
         }
 
-        /// <summary>Every section with its bounds on screen (rows may lie outside RowsArea).</summary>
+        /// <summary>Every section with its bounds on screen in the pane in use (rows may lie outside RowsArea; the first FreezeTopRowCount rows don't scroll).</summary>
         private IEnumerable<KeyValuePair<Section, Rectangle>> SectionBounds()
         {
-            int y = 0;
+            int x = RowsArea.Left - _scrollX, y = 0;
             foreach (Section s in _columnHeaders)
             {
-                yield return new KeyValuePair<Section, Rectangle>(s, new Rectangle(-_scrollX, y, s.Width, s.Height));
+                yield return new KeyValuePair<Section, Rectangle>(s, new Rectangle(x, y, s.Width, s.Height));
                 y += s.Height;
             }
-            y = RowsArea.Top - _scrollY;
+            y = RowsArea.Top;
             foreach (Row row in _rows)
             {
                 if (!row.Visible) continue;
-                yield return new KeyValuePair<Section, Rectangle>(row, new Rectangle(-_scrollX, y, row.Width, row.Height));
+                yield return new KeyValuePair<Section, Rectangle>(row, new Rectangle(x, row.Index < FreezeTopRowCount ? y : y - _scrollY, row.Width, row.Height));
                 y += row.Height;
             }
-            y = RowsArea.Bottom;
+            y = FootersTop;
             foreach (Section s in _columnFooters)
             {
-                yield return new KeyValuePair<Section, Rectangle>(s, new Rectangle(-_scrollX, y, s.Width, s.Height));
+                yield return new KeyValuePair<Section, Rectangle>(s, new Rectangle(x, y, s.Width, s.Height));
                 y += s.Height;
             }
         }
@@ -224,10 +228,9 @@ namespace GrapeCity.Win.MultiRow
         /// <summary>The cell at a point of the control (the last one drawn where cells overlap), or null.</summary>
         private Cell HitTest(Point point)
         {
-            Rectangle rowsArea = RowsArea;
             foreach (var pair in SectionBounds())
             {
-                if (point.Y < pair.Value.Top || point.Y >= pair.Value.Bottom || (pair.Key is Row && !rowsArea.Contains(point))) continue;
+                if (point.Y < pair.Value.Top || point.Y >= pair.Value.Bottom || (pair.Key is Row && !RowClip((Row)pair.Key).Contains(point))) continue;
                 // Frozen cells lie over the others.
                 for (int pass = 0; pass < 2; pass++)
                     for (int i = pair.Key.Cells.Count - 1; i >= 0; i--)

@@ -653,7 +653,6 @@ Public Class Demo2008DataTests
             Assert.NotEqual("Dropped", FirstName(list(1)))
 
             ' Deleting the added row takes the employee away.
-            grid.AllowUserToDeleteRows = True
             grid.CurrentCell = grid(count, "_firstName")
             grid.ViewMode = ViewMode.Row
             Press(grid, Keys.Delete)

@@ -34,7 +34,7 @@ Namespace Demo2008
             Me.Controls.Add(Me.hostPanel)
             Me.Controls.Add(Me.demoTreeView)
             Me.AutoScaleMode = AutoScaleMode.Font
-            Me.ClientSize = New Size(940, 600)
+            Me.ClientSize = New Size(1040, 640)
             Me.StartPosition = FormStartPosition.CenterScreen
             Me.Name = "MainForm"
             Me.Text = "Demo2008"

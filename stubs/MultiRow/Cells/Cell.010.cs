@@ -23,6 +23,11 @@ namespace GrapeCity.Win.MultiRow
             if (GcMultiRow != null) GcMultiRow.Invalidate();
         }
 
+        private void OnStyleChanged(object sender, EventArgs e)
+        {
+            Invalidate();
+        }
+
         /// <summary>
         /// The style the cell is drawn with: the grid's DefaultCellStyle, the alternating style on odd rows, the
         /// template's header styles, the row's DefaultCellStyle, then the cell's own Style (a named, conditional or

@@ -31,8 +31,13 @@ namespace GrapeCity.Win.MultiRow
 
         public CellStyle Style
         {
-            get { return _style ?? (_style = new CellStyle()); }
-            set { _style = value; }
+            get { return _style ?? (Style = new CellStyle()); }
+            set
+            {
+                if (_style != null) _style.Changed -= OnStyleChanged;
+                _style = value;
+                if (value != null) value.Changed += OnStyleChanged;
+            }
         }
 
         public virtual bool ReadOnly
@@ -138,7 +143,8 @@ namespace GrapeCity.Win.MultiRow
         public virtual object Clone()
         {
             var copy = (Cell)MemberwiseClone();
-            copy._style = _style == null ? null : _style.Clone();
+            copy._style = null;
+            if (_style != null) copy.Style = _style.Clone();
             copy.Section = null;
             copy.Selected = false;
             ResetOwnFields(copy);

@@ -11,7 +11,7 @@ namespace GrapeCity.Win.MultiRow
         private static readonly Border HeaderBorder = new Border { Outline = new Line(LineStyle.Thin, SystemColors.ControlDark) };
 
         /// <summary>A Flat header is filled with its FlatAppearance mouse-over colour (or a light highlight).</summary>
-        public FlatStyle FlatStyle { get; set; }
+        public FlatStyle FlatStyle { get; set; } = FlatStyle.System;
 
         protected override bool DefaultReadOnly { get { return true; } }
         internal override MultiRowContentAlignment DefaultTextAlign { get { return MultiRowContentAlignment.MiddleCenter; } }

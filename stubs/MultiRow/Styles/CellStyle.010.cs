@@ -11,15 +11,24 @@ namespace GrapeCity.Win.MultiRow
     {
         public Color DisabledBackColor { get; set; }
         public Color DisabledForeColor { get; set; }
-        public Color SelectionBackColor { get; set; }
-        public Color SelectionForeColor { get; set; }
+        private Color _selectionBackColor, _selectionForeColor, _patternColor;
+        private Color[] _gradientColors;
+        private GradientDirection _gradientDirection;
+        private GradientStyle _gradientStyle;
+        private MultiRowHatchStyle _patternStyle;
+        private object _nullValue;
+        private TextEffect _textEffect;
+        private int _textIndent;
+
+        public Color SelectionBackColor { get { return _selectionBackColor; } set { Set(ref _selectionBackColor, value); } }
+        public Color SelectionForeColor { get { return _selectionForeColor; } set { Set(ref _selectionForeColor, value); } }
         /// <summary>Two or more colours of a gradient background; drawn when GradientStyle is set.</summary>
-        public Color[] GradientColors { get; set; }
-        public GradientDirection GradientDirection { get; set; }
-        public GradientStyle GradientStyle { get; set; }
+        public Color[] GradientColors { get { return _gradientColors; } set { Set(ref _gradientColors, value); } }
+        public GradientDirection GradientDirection { get { return _gradientDirection; } set { Set(ref _gradientDirection, value); } }
+        public GradientStyle GradientStyle { get { return _gradientStyle; } set { Set(ref _gradientStyle, value); } }
         /// <summary>Colour and hatch drawn over the background when PatternStyle is set.</summary>
-        public Color PatternColor { get; set; }
-        public MultiRowHatchStyle PatternStyle { get; set; }
+        public Color PatternColor { get { return _patternColor; } set { Set(ref _patternColor, value); } }
+        public MultiRowHatchStyle PatternStyle { get { return _patternStyle; } set { Set(ref _patternStyle, value); } }
         public Image Image { get; set; }
         public MultiRowContentAlignment ImageAlign { get; set; }
         /// <summary>Stored only.</summary>
@@ -28,11 +37,11 @@ namespace GrapeCity.Win.MultiRow
         public LineAdjustment LineAdjustment { get; set; }
         public Padding Margin { get; set; }
         /// <summary>Shown in place of an empty value.</summary>
-        public object NullValue { get; set; }
+        public object NullValue { get { return _nullValue; } set { Set(ref _nullValue, value); } }
         /// <summary>Shadow, inset and raised text are drawn with an offset copy of the text.</summary>
-        public TextEffect TextEffect { get; set; }
+        public TextEffect TextEffect { get { return _textEffect; } set { Set(ref _textEffect, value); } }
         public MultiRowTextImageRelation TextImageRelation { get; set; }
-        public int TextIndent { get; set; }
+        public int TextIndent { get { return _textIndent; } set { Set(ref _textIndent, value); } }
 
         public CellStyle()
         {

@@ -66,6 +66,9 @@ Public Partial Class OwnerDrawUserControl
         ' 縮小率で変更したフォントサイズを利用する
         Dim cellFont As Font = ZoomFont(e.CellStyle.Font, e.ZoomFactor)
 
+        ' Mono's TextRenderer draws no back colour, so the silver marker is filled under the text first.
+        Dim markerSize As Size = TextRenderer.MeasureText(e.Value.ToString(), cellFont)
+        e.Graphics.FillRectangle(Brushes.Silver, e.CellBounds.X, e.CellBounds.Y + (e.CellBounds.Height - markerSize.Height) \ 2, markerSize.Width, markerSize.Height)
         ' The Preserve flags make TextRenderer honour the grid's clip and scroll translation;
         ' without them text can spill outside the cell.
         TextRenderer.DrawText(e.Graphics, e.Value.ToString(), cellFont, e.CellBounds, e.CellStyle.ForeColor, Color.Silver, TextFormatFlags.VerticalCenter Or TextFormatFlags.PreserveGraphicsClipping Or TextFormatFlags.PreserveGraphicsTranslateTransform)

@@ -105,9 +105,10 @@ Partial Public Class DataModeUserControl
     ''' gcMultiRowVirtual_CellValuePushed is raised when the user changes the value of the cell.
     ''' </summary>
     Private Sub gcMultiRowVirtual_CellValuePushed(ByVal sender As Object, ByVal e As GrapeCity.Win.MultiRow.CellValueEventArgs) Handles gcMultiRowVirtual.CellValuePushed
-        If e.RowIndex < EmployeeDatas.Datas.Count Then
+        If e.RowIndex < EmployeeDatas.Datas.Count AndAlso _editingRowIndex <> e.RowIndex Then
             ' Copies the stored values so the list entry is only replaced when RowValidated
-            ' commits. Rows past the list end keep the blank Employee made in NewRowNeeded.
+            ' commits; a later edit of the same row adds to that copy. Rows past the list end
+            ' keep the blank Employee made in NewRowNeeded.
             _editingEmployee = New Employee(EmployeeDatas.Datas(e.RowIndex).FirstName, EmployeeDatas.Datas(e.RowIndex).LastName, EmployeeDatas.Datas(e.RowIndex).Phone)
             _editingRowIndex = e.RowIndex
         End If
