@@ -117,6 +117,7 @@ namespace GrapeCity.Win.MultiRow
         private int _freezeLeftCellIndex, _freezeTopRowCount;
         /// <summary>Stored only.</summary>
         public FreezeLines FreezeLines { get; set; }
+        /// <summary>The bars between split panes are drawn in its colour and width.</summary>
         public SplitStyle SplitStyle { get; set; }
         /// <summary>Stored only.</summary>
         public Office2007Style ScrollBarOffice2007Style { get; set; }

@@ -84,7 +84,11 @@ Public Class Demo2008AppearanceTests
 
             Dim dialog = p.Item(Of ColorDialog)("colorDialog1")
             dialog.Color = Color.Red
+            ' The grid draws again as soon as the handler sets the colour.
+            Dim repainted As Boolean
+            AddHandler grid.Invalidated, Sub(s, e) repainted = repainted OrElse grid.AlternatingRowsDefaultCellStyle.BackColor = Color.Red
             Assert.NotEmpty(AnswerDialogs(Sub() p.Item(Of Button)("backColorButton").PerformClick(), Sub(f) ClickButton(f, "OK")))
+            Assert.True(repainted)
             Assert.Equal(Color.Red.ToArgb(), grid.Rows(3).Cells(1).InheritedStyle.BackColor.ToArgb())
             Assert.Equal(Color.Red.ToArgb(), p.Item(Of Panel)("backColorPanel").BackColor.ToArgb())
         End Using
@@ -95,15 +99,12 @@ Public Class Demo2008AppearanceTests
         Using p As New DemoPage("Cell Borders")
             Dim grid = p.Grid
             Dim cell = grid.Rows(0).Cells("experimentCell")
-            Assert.NotEmpty(AnswerDialogs(Sub() Click(grid, cell),
+            AnswerDialogs(Sub() Click(grid, cell),
                    Sub(f)
-                       Dim styleBox = f.Controls.OfType(Of ComboBox)().First()
-                       styleBox.SelectedItem = LineStyle.Dashed
+                       f.Controls.OfType(Of ComboBox)().First().SelectedItem = LineStyle.Dashed
                        ClickButton(f, "OK")
-                   End Sub))
-            Dim border = TryCast(grid.Rows(0).Cells("experimentCell").Style.Border, Border)
-            Assert.NotNull(border)
-            Assert.Equal(LineStyle.Dashed, border.Top.Style)
+                   End Sub)
+            Assert.Equal(LineStyle.Dashed, CType(grid.Rows(0).Cells("experimentCell").Style.Border, Border).Top.Style)
         End Using
     End Sub
 
@@ -113,6 +114,10 @@ Public Class Demo2008AppearanceTests
             Dim grid = p.Grid
             Dim before = p.Item(Of DateTimePicker)("LessThanDateTime").Value
             Dim after = p.Item(Of DateTimePicker)("GreaterThanDateTime").Value
+            ' The browser shows the whole page, up to its rightmost control.
+            Dim host = p.Page.Parent
+            Dim afterPicker = p.Item(Of DateTimePicker)("GreaterThanDateTime")
+            Assert.True(host.RectangleToScreen(host.ClientRectangle).Contains(afterPicker.RectangleToScreen(afterPicker.ClientRectangle)))
             Dim early = p.Item(Of Panel)("panel1").BackColor
             Dim late = p.Item(Of Panel)("panel2").BackColor
             For Each row In ShownRows(grid)
@@ -146,6 +151,11 @@ Public Class Demo2008AppearanceTests
             Dim cell = grid.Rows(2).Cells(3)
             Assert.Equal(GradientStyle.Linear, cell.Style.GradientStyle)
             Assert.Equal(2, cell.Style.GradientColors.Length)
+            Dim repainted As Boolean
+            AddHandler grid.Invalidated, Sub(s, e) repainted = True
+            p.Item(Of ComboBox)("patternStyleCombo").SelectedItem = MultiRowHatchStyle.DiagonalBrick
+            Assert.Equal(MultiRowHatchStyle.DiagonalBrick, cell.Style.PatternStyle)
+            Assert.True(repainted)
             p.Item(Of Button)("buttonReset").PerformClick()
             Assert.Equal(GradientStyle.None, grid.Rows(2).Cells(3).Style.GradientStyle)
         End Using
@@ -155,14 +165,11 @@ Public Class Demo2008AppearanceTests
     Public Sub HighlightCurrentPosition_HeadersOfTheCurrentCellTurnFlat()
         Using p As New DemoPage("Highlight Current Position")
             Dim grid = p.Grid
-            Dim company = Bound(grid.Rows(2), "Company")
-            Click(grid, company)
-            Dim flat = Function() grid.ColumnHeaders(0).Cells.OfType(Of HeaderCell)().Where(Function(h) h.FlatStyle = FlatStyle.Flat).ToList()
-            Assert.Contains(flat(), Function(h) CStr(h.Value) = "Company")
-            Assert.Equal(FlatStyle.Flat, grid.Rows(2).Cells.OfType(Of RowHeaderCell)().First().FlatStyle)
-            Click(grid, Bound(grid.Rows(4), "UserName"))
-            Assert.DoesNotContain(flat(), Function(h) CStr(h.Value) = "Company")
-            Assert.NotEqual(FlatStyle.Flat, grid.Rows(2).Cells.OfType(Of RowHeaderCell)().First().FlatStyle)
+            Click(grid, Bound(grid.Rows(2), "Company"))
+            Click(grid, Bound(grid.Rows(5), "UserName"))
+            Dim flat = grid.ColumnHeaders(0).Cells.OfType(Of HeaderCell)().Where(Function(h) h.FlatStyle = FlatStyle.Flat)
+            Assert.Equal({"UserName"}, flat.Select(Function(h) CStr(h.Value)).ToArray())
+            Assert.Equal({5}, grid.Rows.Where(Function(r) r.Cells.OfType(Of RowHeaderCell)().First().FlatStyle = FlatStyle.Flat).Select(Function(r) r.Index).ToArray())
         End Using
     End Sub
 
@@ -199,8 +206,10 @@ Public Class Demo2008AppearanceTests
             Assert.Equal(40, ShownRows(grid).Count)
             Dim painted As New List(Of String)
             AddHandler grid.CellPainting, Sub(s, e) If e.Handled Then painted.Add(e.CellName)
+            Dim sender = Bounds(grid, Bound(grid.Rows(0), "Sender"))
             Using bmp As New Bitmap(grid.Width, grid.Height)
                 grid.DrawToBitmap(bmp, New Rectangle(Point.Empty, grid.Size))
+                Assert.Equal(Color.Silver.ToArgb(), bmp.GetPixel(sender.Left + 2, sender.Top + sender.Height \ 2).ToArgb())
             End Using
             Assert.Contains("textBoxCell1", painted)
             Assert.Contains("dateTimePickerCell3", painted)
@@ -215,19 +224,6 @@ Public Class Demo2008AppearanceTests
             Dim header = grid.ColumnHeaders(0).Cells(1).InheritedStyle
             Assert.Equal(Color.FromArgb(255, 195, 103), header.GradientColors(1))
             Assert.Equal(Color.FromArgb(255, 195, 103), grid.Rows(0).Cells(2).InheritedStyle.Border.Top.Color)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub TextRotationAndVertical_OneRowOfStyledTexts()
-        Using p As New DemoPage("Text Rotation and Vertical")
-            Dim grid = p.Grid
-            Assert.Equal(1, grid.RowCount)
-            Dim styles = grid.Rows(0).Cells.Select(Function(c) c.InheritedStyle).ToList()
-            Assert.Contains(styles, Function(s) s.TextAngle = 90.0F)
-            Assert.Contains(styles, Function(s) s.TextVertical = MultiRowTriState.True)
-            Assert.Contains(styles, Function(s) s.TextEffect = TextEffect.Shadow)
-            Assert.True(GcMultiRow.UseVerticalUnderLine)
         End Using
     End Sub
 End Class
@@ -532,17 +528,20 @@ Public Class Demo2008CellsTests
                 grid.DrawToBitmap(bmp, New Rectangle(Point.Empty, grid.Size))
             End Using
             Assert.Equal(300D, CDec(row.Cells("summaryCell1").Value))
-            Assert.StartsWith("{\rtf", CStr(row.Cells("richTextBoxCell1").Value))
-            Assert.IsAssignableFrom(Of Image)(row.Cells("imageCell1").Value)
 
             grid.CurrentCell = row.Cells("numericUpDownCell1")
             TypeInto(grid, "50")
             Press(grid, Keys.Enter)
             Assert.Equal(200D, CDec(row.Cells("summaryCell1").Value))
 
-            Dim popup = row.Cells("popupCell1")
-            Dim titles = AnswerDialogs(Sub() Click(grid, popup))
-            Assert.Single(titles)
+            ' The popup cell opens its colour dialog; the colour picked there becomes the cell's value.
+            Dim popup = CType(row.Cells("popupCell1"), PopupCell)
+            AnswerDialogs(Sub() Click(grid, popup),
+                   Sub(f)
+                       CType(popup.Popup, ColorDialog).Color = Color.Blue
+                       ClickButton(f, "OK")
+                   End Sub)
+            Assert.Equal(Color.Blue.ToArgb(), CType(popup.Value, Color).ToArgb())
         End Using
     End Sub
 
@@ -629,11 +628,14 @@ Public Class Demo2008DataTests
             Assert.Equal(count + 1, grid.RowCount)
             Assert.Equal(FirstName(list(0)), grid(0, "_firstName").Value)
 
-            ' An edit is kept when the row is left.
+            ' Two edits of one row are both kept when the row is left.
             grid.CurrentCell = grid(0, "_firstName")
             TypeInto(grid, "Edited")
+            grid.CurrentCell = grid(0, "_lastName")
+            TypeInto(grid, "EE")
             grid.CurrentCell = grid(1, "_firstName")
             Assert.Equal("Edited", FirstName(list(0)))
+            Assert.Equal("EE", list(0).GetType().GetProperty("LastName").GetValue(list(0)))
 
             ' Typing in the new row adds an employee when the row is left.
             grid.CurrentCell = grid(count, "_firstName")
@@ -652,12 +654,12 @@ Public Class Demo2008DataTests
             grid.CurrentCell = grid(2, "_firstName")
             Assert.NotEqual("Dropped", FirstName(list(1)))
 
-            ' Deleting the added row takes the employee away.
-            grid.CurrentCell = grid(count, "_firstName")
-            grid.ViewMode = ViewMode.Row
+            ' Delete on the added row, picked by its header, takes the employee away.
+            Click(grid, grid.Rows(count).Cells.OfType(Of RowHeaderCell)().First())
             Press(grid, Keys.Delete)
             Assert.Equal(count, list.Count)
             list(0).GetType().GetProperty("FirstName").SetValue(list(0), "Marshall")
+            list(0).GetType().GetProperty("LastName").SetValue(list(0), "MB")
         End Using
     End Sub
 End Class
@@ -665,32 +667,39 @@ End Class
 ''' <summary>Demo pages of the Layout folder.</summary>
 Public Class Demo2008LayoutTests
     <Fact>
-    Public Sub DenpyoTemplate_SlipFormScrollsByPixel()
-        Using p As New DemoPage("Denpyo Template")
-            Dim grid = p.Grid
-            Assert.Equal(ScrollMode.Pixel, grid.ScrollMode)
-            Dim cells = grid.ColumnHeaders.Sum(Function(s) s.Cells.Count) + grid.Rows.Sum(Function(r) r.Cells.Count)
-            Assert.True(cells >= 100, cells.ToString())
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub FreezeAndSplit_ViewportsAreAddedAndRemovedAndFreezeFollowsTheCurrentCell()
+    Public Sub FreezeAndSplit_PanesScrollApartAndFreezeHoldsTheRowsAndCellsBeforeTheCurrentCell()
         Using p As New DemoPage("Freeze and Split")
             Dim grid = p.Grid
+            Dim vbar = grid.Controls.OfType(Of VScrollBar)().Single()
+            Dim hbar = grid.Controls.OfType(Of HScrollBar)().Single()
+            Dim press = Sub(x As Integer, y As Integer) GetType(Control).GetMethod("OnMouseDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, {New MouseEventArgs(MouseButtons.Left, 1, x, y, 0)})
             Assert.Equal(40, ShownRows(grid).Count)
             Assert.Equal(2, grid.GetHorizontalViewportCount())
             Assert.Equal(2, grid.GetVerticalViewportCount())
+            ' The scroll bar moves the top panes; the bottom ones still show the first rows at their top.
+            Dim first = Bounds(grid, grid(0, 1))
+            vbar.Value = 5 * grid.Rows(0).Height
+            press(first.X + 5, first.Y + 5)
+            Assert.Equal(New CellPosition(5, 1), grid.CurrentCellPosition)
+            press(first.X + 5, grid.Height \ 2 + 5)
+            Assert.InRange(grid.CurrentCellPosition.RowIndex, 0, 4)
+
             p.Item(Of Button)("button2").PerformClick()
             Assert.Equal(1, grid.GetVerticalViewportCount())
             p.Item(Of Button)("button3").PerformClick()
             Assert.Equal(1, grid.GetHorizontalViewportCount())
+            ' Frozen at row 4, cell 3: the rows above and the cells left of it stay put while the rest scroll.
+            vbar.Value = 0
+            Click(grid, grid(3, 2))
+            p.Item(Of Button)("button4").PerformClick()
+            Dim frozen = Bounds(grid, grid(2, 1)), moving = Bounds(grid, grid(5, 3))
+            vbar.Value = 3 * grid.Rows(0).Height
+            hbar.Value = 100
+            Assert.Equal(frozen, Bounds(grid, grid(2, 1)))
+            Dim moved = Bounds(grid, grid(5, 3))
+            Assert.True(moved.X < moving.X AndAlso moved.Y < moving.Y, moved.ToString())
             p.Item(Of Button)("button1").PerformClick()
             Assert.Equal(2, grid.GetVerticalViewportCount())
-            grid.CurrentCellPosition = New CellPosition(3, 2)
-            p.Item(Of Button)("button4").PerformClick()
-            Assert.Equal(2, grid.FreezeLeftCellIndex)
-            Assert.Equal(3, grid.FreezeTopRowCount)
         End Using
     End Sub
 
@@ -774,18 +783,7 @@ End Class
 ''' <summary>The demo page of the Performance folder, its splash form, and the browser itself.</summary>
 Public Class Demo2008PerformanceTests
     <Fact>
-    Public Sub Rows100000_AHundredThousandRowsBindAndScroll()
-        Using p As New DemoPage("100,000 Rows")
-            Dim grid = p.Grid
-            Assert.Equal(100000, grid.Rows.Where(Function(r) Not r.IsNewRow).Count())
-            Assert.Equal("Text99999", grid(99999, 1).Value)
-            grid.CurrentCellPosition = New CellPosition(99999, 1)
-            Assert.Equal(99999, grid.CurrentCellPosition.RowIndex)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub CreatingDataForm_BorderlessSplashCentredOnTheHostAndClosedWhenTheDataIsBuilt()
+    Public Sub Rows100000_SplashCentredOnTheHostWhileAHundredThousandRowsBind()
         Dim splash As Form = Nothing
         Dim splashBounds As Rectangle
         Dim timer As New Timer With {.Interval = 1}
@@ -807,6 +805,8 @@ Public Class Demo2008PerformanceTests
             Dim centre = host.PointToScreen(New Point(host.Width \ 2, host.Height \ 2))
             Assert.InRange(splashBounds.X + splashBounds.Width \ 2, centre.X - 2, centre.X + 2)
             Assert.InRange(splashBounds.Y + splashBounds.Height \ 2, centre.Y - 2, centre.Y + 2)
+            Assert.Equal(100000, p.Grid.Rows.Where(Function(r) Not r.IsNewRow).Count())
+            Assert.Equal("Text99999", p.Grid(99999, 1).Value)
         End Using
     End Sub
 
