@@ -84,9 +84,11 @@ namespace GrapeCity.Win.MultiRow
         public SplitStyle(Color color, int width)
         {
             Color = color;
+            Width = width;
         }
 
         public Color Color { get; set; }
+        public int Width { get; set; }
     }
 }
 
