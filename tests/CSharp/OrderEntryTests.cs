@@ -193,6 +193,30 @@ namespace Samples.Tests
                 new[] { "PaymentMethod", "PaymentNumber", "AmtPaid", "BalanceDue" }.Select(c => order[c]).ToArray());
         }
 
+        /// <summary>Sends each character to the control that has the keyboard focus, as the keyboard does: Enter as a key, any other as a character.</summary>
+        void Keyboard(string keys)
+        {
+            foreach (char k in keys)
+            {
+                var focused = Dialogs.AllControls(main).First(c => c.Focused);
+                var message = Message.Create(focused.Handle, k == '\r' ? 0x100 : 0x102, (IntPtr)k, IntPtr.Zero);   // WM_KEYDOWN, WM_CHAR
+                typeof(Control).GetMethod("WndProc", System.Reflection.BindingFlags.NonPublic | System.Reflection.BindingFlags.Instance).Invoke(focused, new object[] { message });
+            }
+        }
+
+        [Fact]
+        public void ACardOrderTypedFromTheKeyboardStoresEachDetail()
+        {
+            EnterOrder("Visa");
+            Grid.Click(Spread("ssPayment"), 3, 1);
+            Keyboard("411111111111111\r122028\rThomas Hardy\r");
+            Dialogs.Answer(() => Click("btnSavePrint"));
+
+            var order = Query("Select * from Orders where OrderID = 4").Rows[0];
+            Assert.Equal(new object[] { "411111111111111", "12/2028", "Thomas Hardy" },
+                new[] { "PaymentNumber", "CardExpDate", "CardholderName" }.Select(c => order[c]).ToArray());
+        }
+
         [Fact]
         public void SaveListsTheMissingPaymentDetails()
         {

@@ -376,7 +376,7 @@ namespace FarPoint.Win.Spread
             s.SetActiveCell(r, c);
             ScrollToActiveCell(s);
             if (wasEditing || EditModePermanent) StartCellEditing();
-            Focus();
+            if (editor == null) Focus();
             return true;
         }
 
