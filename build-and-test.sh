@@ -1,5 +1,5 @@
 #!/usr/bin/env bash
-# Installs what is missing (Mono, Xvfb, the DejaVu fonts PDF export embeds, a PDF viewer and its opener), builds every project and runs both test projects under Mono.
+# Installs what is missing (Mono, Xvfb, the DejaVu fonts PDF export embeds), builds every project and runs both test projects under Mono.
 # Ends with the line "N passed, N failed"; exits non-zero when the build or a test fails.
 set -u
 cd "$(dirname "$0")"

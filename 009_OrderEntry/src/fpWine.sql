@@ -1,6 +1,6 @@
 -- fpWine: the wine shop's database (customers, employees, wines and their vendors and categories, orders), as one
 -- plain SQL script. The Jet stand-in makes the database file fpWine.mdb from it, beside it, on first use.
--- Whole numbers come back as Int32, CURRENCY as Decimal, DATETIME as DateTime, REAL as Single, DOUBLE as Double.
+-- Whole numbers come back as Int32, CURRENCY as Decimal, DATETIME as DateTime, DOUBLE as Double.
 
 CREATE TABLE Customers (
   ID INTEGER PRIMARY KEY,
@@ -54,7 +54,7 @@ CREATE TABLE OrderDetails (
   UnitPrice CURRENCY,
   LineTotal CURRENCY,
   Quantity INTEGER,
-  Discount REAL
+  Discount DOUBLE
 );
 
 -- Orders with a balance still to pay; AccountOpen is Access's Yes (-1) or No (0).

@@ -319,6 +319,29 @@ namespace Samples.Tests
         }
 
         [Fact]
+        public void EditADiscountedOrderShowsItsStoredFigures()
+        {
+            Grid.DoubleClick(Search("mnuEnterOrder", 0, 1, "Around"), 0, 2);
+            var products = Spread("ssProducts");
+            Grid.Pick(products, 0, 1, "1");
+            Grid.Type(products, 0, 0, "2");
+            Grid.Type(products, 0, 3, "5");
+            Grid.Pick(products, 1, 1, "3");
+            Grid.Type(products, 1, 0, "1");
+            Grid.Pick(Spread("ssPayment"), 0, 1, "Overnight");
+            Grid.Type(Spread("ssTotal"), 1, 1, "7.5");
+            Grid.Pick(Spread("ssPayment"), 1, 1, "Janet Leverling");
+            Grid.Pick(Spread("ssPayment"), 2, 1, "Cash");
+            Dialogs.Answer(() => Click("btnSavePrint"));
+
+            Grid.DoubleClick(Search("mnuEditOrder", 2, 3, "4"), 0, 0);
+            Assert.Equal("Edit Order #4", Child.Text);
+            var totals = Spread("ssTotal").Sheets[0];
+            string currency = System.Globalization.NumberFormatInfo.CurrentInfo.CurrencySymbol;
+            Assert.Equal(new[] { "37.80", "2.84", "48.00", "88.64", "88.64", "0.00" }, Enumerable.Range(0, 6).Select(r => totals.Cells[r, 2].Text.Replace(currency, "")).ToArray());
+        }
+
+        [Fact]
         public void EditACustomerStoresTheChange()
         {
             var found = Search("mnuEditCust", 0, 1, "Bottom");
