@@ -193,6 +193,30 @@ namespace Samples.Tests
                 new[] { "PaymentMethod", "PaymentNumber", "AmtPaid", "BalanceDue" }.Select(c => order[c]).ToArray());
         }
 
+        /// <summary>Sends each character to the control that has the keyboard focus, as the keyboard does: Enter as a key, any other as a character.</summary>
+        void Keyboard(string keys)
+        {
+            foreach (char k in keys)
+            {
+                var focused = Dialogs.AllControls(main).First(c => c.Focused);
+                var message = Message.Create(focused.Handle, k == '\r' ? 0x100 : 0x102, (IntPtr)k, IntPtr.Zero);   // WM_KEYDOWN, WM_CHAR
+                typeof(Control).GetMethod("WndProc", System.Reflection.BindingFlags.NonPublic | System.Reflection.BindingFlags.Instance).Invoke(focused, new object[] { message });
+            }
+        }
+
+        [Fact]
+        public void ACardOrderTypedFromTheKeyboardStoresEachDetail()
+        {
+            EnterOrder("Visa");
+            Grid.Click(Spread("ssPayment"), 3, 1);
+            Keyboard("411111111111111\r122028\rThomas Hardy\r");
+            Dialogs.Answer(() => Click("btnSavePrint"));
+
+            var order = Query("Select * from Orders where OrderID = 4").Rows[0];
+            Assert.Equal(new object[] { "411111111111111", "12/2028", "Thomas Hardy" },
+                new[] { "PaymentNumber", "CardExpDate", "CardholderName" }.Select(c => order[c]).ToArray());
+        }
+
         [Fact]
         public void SaveListsTheMissingPaymentDetails()
         {
@@ -292,6 +316,29 @@ namespace Samples.Tests
             Assert.Equal(5, lines.Rows[0]["Quantity"]);
             Assert.Equal(75m, lines.Rows[0]["LineTotal"]);
             Assert.Equal(9.50m, lines.Rows[1]["LineTotal"]);
+        }
+
+        [Fact]
+        public void EditADiscountedOrderShowsItsStoredFigures()
+        {
+            Grid.DoubleClick(Search("mnuEnterOrder", 0, 1, "Around"), 0, 2);
+            var products = Spread("ssProducts");
+            Grid.Pick(products, 0, 1, "1");
+            Grid.Type(products, 0, 0, "2");
+            Grid.Type(products, 0, 3, "5");
+            Grid.Pick(products, 1, 1, "3");
+            Grid.Type(products, 1, 0, "1");
+            Grid.Pick(Spread("ssPayment"), 0, 1, "Overnight");
+            Grid.Type(Spread("ssTotal"), 1, 1, "7.5");
+            Grid.Pick(Spread("ssPayment"), 1, 1, "Janet Leverling");
+            Grid.Pick(Spread("ssPayment"), 2, 1, "Cash");
+            Dialogs.Answer(() => Click("btnSavePrint"));
+
+            Grid.DoubleClick(Search("mnuEditOrder", 2, 3, "4"), 0, 0);
+            Assert.Equal("Edit Order #4", Child.Text);
+            var totals = Spread("ssTotal").Sheets[0];
+            string currency = System.Globalization.NumberFormatInfo.CurrentInfo.CurrencySymbol;
+            Assert.Equal(new[] { "37.80", "2.84", "48.00", "88.64", "88.64", "0.00" }, Enumerable.Range(0, 6).Select(r => totals.Cells[r, 2].Text.Replace(currency, "")).ToArray());
         }
 
         [Fact]
