@@ -1,6 +1,7 @@
 using System;
 using System.Collections.Generic;
 using System.Data;
+using System.Drawing;
 using System.Globalization;
 using System.IO;
 using System.Linq;
@@ -235,6 +236,31 @@ namespace Samples.Tests
         }
 
         [Fact]
+        public void InvoiceDrawsTheAddressOnceOverTheEmptyCellsBesideIt()
+        {
+            var list = main.MdiChildren.OfType<DataTemplate>().Single();
+            var grid = Field<FpSpread>(list, "listSpread");
+            ClickCell(grid, RowOf(grid.ActiveSheet, "OrderID", 10250));
+            Field<ToolStripButton>(list, "tsbtnEdit").PerformClick();
+            Bitmap narrow = null, wide = null;
+            Point address = Point.Empty;
+            Dialogs.Answer(() => Field<Button>(main.MdiChildren.OfType<Orders>().Single(), "btnPrint").PerformClick(), f =>
+            {
+                var spread = Field<FpSpread>(f, "fpSpread1");
+                address = CellCenter(spread, 2, 0);
+                narrow = Snapshot(spread);
+                spread.ActiveSheet.Columns[0].Width += 40;
+                wide = Snapshot(spread);
+                return false;
+            });
+
+            // Drawn once across the empty cells, the two-line address looks the same however wide its own cell is.
+            for (int y = address.Y - 15; y < address.Y + 15; y++)
+                for (int x = 0; x < 340; x++)
+                    Assert.Equal(narrow.GetPixel(x, y).ToArgb(), wide.GetPixel(x, y).ToArgb());
+        }
+
+        [Fact]
         public void CategoryShowsItsDescriptionAndOneBlockPerProduct()
         {
             MenuItem("&Categories").PerformClick();
@@ -302,6 +328,29 @@ namespace Samples.Tests
         }
 
         [Fact]
+        public void GroupByBoxShowsTheGroupBarAndAHeaderDroppedOnItGroupsTheRows()
+        {
+            var list = main.MdiChildren.OfType<DataTemplate>().Single();
+            var grid = Field<FpSpread>(list, "listSpread");
+            int city = grid.ActiveSheet.Columns["ShipCity"].Index;
+            int bar = Color.FromArgb(227, 239, 255).ToArgb();
+            ClickHeader(grid, city);
+            Field<ToolStripMenuItem>(list, "groupByBoxToolStripMenuItem").PerformClick();
+            var header = CellCenter(grid, 0, city);
+            header.Y -= 20;
+            Assert.Equal(bar, Snapshot(grid).GetPixel(header.X, 2).ToArgb());
+
+            Raise(grid, "OnMouseDown", new MouseEventArgs(MouseButtons.Left, 1, header.X, header.Y, 0));
+            Raise(grid, "OnMouseUp", new MouseEventArgs(MouseButtons.Left, 1, header.X - 100, 5, 0));
+            var grouped = Assert.IsType<GroupDataModel>(grid.ActiveSheet.Models.Data);
+            Assert.True(grouped.IsGroupHeader(0));
+            Assert.Equal("Berlin (1 item)", grid.ActiveSheet.Cells[0, city].Text);
+
+            Field<ToolStripMenuItem>(list, "groupByBoxToolStripMenuItem").PerformClick();
+            Assert.NotEqual(bar, Snapshot(grid).GetPixel(header.X, 2).ToArgb());
+        }
+
+        [Fact]
         public void PrintOrdersPrintsTheListWithPreviewAndPrintDialog()
         {
             var grid = Field<FpSpread>(main.MdiChildren.OfType<DataTemplate>().Single(), "listSpread");
@@ -323,6 +372,13 @@ namespace Samples.Tests
             XSetInputFocus(display, form.Handle, 2, IntPtr.Zero);
             XCloseDisplay(display);
             Pump(100);
+        }
+
+        static Bitmap Snapshot(Control c)
+        {
+            var b = new Bitmap(c.Width, c.Height);
+            c.DrawToBitmap(b, new Rectangle(0, 0, c.Width, c.Height));
+            return b;
         }
 
         static void Pump(int ms)

@@ -9,7 +9,7 @@ namespace Samples.Tests
     /// <summary>Works a FarPoint grid as a user does: mouse clicks on cells, typing into a cell's editor, picking a combo item.</summary>
     public static class Grid
     {
-        static Point CellCenter(FpSpread spread, int row, int column)
+        public static Point CellCenter(FpSpread spread, int row, int column)
         {
             var sheet = spread.ActiveSheet;
             var r = (Rectangle)typeof(FpSpread).GetMethod("CellRectangle", BindingFlags.NonPublic | BindingFlags.Instance)

@@ -59,6 +59,28 @@ namespace FarPoint.Win.Spread
             return true;
         }
 
+        int GroupBarHeight(SheetView s) { return s.GroupBarVisible ? 24 : 0; }
+
+        /// <summary>Paints the group bar above the column headers: a plain band in GroupBarBackColor with GroupBarText (or a prompt).</summary>
+        void PaintGroupBar(System.Drawing.Graphics g, SheetView s)
+        {
+            if (GroupBarHeight(s) == 0) return;
+            var a = new Appearance { BackColor = s.GroupBarBackColor.IsEmpty ? System.Drawing.SystemColors.Control : s.GroupBarBackColor, Font = Font };
+            var band = new System.Drawing.Rectangle(0, 0, ViewSize.Width, GroupBarHeight(s));
+            using (var back = new System.Drawing.SolidBrush(a.BackColor)) g.FillRectangle(back, band);
+            CellType.BaseCellType.DrawText(g, band, a, GroupBarText ?? "Drag a column header here to group by that column.", a.ForeColor, false);
+        }
+
+        /// <summary>A column header dragged onto the group bar groups the rows by that column through a GroupDataModel.</summary>
+        void DropOnGroupBar(System.Drawing.Point p, int column)
+        {
+            var s = ActiveSheet;
+            if (s == null || !s.AllowGroup || p.Y < 0 || p.Y / Zoom >= GroupBarHeight(s)) return;
+            var grouped = s.Models.Data as Model.GroupDataModel;
+            if (grouped == null) s.Models.Data = grouped = new Model.GroupDataModel(s.Models.Data);
+            grouped.Group(new[] { new SortInfo(column, true) });
+        }
+
         /// <summary>Saves every sheet's values as an Excel 97-2003 workbook (.xls): texts, numbers, dates, formula results and spans;
         /// dates, amounts of currency cells and fractions of percent cells carry their number format.</summary>
         public bool SaveExcel(string fileName, FarPoint.Excel.ExcelSaveFlags flags)

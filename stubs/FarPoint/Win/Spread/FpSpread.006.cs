@@ -182,6 +182,7 @@ namespace FarPoint.Win.Spread
         protected override void OnMouseUp(MouseEventArgs e)
         {
             base.OnMouseUp(e);
+            if (anchorRow == -1 && anchorColumn >= 0 && e.Button == MouseButtons.Left) DropOnGroupBar(e.Location, anchorColumn);
             anchorRow = anchorColumn = -2;
         }
 
@@ -274,7 +275,7 @@ namespace FarPoint.Win.Spread
             }
         }
 
-        /// <summary>Left-aligned text too wide for its cell runs on over the empty cells to its right.</summary>
+        /// <summary>Left-aligned text too wide for its cell runs on over the empty cells to its right, drawn once over them and the cell.</summary>
         void PaintOverflow(Graphics g, SheetView s)
         {
             var view = ViewSize;
@@ -301,7 +302,7 @@ namespace FarPoint.Win.Spread
                             if (width > w)
                             {
                                 var rect = new Rectangle(x, y, width, h);
-                                using (var b = new SolidBrush(a.BackColor)) g.FillRectangle(b, x + w - 1, y, width - w, h - 1);
+                                using (var b = new SolidBrush(a.BackColor)) g.FillRectangle(b, x, y, width - 1, h - 1);
                                 CellType.BaseCellType.DrawText(g, rect, a, text, a.ForeColor, false);
                             }
                         }
@@ -387,7 +388,7 @@ namespace FarPoint.Win.Spread
 
         void PaintColumn(Graphics g, SheetView s, int column, int x, int width, Pen gridPen, Pen vGridPen)
         {
-            for (int hr = 0, hy = 0; hr < s.ColumnHeader.RowCount && s.ColumnHeader.Visible; hr++)
+            for (int hr = 0, hy = GroupBarHeight(s); hr < s.ColumnHeader.RowCount && s.ColumnHeader.Visible; hr++)
             {
                 int hh = (int)s.RowHeight(SheetView.Area.ColumnHeader, hr);
                 PaintHeaderCell(g, s, new Rectangle(x, hy, width, hh), s.HeaderText(hr, column), s.HeaderInfo(hr, column, false), Font);

@@ -53,7 +53,7 @@ namespace FarPoint.Win.Spread
             if (!s.ColumnHeader.Visible) return 0;
             float h = 0;
             for (int r = 0; r < s.ColumnHeader.RowCount; r++) h += s.RowHeight(SheetView.Area.ColumnHeader, r);
-            return (int)h + BarHeight(s);
+            return (int)h + BarHeight(s) + GroupBarHeight(s);
         }
 
         int RowHeaderWidth(SheetView s) { return s.RowHeader.Visible ? (int)SheetView.DefaultRowHeaderWidth : 0; }
@@ -92,6 +92,7 @@ namespace FarPoint.Win.Spread
             if (s == null) return false;
             var z = Zoom;
             int px = (int)(p.X / z), py = (int)(p.Y / z);
+            if (py < GroupBarHeight(s)) return false;   // the group bar
             int hh = HeaderHeight(s), rw = RowHeaderWidth(s);
             if (py < hh) row = -1;
             else foreach (var r in ShownRows(s)) { int y = RowY(s, r); if (s.RowVisible(r) && py >= y && py < y + (int)s.RowHeight(SheetView.Area.Cells, r)) row = r; }
@@ -182,7 +183,7 @@ namespace FarPoint.Win.Spread
             // column header
             if (hh > 0)
             {
-                int hy = 0;
+                int hy = GroupBarHeight(s);
                 for (int hr = 0; hr < s.ColumnHeader.RowCount; hr++)
                 {
                     int h = (int)s.RowHeight(SheetView.Area.ColumnHeader, hr);
@@ -217,6 +218,7 @@ namespace FarPoint.Win.Spread
                 }
                 if (hh > 0) PaintHeaderCell(g, s, new Rectangle(0, 0, rw, hh), "", null, font);
             }
+            PaintGroupBar(g, s);
             PaintExtra(g, s, gridPen, vGridPen);
             // active cell
             if (Focused || ContainsFocus || editor != null)

@@ -11,7 +11,7 @@ namespace FarPoint.Win.Spread
 {
     public partial class SheetView
     {
-        bool autoGenerateColumns = true, dataAllowAddNew;
+        bool autoGenerateColumns = true, dataAllowAddNew, groupBarVisible;
         readonly List<Rectangle> selections = new List<Rectangle>();
         internal readonly Dictionary<int, bool> resizable = new Dictionary<int, bool>();
         internal readonly List<int[]> rangeGroups = new List<int[]>();
@@ -27,9 +27,11 @@ namespace FarPoint.Win.Spread
         public ReferenceStyle ReferenceStyle { get; set; }
         public FarPoint.Win.VisualStyles VisualStyles { get; set; }
         public HeaderAutoText RowHeaderAutoText { get; set; }
+        /// <summary>Whether a column header dropped on the group bar groups the rows by that column.</summary>
         public bool AllowGroup { get; set; }
         public Color GroupBarBackColor { get; set; }
-        public bool GroupBarVisible { get; set; }
+        /// <summary>Whether the group bar shows above the column headers.</summary>
+        public bool GroupBarVisible { get { return groupBarVisible; } set { groupBarVisible = value; Changed(); } }
 
         /// <summary>When set (the default), binding a DataSource shows every source column; otherwise BindDataColumn picks them.</summary>
         public bool AutoGenerateColumns { get { return autoGenerateColumns; } set { autoGenerateColumns = value; } }
