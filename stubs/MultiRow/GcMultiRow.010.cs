@@ -721,7 +721,7 @@ namespace GrapeCity.Win.MultiRow
         /// </summary>
         private int FrozenShift(Cell cell)
         {
-            if (_scrollX == 0 || _template == null) return 0;
+            if (_template == null) return 0;
             Cell left = FindTemplateCell(FreezeLeftCellName), right = FindTemplateCell(FreezeRightCellName);
             CellCollection cells = _template.Row.Cells;
             int leftEdge = left != null ? left.Location.X + left.Size.Width
@@ -823,9 +823,10 @@ namespace GrapeCity.Win.MultiRow
         private void ActivateBands(int bandX, int bandY)
         {
             UseBands(bandX, bandY);
-            UpdateScrollBar();
+            // The bars take this pane's positions first: a new LargeChange would clamp the old pane's and raise ValueChanged.
             _scrollBar.Value = Math.Min(_scrollY, _scrollBar.Maximum);
             _hScrollBar.Value = Math.Min(_scrollX, _hScrollBar.Maximum);
+            UpdateScrollBar();
             Invalidate();
         }
 

@@ -196,6 +196,17 @@ Public Class Demo2008AppearanceTests
             p.Item(Of RadioButton)("noneRadioButton").Checked = True
             Assert.Equal(Office2007Style.None, grid.ScrollBarOffice2007Style)
             Assert.Equal(LineStyle.None, grid.ColumnHeaders(0).Cells(1).Style.Border.Top.Style)
+            ' Each scheme draws the headers in a colour of its own.
+            Dim header = Bounds(grid, grid.ColumnHeaders(0).Cells(1))
+            Dim fills = {"blueRadioButton", "silverRadioButton", "blackRadioButton", "noneRadioButton"}.Select(
+                Function(name)
+                    p.Item(Of RadioButton)(name).Checked = True
+                    Using bmp As New Bitmap(grid.Width, grid.Height)
+                        grid.DrawToBitmap(bmp, New Rectangle(Point.Empty, grid.Size))
+                        Return bmp.GetPixel(header.X + 5, header.Y + 3).ToArgb()
+                    End Using
+                End Function)
+            Assert.Equal(4, fills.Distinct().Count())
         End Using
     End Sub
 
@@ -685,16 +696,23 @@ Public Class Demo2008LayoutTests
             Assert.Equal(40, ShownRows(grid).Count)
             Assert.Equal(2, grid.GetHorizontalViewportCount())
             Assert.Equal(2, grid.GetVerticalViewportCount())
-            ' The scroll bar moves the top panes; the bottom ones still show the first rows at their top.
-            Dim first = Bounds(grid, grid(0, 1))
+            ' The scroll bar moves the top panes, here to their end; a click in the taller bottom ones, which still
+            ' show the first rows, selects the clicked row and leaves them there.
+            Dim first = Bounds(grid, grid(0, 1)), bottom = grid.Height - hbar.Height - 10
+            vbar.Value = vbar.Maximum - vbar.LargeChange + 1
+            press(first.X + 5, bottom)
+            Assert.Equal(0, vbar.Value)
+            Assert.True(Bounds(grid, grid.CurrentCell).Contains(first.X + 5, bottom))
+            vbar.Value = 2 * vbar.LargeChange
+            press(first.X + 5, first.Y + 5)
             vbar.Value = 5 * grid.Rows(0).Height
             press(first.X + 5, first.Y + 5)
             Assert.Equal(New CellPosition(5, 1), grid.CurrentCellPosition)
-            press(first.X + 5, grid.Height \ 2 + 5)
-            Assert.InRange(grid.CurrentCellPosition.RowIndex, 0, 4)
-
+            ' With the bottom pane two pages down, removing the split keeps the top pane's position.
+            press(first.X + 5, bottom)
             p.Item(Of Button)("button2").PerformClick()
             Assert.Equal(1, grid.GetVerticalViewportCount())
+            Assert.Equal(5 * grid.Rows(0).Height, vbar.Value)
             p.Item(Of Button)("button3").PerformClick()
             Assert.Equal(1, grid.GetHorizontalViewportCount())
             ' Frozen at row 4, cell 3: the rows above and the cells left of it stay put while the rest scroll.
@@ -718,15 +736,14 @@ Public Class Demo2008LayoutTests
             Dim grid = p.Grid
             Assert.Equal("Sender", grid.Rows(0).Cells(grid.FreezeLeftCellName).DataField)
             Assert.Equal("Importance", grid.Rows(0).Cells(grid.FreezeRightCellName).DataField)
-            ' The row is wider than the grid: scrolled sideways, the middle moves and the frozen cells stay put.
+            ' The row is wider than the grid: Importance shows at the right edge from the start; scrolled sideways, the
+            ' middle moves and the frozen cells stay put.
             Dim row = grid.Rows(0)
             Dim sender = Bounds(grid, Bound(row, "Sender"))
             Dim subject = Bounds(grid, Bound(row, "Subject"))
-            Dim bar = grid.Controls.OfType(Of HScrollBar)().Single(Function(b) b.Visible)
-            bar.Value = 100
-            Pump(2)
             Dim importance = Bounds(grid, Bound(row, "Importance"))
             Assert.InRange(importance.Right, 0, grid.ClientSize.Width)
+            Dim bar = grid.Controls.OfType(Of HScrollBar)().Single(Function(b) b.Visible)
             bar.Value = bar.Maximum - bar.LargeChange
             Pump(2)
             Assert.Equal(sender, Bounds(grid, Bound(row, "Sender")))

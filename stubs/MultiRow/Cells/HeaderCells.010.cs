@@ -20,8 +20,22 @@ namespace GrapeCity.Win.MultiRow
         public GutterStyles GutterStyles { get; set; }
         /// <summary>Stored only.</summary>
         public HoverDirection HoverDirection { get; set; }
-        /// <summary>Stored only: the scheme is not drawn.</summary>
+        /// <summary>Office2007Blue, Office2007Silver and Office2007Black fill the header in the scheme's colour; the others leave it plain.</summary>
         public Office2007Style Office2007Style { get; set; }
+
+        private Color SchemeBackColor
+        {
+            get
+            {
+                switch (Office2007Style)
+                {
+                    case Office2007Style.Office2007Blue: return Color.FromArgb(191, 219, 255);
+                    case Office2007Style.Office2007Silver: return Color.FromArgb(214, 219, 229);
+                    case Office2007Style.Office2007Black: return Color.FromArgb(165, 165, 165);
+                    default: return SystemColors.Control;
+                }
+            }
+        }
 
         public override object Clone()
         {

@@ -15,7 +15,7 @@ namespace GrapeCity.Win.MultiRow
 
         protected override bool DefaultReadOnly { get { return true; } }
         internal override MultiRowContentAlignment DefaultTextAlign { get { return MultiRowContentAlignment.MiddleCenter; } }
-        internal override Color DefaultBackColor { get { return SystemColors.Control; } }
+        internal override Color DefaultBackColor { get { return SchemeBackColor; } }
         internal override BorderBase DefaultBorder { get { return HeaderBorder; } }
     }
 
