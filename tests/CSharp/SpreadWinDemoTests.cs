@@ -101,6 +101,20 @@ namespace Samples.Tests
         }
 
         [Fact]
+        public void BordersSetsTheBorderOnTheCellTheArrowKeyMovedTo()
+        {
+            using (var form = Open(new SpreadWinDemo.Borders.Borders()))
+            {
+                var spread = Field<FpSpread>(form, "fpSpread1");
+                Grid.Click(spread, 3, 3);
+                Raise(spread, "OnKeyDown", new KeyEventArgs(Keys.Down));
+                Field<Button>(form, "setBorderButton").PerformClick();
+                Assert.NotNull(spread.ActiveSheet.Cells[4, 3].Border);
+                Assert.Null(spread.ActiveSheet.Cells[3, 3].Border);
+            }
+        }
+
+        [Fact]
         public void BordersSetsGridLinesAndHidesThemUntilShownAgain()
         {
             using (var form = Open(new SpreadWinDemo.Borders.Borders()))
@@ -163,6 +177,29 @@ namespace Samples.Tests
         }
 
         [Fact]
+        public void FrozenRowShowsNoCellScrolledUnderItAndEnterBringsTheNextCellBelowIt()
+        {
+            using (var form = Open(new SpreadWinDemo.FreezingRowsColumns.FreezingRowsColumns()))
+            {
+                var spread = Field<FpSpread>(form, "fpSpread1");
+                var sheet = spread.ActiveSheet;
+                Field<TextBox>(form, "lrCount").Text = "1";
+                Field<Button>(form, "SetFreezeRowCount").PerformClick();
+                Grid.Click(spread, 6, 4);   // E7, then scrolled to just under the band
+                Raise(spread, "OnMouseWheel", new MouseEventArgs(MouseButtons.None, 0, 0, 0, -120));
+                Raise(spread, "OnMouseWheel", new MouseEventArgs(MouseButtons.None, 0, 0, 0, -120));
+                var e1 = CellRect(sheet, 0, 4);
+                using (var shot = Snapshot(spread)) Assert.Equal(SystemColors.Window.ToArgb(), shot.GetPixel(e1.X + 4, e1.Y + 4).ToArgb());
+
+                Grid.Click(spread, 0, 3);   // D1, Enter: D2 shows below the band, where a click finds it
+                Raise(spread, "OnKeyDown", new KeyEventArgs(Keys.Return));
+                var d2 = CellRect(sheet, 1, 3);
+                Click(spread, d2.X + 5, d2.Y + 5);
+                Assert.Equal(new[] { 1, 3 }, new[] { sheet.ActiveRowIndex, sheet.ActiveColumnIndex });
+            }
+        }
+
+        [Fact]
         public void FilteringComboPicksTheFilterMode()
         {
             using (var form = Open(new SpreadWinDemo.Filtering.Filtering()))
@@ -175,6 +212,25 @@ namespace Samples.Tests
                     combo.SelectedIndex = mode;
                     Assert.Equal(modes[mode], sheet.AutoFilterMode);
                 }
+            }
+        }
+
+        [Fact]
+        public void FilteringSortShowsOnlyTheFilteredRowsInTheNewOrder()
+        {
+            using (var form = Open(new SpreadWinDemo.Filtering.Filtering()))
+            {
+                var spread = Field<FpSpread>(form, "fpSpread1");
+                var sheet = spread.ActiveSheet;
+                Action<int, string> menu = (column, item) =>
+                {
+                    var header = CellRect(sheet, 0, column);
+                    Click(spread, header.Right - 9, header.Y - 10);   // the column's filter button
+                    Field<ContextMenuStrip>(spread, "filterMenu").Items.Cast<ToolStripItem>().Single(i => i.Text == item).PerformClick();
+                };
+                menu(1, "Seafood");
+                menu(2, "Sort Descending");
+                Assert.Equal(new[] { "Ikura", "Konbu" }, Enumerable.Range(0, sheet.RowCount).Where(r => sheet.Rows[r].Visible).Select(r => sheet.Cells[r, 0].Text).ToArray());
             }
         }
 
@@ -228,6 +284,8 @@ namespace Samples.Tests
                 spread.EditingControl.Text = "=NOSUCH(1)";
                 spread.StopCellEditing();
                 Assert.Equal("#NAME?", spread.ActiveSheet.Cells[0, 3].Text);
+                Type(spread, 0, 4, "=SUM(A1");   // a formula cut short
+                Assert.Equal("#NAME?", spread.ActiveSheet.Cells[0, 4].Text);
             }
         }
 

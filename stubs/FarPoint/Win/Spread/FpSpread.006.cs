@@ -55,7 +55,8 @@ namespace FarPoint.Win.Spread
         {
             if (AllowUserFormulas && text != null && text.StartsWith("=") && text.Length > 1)
             {
-                s.Cells[row, column].Formula = text.Substring(1);
+                try { s.Cells[row, column].Formula = text.Substring(1); }
+                catch (FormatException) { s.Cells[row, column].Formula = null; s.SetValue(row, column, "#NAME?"); }   // a formula that can't be read shows the error value, as an unknown name does
                 return true;
             }
             var info = s.CellInfo(row, column, false);
@@ -109,6 +110,11 @@ namespace FarPoint.Win.Spread
             if (row >= t) return Math.Min(ViewSize.Height - (TabsShown ? TabHeight : 0) - RowsHeight(s, t, s.RowCount), hh + RowsHeight(s, topRow, t)) + RowsHeight(s, t, row);
             return hh + RowsHeight(s, topRow, row) - RowsHeight(s, row, topRow);
         }
+
+        /// <summary>True when a row that scrolls is scrolled off the top or lies under the leading frozen rows.</summary>
+        bool RowCovered(SheetView s, int row) { return row >= s.FrozenRowCount && RowY(s, row) < HeaderHeight(s) + RowsHeight(s, 0, s.FrozenRowCount); }
+
+        bool ColumnCovered(SheetView s, int column) { return column >= s.FrozenColumnCount && ColumnX(s, column) < RowHeaderWidth(s) + ColumnsWidth(s, 0, s.FrozenColumnCount); }
 
         /// <summary>The rows that show, in the order they are painted, a later one over an earlier: the scrolled ones, then the leading and the trailing frozen ones.</summary>
         IEnumerable<int> ShownRows(SheetView s)
@@ -318,6 +324,8 @@ namespace FarPoint.Win.Spread
             int r1 = range.Row == -1 ? 0 : range.Row, c1 = range.Column == -1 ? 0 : range.Column;
             int r2 = range.Row == -1 ? s.RowCount - 1 : range.Row + range.RowCount - 1, c2 = range.Column == -1 ? s.ColumnCount - 1 : range.Column + range.ColumnCount - 1;
             r1 = Math.Max(r1, topRow); c1 = Math.Max(c1, leftColumn);
+            while (range.Row >= s.FrozenRowCount && r1 <= r2 && RowCovered(s, r1)) r1++;   // a block below a frozen band shows none of it under the band
+            while (range.Column >= s.FrozenColumnCount && c1 <= c2 && ColumnCovered(s, c1)) c1++;
             if (r1 > r2 || c1 > c2) return Rectangle.Empty;
             int x = ColumnX(s, c1), y = HeaderHeight(s) + RowsHeight(s, topRow, r1);
             int w = 0, h = 0, view = ViewSize.Height;

@@ -58,10 +58,10 @@ namespace FarPoint.Win.Spread
 
         int RowHeaderWidth(SheetView s) { return s.RowHeader.Visible ? (int)SheetView.DefaultRowHeaderWidth : 0; }
 
-        /// <summary>The unzoomed rectangle of a cell (a span's first cell gives the whole span), or empty when scrolled out.</summary>
+        /// <summary>The unzoomed rectangle of a cell (a span's first cell gives the whole span), or empty when scrolled out or under a frozen band.</summary>
         internal Rectangle CellRectangle(SheetView s, int row, int column)
         {
-            if ((row < topRow && row >= s.FrozenRowCount) || (column < leftColumn && column >= s.FrozenColumnCount) || !s.RowVisible(row) || !s.ColumnVisible(column)) return Rectangle.Empty;
+            if (RowCovered(s, row) || ColumnCovered(s, column) || !s.RowVisible(row) || !s.ColumnVisible(column)) return Rectangle.Empty;
             int x = ColumnX(s, column), y = RowY(s, row);
             int w = (int)s.ColumnWidth(column), h = (int)s.RowHeight(SheetView.Area.Cells, row);
             var span = s.Models.Span.Find(row, column);
@@ -374,6 +374,7 @@ namespace FarPoint.Win.Spread
             }
             else return false;
             s.SetActiveCell(r, c);
+            s.ClearSelection(); s.AddSelection(r, c, 1, 1);   // the new active cell is the one selected, as after a click
             ScrollToActiveCell(s);
             if (wasEditing || EditModePermanent) StartCellEditing();
             Focus();
@@ -394,14 +395,15 @@ namespace FarPoint.Win.Spread
 
         void ScrollToActiveCell(SheetView s)
         {
-            if (s.ActiveRowIndex < topRow && s.ActiveRowIndex >= s.FrozenRowCount) topRow = s.ActiveRowIndex;   // frozen cells show as they are
+            if (RowCovered(s, s.ActiveRowIndex))   // scrolled off or under the frozen rows: it comes to show below them (frozen cells show as they are)
+                while (topRow > 0 && RowCovered(s, s.ActiveRowIndex)) topRow--;
             else
             {
                 int h = ViewSize.Height - HeaderHeight(s), used = 0;
                 for (int r = topRow; r <= s.ActiveRowIndex; r++) if (s.RowVisible(r)) used += (int)s.RowHeight(SheetView.Area.Cells, r);
                 while (used > h && topRow < s.ActiveRowIndex) { if (s.RowVisible(topRow)) used -= (int)s.RowHeight(SheetView.Area.Cells, topRow); topRow++; }
             }
-            if (s.ActiveColumnIndex < leftColumn && s.ActiveColumnIndex >= s.FrozenColumnCount) leftColumn = s.ActiveColumnIndex;
+            while (leftColumn > 0 && ColumnCovered(s, s.ActiveColumnIndex)) leftColumn--;
             LayoutView(); Invalidate();
         }
 

@@ -433,6 +433,7 @@ namespace FarPoint.Win.Spread
                 if (m.Field(column) < 0) return;
                 m.BoundView.Sort = "[" + m.FieldName(column) + "]" + (ascending ? " ASC" : " DESC");
                 Recalculate(false); Changed();
+                AutoFilterColumn(column, FilterOf(column));   // the rows a filter hides follow the sort
                 return;
             }
             var movable = new List<int>();
@@ -457,6 +458,7 @@ namespace FarPoint.Win.Spread
             for (int i = 0; i < movable.Count; i++) order[movable[i]] = sorted[i];
             m.Reorder(order);
             Recalculate(false); Changed();
+            AutoFilterColumn(column, FilterOf(column));
         }
 
         internal void Changed() { if (FpSpread != null) FpSpread.SheetChanged(this); }
