@@ -305,6 +305,9 @@ namespace Samples.Tests
                 Raise(box, "OnKeyDown", new KeyEventArgs(Keys.Return));
                 Assert.Equal(1006.40, (double)spread.ActiveSheet.Cells[0, 3].Value, 2);
                 Assert.Equal(1509.60, (double)spread.ActiveSheet.Cells[0, 1].Value, 2);
+                box.Text = "=SUM(A1";   // cut short
+                Raise(box, "OnKeyDown", new KeyEventArgs(Keys.Return));
+                Assert.Equal("#NAME?", spread.ActiveSheet.Cells[0, 3].Text);
 
                 Field<CheckBox>(form, "checkBox1").Checked = false;
                 Assert.Equal("", box.Text);

@@ -46,7 +46,9 @@ namespace FarPoint.Win.Spread
             if (e.KeyCode == Keys.Return)
             {
                 var cell = spread.ActiveSheet.ActiveCell;
-                if (Text.StartsWith("=") && Text.Length > 1) cell.Formula = Text.Substring(1);
+                if (Text.StartsWith("=") && Text.Length > 1)
+                    try { cell.Formula = Text.Substring(1); }
+                    catch (FormatException) { cell.Formula = null; cell.Value = "#NAME?"; }   // one that can't be read shows the error value, as in the cell
                 else { cell.Formula = null; cell.Text = Text; }
                 ShowCell();
                 e.Handled = e.SuppressKeyPress = true;
