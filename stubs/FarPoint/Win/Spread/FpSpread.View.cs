@@ -376,7 +376,8 @@ namespace FarPoint.Win.Spread
             }
             else return false;
             s.SetActiveCell(r, c);
-            s.ClearSelection(); s.AddSelection(r, c, 1, 1);   // the new active cell is the one selected, as after a click
+            s.ClearSelection();   // the new active cell is the one selected (its whole row in row mode), as after a click
+            if (s.OperationMode == OperationMode.RowMode) s.AddSelection(r, 0, 1, s.ColumnCount); else s.AddSelection(r, c, 1, 1);
             ScrollToActiveCell(s);
             if (wasEditing || EditModePermanent) StartCellEditing();
             if (editor == null) Focus();
