@@ -374,13 +374,6 @@ namespace Samples.Tests
             Pump(100);
         }
 
-        static Bitmap Snapshot(Control c)
-        {
-            var b = new Bitmap(c.Width, c.Height);
-            c.DrawToBitmap(b, new Rectangle(0, 0, c.Width, c.Height));
-            return b;
-        }
-
         static void Pump(int ms)
         {
             var end = DateTime.Now.AddMilliseconds(ms);

@@ -9,6 +9,13 @@ namespace Samples.Tests
     /// <summary>Works a FarPoint grid as a user does: mouse clicks on cells, typing into a cell's editor, picking a combo item.</summary>
     public static class Grid
     {
+        public static Bitmap Snapshot(Control c)
+        {
+            var b = new Bitmap(c.Width, c.Height);
+            c.DrawToBitmap(b, new Rectangle(0, 0, c.Width, c.Height));
+            return b;
+        }
+
         public static Point CellCenter(FpSpread spread, int row, int column)
         {
             var sheet = spread.ActiveSheet;

@@ -30,13 +30,6 @@ namespace Samples.Tests
             return new Rectangle(x, y, (int)s.Columns[column].Width, (int)s.Rows[row].Height);
         }
 
-        static Bitmap Snapshot(Control c)
-        {
-            var b = new Bitmap(c.Width, c.Height);
-            c.DrawToBitmap(b, new Rectangle(0, 0, c.Width, c.Height));
-            return b;
-        }
-
         static T Open<T>(T form) where T : Form
         {
             form.Show();
