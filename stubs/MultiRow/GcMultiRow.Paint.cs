@@ -102,7 +102,7 @@ namespace GrapeCity.Win.MultiRow
                 backColor = header.FlatAppearance.MouseOverBackColor.IsEmpty ? ControlPaint.Light(SystemColors.Highlight, 1.5f) : header.FlatAppearance.MouseOverBackColor;
             if (!backColor.IsEmpty)
                 using (var back = new SolidBrush(backColor)) g.FillRectangle(back, r);
-            if (!cell.Selected && style.GradientStyle != GradientStyle.None && style.GradientColors != null && style.GradientColors.Length >= 2 && r.Width > 0 && r.Height > 0)
+            if (!cell.Selected && style.GradientStyle != GradientStyle.None && style.GradientColors != null && style.GradientColors.Length >= 1 && r.Width > 0 && r.Height > 0)
             {
                 float angle = style.GradientDirection == GradientDirection.Vertical || style.GradientDirection == GradientDirection.Top || style.GradientDirection == GradientDirection.TopToBottom ? 90f
                     : style.GradientDirection == GradientDirection.BackwardDiagonal || style.GradientDirection == GradientDirection.Backward ? 135f

@@ -753,6 +753,20 @@ Public Class Demo2008LayoutTests
     End Sub
 
     <Fact>
+    Public Sub RowHeaderAndFooter_SenderAndImportanceAreTintedByTheirOneColourGradient()
+        Using p As New DemoPage("Row Header and Footer")
+            Dim grid = p.Grid
+            Dim sender = Bounds(grid, Bound(grid.Rows(1), "Sender"))
+            Dim importance = Bounds(grid, Bound(grid.Rows(1), "Importance"))
+            Using bmp As New Bitmap(grid.Width, grid.Height)
+                grid.DrawToBitmap(bmp, New Rectangle(Point.Empty, grid.Size))
+                Assert.Equal(Color.FromArgb(235, 237, 200).ToArgb(), bmp.GetPixel(sender.Right - 3, sender.Top + 3).ToArgb())
+                Assert.Equal(Color.FromArgb(167, 255, 187).ToArgb(), bmp.GetPixel(importance.Left + 3, importance.Top + 3).ToArgb())
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub StandardGrid_EightCaptionedColumnsRowHeaderAndZebraRows()
         Using p As New DemoPage("Standard Grid")
             Dim grid = p.Grid

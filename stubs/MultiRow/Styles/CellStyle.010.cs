@@ -22,7 +22,7 @@ namespace GrapeCity.Win.MultiRow
 
         public Color SelectionBackColor { get { return _selectionBackColor; } set { Set(ref _selectionBackColor, value); } }
         public Color SelectionForeColor { get { return _selectionForeColor; } set { Set(ref _selectionForeColor, value); } }
-        /// <summary>Two or more colours of a gradient background; drawn when GradientStyle is set.</summary>
+        /// <summary>One or more colours of a gradient background (one fills the cell with it); drawn when GradientStyle is set.</summary>
         public Color[] GradientColors { get { return _gradientColors; } set { Set(ref _gradientColors, value); } }
         public GradientDirection GradientDirection { get { return _gradientDirection; } set { Set(ref _gradientDirection, value); } }
         public GradientStyle GradientStyle { get { return _gradientStyle; } set { Set(ref _gradientStyle, value); } }
