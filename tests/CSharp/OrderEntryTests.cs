@@ -342,6 +342,17 @@ namespace Samples.Tests
         }
 
         [Fact]
+        public void EditOrderDrawsAnItemNumberLeftOfItsComboButton()
+        {
+            Grid.DoubleClick(Search("mnuEditOrder", 0, 1, "Alfreds"), 0, 0);
+            var products = Spread("ssProducts");
+            var center = Grid.CellCenter(products, 0, 1);
+            int right = center.X + (int)products.Sheets[0].Columns[1].Width / 2 - 15;   // the button takes the cell's right 14 px
+            using (var shot = Grid.Snapshot(products))
+                Assert.Contains(Enumerable.Range(center.X, right - center.X), x => shot.GetPixel(x, center.Y).GetBrightness() < 0.5);
+        }
+
+        [Fact]
         public void EditACustomerStoresTheChange()
         {
             var found = Search("mnuEditCust", 0, 1, "Bottom");
@@ -457,6 +468,13 @@ namespace Samples.Tests
             sheet = RunReport("Daily Sales", "01/13/2006").Sheets[0];   // no end date: up to now
             Assert.Equal(2, sheet.RowCount);
             Assert.Equal(new DateTime(2006, 1, 13), sheet.GetValue(0, 0));
+        }
+
+        [Fact]
+        public void DailySalesReportWithABeginDateThatIsNoDateUsesTheDefaultDates()
+        {
+            var sheet = RunReport("Daily Sales", "abc").Sheets[0];   // from 01/01/1980 up to now: both days
+            Assert.Equal(new object[] { new DateTime(2006, 1, 12), new DateTime(2006, 1, 13) }, new[] { sheet.GetValue(0, 0), sheet.GetValue(1, 0) });
         }
         [Fact]
         public void ExcelArchiveOpensTheChosenWorkbook()

@@ -20,7 +20,7 @@ namespace FarPoint.Win.Spread.CellType
         {
             if (string.IsNullOrEmpty(text)) return null;
             DateTime d;
-            return DateTime.TryParse(text, CultureInfo.CurrentCulture, DateTimeStyles.None, out d) ? (object)d : text;
+            return DateTime.TryParse(text, CultureInfo.CurrentCulture, DateTimeStyles.None, out d) ? (object)d : null;
         }
     }
 
@@ -68,7 +68,8 @@ namespace FarPoint.Win.Spread.CellType
 
         public override void PaintCell(Graphics g, Rectangle r, Appearance appearance, object value, bool isSelected, bool isLocked, float zoomFactor)
         {
-            base.PaintCell(g, r, appearance, value, isSelected, isLocked, zoomFactor);
+            using (var back = new SolidBrush(appearance.BackColor)) g.FillRectangle(back, r);
+            DrawText(g, new Rectangle(r.X, r.Y, r.Width - 14, r.Height), appearance, Format(value), TextColor(appearance, value), IsNumeric(value));
             var arrow = new Rectangle(r.Right - 14, r.Y + 1, 13, r.Height - 2);
             ControlPaint.DrawComboButton(g, arrow, ButtonState.Flat);
         }
