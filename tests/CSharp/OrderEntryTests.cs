@@ -289,6 +289,21 @@ namespace Samples.Tests
         }
 
         [Fact]
+        public void TheInvoiceOfACardOrderShowsTheWholeCardNumberAndPhone()
+        {
+            Grid.DoubleClick(Search("mnuFindOrder", 3, 1, "01/13/2006"), 0, 0);
+            FpSpread invoice = null;
+            Dialogs.Answer(() => Click("btnSavePrint"), f => { invoice = Grid.Find<FpSpread>(f, "ssInvoice"); f.Close(); return true; });
+            var sheet = invoice.Sheets[0];
+            foreach (var cell in new[] { new[] { 7, 3 }, new[] { 18, 3 }, new[] { 55, 1 } })   // card number, phone, card number
+            {
+                var span = sheet.Models.Span.Find(cell[0], cell[1]);
+                int width = Enumerable.Range(cell[1], span == null ? 1 : span[3]).Sum(c => (int)sheet.Columns[c].Width);
+                Assert.InRange(TextRenderer.MeasureText(sheet.Cells[cell[0], cell[1]].Text, invoice.Font).Width + 4, 40, width);
+            }
+        }
+
+        [Fact]
         public void EditAnOrderAndSaveItStoresTheChanges()
         {
             var found = Search("mnuEditOrder", 0, 1, "Alfreds");
