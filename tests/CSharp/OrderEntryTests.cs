@@ -289,6 +289,21 @@ namespace Samples.Tests
         }
 
         [Fact]
+        public void TheInvoiceOfACardOrderShowsTheWholeCardNumberAndPhone()
+        {
+            Grid.DoubleClick(Search("mnuFindOrder", 3, 1, "01/13/2006"), 0, 0);
+            FpSpread invoice = null;
+            Dialogs.Answer(() => Click("btnSavePrint"), f => { invoice = Grid.Find<FpSpread>(f, "ssInvoice"); f.Close(); return true; });
+            var sheet = invoice.Sheets[0];
+            foreach (var cell in new[] { new[] { 7, 3 }, new[] { 18, 3 }, new[] { 55, 1 } })   // card number, phone, card number
+            {
+                var span = sheet.Models.Span.Find(cell[0], cell[1]);
+                int width = Enumerable.Range(cell[1], span == null ? 1 : span[3]).Sum(c => (int)sheet.Columns[c].Width);
+                Assert.InRange(TextRenderer.MeasureText(sheet.Cells[cell[0], cell[1]].Text, invoice.Font).Width + 4, 40, width);
+            }
+        }
+
+        [Fact]
         public void EditAnOrderAndSaveItStoresTheChanges()
         {
             var found = Search("mnuEditOrder", 0, 1, "Alfreds");
@@ -339,6 +354,17 @@ namespace Samples.Tests
             var totals = Spread("ssTotal").Sheets[0];
             string currency = System.Globalization.NumberFormatInfo.CurrentInfo.CurrencySymbol;
             Assert.Equal(new[] { "37.80", "2.84", "48.00", "88.64", "88.64", "0.00" }, Enumerable.Range(0, 6).Select(r => totals.Cells[r, 2].Text.Replace(currency, "")).ToArray());
+        }
+
+        [Fact]
+        public void EditOrderDrawsAnItemNumberLeftOfItsComboButton()
+        {
+            Grid.DoubleClick(Search("mnuEditOrder", 0, 1, "Alfreds"), 0, 0);
+            var products = Spread("ssProducts");
+            var center = Grid.CellCenter(products, 0, 1);
+            int right = center.X + (int)products.Sheets[0].Columns[1].Width / 2 - 15;   // the button takes the cell's right 14 px
+            using (var shot = Grid.Snapshot(products))
+                Assert.Contains(Enumerable.Range(center.X, right - center.X), x => shot.GetPixel(x, center.Y).GetBrightness() < 0.5);
         }
 
         [Fact]
@@ -457,6 +483,13 @@ namespace Samples.Tests
             sheet = RunReport("Daily Sales", "01/13/2006").Sheets[0];   // no end date: up to now
             Assert.Equal(2, sheet.RowCount);
             Assert.Equal(new DateTime(2006, 1, 13), sheet.GetValue(0, 0));
+        }
+
+        [Fact]
+        public void DailySalesReportWithABeginDateThatIsNoDateUsesTheDefaultDates()
+        {
+            var sheet = RunReport("Daily Sales", "abc").Sheets[0];   // from 01/01/1980 up to now: both days
+            Assert.Equal(new object[] { new DateTime(2006, 1, 12), new DateTime(2006, 1, 13) }, new[] { sheet.GetValue(0, 0), sheet.GetValue(1, 0) });
         }
         [Fact]
         public void ExcelArchiveOpensTheChosenWorkbook()
