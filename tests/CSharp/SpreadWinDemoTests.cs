@@ -193,6 +193,41 @@ namespace Samples.Tests
         }
 
         [Fact]
+        public void RightKeyScrollsTheSheetSidewaysToTheActiveCell()
+        {
+            using (var form = Open(new SpreadWinDemo.FreezingRowsColumns.FreezingRowsColumns()))
+            {
+                var spread = Field<FpSpread>(form, "fpSpread1");
+                Grid.Click(spread, 1, 6);   // G2, 12 x Right: S2
+                for (int i = 0; i < 12; i++) Raise(spread, "OnKeyDown", new KeyEventArgs(Keys.Right));
+                Assert.True(spread.ClientRectangle.Contains(CellCenter(spread, 1, 18)));
+            }
+        }
+
+        [Fact]
+        public void KeyMovesBringACellOutFromUnderTheTrailingBandsAndKeepTheSheetStillInABand()
+        {
+            using (var form = Open(new SpreadWinDemo.FreezingRowsColumns.FreezingRowsColumns()))
+            {
+                var spread = Field<FpSpread>(form, "fpSpread1");
+                var sheet = spread.ActiveSheet;
+                Field<TextBox>(form, "trCount").Text = Field<TextBox>(form, "tcCount").Text = "2";
+                Field<Button>(form, "SetTrailingRowCount").PerformClick();
+                Field<Button>(form, "SetTrailingColumnCount").PerformClick();
+                Action<int, int, Keys, int> move = (row, column, key, times) => { Grid.Click(spread, row, column); for (int i = 0; i < times; i++) Raise(spread, "OnKeyDown", new KeyEventArgs(key)); };
+                move(15, 4, Keys.Down, 2);   // E16 to E18 and I7 to L7: each shows clear of the bands, where a click finds it
+                Grid.Click(spread, 17, 4);
+                Assert.Equal(new[] { 17, 4 }, new[] { sheet.ActiveRowIndex, sheet.ActiveColumnIndex });
+                move(6, 8, Keys.Right, 3);
+                Grid.Click(spread, 6, 11);
+                Assert.Equal(new[] { 6, 11 }, new[] { sheet.ActiveRowIndex, sheet.ActiveColumnIndex });
+                move(498, 11, Keys.Return, 1);   // L499 to L500 in the band: E18 stays where it was
+                Grid.Click(spread, 17, 4);
+                Assert.Equal(new[] { 17, 4 }, new[] { sheet.ActiveRowIndex, sheet.ActiveColumnIndex });
+            }
+        }
+
+        [Fact]
         public void FilteringComboPicksTheFilterMode()
         {
             using (var form = Open(new SpreadWinDemo.Filtering.Filtering()))

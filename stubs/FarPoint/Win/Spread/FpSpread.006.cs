@@ -111,10 +111,10 @@ namespace FarPoint.Win.Spread
             return hh + RowsHeight(s, topRow, row) - RowsHeight(s, row, topRow);
         }
 
-        /// <summary>True when a row that scrolls is scrolled off the top or lies under the leading frozen rows.</summary>
-        bool RowCovered(SheetView s, int row) { return row >= s.FrozenRowCount && RowY(s, row) < HeaderHeight(s) + RowsHeight(s, 0, s.FrozenRowCount); }
+        /// <summary>True when a row that scrolls is scrolled off the top or lies under the leading frozen rows, or lies (even in part) under the trailing ones or past them.</summary>
+        bool RowCovered(SheetView s, int row) { int t = s.RowCount - s.FrozenTrailingRowCount; return row >= s.FrozenRowCount && row < t && (RowY(s, row) < HeaderHeight(s) + RowsHeight(s, 0, s.FrozenRowCount) || (t < s.RowCount && RowY(s, row) + RowsHeight(s, row, row + 1) > RowY(s, t))); }
 
-        bool ColumnCovered(SheetView s, int column) { return column >= s.FrozenColumnCount && ColumnX(s, column) < RowHeaderWidth(s) + ColumnsWidth(s, 0, s.FrozenColumnCount); }
+        bool ColumnCovered(SheetView s, int column) { int t = s.ColumnCount - s.FrozenTrailingColumnCount; return column >= s.FrozenColumnCount && column < t && (ColumnX(s, column) < RowHeaderWidth(s) + ColumnsWidth(s, 0, s.FrozenColumnCount) || (t < s.ColumnCount && ColumnX(s, column) + ColumnsWidth(s, column, column + 1) > ColumnX(s, t))); }
 
         /// <summary>The rows that show, in the order they are painted, a later one over an earlier: the scrolled ones, then the leading and the trailing frozen ones.</summary>
         IEnumerable<int> ShownRows(SheetView s)
@@ -328,11 +328,12 @@ namespace FarPoint.Win.Spread
             while (range.Row >= s.FrozenRowCount && r1 <= r2 && RowCovered(s, r1)) r1++;   // a block below a frozen band shows none of it under the band
             while (range.Column >= s.FrozenColumnCount && c1 <= c2 && ColumnCovered(s, c1)) c1++;
             if (r1 > r2 || c1 > c2) return Rectangle.Empty;
-            int x = ColumnX(s, c1), y = HeaderHeight(s) + RowsHeight(s, topRow, r1);
-            int w = 0, h = 0, view = ViewSize.Height;
-            for (int c = c1; c <= c2 && x + w < ViewSize.Width; c++) if (s.ColumnVisible(c)) w += (int)s.ColumnWidth(c);
+            int t = s.RowCount - s.FrozenTrailingRowCount, tc = s.ColumnCount - s.FrozenTrailingColumnCount;
+            int x = ColumnX(s, c1), y = r1 < t ? HeaderHeight(s) + RowsHeight(s, topRow, r1) : RowY(s, r1);
+            int w = 0, h = 0, view = r1 < t ? RowY(s, t) : ViewSize.Height, right = c1 < tc ? ColumnX(s, tc) : ViewSize.Width;   // scrolled cells stop at a trailing band
+            for (int c = c1; c <= c2 && x + w < right; c++) if (s.ColumnVisible(c)) w += (int)s.ColumnWidth(c);
             for (int r = r1; r <= r2 && y + h < view; r++) if (s.RowVisible(r)) h += (int)s.RowHeight(SheetView.Area.Cells, r);
-            return w > 0 && h > 0 ? new Rectangle(x, y, w, h) : Rectangle.Empty;
+            return w > 0 && h > 0 ? new Rectangle(x, y, Math.Min(w, right - x), Math.Min(h, view - y)) : Rectangle.Empty;
         }
 
         /// <summary>Frozen rows and columns stay in place: leading ones are drawn again at the top and left when scrolled away, trailing ones at the bottom and right.</summary>
@@ -349,9 +350,9 @@ namespace FarPoint.Win.Spread
             }
             if (s.FrozenTrailingRowCount > 0)
             {
-                int y = RowY(s, s.RowCount - s.FrozenTrailingRowCount);
-                g.DrawLine(Pens.Black, rw, y, view.Width, y);
+                int top = RowY(s, s.RowCount - s.FrozenTrailingRowCount), y = top;
                 for (int r = s.RowCount - s.FrozenTrailingRowCount; r < s.RowCount; r++) { if (!s.RowVisible(r)) continue; int rh = (int)s.RowHeight(SheetView.Area.Cells, r); PaintRow(g, s, r, y, rh, gridPen, vGridPen); y += rh; }
+                g.DrawLine(Pens.Black, rw, top, view.Width, top);
             }
             if (s.FrozenColumnCount > 0 && leftColumn > 0)
             {
@@ -361,9 +362,9 @@ namespace FarPoint.Win.Spread
             }
             if (s.FrozenTrailingColumnCount > 0)
             {
-                int x = ColumnX(s, s.ColumnCount - s.FrozenTrailingColumnCount);
-                g.DrawLine(Pens.Black, x, hh, x, bottom);
+                int left = ColumnX(s, s.ColumnCount - s.FrozenTrailingColumnCount), x = left;
                 for (int c = s.ColumnCount - s.FrozenTrailingColumnCount; c < s.ColumnCount; c++) { if (!s.ColumnVisible(c)) continue; int cw = (int)s.ColumnWidth(c); PaintColumn(g, s, c, x, cw, gridPen, vGridPen); x += cw; }
+                g.DrawLine(Pens.Black, left, hh, left, bottom);
             }
         }
 

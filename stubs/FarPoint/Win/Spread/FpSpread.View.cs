@@ -398,15 +398,17 @@ namespace FarPoint.Win.Spread
 
         void ScrollToActiveCell(SheetView s)
         {
-            if (RowCovered(s, s.ActiveRowIndex))   // scrolled off or under the frozen rows: it comes to show below them (frozen cells show as they are)
-                while (topRow > 0 && RowCovered(s, s.ActiveRowIndex)) topRow--;
-            else
+            int row = s.ActiveRowIndex, column = s.ActiveColumnIndex, t = s.RowCount - s.FrozenTrailingRowCount, tc = s.ColumnCount - s.FrozenTrailingColumnCount;
+            if (row >= s.FrozenRowCount && row < t)   // scrolled off or under a frozen band, a cell comes to show next to it (frozen cells show as they are)
             {
-                int h = ViewSize.Height - HeaderHeight(s), used = 0;
-                for (int r = topRow; r <= s.ActiveRowIndex; r++) if (s.RowVisible(r)) used += (int)s.RowHeight(SheetView.Area.Cells, r);
-                while (used > h && topRow < s.ActiveRowIndex) { if (s.RowVisible(topRow)) used -= (int)s.RowHeight(SheetView.Area.Cells, topRow); topRow++; }
+                while (topRow > 0 && RowY(s, row) < HeaderHeight(s) + RowsHeight(s, 0, s.FrozenRowCount)) topRow--;
+                while (topRow < row && RowY(s, row) + RowsHeight(s, row, row + 1) > RowY(s, t)) topRow++;
             }
-            while (leftColumn > 0 && ColumnCovered(s, s.ActiveColumnIndex)) leftColumn--;
+            if (column >= s.FrozenColumnCount && column < tc)
+            {
+                while (leftColumn > 0 && ColumnX(s, column) < RowHeaderWidth(s) + ColumnsWidth(s, 0, s.FrozenColumnCount)) leftColumn--;
+                while (leftColumn < column && ColumnX(s, column) + ColumnsWidth(s, column, column + 1) > ColumnX(s, tc)) leftColumn++;
+            }
             LayoutView(); Invalidate();
         }
 
