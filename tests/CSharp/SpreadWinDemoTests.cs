@@ -345,6 +345,19 @@ namespace Samples.Tests
         }
 
         [Fact]
+        public void ACellClickedInTheFrozenTotalRowIsHighlightedBelowTheBandsLine()
+        {
+            using (var form = Open(new SpreadWinDemo.Formulas.Formulas()))
+            {
+                var spread = Field<FpSpread>(form, "FpSpread1");
+                Func<int, Color> clicked = row => { Grid.Click(spread, row, 1); var p = CellCenter(spread, row, 1); using (var shot = Snapshot(spread)) return shot.GetPixel(p.X - 30, p.Y); };
+                Assert.Equal(clicked(3).ToArgb(), clicked(4).ToArgb());   // B5 shows as B4 did
+                var a5 = CellCenter(spread, 4, 0);
+                using (var shot = Snapshot(spread)) Assert.Equal(Color.Black.ToArgb(), shot.GetPixel(a5.X, a5.Y - 10).ToArgb());
+            }
+        }
+
+        [Fact]
         public void ConditionalFormatShowsItsRuleSamples()
         {
             using (var form = Open(new SpreadWinDemo.ConditionalFormat.ConditionalFormat()))
