@@ -86,7 +86,7 @@ namespace FpNorthWind
             if (type == typeof(DateTime) && value is string)
                 return DateTime.Parse((string)value, CultureInfo.InvariantCulture);
             if (type == typeof(decimal) && value is double)
-                return Math.Round(Convert.ToDecimal((double)value), 2);
+                return Math.Round(Convert.ToDecimal((double)value), 2, MidpointRounding.AwayFromZero);
             return Convert.ChangeType(value, type, CultureInfo.InvariantCulture);
         }
 

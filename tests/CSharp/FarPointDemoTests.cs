@@ -314,6 +314,16 @@ namespace Samples.Tests
         }
 
         [Fact]
+        public void SalesReportRoundsAHalfCentUpAsTheOrderFormDoes()
+        {
+            MenuItem("Sales &Report by Country").DropDownItems.Cast<ToolStripItem>().Single(i => i.Text == "USA").PerformClick();
+            var sheet = Field<FpSpread>(main.MdiChildren.OfType<ReportByCountry>().Single(), "fpSpread1").ActiveSheet;
+            var rows = Enumerable.Range(0, sheet.RowCount).ToList();
+            Assert.Equal("$1598.43", sheet.Cells[rows.Single(r => 10276.Equals(sheet.Cells[r, 2].Value)), 3].Text);
+            Assert.Equal("$10795.95", sheet.Cells[rows.Single(r => (string)sheet.Cells[r, 0].Value == "Total for USA"), 3].Text);
+        }
+
+        [Fact]
         public void CustomizeCurrentViewHidesTheColumnsMovedToTheHiddenList()
         {
             var list = main.MdiChildren.OfType<DataTemplate>().Single();
