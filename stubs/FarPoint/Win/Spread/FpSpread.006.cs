@@ -390,7 +390,7 @@ namespace FarPoint.Win.Spread
             {
                 if (!s.ColumnVisible(c)) continue;
                 int w = (int)s.ColumnWidth(c);
-                PaintOneCell(g, s, row, c, new Rectangle(x, y, w, height), (s.OperationMode == OperationMode.SingleSelect && row == s.ActiveRowIndex) || s.IsSelected(row, c), gridPen, vGridPen);
+                PaintOneCell(g, s, row, c, new Rectangle(x, y, w, height), gridPen, vGridPen);
                 x += w;
             }
         }
@@ -404,7 +404,7 @@ namespace FarPoint.Win.Spread
                 hy += hh;
             }
             foreach (var r in ShownRows(s))
-                if (s.RowVisible(r)) PaintOneCell(g, s, r, column, new Rectangle(x, RowY(s, r), width, (int)s.RowHeight(SheetView.Area.Cells, r)), (s.OperationMode == OperationMode.SingleSelect && r == s.ActiveRowIndex) || s.IsSelected(r, column), gridPen, vGridPen);
+                if (s.RowVisible(r)) PaintOneCell(g, s, r, column, new Rectangle(x, RowY(s, r), width, (int)s.RowHeight(SheetView.Area.Cells, r)), gridPen, vGridPen);
         }
 
         #endregion

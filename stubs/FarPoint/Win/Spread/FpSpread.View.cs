@@ -173,8 +173,7 @@ namespace FarPoint.Win.Spread
                     {
                         int r0 = span == null ? r : span[0], c0 = span == null ? c : span[1];
                         var rect = span == null ? new Rectangle(x, y, cw, rh) : new Rectangle(ColumnX(s, c0), RowY(s, r0), ColumnsWidth(s, c0, c0 + span[3]), RowsHeight(s, r0, r0 + span[2]));
-                        bool selected = (s.OperationMode == OperationMode.SingleSelect && r0 == s.ActiveRowIndex) || s.IsSelected(r0, c0);
-                        PaintOneCell(g, s, r0, c0, rect, selected, gridPen, vGridPen);
+                        PaintOneCell(g, s, r0, c0, rect, gridPen, vGridPen);
                     }
                     x += cw;
                 }
@@ -234,8 +233,9 @@ namespace FarPoint.Win.Spread
         }
 
         /// <summary>Paints a cell (a span's first cell with the span's rectangle): its type, clipped, highlighted when selected, then its grid lines below and right, then its border.</summary>
-        void PaintOneCell(Graphics g, SheetView s, int r, int c, Rectangle rect, bool selected, Pen gridPen, Pen vGridPen)
+        void PaintOneCell(Graphics g, SheetView s, int r, int c, Rectangle rect, Pen gridPen, Pen vGridPen)
         {
+            bool selected = (s.OperationMode == OperationMode.SingleSelect && r == s.ActiveRowIndex) || s.IsSelected(r, c);
             var a = s.GetAppearance(r, c, Font);
             if (selected) { a.BackColor = SystemColors.Highlight; a.ForeColor = SystemColors.HighlightText; }
             var state = g.Save();
