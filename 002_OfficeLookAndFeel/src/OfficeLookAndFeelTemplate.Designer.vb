@@ -252,7 +252,7 @@ Partial Public Class OfficeLookAndFeelTemplate
         Me.TextBoxCell7.TabIndex = 7
         Me.TextBoxCell8.Location = New System.Drawing.Point(401, 0)
         Me.TextBoxCell8.Name = "TextBoxCell8"
-        Me.TextBoxCell8.Size = New System.Drawing.Size(160, 42)
+        Me.TextBoxCell8.Size = New System.Drawing.Size(160, 21)
         CellStyle19.Font = New System.Drawing.Font("Verdana", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.TextBoxCell8.Style = CellStyle19
         Me.TextBoxCell8.TabIndex = 8
