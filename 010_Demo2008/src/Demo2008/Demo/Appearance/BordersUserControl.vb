@@ -66,6 +66,7 @@ Public Class BordersUserControl
 					e.Graphics.DrawPath(p, path)
 					e.Graphics.SmoothingMode = mode
 				End Using
+				path.Dispose()
 			ElseIf e.CellName = "ownerDrawCell2" Then
 				'パスを作成
 				Dim path As New Drawing2D.GraphicsPath
@@ -81,6 +82,7 @@ Public Class BordersUserControl
 					e.Graphics.DrawPath(p, path)
 					e.Graphics.SmoothingMode = mode
 				End Using
+				path.Dispose()
 			ElseIf e.CellName = "ownerDrawCell3" Then
 				Using p As New Pen(Color.Black)
 					Dim mode As Drawing2D.SmoothingMode = e.Graphics.SmoothingMode
