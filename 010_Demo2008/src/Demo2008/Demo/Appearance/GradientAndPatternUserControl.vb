@@ -105,7 +105,7 @@ Partial Public Class GradientAndPatternUserControl
     End Sub
 
     Private Sub ApplyPattern()
-        If Me.patternStyleCombo.SelectedItem = Nothing Then
+        If Me.patternStyleCombo.SelectedItem Is Nothing Then
             Return
         End If
 
