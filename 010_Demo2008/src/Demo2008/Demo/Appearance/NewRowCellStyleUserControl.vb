@@ -57,8 +57,8 @@ Public Class NewRowCellStyleUserControl
                 '//  Apply edit-control style only if current cell is in this row.
                 If (context.RowIndex = context.GcMultiRow.CurrentCellPosition.RowIndex) Then
 
-                    ' cellColor is always white here, since a row cannot be both last and second
-                    ' last; the editor and its panel are painted to match.
+                    cellColor = Color.FromArgb(255, 255, 0)
+                    ' The editor and its panel are painted to match the row's highlight colour.
                     If (context.GcMultiRow.EditingControl IsNot Nothing) Then
                         context.GcMultiRow.EditingControl.BackColor = cellColor
                         context.GcMultiRow.EditingPanel.BackColor = cellColor
