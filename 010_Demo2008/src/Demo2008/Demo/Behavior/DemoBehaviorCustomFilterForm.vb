@@ -63,6 +63,8 @@ Namespace Demo2008.Demo.Behavior
 
                 MyBase.OnClick(e)
             End If
+
+            dialog.Dispose()
         End Sub
     End Class
 
