@@ -63,9 +63,9 @@ Namespace Demo2008.Demo.Behavior
 				If DateTime.Compare(targetDateTime, BeforeTime) <= 0 Then
 					Return False
 				End If
-			ElseIf myText.Equals("After 2002-6-5", StringComparison.InvariantCulture) Then
-				' "After" keeps only dates strictly later than 2002-6-5, the bound held by BeforeTime.
-				If DateTime.Compare(targetDateTime, BeforeTime) > 0 Then
+			ElseIf myText.Equals("After 2002-6-15", StringComparison.InvariantCulture) Then
+				' "After" keeps only dates strictly later than AfterTime.
+				If DateTime.Compare(targetDateTime, AfterTime) > 0 Then
 					Return False
 				End If
 			Else

@@ -110,7 +110,7 @@ Namespace Demo2008.Demo.Behavior
 			Me.filteringCheckBoxCell1.TabIndex = 7
 			Me.filteringCheckBoxCell1.ThreeState = True
 			Me.filteringDateTimeComboBoxCell1.FilteringCellIndex = 4
-			Me.filteringDateTimeComboBoxCell1.Items.AddRange(New Object() {"ShowAll", "Before 2002-6-5", "2002-6-5 ～ 2002-6-15", "After 2002-6-5"})
+			Me.filteringDateTimeComboBoxCell1.Items.AddRange(New Object() {"ShowAll", "Before 2002-6-5", "2002-6-5 ～ 2002-6-15", "After 2002-6-15"})
 			Me.filteringDateTimeComboBoxCell1.Location = New System.Drawing.Point(388, 25)
 			Me.filteringDateTimeComboBoxCell1.Name = "filteringDateTimeComboBoxCell1"
 			Me.filteringDateTimeComboBoxCell1.Size = New System.Drawing.Size(200, 21)
