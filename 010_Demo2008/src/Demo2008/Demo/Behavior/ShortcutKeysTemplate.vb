@@ -336,7 +336,7 @@ Public NotInheritable Class ShortcutKeysTemplate
         Me.columnHeaderCell10.GutterStyles = CType(0, GrapeCity.Win.MultiRow.GutterStyles)
         Me.columnHeaderCell10.Location = New System.Drawing.Point(950, 0)
         Me.columnHeaderCell10.Name = "columnHeaderCell10"
-        Me.columnHeaderCell10.Size = New System.Drawing.Size(100, 20)
+        Me.columnHeaderCell10.Size = New System.Drawing.Size(90, 20)
         borderObject4.Outline = New GrapeCity.Win.MultiRow.Line(CType(6, GrapeCity.Win.MultiRow.LineStyle), System.Drawing.Color.Silver)
         cellStyle13.Border = borderObject4
         Me.columnHeaderCell10.Style = cellStyle13
