@@ -179,15 +179,15 @@ Public Class SortUserControl
         Public Function Compare(ByVal x As Object, ByVal y As Object) As Integer Implements System.Collections.IComparer.Compare
 
             ' Nothing compares greater than any value.
-            If (x = Nothing) AndAlso (y = Nothing) Then
+            If (x Is Nothing) AndAlso (y Is Nothing) Then
                 Return 0
             End If
 
-            If (x = Nothing) Then
+            If (x Is Nothing) Then
                 Return 1
             End If
 
-            If (y = Nothing) Then
+            If (y Is Nothing) Then
                 Return -1
             End If
 
