@@ -345,7 +345,7 @@ Partial Public Class Tax1040Template
         'maskedTextBoxCell1
         '
         Me.maskedTextBoxCell1.Location = New System.Drawing.Point(254, 2095)
-        Me.maskedTextBoxCell1.Mask = "0000000000"
+        Me.maskedTextBoxCell1.Mask = "000000000"
         Me.maskedTextBoxCell1.Name = "maskedTextBoxCell1"
         Me.maskedTextBoxCell1.Size = New System.Drawing.Size(185, 21)
         cellStyle375.Border = border147
@@ -359,7 +359,7 @@ Partial Public Class Tax1040Template
         Me.maskedTextBoxCell2.Location = New System.Drawing.Point(254, 2116)
         Me.maskedTextBoxCell2.Mask = "00000000000000000"
         Me.maskedTextBoxCell2.Name = "maskedTextBoxCell2"
-        Me.maskedTextBoxCell2.Selectable = false
+        Me.maskedTextBoxCell2.Selectable = true
         Me.maskedTextBoxCell2.Size = New System.Drawing.Size(443, 21)
         cellStyle376.Border = border148
         cellStyle376.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!)
