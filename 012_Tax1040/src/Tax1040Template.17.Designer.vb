@@ -433,7 +433,7 @@ Partial Class Tax1040Template
         style28.ImeMode = System.Windows.Forms.ImeMode.Off
         Me.labelCell162.Style = style28
         Me.labelCell162.TabIndex = 2387
-        Me.labelCell162.Value = "b"
+        Me.labelCell162.Value = "c"
         '
         'checkBoxCell37
         '
