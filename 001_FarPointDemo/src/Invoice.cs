@@ -631,6 +631,7 @@ namespace FarPoint.Demo
 				// Writes the whole workbook to the chosen path with no extra save flags.
 				fpSpread1.SaveExcel(fileName, FarPoint.Excel.ExcelSaveFlags.NoFlagsSet);
 			}
+			saveFileDialog1.Dispose();
 		}
 
 		private void btnPrint_Click(object sender, System.EventArgs e)
