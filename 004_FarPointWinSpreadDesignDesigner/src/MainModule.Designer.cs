@@ -39,7 +39,7 @@ namespace FarPoint.Win.Spread.Design.Designer
 
 			blnShowStartupImage = Microsoft.VisualBasic.CompilerServices.Conversions.ToBoolean(Microsoft.VisualBasic.Interaction.GetSetting("FarPoint.Win.Spread.Design", "Startup", "StartupScreen", "True"));
 
-			if (blnShowStartupImage == false) {
+			if (blnShowStartupImage == true) {
 				startUpScreen = new StartupScreen();
 				startUpScreen.AutoSize = true;
 				foreach (Control c in startUpScreen.Controls) {
@@ -62,7 +62,7 @@ namespace FarPoint.Win.Spread.Design.Designer
 
 			designerform = new DesignerMain();
 
-			if (blnShowStartupImage == false) {
+			if (blnShowStartupImage == true) {
 				//Hide the startup image after the form has been shown
 				designerform.Shown += new EventHandler(HideStartupScreen);
 				designerform.FormClosed += new FormClosedEventHandler(CloseStartupScreen);
