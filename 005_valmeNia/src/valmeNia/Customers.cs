@@ -156,8 +156,8 @@ namespace valmeNia
 				// Try and fill the data set
 				try
 				{
+					oConn.Open();  // Kept open so the new ID can be read on the same connection
 					oAdapter.Fill(ds);
-					oConn.Close();  // This is explicitly but it's actually not necessary because the Fill method opens and closes the connection itself
 					oAdapter.Dispose();
 				}
 				catch (Exception fpException)
@@ -169,14 +169,14 @@ namespace valmeNia
 				//Get new customer ID created
 				try
 				{
-					oConn.Open();
 					OleDbCommand cmdID = new OleDbCommand(strSql, oConn);
-					cmdID.CommandText = "SELECT MAX(ID) FROM Customers";
-					id = (int)cmdID.ExecuteScalar();
+					cmdID.CommandText = "SELECT @@IDENTITY";
+					id = Convert.ToInt32(cmdID.ExecuteScalar());
 					oConn.Close();
 				}
 				catch (Exception fpException)
 				{
+					oConn.Close();
 					throw(fpException);
 				}
 			    return id;
