@@ -250,10 +250,10 @@ namespace valmeNia
 				cmd.Parameters["@subCategoryID"].Value = subCategoryID;
 				
 				cmd.Parameters.Add("@country", SqlDbType.VarChar, 50);
-				cmd.Parameters["@country"].Value = country;
+				cmd.Parameters["@country"].Value = country ?? "";
 				
 				cmd.Parameters.Add("@state", SqlDbType.VarChar, 50);
-				cmd.Parameters["@state"].Value = state;
+				cmd.Parameters["@state"].Value = state ?? "";
 				
 				try 
 				{
