@@ -32,7 +32,7 @@ public class SpreadButton : Button, FarPoint.Win.Spread.DrawingSpace.IEmbeddedCo
 		oldClip = g.Clip;
 		g.SetClip(r, System.Drawing.Drawing2D.CombineMode.Intersect);
 		r = new Rectangle(r.X, r.Y, this.Width, this.Height);
-		g.FillRectangle(new SolidBrush(Color.Yellow),r);
+		g.FillRectangle(Brushes.Yellow,r);
 		System.Windows.Forms.ControlPaint.DrawButton(g, r, ButtonState.All);
 		g.SetClip(oldClip, System.Drawing.Drawing2D.CombineMode.Replace);
 	}
