@@ -34,8 +34,8 @@ public class SpreadComboBox : ComboBox, IEmbeddedControlSupport
     oldClip = g.Clip;
     g.SetClip(r, System.Drawing.Drawing2D.CombineMode.Intersect);
     r = new Rectangle(r.X, r.Y, this.Width, this.Height);
-    g.FillRectangle(new SolidBrush(Color.Yellow),r);
-    g.DrawString("ComboBox", this.Font,new SolidBrush(Color.Black), r.X, r.Y);
+    g.FillRectangle(Brushes.Yellow,r);
+    g.DrawString("ComboBox", this.Font,Brushes.Black, r.X, r.Y);
     r.X = r.X + r.Width - SystemInformation.CaptionButtonSize.Width;
     r.Width = SystemInformation.CaptionButtonSize.Width;
     System.Windows.Forms.ControlPaint.DrawComboButton(g, r, ButtonState.Normal);
