@@ -42,8 +42,11 @@ public class SpreadPropertyGrid : PropertyGrid, IEmbeddedControlSupport
 		Region oldClip;
 		oldClip = g.Clip;
 		g.SetClip(r, System.Drawing.Drawing2D.CombineMode.Intersect);
-		g.FillRectangle(new SolidBrush(this.BackColor),r);
-		g.DrawString("PropertyGrid", this.Font,new SolidBrush(Color.White), r.X, r.Y);
+		using (SolidBrush backBrush = new SolidBrush(this.BackColor))
+			g.FillRectangle(backBrush,r);
+		using (SolidBrush textBrush = new SolidBrush(Color.White))
+			g.DrawString("PropertyGrid", this.Font,textBrush, r.X, r.Y);
 		g.SetClip(oldClip, System.Drawing.Drawing2D.CombineMode.Replace);
+		oldClip.Dispose();
 	}
 }
