@@ -34,8 +34,10 @@ public class SpreadTextBox : TextBox, IEmbeddedControlSupport
 		Region oldClip;
 		oldClip = g.Clip;
 		g.SetClip(r, System.Drawing.Drawing2D.CombineMode.Intersect);
-		g.FillRectangle(new SolidBrush(this.BackColor),r);
-		g.DrawString(this.Text, this.Font,new SolidBrush(this.ForeColor), r.X, r.Y);
+		using (SolidBrush backBrush = new SolidBrush(this.BackColor))
+			g.FillRectangle(backBrush,r);
+		using (SolidBrush foreBrush = new SolidBrush(this.ForeColor))
+			g.DrawString(this.Text, this.Font,foreBrush, r.X, r.Y);
 		g.SetClip(oldClip, System.Drawing.Drawing2D.CombineMode.Replace);
 	}
 	public void Me_TextChanged(object sender, EventArgs e)
