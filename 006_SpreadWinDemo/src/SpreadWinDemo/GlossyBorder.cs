@@ -97,6 +97,10 @@ namespace SpreadWinDemo
 				g.FillRectangle(lightBrush, x + width - 5, y + 4, 1, height - 8);
 				g.FillRectangle(clrBrush, x + width - 6, y + 5, 1, height - 10);
 				g.FillRectangle(darkBrush, x + width - 7, y + 6, 1, height - 12);
+				clrBrush.Dispose();
+				lightBrush.Dispose();
+				lightLightBrush.Dispose();
+				darkBrush.Dispose();
 			}
 		}
 	}
