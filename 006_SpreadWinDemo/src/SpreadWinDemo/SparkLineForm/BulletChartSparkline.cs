@@ -178,6 +178,7 @@ namespace SpreadWinDemo.SparkLineForm
                 rangeSegmentData = new CellRangeSegmentData(sheet, rangeExpression.Row, rangeExpression.Column,
                     rangeExpression.RowCount, rangeExpression.ColumnCount,
                     new ChartDataSetting());
+                ((ISegmentData)rangeSegmentData).DataChanged += segmentData_DataChanged;
             }
             return rangeSegmentData;
         }
