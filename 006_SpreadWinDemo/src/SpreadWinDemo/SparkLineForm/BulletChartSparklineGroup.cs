@@ -542,6 +542,8 @@ namespace SpreadWinDemo.SparkLineForm
                 if (!(value is BulletChartSparklineSetting))
                     throw new ArgumentException("Invalid setting type - must be BulletChartSparklineSetting");
 
+                if (mSetting != null)
+                    mSetting.PropertyChanged -= mSetting_PropertyChanged;
                 mSetting = (BulletChartSparklineSetting)value;
                 mSetting.PropertyChanged += mSetting_PropertyChanged;
                 FireUpdated();
