@@ -65,12 +65,12 @@ namespace SpreadWinDemo.SparkLineForm
             g.SetClip(r);
 
             //multiple ranges
-            System.Drawing.Brush goodScale = new System.Drawing.SolidBrush(Darker(ColorScheme, -100));
-            g.FillRectangle(goodScale, r.X, r.Y, good, r.Height);
+            using (System.Drawing.Brush goodScale = new System.Drawing.SolidBrush(Darker(ColorScheme, -100)))
+                g.FillRectangle(goodScale, r.X, r.Y, good, r.Height);
 
 
-            System.Drawing.Brush badScale = new System.Drawing.SolidBrush(ColorScheme);
-            g.FillRectangle(badScale, r.X, r.Y, bad, r.Height);
+            using (System.Drawing.Brush badScale = new System.Drawing.SolidBrush(ColorScheme))
+                g.FillRectangle(badScale, r.X, r.Y, bad, r.Height);
 
             //tick marks on the bottom
 
@@ -152,12 +152,12 @@ namespace SpreadWinDemo.SparkLineForm
                 g.SetClip(r);
                 //multiple ranges
 
-                System.Drawing.Brush goodScale = new System.Drawing.SolidBrush(Darker(ColorScheme, -100));
-                g.FillRectangle(goodScale, r.X, r.Bottom - good, r.Width, good);
+                using (System.Drawing.Brush goodScale = new System.Drawing.SolidBrush(Darker(ColorScheme, -100)))
+                    g.FillRectangle(goodScale, r.X, r.Bottom - good, r.Width, good);
 
 
-                System.Drawing.Brush badScale = new System.Drawing.SolidBrush(ColorScheme);
-                g.FillRectangle(badScale, r.X, r.Y + r.Height - bad, r.Width, bad);
+                using (System.Drawing.Brush badScale = new System.Drawing.SolidBrush(ColorScheme))
+                    g.FillRectangle(badScale, r.X, r.Y + r.Height - bad, r.Width, bad);
 
                 //tick marks on the bottom
 
