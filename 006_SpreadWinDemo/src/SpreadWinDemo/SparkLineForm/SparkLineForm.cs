@@ -526,9 +526,8 @@ namespace SpreadWinDemo.SparkLineForm
             {
                 ISparkline line = null;
                 ISparklineGroup group = null;
-                // In each row, only the first cell that is not the active cell is examined. The
-                // inner loop breaks after that cell either way, and the outer loop stops once a
-                // match is found.
+                // Every cell except the active cell is examined. The inner loop breaks once a
+                // match is found, and the outer loop then stops as well.
                 for (int i = range.Row; i < range.Row + range.RowCount; i++)
                 {
                     for (int j = range.Column; j < range.Column + range.ColumnCount; j++)
@@ -543,7 +542,7 @@ namespace SpreadWinDemo.SparkLineForm
                             // in spGroup does not count as a different group.
                             if (line == null || group.Equals(this.spGroup))
                             {
-                                break;
+                                continue;
                             }
                             // Example: with K5:K6 selected and K5 active, cell (5,10) holds the
                             // line sparkline's group. That differs from the column group at K5, so
