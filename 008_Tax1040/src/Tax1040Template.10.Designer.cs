@@ -300,7 +300,7 @@ namespace Tax1040
             // maskedTextBoxCell1
             //
             this.maskedTextBoxCell1.Location = new System.Drawing.Point(254, 2095);
-            this.maskedTextBoxCell1.Mask = "0000000000";
+            this.maskedTextBoxCell1.Mask = "000000000";
             this.maskedTextBoxCell1.Name = "maskedTextBoxCell1";
             this.maskedTextBoxCell1.Size = new System.Drawing.Size(185, 21);
             GrapeCity.Win.MultiRow.Border cellStyle146Border = new GrapeCity.Win.MultiRow.Border();
@@ -316,7 +316,7 @@ namespace Tax1040
             this.maskedTextBoxCell2.Location = new System.Drawing.Point(254, 2116);
             this.maskedTextBoxCell2.Mask = "00000000000000000";
             this.maskedTextBoxCell2.Name = "maskedTextBoxCell2";
-            this.maskedTextBoxCell2.Selectable = false;
+            this.maskedTextBoxCell2.Selectable = true;
             this.maskedTextBoxCell2.Size = new System.Drawing.Size(443, 21);
             GrapeCity.Win.MultiRow.Border cellStyle147Border = new GrapeCity.Win.MultiRow.Border();
             GrapeCity.Win.MultiRow.CellStyle cellStyle147 = new GrapeCity.Win.MultiRow.CellStyle();
