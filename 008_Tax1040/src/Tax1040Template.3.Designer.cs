@@ -699,7 +699,7 @@ namespace Tax1040
 			cellStyle46.Border = border46;
 			this.textBoxCell57.Style = cellStyle46;
 			this.textBoxCell57.TabIndex = 339;
-			this.textBoxCell57.Value = "Oridinary dividends .  .  .  .  ..  .  .  .  ..  .  .  .  ..  .  .  .  ..  .  .  .  ..  .  .  .  ..  .  .  .  ..  .  .  .  .";
+			this.textBoxCell57.Value = "Qualified dividends .  .  .  .  ..  .  .  .  ..  .  .  .  ..  .  .  .  ..  .  .  .  ..  .  .  .  ..  .  .  .  ..  .  .  .  .";
 			// 
 			// textBoxCell59
 			// 
