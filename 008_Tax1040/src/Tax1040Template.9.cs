@@ -153,7 +153,7 @@ namespace Tax1040
 			cellstyle12.ImeMode = System.Windows.Forms.ImeMode.Off;
 			((Cell)(this.labelCell162)).Style = cellstyle12;
 			((Cell)(this.labelCell162)).TabIndex = 2387;
-			this.labelCell162.Value = "b";
+			this.labelCell162.Value = "c";
 			((Cell)(this.checkBoxCell37)).Location = new System.Drawing.Point(547, 1738);
 			((Cell)(this.checkBoxCell37)).Name = "checkBoxCell37";
 			((Cell)(this.checkBoxCell37)).Size = new System.Drawing.Size(86, 21);
