@@ -318,7 +318,7 @@ namespace OrderEntry
                     Customers objCustomers = new Customers(Config.ConnectionString);
 
                     // Any exception, whether from ToString on an empty cell or from the update
-                    // call itself, lands in the catch below; Convert.ToDecimal turns an empty
+                    // call itself, lands in the catches below; Convert.ToDecimal turns an empty
                     // discount into 0.
                     objCustomers.UpdateCustomer(ssCust.Sheets[0].GetValue(1, 1).ToString(), ssCust.Sheets[0].GetValue(2, 1).ToString(),
                                             ssCust.Sheets[0].GetValue(3, 1).ToString(), ssCust.Sheets[0].GetValue(1, 3).ToString(),
@@ -329,10 +329,15 @@ namespace OrderEntry
                                             Convert.ToDecimal(ssCust.Sheets[0].GetValue(7, 1)), custid);
 
                 }
-                catch (System.Exception)
+                catch (System.NullReferenceException)
                 {
                     MessageBox.Show("Please fill in values for all fields");
                     // Returning here skips the success message.
+                    return;
+                }
+                catch (System.Exception ex)
+                {
+                    MessageBox.Show(ex.Message, "Save Problem", MessageBoxButtons.OK, MessageBoxIcon.Error);
                     return;
                 }
 
@@ -369,9 +374,14 @@ namespace OrderEntry
                                             ssCust.Sheets[0].GetValue(6, 3).ToString(), ssCust.Sheets[0].GetValue(4, 1) as string,
                                             ssCust.Sheets[0].GetValue(5, 1).ToString(), ssCust.Sheets[0].GetValue(6, 1).ToString(), Convert.ToDecimal(ssCust.Sheets[0].GetValue(7, 1)));
                 }
-                catch (System.Exception)
+                catch (System.NullReferenceException)
                 {
                     MessageBox.Show("Please fill in values for all fields");
+                    return;
+                }
+                catch (System.Exception ex)
+                {
+                    MessageBox.Show(ex.Message, "Save Problem", MessageBoxButtons.OK, MessageBoxIcon.Error);
                     return;
                 }
                 MessageBox.Show("The Customer has been saved.", "Customer Saved", MessageBoxButtons.OK, MessageBoxIcon.Information);
