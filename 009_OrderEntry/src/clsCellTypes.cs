@@ -54,9 +54,10 @@ internal class BurgandyGradientHeader : TextCellType
             // + 60.
             textRec = new RectangleF(r.X + (r.Width - g.MeasureString(value.ToString(), fnt).Width) / 2, r.Y, g.MeasureString(value.ToString(), fnt).Width, r.Height);
             g.DrawString(Convert.ToString(value), fnt, textBrush, textRec);
-            topbrush.Dispose();
-            textBrush.Dispose();
         }
+        topbrush.Dispose();
+        textBrush.Dispose();
+        fnt.Dispose();
     }
 
 }
@@ -94,9 +95,10 @@ internal class GreenGradientHeader : TextCellType
         {
             textRec = new RectangleF(r.X + (r.Width - g.MeasureString(value.ToString(), fnt).Width) / 2, r.Y, g.MeasureString(value.ToString(), fnt).Width, r.Height);
             g.DrawString(Convert.ToString(value), fnt, textBrush, textRec);
-            topbrush.Dispose();
-            textBrush.Dispose();
         }
+        topbrush.Dispose();
+        textBrush.Dispose();
+        fnt.Dispose();
     }
 
 }
