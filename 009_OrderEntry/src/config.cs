@@ -14,6 +14,7 @@ static class Config
         if (rk != null) // if Spread.Net installed
         {
             path = (string)rk.GetValue("v7.20.20132.1");
+            rk.Close();
         }
         else
         {
