@@ -83,6 +83,7 @@ namespace Demo.Appearance
 
 						e.Graphics.SmoothingMode = smoothingMode;
 					}
+					path.Dispose();
 				}
 				else if (e.CellName == "ownerDrawCell2")
 				{
@@ -99,6 +100,7 @@ namespace Demo.Appearance
 
 						e.Graphics.SmoothingMode = smoothingMode;
 					}
+					path.Dispose();
 				}
 				else if (e.CellName == "ownerDrawCell3")
 				{
