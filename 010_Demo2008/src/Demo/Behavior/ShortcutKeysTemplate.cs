@@ -229,7 +229,7 @@ namespace Demo.Behavior
 			columnHeaderCell10.GutterStyles = GutterStyles.None;
 			columnHeaderCell10.Location = new System.Drawing.Point(950, 0);
 			columnHeaderCell10.Name = "columnHeaderCell10";
-			columnHeaderCell10.Size = new System.Drawing.Size(100, 20);
+			columnHeaderCell10.Size = new System.Drawing.Size(90, 20);
 			columnHeaderCell10.Style = new CellStyle() { Border = new Border() { Outline = new Line(LineStyle.Thin, System.Drawing.Color.Silver) } };
 			columnHeaderCell10.TabIndex = 10;
 			columnHeaderCell10.UseVisualStyleBackColor = false;
