@@ -75,7 +75,7 @@ namespace Demo.Behavior {
             var column3 = template.ColumnHeaders[0].Cells["colorSortColumnHeaderCell"] as ColumnHeaderCell;
             column3.SelectionMode = MultiRowSelectionMode.None;
             column3.SortMode = SortMode.Automatic;
-            column2.SortCellName = "ZipCode";
+            column3.SortCellName = "ZipCode";
 
             // テンプレートをコントロールに設定
             gcMultiRow1.Template = template;
