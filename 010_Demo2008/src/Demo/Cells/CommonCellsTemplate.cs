@@ -146,6 +146,11 @@ namespace Demo.Cells
             this.labelCell21.TabIndex = 0;
             this.labelCell21.Value = "Common Cells";
 
+            ColumnHeaderSection columnHeaderSection1 = new ColumnHeaderSection();
+            columnHeaderSection1.Cells.Add(this.labelCell21);
+            columnHeaderSection1.Height = this.labelCell21.Location.Y + this.labelCell21.Size.Height;
+            this.ColumnHeaders.Add(columnHeaderSection1);
+
             // buttonCell1
             this.buttonCell1.Location = new System.Drawing.Point(173, 60);
             this.buttonCell1.Name = "buttonCell1";
