@@ -373,7 +373,7 @@ namespace Demo.Data
 			// 
 			// summaryCell7
 			// 
-			mathStatistics2.CellName = "summaryCell2";
+			mathStatistics2.CellName = "summaryCell3";
 			mathStatistics2.StatisticsType = GrapeCity.Win.MultiRow.StatisticsType.Average;
 			this.summaryCell7.Calculation = mathStatistics2;
 			this.summaryCell7.Location = new System.Drawing.Point(371, 10);
@@ -391,7 +391,7 @@ namespace Demo.Data
 			// 
 			// summaryCell8
 			// 
-			mathStatistics3.CellName = "summaryCell3";
+			mathStatistics3.CellName = "summaryCell2";
 			mathStatistics3.StatisticsType = GrapeCity.Win.MultiRow.StatisticsType.Count;
 			this.summaryCell8.Calculation = mathStatistics3;
 			this.summaryCell8.Location = new System.Drawing.Point(266, 10);
