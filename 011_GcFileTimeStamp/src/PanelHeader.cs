@@ -31,7 +31,7 @@ public class PanelHeader : Control
         if (e.ClipRectangle.IsEmpty != true)
         {
 
-            using (LinearGradientBrush brush = new LinearGradientBrush(e.ClipRectangle, BackColor, _gradientColor, 90f))
+            using (LinearGradientBrush brush = new LinearGradientBrush(this.ClientRectangle, BackColor, _gradientColor, 90f))
             {
                 e.Graphics.FillRectangle(brush, e.ClipRectangle);
             }
@@ -41,14 +41,14 @@ public class PanelHeader : Control
             {
                 e.Graphics.DrawLine(
                     target,
-                    new Point(e.ClipRectangle.X, e.ClipRectangle.Y),
-                    new Point(e.ClipRectangle.X + e.ClipRectangle.Width, e.ClipRectangle.Y));
+                    new Point(this.ClientRectangle.X, this.ClientRectangle.Y),
+                    new Point(this.ClientRectangle.X + this.ClientRectangle.Width, this.ClientRectangle.Y));
             }
 
             using (SolidBrush brush = new SolidBrush(ForeColor))
             {
                 e.Graphics.DrawString(base.Text, base.Font, brush,
-                    new PointF(10f, ((e.ClipRectangle.Height / 2) - (e.Graphics.MeasureString(base.Text, base.Font).Height / 2))));
+                    new PointF(10f, ((this.ClientRectangle.Height / 2) - (e.Graphics.MeasureString(base.Text, base.Font).Height / 2))));
             }
         }
 
