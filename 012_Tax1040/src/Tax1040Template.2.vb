@@ -383,7 +383,7 @@ Partial Public Class Tax1040Template
         CellStyle35.Border = Border22
         Me.textBoxCell57.Style = CellStyle35
         Me.textBoxCell57.TabIndex = 339
-        Me.textBoxCell57.Value = "Oridinary dividends .  .  .  .  ..  .  .  .  ..  .  .  .  ..  .  .  .  ..  .  .  .  ..  .  .  .  ..  .  .  .  ..  .  .  .  ."
+        Me.textBoxCell57.Value = "Qualified dividends .  .  .  .  ..  .  .  .  ..  .  .  .  ..  .  .  .  ..  .  .  .  ..  .  .  .  ..  .  .  .  ..  .  .  .  ."
         '
         'textBoxCell59
         '
