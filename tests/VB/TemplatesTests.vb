@@ -142,7 +142,7 @@ Public Class TemplatesTests
 
         ' The routing number keeps the first key typed, into the empty box and over a full one.
         Dim routing = row.Cells("maskedTextBoxCell1")
-        For Each digits In {"1234567890", "9876543210"}
+        For Each digits In {"123456789", "987654321"}
             grid.CurrentCell = routing
             TypeChar(grid, digits(0))
             For Each c In digits.Substring(1)
