@@ -152,4 +152,22 @@ Public Class TemplatesTests
             Assert.Equal(digits, routing.Value)
         Next
     End Sub
+
+    <Fact>
+    Public Sub Tax1040_DirectDepositTakesANineDigitRoutingNumberThenTabsToTheAccountNumber()
+        Open("Tax1040")
+        Dim row = grid.Rows(0)
+        grid.CurrentCell = row.Cells("maskedTextBoxCell1")
+        TypeChar(grid, "1"c)
+        For Each c In "23456789"
+            TypeChar(grid.EditingControl, c)
+        Next
+        Assert.True(CType(grid.EditingControl, MaskedTextBox).MaskCompleted)
+        Press(grid, Keys.Tab)
+        Assert.Same(row.Cells("maskedTextBoxCell2"), grid.CurrentCell)
+        TypeInto(grid, "12345678901234567")
+        Press(grid, Keys.Tab)
+        Assert.Equal("123456789", row.Cells("maskedTextBoxCell1").Value)
+        Assert.Equal("12345678901234567", row.Cells("maskedTextBoxCell2").Value)
+    End Sub
 End Class
