@@ -170,4 +170,12 @@ Public Class TemplatesTests
         Assert.Equal("123456789", row.Cells("maskedTextBoxCell1").Value)
         Assert.Equal("12345678901234567", row.Cells("maskedTextBoxCell2").Value)
     End Sub
+
+    <Fact>
+    Public Sub Tax1040_Line9bIsQualifiedDividendsAndLine59LettersItsBoxesABC()
+        Open("Tax1040")
+        Dim row = grid.Rows(0)
+        Assert.StartsWith("Qualified dividends", Shown(row.Cells("textBoxCell57")))
+        Assert.Equal({"a", "b", "c"}, {"labelCell152", "labelCell158", "labelCell162"}.Select(Function(n) Shown(row.Cells(n))).ToArray())
+    End Sub
 End Class
