@@ -1,4 +1,6 @@
+Imports System.Drawing
 Imports System.IO
+Imports System.Reflection
 Imports GrapeCity.Win.MultiRow
 Imports GcFileTimeStamp
 
@@ -135,5 +137,31 @@ Public Class GcFileTimeStampTests
         Assert.Equal(updated, IO.File.GetLastWriteTime(file))
         Assert.Equal(accessed, IO.File.GetLastAccessTime(file))
         Assert.Equal(New Date(2020, 5, 6, 13, 45, 10), IO.File.GetLastWriteTime(Path.Combine(folder, "a.txt")))
+    End Sub
+
+    <Fact>
+    Public Sub PanelHeader_AStripPaintedAgainLooksAsInTheWholeHeader()
+        Dim header = Find(Of PanelHeader)("PanelHeader1")
+        Dim size = header.ClientSize
+        Using whole As New Bitmap(size.Width, size.Height), again As New Bitmap(size.Width, size.Height)
+            PaintHeader(header, whole, header.ClientRectangle)
+            PaintHeader(header, again, header.ClientRectangle)
+            ' A window that covered the lower half of the header moves away: only that strip is painted again.
+            PaintHeader(header, again, New Rectangle(0, size.Height \ 2, size.Width, size.Height - size.Height \ 2))
+            Dim changed = 0
+            For y = 0 To size.Height - 1
+                For x = 0 To size.Width - 1
+                    If whole.GetPixel(x, y) <> again.GetPixel(x, y) Then changed += 1
+                Next
+            Next
+            Assert.Equal(0, changed)
+        End Using
+    End Sub
+
+    Private Shared Sub PaintHeader(header As PanelHeader, picture As Bitmap, clip As Rectangle)
+        Using g = Graphics.FromImage(picture)
+            g.SetClip(clip)
+            GetType(PanelHeader).GetMethod("OnPaint", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(header, {New PaintEventArgs(g, clip)})
+        End Using
     End Sub
 End Class
