@@ -48,6 +48,9 @@ Public Class TemplatesTests
         Assert.Contains(textCells, Function(c) c.Location.Y = 0)
         Assert.Contains(textCells, Function(c) c.Location.Y = 21)
         Assert.All(textCells, Sub(c) Assert.InRange(c.Location.Y + c.Size.Height, 1, 42))
+        ' No cell lies over another, so each shows what is typed into it.
+        Dim area = Function(c As Cell) New Rectangle(c.Location, c.Size)
+        Assert.Empty(From a In textCells From b In textCells Where a IsNot b AndAlso area(a).IntersectsWith(area(b)) Select a.Name)
 
         TypeInto(record.Cells("TextBoxCell1"), "first", record.Cells("TextBoxCell2"))
         TypeInto(grid.Rows(1).Cells("TextBoxCell3"), "second", grid.Rows(1).Cells("TextBoxCell4"))
