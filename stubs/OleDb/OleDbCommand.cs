@@ -72,7 +72,8 @@ namespace System.Data.OleDb
 
         /// <summary>
         /// Translates: "?" becomes @p0, @p1, … (and the column each is compared with or inserted into is given back),
-        /// "TOP n" becomes "LIMIT n", "+" next to a text literal joins text ("||"). Brackets, LIKE with %, aliases
+        /// "TOP n" becomes "LIMIT n", "+" next to a text literal joins text ("||"), "@@IDENTITY" becomes the connection's
+        /// last inserted row id. Brackets, LIKE with %, aliases
         /// and INNER JOIN are SQLite's too.
         /// </summary>
         public static string Translate(string sql, out List<string> columns)
@@ -107,6 +108,12 @@ namespace System.Data.OleDb
                     }
                     columns.Add(column);
                     sb.Append("@p").Append(n++);
+                    continue;
+                }
+                if (c == '@' && string.Compare(sql, i, "@@IDENTITY", 0, 10, StringComparison.OrdinalIgnoreCase) == 0)
+                {
+                    sb.Append("last_insert_rowid()");
+                    i += 9;
                     continue;
                 }
                 if (c == '+')
