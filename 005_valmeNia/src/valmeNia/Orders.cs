@@ -198,6 +198,7 @@ namespace valmeNia
 				try
 				{
 					//a dataset is filled with the data from the Access database 
+					conODBC.Open();  // kept open so the new ID can be read on the same connection
 					odbAdapter.Fill(objDataSetOrders); 
 				}
 				catch ( Exception e )
@@ -214,12 +215,10 @@ namespace valmeNia
 				//and return back to caller  
 				try
 				{
-					//open the connection, build the retrieve string and execute the sql
+					//build the retrieve string and execute the sql on the still open connection
 
-					conODBC.Open();
-							
 					OleDbCommand adoCommand = new OleDbCommand(strSql, conODBC);
-					adoCommand.CommandText = "SELECT MAX(OrderID) FROM Orders";  
+					adoCommand.CommandText = "SELECT @@IDENTITY";  
 					strOrderID = (int)adoCommand.ExecuteScalar(); 					
 				}
 				catch ( Exception e )
