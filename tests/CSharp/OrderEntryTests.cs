@@ -168,6 +168,19 @@ namespace Samples.Tests
             Assert.Equal(32.40m, invoice.GetValue(21, 6));
         }
         [Fact]
+        public void AnOrderSavedJustBeforeAnotherUsersKeepsItsLinesAndInvoice()
+        {
+            // another user's order is added right after ours
+            Query("CREATE TRIGGER OtherUser AFTER INSERT ON Orders WHEN NEW.CustomerID = 3 BEGIN INSERT INTO Orders (CustomerID, BillCompany, OrderDate) VALUES (6, 'Great Lakes Food Market', NEW.OrderDate); END");
+            EnterOrder();
+            var seen = Dialogs.Answer(() => Click("btnSavePrint"), f => { if (f is invoice) f.Close(); return f is invoice; });
+
+            Assert.StartsWith("invoice: Print Invoice #4", Assert.Single(seen));
+            Assert.Equal(2, Query("Select * from OrderDetails where OrderNum = 4").Rows.Count);
+            Assert.Empty(Query("Select * from OrderDetails where OrderNum = 5").Rows);
+        }
+
+        [Fact]
         public void EnterOrderPaidByCardOrCheckStoresThePaymentDetails()
         {
             EnterOrder("Visa");
@@ -385,6 +398,19 @@ namespace Samples.Tests
             Assert.Equal(0.02, (double)row["discount"], 6);
         }
 
+        [Fact]
+        public void ACustomerSaveThatTheDatabaseRefusesTellsWhy()
+        {
+            Grid.DoubleClick(Search("mnuEditCust", 0, 1, "Bottom"), 0, 2);
+            Grid.Type(Spread("ssCust"), 2, 1, "Liz Lincoln");
+            foreach (var file in new[] { "fpWine.mdb", "fpWine.sql" })   // the database has gone away
+                File.Move(Path.Combine(folder, file), Path.Combine(folder, file + ".away"));
+            var seen = Dialogs.Answer(() => Click("btnSave"));
+
+            Assert.Contains("Could not find file", Assert.Single(seen));
+            Assert.DoesNotContain("Please fill in values for all fields", seen[0]);
+        }
+
         /// <summary>Opens Add Customer and types every field but those left out.</summary>
         FpSpread AddCustomer(params string[] leftOut)
         {
@@ -424,6 +450,20 @@ namespace Samples.Tests
             Assert.Contains("The Customer has been updated.", Assert.Single(seen));
             Assert.Equal(7, Query("Select * from Customers").Rows.Count);
             Assert.Equal("Manager", Query("Select * from Customers where ID = 7").Rows[0]["ContactTitle"]);
+        }
+
+        [Fact]
+        public void ACustomerAddedJustBeforeAnotherUsersIsTheOneASecondSaveUpdates()
+        {
+            // another user's customer is added right after ours
+            Query("CREATE TRIGGER OtherUser AFTER INSERT ON Customers WHEN NEW.CompanyName = 'Chop-suey Chinese' BEGIN INSERT INTO Customers (CompanyName, ContactName) VALUES ('Wellington Importadora', 'Paula Parente'); END");
+            AddCustomer();
+            Assert.Contains("The Customer has been saved.", Assert.Single(Dialogs.Answer(() => Click("btnSave"))));
+
+            Grid.Type(Spread("ssCust"), 3, 1, "Manager");
+            Assert.Contains("The Customer has been updated.", Assert.Single(Dialogs.Answer(() => Click("btnSave"))));
+            Assert.Equal("Manager", Query("Select * from Customers where ID = 7").Rows[0]["ContactTitle"]);
+            Assert.Equal("Wellington Importadora", Query("Select * from Customers where ID = 8").Rows[0]["CompanyName"]);
         }
 
         [Fact]
