@@ -35,6 +35,7 @@ public class SpreadButton : Button, FarPoint.Win.Spread.DrawingSpace.IEmbeddedCo
 		g.FillRectangle(Brushes.Yellow,r);
 		System.Windows.Forms.ControlPaint.DrawButton(g, r, ButtonState.All);
 		g.SetClip(oldClip, System.Drawing.Drawing2D.CombineMode.Replace);
+		oldClip.Dispose();
 	}
 	public void Me_Click(object sender, EventArgs e)
 	{
