@@ -40,6 +40,7 @@ public class SpreadComboBox : ComboBox, IEmbeddedControlSupport
     r.Width = SystemInformation.CaptionButtonSize.Width;
     System.Windows.Forms.ControlPaint.DrawComboButton(g, r, ButtonState.Normal);
     g.SetClip(oldClip, System.Drawing.Drawing2D.CombineMode.Replace);
+    oldClip.Dispose();
   }
   	public void Me_SelectedValueChanged(object sender, EventArgs e)
 	{
