@@ -39,6 +39,7 @@ public class SpreadTextBox : TextBox, IEmbeddedControlSupport
 		using (SolidBrush foreBrush = new SolidBrush(this.ForeColor))
 			g.DrawString(this.Text, this.Font,foreBrush, r.X, r.Y);
 		g.SetClip(oldClip, System.Drawing.Drawing2D.CombineMode.Replace);
+		oldClip.Dispose();
 	}
 	public void Me_TextChanged(object sender, EventArgs e)
 	{
