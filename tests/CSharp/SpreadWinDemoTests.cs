@@ -433,6 +433,19 @@ namespace Samples.Tests
         }
 
         [Fact]
+        public void GroupIsOfferedWhenALaterCellOfTheSelectionHoldsAnotherGroupsSparkline()
+        {
+            using (var form = Open(new SparkLineForm()))
+            {
+                var sheet = Field<FpSpread>(form, "FpSpread1").ActiveSheet;
+                sheet.SetActiveCell(4, 10);
+                sheet.AddSelection(4, 9, 2, 2);   // J5:K6 with K5 active: J5 and J6 are empty, K6 holds the line sparkline
+                OpenMenu(form);
+                Assert.True(Field<ToolStripMenuItem>(form, "GroupSparklinesToolStripMenuItem").Enabled);
+            }
+        }
+
+        [Fact]
         public void CustomVerticalAxisMinimumIsTypedInItsDialog()
         {
             using (var form = Open(new SparkLineForm()))
