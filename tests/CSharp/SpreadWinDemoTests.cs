@@ -446,6 +446,40 @@ namespace Samples.Tests
         }
 
         [Fact]
+        public void BulletChartLoadedFromXmlAsksToBeRedrawnWhenASourceCellChanges()
+        {
+            using (var form = Open(new SparkLineForm()))
+            {
+                var spread = Field<FpSpread>(form, "FpSpread1");
+                var sheet = spread.ActiveSheet;
+                ISparklineGroup saved; ISparkline line;
+                sheet.SparklineContainer.GetSparkline(36, 12, out saved, out line);
+                var text = new StringWriter();
+                using (var w = new System.Xml.XmlTextWriter(text))
+                {
+                    w.WriteStartElement("sparkline");
+                    Assert.True(((ISerializeSupport)line).Serialize(w));
+                    w.WriteEndElement();
+                }
+                var doc = new System.Xml.XmlDocument();
+                doc.LoadXml(text.ToString());
+                var reader = new System.Xml.XmlNodeReader(doc.DocumentElement);
+                reader.Read();
+                var loaded = new BulletChartSparkline();
+                Assert.True(loaded.Deserialize(reader));
+                var group = new BulletChartSparklineGroup();
+                group.Add(loaded);
+                group.ReLoadFormula(spread, sheet);
+
+                int updates = 0;
+                group.Updated += (s, e) => updates++;
+                sheet.Cells[36, 10].Value = 60;   // the chart's "bad" cell
+                Assert.Equal(60.0, loaded.Bad.GetValue(0));
+                Assert.Equal(1, updates);
+            }
+        }
+
+        [Fact]
         public void CustomVerticalAxisMinimumIsTypedInItsDialog()
         {
             using (var form = Open(new SparkLineForm()))
