@@ -94,6 +94,18 @@ namespace Samples.Tests
         }
 
         [Fact]
+        public void BordersPatternStripFillsEveryCellOfEachTwoByTwoBlock()
+        {
+            using (var form = Open(new SpreadWinDemo.Borders.Borders()))
+            {
+                var sheet = Field<FpSpread>(form, "fpSpread1").ActiveSheet;
+                for (int row = 0; row < 128; row++)
+                    for (int column = 10; column < 18; column++)
+                        Assert.True(sheet.Cells[row, column].Border != null, "no sample at (" + row + ", " + column + ")");
+            }
+        }
+
+        [Fact]
         public void BordersSetsTheBorderOnTheCellTheArrowKeyMovedTo()
         {
             using (var form = Open(new SpreadWinDemo.Borders.Borders()))
