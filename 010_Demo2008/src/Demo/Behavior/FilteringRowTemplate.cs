@@ -135,7 +135,7 @@ namespace Demo.Behavior
                 "ShowAll",
                 "Before 2002-6-5",
                 "2002-6-5 ～ 2002-6-15",
-                "After 2002-6-5"
+                "After 2002-6-15"
             });
             this.filteringDateTimeComboBoxCell1.Location = new Point(388, 25);
             this.filteringDateTimeComboBoxCell1.Name = "filteringDateTimeComboBoxCell1";
