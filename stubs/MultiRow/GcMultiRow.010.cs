@@ -194,8 +194,10 @@ namespace GrapeCity.Win.MultiRow
 
         public bool IsCurrentCellInEditMode { get { return _editingControl != null || _editingCell != null; } }
 
-        /// <summary>The panel under the editing control.</summary>
-        public Control EditingPanel { get { return this; } }
+        private readonly Panel _editingPanel = new Panel();
+
+        /// <summary>The panel under the editing control; the editor covers its cell here, so the panel shows nowhere.</summary>
+        public Control EditingPanel { get { return _editingPanel; } }
 
         public Cell this[int rowIndex, int cellIndex] { get { return _rows[rowIndex].Cells[cellIndex]; } }
         public Cell this[int rowIndex, string cellName] { get { return _rows[rowIndex].Cells[cellName]; } }
