@@ -162,6 +162,31 @@ Public Class Demo2008AppearanceTests
     End Sub
 
     <Fact>
+    Public Sub PatternAndGradient_TheHatchStyleWhoseValueIsZeroIsApplied()
+        Using p As New DemoPage("Pattern and Gradient")
+            Dim grid = p.Grid
+            Click(grid, grid.Rows(2).Cells(3))
+            p.Item(Of ComboBox)("patternStyleCombo").SelectedItem = MultiRowHatchStyle.Horizontal
+            Assert.Equal(MultiRowHatchStyle.Horizontal, grid.Rows(2).Cells(3).Style.PatternStyle)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub NewRowCellStyle_TheRowBeingEditedAboveTheNewRowIsYellow()
+        Using p As New DemoPage("New Row Cell Style")
+            Dim grid = p.Grid
+            Dim back = grid.BackColor
+            Dim cell = grid.Rows(grid.RowCount - 2).Cells(1)
+            Click(grid, cell)
+            Assert.True(grid.BeginEdit(False))
+            Assert.Equal(Color.FromArgb(255, 255, 0), cell.InheritedStyle.BackColor)
+            Assert.Equal(Color.FromArgb(255, 255, 0), grid.EditingControl.BackColor)
+            ' Only the editor takes the colour, not the whole grid.
+            Assert.Equal(back, grid.BackColor)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub HighlightCurrentPosition_HeadersOfTheCurrentCellTurnFlat()
         Using p As New DemoPage("Highlight Current Position")
             Dim grid = p.Grid
@@ -326,6 +351,24 @@ Public Class Demo2008BehaviorTests
             Assert.NotEmpty(shown)
             Assert.True(shown.Count < all)
             Assert.True(shown.All(Function(r) CDate(r.Cells(4).Value) > New Date(2002, 6, 5) AndAlso CDate(r.Cells(4).Value) < New Date(2002, 6, 15)))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub FilteringRow_TheLastDateOptionShowsTheDatesAfterTheRange()
+        Using p As New DemoPage("Filtering Row")
+            Dim grid = p.Grid
+            Dim after = "After 2002-6-15"
+            grid.CurrentCell = grid.ColumnHeaders(0).Cells("filteringDateTimeComboBoxCell1")
+            grid.BeginEdit(False)
+            Dim box = CType(grid.EditingControl, ComboBox)
+            Assert.Contains(after, box.Items.Cast(Of Object)().Select(Function(i) CStr(i)))
+            box.SelectedItem = after
+            Press(grid, Keys.Enter)
+            Dim late = Function(r As Row) CDate(r.Cells(4).Value) > New Date(2002, 6, 15)
+            Assert.NotEmpty(ShownRows(grid))
+            Assert.True(ShownRows(grid).All(late))
+            Assert.Equal(grid.Rows.Where(Function(r) Not r.IsNewRow AndAlso late(r)).Count(), ShownRows(grid).Count)
         End Using
     End Sub
 
