@@ -94,6 +94,18 @@ namespace Samples.Tests
         }
 
         [Fact]
+        public void BordersPatternStripFillsEveryCellOfEachTwoByTwoBlock()
+        {
+            using (var form = Open(new SpreadWinDemo.Borders.Borders()))
+            {
+                var sheet = Field<FpSpread>(form, "fpSpread1").ActiveSheet;
+                for (int row = 0; row < 128; row++)
+                    for (int column = 10; column < 18; column++)
+                        Assert.True(sheet.Cells[row, column].Border != null, "no sample at (" + row + ", " + column + ")");
+            }
+        }
+
+        [Fact]
         public void BordersSetsTheBorderOnTheCellTheArrowKeyMovedTo()
         {
             using (var form = Open(new SpreadWinDemo.Borders.Borders()))
@@ -429,6 +441,53 @@ namespace Samples.Tests
                 Assert.Null(item);
                 sheet.SparklineContainer.GetSparkline(5, 10, out group, out item);
                 Assert.Null(item);
+            }
+        }
+
+        [Fact]
+        public void GroupIsOfferedWhenALaterCellOfTheSelectionHoldsAnotherGroupsSparkline()
+        {
+            using (var form = Open(new SparkLineForm()))
+            {
+                var sheet = Field<FpSpread>(form, "FpSpread1").ActiveSheet;
+                sheet.SetActiveCell(4, 10);
+                sheet.AddSelection(4, 9, 2, 2);   // J5:K6 with K5 active: J5 and J6 are empty, K6 holds the line sparkline
+                OpenMenu(form);
+                Assert.True(Field<ToolStripMenuItem>(form, "GroupSparklinesToolStripMenuItem").Enabled);
+            }
+        }
+
+        [Fact]
+        public void BulletChartLoadedFromXmlAsksToBeRedrawnWhenASourceCellChanges()
+        {
+            using (var form = Open(new SparkLineForm()))
+            {
+                var spread = Field<FpSpread>(form, "FpSpread1");
+                var sheet = spread.ActiveSheet;
+                ISparklineGroup saved; ISparkline line;
+                sheet.SparklineContainer.GetSparkline(36, 12, out saved, out line);
+                var text = new StringWriter();
+                using (var w = new System.Xml.XmlTextWriter(text))
+                {
+                    w.WriteStartElement("sparkline");
+                    Assert.True(((ISerializeSupport)line).Serialize(w));
+                    w.WriteEndElement();
+                }
+                var doc = new System.Xml.XmlDocument();
+                doc.LoadXml(text.ToString());
+                var reader = new System.Xml.XmlNodeReader(doc.DocumentElement);
+                reader.Read();
+                var loaded = new BulletChartSparkline();
+                Assert.True(loaded.Deserialize(reader));
+                var group = new BulletChartSparklineGroup();
+                group.Add(loaded);
+                group.ReLoadFormula(spread, sheet);
+
+                int updates = 0;
+                group.Updated += (s, e) => updates++;
+                sheet.Cells[36, 10].Value = 60;   // the chart's "bad" cell
+                Assert.Equal(60.0, loaded.Bad.GetValue(0));
+                Assert.Equal(1, updates);
             }
         }
 

@@ -48,6 +48,9 @@ Public Class TemplatesTests
         Assert.Contains(textCells, Function(c) c.Location.Y = 0)
         Assert.Contains(textCells, Function(c) c.Location.Y = 21)
         Assert.All(textCells, Sub(c) Assert.InRange(c.Location.Y + c.Size.Height, 1, 42))
+        ' No cell lies over another, so each shows what is typed into it.
+        Dim area = Function(c As Cell) New Rectangle(c.Location, c.Size)
+        Assert.Empty(From a In textCells From b In textCells Where a IsNot b AndAlso area(a).IntersectsWith(area(b)) Select a.Name)
 
         TypeInto(record.Cells("TextBoxCell1"), "first", record.Cells("TextBoxCell2"))
         TypeInto(grid.Rows(1).Cells("TextBoxCell3"), "second", grid.Rows(1).Cells("TextBoxCell4"))
@@ -142,7 +145,7 @@ Public Class TemplatesTests
 
         ' The routing number keeps the first key typed, into the empty box and over a full one.
         Dim routing = row.Cells("maskedTextBoxCell1")
-        For Each digits In {"1234567890", "9876543210"}
+        For Each digits In {"123456789", "987654321"}
             grid.CurrentCell = routing
             TypeChar(grid, digits(0))
             For Each c In digits.Substring(1)
@@ -151,5 +154,31 @@ Public Class TemplatesTests
             Press(grid, Keys.Tab)
             Assert.Equal(digits, routing.Value)
         Next
+    End Sub
+
+    <Fact>
+    Public Sub Tax1040_DirectDepositTakesANineDigitRoutingNumberThenTabsToTheAccountNumber()
+        Open("Tax1040")
+        Dim row = grid.Rows(0)
+        grid.CurrentCell = row.Cells("maskedTextBoxCell1")
+        TypeChar(grid, "1"c)
+        For Each c In "23456789"
+            TypeChar(grid.EditingControl, c)
+        Next
+        Assert.True(CType(grid.EditingControl, MaskedTextBox).MaskCompleted)
+        Press(grid, Keys.Tab)
+        Assert.Same(row.Cells("maskedTextBoxCell2"), grid.CurrentCell)
+        TypeInto(grid, "12345678901234567")
+        Press(grid, Keys.Tab)
+        Assert.Equal("123456789", row.Cells("maskedTextBoxCell1").Value)
+        Assert.Equal("12345678901234567", row.Cells("maskedTextBoxCell2").Value)
+    End Sub
+
+    <Fact>
+    Public Sub Tax1040_Line9bIsQualifiedDividendsAndLine59LettersItsBoxesABC()
+        Open("Tax1040")
+        Dim row = grid.Rows(0)
+        Assert.StartsWith("Qualified dividends", Shown(row.Cells("textBoxCell57")))
+        Assert.Equal({"a", "b", "c"}, {"labelCell152", "labelCell158", "labelCell162"}.Select(Function(n) Shown(row.Cells(n))).ToArray())
     End Sub
 End Class
