@@ -475,7 +475,7 @@ namespace FarPoint.Demo
 
                         #region Insert or update
                         //Excute the Order table insert or update action.
-                        bool flag = true;
+                        bool detailsSaved = true;
                         if (this.currentAction == ActionType.Add)
                         {
                             // The returned ID becomes orderID, so the detail rows below attach to
@@ -506,9 +506,9 @@ namespace FarPoint.Demo
                                                         this.dtOrderDetails.Rows[i]["UnitPrice"],
                                                         this.dtOrderDetails.Rows[i]["Quantity"],
                                                         this.dtOrderDetails.Rows[i]["Discount"]};
-                            // flag stays true only if every Insert returns true; otherwise the
+                            // detailsSaved stays true only if every Insert returns true; otherwise the
                             // window stays open and shows no message.
-                            flag &= OrderDetails.Insert(itemArray);
+                            detailsSaved &= OrderDetails.Insert(itemArray);
                         }
                         #endregion 
                        
@@ -516,7 +516,7 @@ namespace FarPoint.Demo
                         #region Load data and popup info
 
                         //Load the orders and popup info to let you know the action is completed
-                        if (flag)
+                        if (detailsSaved)
                         {
                             // if edit
                             if (currentAction == ActionType.Edit)
