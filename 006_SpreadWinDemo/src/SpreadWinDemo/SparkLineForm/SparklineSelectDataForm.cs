@@ -4,7 +4,6 @@ using System.Collections.Generic;
 using System.ComponentModel;
 using System.Drawing;
 using System.Linq;
-using System.Runtime.CompilerServices;
 using System.Windows.Forms;
 using FarPoint.Win.Spread;
 using FarPoint.Win.Spread.Chart;
@@ -159,7 +158,7 @@ namespace SpreadWinDemo.SparkLineForm
                 for (var jj = 0; jj <= aEnd1; jj++)
                 {
                     ModelessTextBox aTextbox;
-                    var sparkValue = RuntimeHelpers.GetObjectValue(_sparklineType.InvokeMember(dataMembers[jj].Name, BindingFlags.GetProperty, null, aSparkline, null));
+                    var sparkValue = _sparklineType.InvokeMember(dataMembers[jj].Name, BindingFlags.GetProperty, null, aSparkline, null);
                     if (sparkValue.GetType() == typeof(SheetCellRange))
                     {
                         var aValue = (SheetCellRange)sparkValue;
@@ -359,8 +358,8 @@ namespace SpreadWinDemo.SparkLineForm
                     var aEnd2 = dataMembers.Count - 1;
                     for (var ii = 0; ii <= aEnd2; ii++)
                     {
-                        var aData = RuntimeHelpers.GetObjectValue(_sparklineType.InvokeMember(dataMembers[ii].Name, BindingFlags.GetProperty, null, newSparkline, null));
-                        _sparklineType.InvokeMember(dataMembers[ii].Name, BindingFlags.SetProperty, null, _sparkline, new object[] { RuntimeHelpers.GetObjectValue(aData) });
+                        var aData = _sparklineType.InvokeMember(dataMembers[ii].Name, BindingFlags.GetProperty, null, newSparkline, null);
+                        _sparklineType.InvokeMember(dataMembers[ii].Name, BindingFlags.SetProperty, null, _sparkline, new object[] { aData });
                     }
                 }
             }
