@@ -1,4 +1,0 @@
-Partial Public Class Tax1040Template
-    Inherits GrapeCity.Win.MultiRow.Template
-
-End Class

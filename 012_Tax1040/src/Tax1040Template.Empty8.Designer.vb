@@ -1,4 +1,0 @@
-Partial Class Tax1040Template
-    Inherits GrapeCity.Win.MultiRow.Template
-
-End Class
