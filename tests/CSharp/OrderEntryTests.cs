@@ -222,11 +222,11 @@ namespace Samples.Tests
         {
             EnterOrder("Visa");
             Grid.Click(Spread("ssPayment"), 3, 1);
-            Keyboard("411111111111111\r122028\rThomas Hardy\r");
+            Keyboard("4111111111111111\r122028\rThomas Hardy\r");   // a Visa number has sixteen digits
             Dialogs.Answer(() => Click("btnSavePrint"));
 
             var order = Query("Select * from Orders where OrderID = 4").Rows[0];
-            Assert.Equal(new object[] { "411111111111111", "12/2028", "Thomas Hardy" },
+            Assert.Equal(new object[] { "4111111111111111", "12/2028", "Thomas Hardy" },
                 new[] { "PaymentNumber", "CardExpDate", "CardholderName" }.Select(c => order[c]).ToArray());
         }
 

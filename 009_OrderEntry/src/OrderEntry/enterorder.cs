@@ -1153,8 +1153,8 @@ namespace OrderEntry
 			
 			//credit card format
 			MaskCellType maskCC = new MaskCellType();
-			// Fifteen digit placeholders, so the card number cell accepts up to fifteen digits.
-			maskCC.Mask = "###############";
+			// Sixteen digit placeholders, so the card number cell accepts up to sixteen digits.
+			maskCC.Mask = "################";
 			ssPayment.Sheets[0].Cells[3, 1].CellType = maskCC;
 			
 			MaskCellType maskdate = new MaskCellType();
